@@ -1,0 +1,61 @@
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui.Common.Theme.System {
+    /// <summary>
+    /// Bottom window frame edge, drawn straight to an HDC. It draws nothing unless the control is a
+    /// FormFrameBottomBorder.
+    /// </summary>
+    [Serializable]
+    public class FormFrameBottomBorderGlyph : Glyph {
+        private bool _Active = true;
+
+        public override void Render(global::System.Windows.Forms.Control control, IntPtr hdc, Rectangle bounds) {
+            FormFrameBottomBorder cb = control as FormFrameBottomBorder;
+            if (cb == null) {
+                return;
+            }
+            IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
+            if (themeHandle != IntPtr.Zero) {
+                WinApi.RECT r = new WinApi.RECT(bounds);
+                // The themed frame bottom is widened across both side borders, so its corners line
+                // up with them.
+                r.left -= cb.FormFrame.LeftBorder.Width;
+                r.right += cb.FormFrame.RightBorder.Width;
+                UxThemeUtilities.DrawThemeBackground(themeHandle, hdc, Convert.ToInt32(UxThemePart.WP_FRAMEBOTTOM), Convert.ToInt32(Active ? UxThemeState.FS_ACTIVE : UxThemeState.FS_INACTIVE), ref r, ref r);
+            }
+            else {
+                WinApi.RECT r = new WinApi.RECT(bounds);
+                IntPtr b = WinApi.CreateSolidBrush(GdiUtilities.ColorToRgb(Active ? SystemColors.ActiveBorder : SystemColors.InactiveBorder));
+                WinApi.FillRect(hdc, ref r, b);
+                WinApi.DeleteObject(b);
+                WinApi.POINT p = new WinApi.POINT();
+                // The pen that was previously selected is kept, so it can be put back at the end.
+                IntPtr lightPen = WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark)));
+                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 1, ref p);
+                WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 1);
+                // The newly created pen is selected first, and then the returned ControlDarkDark
+                // pen is deleted.
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
+                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 2, ref p);
+                WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 2);
+                // Putting the original pen back hands over the last created pen to be deleted.
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, lightPen));
+                if (FormFrameTitleBarGlyph.Border3DFrame(cb.FormFrame)) {
+                    // For 3D frames, a one-border-high strip at the top is extended sideways by
+                    // the border width and gets a raised edge.
+                    r.bottom = r.top + SystemInformation.Border3DSize.Height;
+                    r.left -= SystemInformation.Border3DSize.Width;
+                    r.right += SystemInformation.Border3DSize.Width;
+                    WinApi.DrawEdge(hdc, ref r, 10, 13);
+                }
+            }
+        }
+
+        public bool Active {
+            get { return _Active; }
+            set { _Active = value; }
+        }
+    }
+}

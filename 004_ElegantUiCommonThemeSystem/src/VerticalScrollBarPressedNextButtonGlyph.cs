@@ -1,0 +1,16 @@
+using System;
+using System.Windows.Forms;
+
+namespace Elegant.Ui.Common.Theme.System
+{
+    /// <summary>
+    /// Draws a pressed down arrow. The classic fallback draws it as a pushed button.
+    /// </summary>
+    [Serializable]
+    public class VerticalScrollBarPressedNextButtonGlyph : VerticalScrollBarNextButtonBaseGlyph
+    {
+        protected override UxThemeState ThemeState { get { return UxThemeState.DownPressed; } }
+
+        protected override ButtonState ButtonState { get { return ButtonState.Pushed; } }
+    }
+}
