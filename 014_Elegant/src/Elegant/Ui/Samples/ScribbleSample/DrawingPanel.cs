@@ -186,6 +186,8 @@ namespace Elegant.Ui.Samples.ScribbleSample
 				return;
 
 			Capture=false;
+			Polyline polyline=_currentPolyline;
+			_currentPolyline=null;
 
 			// Points left of or above the drawing origin are dropped.
 			if (e.X+_ScrollOffset.X<0 || e.Y+ _ScrollOffset.Y<0)
@@ -193,8 +195,7 @@ namespace Elegant.Ui.Samples.ScribbleSample
 
 			CheckDrawingSizeIncreased(e);
 
-			_currentPolyline.Points.Add(new PointF(e.X+_ScrollOffset.X, e.Y+_ScrollOffset.Y));
-			_currentPolyline=null;
+			polyline.Points.Add(new PointF(e.X+_ScrollOffset.X, e.Y+_ScrollOffset.Y));
 		}
 
 		/// <summary>

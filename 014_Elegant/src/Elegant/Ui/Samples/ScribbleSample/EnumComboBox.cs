@@ -23,7 +23,7 @@ namespace Elegant.Ui.Samples.ScribbleSample
 			DataSource=Enum.GetValues(enumType);
 		}
 
-		public void InitializeItems(Type enumType, Enum[] excludedValues)
+		public void InitializeItems(Type enumType, params Enum[] excludedValues)
 		{
 			Items.Clear();
 			Array values=Enum.GetValues(enumType);

@@ -396,12 +396,12 @@ namespace Elegant.Ui.Samples.ScribbleSample
 			this.HomeTabPage = new Elegant.Ui.RibbonTabPage();
 			this.PenStyleGroup = new Elegant.Ui.RibbonGroup();
 			this.PenThicknessNumericUpDown = new Elegant.Ui.NumericUpDown();
-			this.PenDashStyleComboBox = new Elegant.Ui.DashStyleComboBox();
-			this.LineJoinStyleComboBox = new Elegant.Ui.EnumComboBox();
+			this.PenDashStyleComboBox = new Elegant.Ui.Samples.ScribbleSample.DashStyleComboBox();
+			this.LineJoinStyleComboBox = new Elegant.Ui.Samples.ScribbleSample.EnumComboBox();
 			this.separator3 = new Elegant.Ui.Separator();
-			this.StartCapComboBox = new Elegant.Ui.EnumComboBox();
-			this.EndCapComboBox = new Elegant.Ui.EnumComboBox();
-			this.DashCapComboBox = new Elegant.Ui.EnumComboBox();
+			this.StartCapComboBox = new Elegant.Ui.Samples.ScribbleSample.EnumComboBox();
+			this.EndCapComboBox = new Elegant.Ui.Samples.ScribbleSample.EnumComboBox();
+			this.DashCapComboBox = new Elegant.Ui.Samples.ScribbleSample.EnumComboBox();
 			this.PenColorGroup = new Elegant.Ui.RibbonGroup();
 			this.DrawingGroup = new Elegant.Ui.RibbonGroup();
 			this.ClearDrawingButton = new Elegant.Ui.Button();
@@ -461,6 +461,8 @@ namespace Elegant.Ui.Samples.ScribbleSample
 			this.applicationMenu1.Height = 100;
 			this.applicationMenu1.HideByClickingOnParentControl = false;
 			this.applicationMenu1.Items.AddRange(new System.Windows.Forms.Control[] {
+            this.CurrentUIThemeOfAppMenuDropDown,
+            this.separator2,
             this.Item1OfAppMenuButton,
             this.Item2OfAppMenuButton,
             this.Item3OfAppMenuButton,

@@ -1,0 +1,367 @@
+// Stand-in for the Elegant.Ui library (not in the repository): buttons, labels and separators.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum ButtonState
+	{
+		Normal,
+		Hovered,
+		Pressed,
+		Disabled,
+		Focused,
+	}
+
+	public enum ToggleButtonState
+	{
+		Normal,
+		Hovered,
+		Pressed,
+		Disabled,
+		SelectedNormal,
+		SelectedHovered,
+		SelectedPressed,
+		SelectedDisabled,
+	}
+
+	/// <summary>A clickable control with an image and text; a click executes the bound command.</summary>
+	public partial class Button : Control
+	{
+		private bool _hovered;
+		private bool _mouseDown;
+
+		public Button()
+		{
+			SetStyle(ControlStyles.StandardClick | ControlStyles.StandardDoubleClick, false);
+			SetStyle(ControlStyles.StandardClick, true);
+		}
+
+		protected bool IsHovered
+		{
+			get { return _hovered; }
+		}
+
+		protected bool IsMouseDown
+		{
+			get { return _mouseDown; }
+		}
+
+		/// <summary>The state name under which the images and the look are chosen.</summary>
+		protected virtual string StateName
+		{
+			get
+			{
+				if (!Enabled)
+					return "Disabled";
+				if (_mouseDown)
+					return "Pressed";
+				return _hovered ? "Hovered" : "Normal";
+			}
+		}
+
+		protected override void OnMouseEnter(EventArgs e)
+		{
+			_hovered = true;
+			Invalidate();
+			base.OnMouseEnter(e);
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			_hovered = false;
+			_mouseDown = false;
+			Invalidate();
+			base.OnMouseLeave(e);
+		}
+
+		protected override void OnMouseDown(MouseEventArgs e)
+		{
+			if (e.Button == MouseButtons.Left)
+			{
+				_mouseDown = true;
+				Invalidate();
+			}
+			base.OnMouseDown(e);
+		}
+
+		protected override void OnMouseUp(MouseEventArgs e)
+		{
+			_mouseDown = false;
+			Invalidate();
+			base.OnMouseUp(e);
+		}
+
+		protected override void OnEnabledChanged(EventArgs e)
+		{
+			Invalidate();
+			base.OnEnabledChanged(e);
+		}
+
+		protected override void OnTextChanged(EventArgs e)
+		{
+			Invalidate();
+			base.OnTextChanged(e);
+		}
+
+		protected override void OnClick(EventArgs e)
+		{
+			base.OnClick(e);
+			ExecuteCommand();
+		}
+
+		/// <summary>Raises Click as a user's click does.</summary>
+		public void PerformClick()
+		{
+			if (Enabled)
+				OnClick(EventArgs.Empty);
+		}
+
+		/// <summary>Whether the button draws its pressed look.</summary>
+		protected virtual bool DrawsPressed
+		{
+			get { return _mouseDown; }
+		}
+
+		protected override void PaintBackground(PaintEventArgs e)
+		{
+			base.PaintBackground(e);
+			Color fill = DrawsPressed ? Palette.Pressed : _hovered && Enabled ? Palette.Hover : Color.Empty;
+			if (fill.IsEmpty)
+				return;
+			Rectangle r = ClientRectangle;
+			r.Width--;
+			r.Height--;
+			using (Brush brush = new SolidBrush(fill))
+				e.Graphics.FillRectangle(brush, r);
+			using (Pen pen = new Pen(Palette.Border))
+				e.Graphics.DrawRectangle(pen, r);
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			PaintImageAndText(e.Graphics, ClientRectangle);
+			base.OnPaintForeground(e);
+		}
+
+		/// <summary>Paints the image for the current state and the text: a large image above the
+		/// text when the button is tall, else a small image left of the text.</summary>
+		protected void PaintImageAndText(Graphics g, Rectangle bounds)
+		{
+			bool large = bounds.Height >= 40;
+			Image image = (large ? LargeImages : SmallImages).GetImage(StateName) ?? (large ? SmallImages : LargeImages).GetImage(StateName);
+			Color textColor = Enabled ? Palette.Foreground : SystemColors.GrayText;
+			Rectangle textBounds = bounds;
+			if (image != null)
+			{
+				Size size = large ? new Size(Math.Min(image.Width, 32), Math.Min(image.Height, 32)) : new Size(Math.Min(image.Width, 16), Math.Min(image.Height, 16));
+				if (large && Height > Width + 8 || large && string.IsNullOrEmpty(Text))
+				{
+					g.DrawImage(image, new Rectangle(bounds.Left + (bounds.Width - size.Width) / 2, bounds.Top + 3, size.Width, size.Height));
+					textBounds = Rectangle.FromLTRB(bounds.Left, bounds.Top + size.Height + 4, bounds.Right, bounds.Bottom);
+				}
+				else
+				{
+					g.DrawImage(image, new Rectangle(bounds.Left + 3, bounds.Top + (bounds.Height - size.Height) / 2, size.Width, size.Height));
+					textBounds = Rectangle.FromLTRB(bounds.Left + size.Width + 6, bounds.Top, bounds.Right, bounds.Bottom);
+				}
+			}
+			if (!string.IsNullOrEmpty(Text))
+			{
+				TextFormatFlags flags = TextFormatFlags.WordBreak | TextFormatFlags.EndEllipsis | (image != null && textBounds.Top > bounds.Top ? TextFormatFlags.HorizontalCenter : TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+				TextRenderer.DrawText(g, Text, Font, textBounds, textColor, flags);
+			}
+		}
+
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			Size text = TextRenderer.MeasureText(Text ?? "", Font);
+			Image image = SmallImages.GetImage("Normal");
+			int width = text.Width + 8 + (image != null ? Math.Min(image.Width, 16) + 6 : 0);
+			return new Size(width, Math.Max(22, text.Height + 6));
+		}
+	}
+
+	/// <summary>A button that stays pressed until clicked again or released by another button
+	/// of its radio group; its bound command's data is the pressed state.</summary>
+	public partial class ToggleButton : Button
+	{
+		private static readonly List<ToggleButton> _liveButtons = new List<ToggleButton>();
+		private bool _pressed;
+
+		public ToggleButton()
+		{
+			_liveButtons.Add(this);
+		}
+
+		public string RadioGroupName { get; set; }
+
+		public bool Pressed
+		{
+			get { return _pressed; }
+			set
+			{
+				if (_pressed == value)
+					return;
+				_pressed = value;
+				if (value && !string.IsNullOrEmpty(RadioGroupName))
+				{
+					foreach (ToggleButton other in _liveButtons.ToArray())
+					{
+						if (other != this && other.RadioGroupName == RadioGroupName && (Command == null || other.Command != Command) && other.FindForm() == FindForm())
+							other.Pressed = false;
+					}
+				}
+				Invalidate();
+				SetCommandData(value);
+				OnPressedChanged(EventArgs.Empty);
+			}
+		}
+
+		public event EventHandler PressedChanged;
+
+		protected virtual void OnPressedChanged(EventArgs e)
+		{
+			PressedChanged?.Invoke(this, e);
+		}
+
+		protected override string StateName
+		{
+			get
+			{
+				string name = base.StateName;
+				return _pressed ? (name == "Normal" ? "Pressed" : "Selected" + name) : name;
+			}
+		}
+
+		protected override bool DrawsPressed
+		{
+			get { return _pressed || IsMouseDown; }
+		}
+
+		protected override void OnCommandDataChanged(object data)
+		{
+			if (data is bool)
+				Pressed = (bool)data;
+		}
+
+		protected override void OnClick(EventArgs e)
+		{
+			Pressed = !Pressed;
+			base.OnClick(e);
+		}
+
+		protected override void Dispose(bool disposing)
+		{
+			if (disposing)
+				_liveButtons.Remove(this);
+			base.Dispose(disposing);
+		}
+	}
+
+	/// <summary>Lays out its buttons in one row.</summary>
+	public partial class ButtonGroup : Control
+	{
+		public ButtonGroup()
+		{
+			AutoSize = true;
+		}
+
+		private static int GetItemWidth(System.Windows.Forms.Control control)
+		{
+			return control is Button && string.IsNullOrEmpty(control.Text) ? 22 : Math.Max(22, control.GetPreferredSize(Size.Empty).Width);
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			int x = 0;
+			foreach (System.Windows.Forms.Control control in Controls)
+			{
+				if (IsHidden(control))
+					continue;
+				control.SetBounds(x, 0, GetItemWidth(control), 22);
+				x += control.Width;
+			}
+		}
+
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			int width = 0;
+			foreach (System.Windows.Forms.Control control in Controls)
+			{
+				if (!IsHidden(control))
+					width += GetItemWidth(control);
+			}
+			return new Size(Math.Max(width, 10), 22);
+		}
+
+		protected override void OnControlAdded(ControlEventArgs e)
+		{
+			base.OnControlAdded(e);
+			if (Parent != null)
+				Parent.PerformLayout();
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Rectangle r = ClientRectangle;
+			r.Width--;
+			r.Height--;
+			using (Pen pen = new Pen(Palette.Border))
+				e.Graphics.DrawRectangle(pen, r);
+		}
+	}
+
+	public partial class Label : Control
+	{
+		protected override void OnTextChanged(EventArgs e)
+		{
+			Invalidate();
+			base.OnTextChanged(e);
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Image image = SmallImages.GetImage("Normal");
+			Rectangle r = ClientRectangle;
+			if (image != null)
+			{
+				e.Graphics.DrawImage(image, new Rectangle(r.Left, r.Top + (r.Height - 16) / 2, 16, 16));
+				r = Rectangle.FromLTRB(r.Left + 20, r.Top, r.Right, r.Bottom);
+			}
+			TextRenderer.DrawText(e.Graphics, Text, Font, r, Palette.Foreground, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+		}
+
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			Size text = TextRenderer.MeasureText(Text ?? "", Font);
+			return new Size(text.Width + 4 + (SmallImages.GetImage("Normal") != null ? 20 : 0), Math.Max(20, text.Height + 4));
+		}
+	}
+
+	public enum SeparatorOrientation
+	{
+		Vertical,
+		Horizontal,
+	}
+
+	public partial class Separator : Control
+	{
+		public SeparatorOrientation Orientation { get; set; }
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			using (Pen pen = new Pen(Palette.Border))
+			{
+				if (Orientation == SeparatorOrientation.Horizontal)
+					e.Graphics.DrawLine(pen, 2, Height / 2, Width - 3, Height / 2);
+				else
+					e.Graphics.DrawLine(pen, Width / 2, 2, Width / 2, Height - 3);
+			}
+		}
+	}
+}

@@ -1,0 +1,237 @@
+// Stand-in for the Elegant.Ui library (not in the repository): the base of the Elegant controls.
+using System;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	/// <summary>What every Elegant control offers, also to lists that hold several kinds.</summary>
+	public interface IControl
+	{
+		string Id { get; set; }
+		string CommandName { get; set; }
+		Command Command { get; set; }
+		string Text { get; set; }
+	}
+
+	public class ScreenTip
+	{
+		public string Caption { get; set; }
+		public string Text { get; set; }
+		public Image Image { get; set; }
+		public string FooterText { get; set; }
+	}
+
+	/// <summary>
+	/// Base of the Elegant controls: a WinForms control with an Id, a bound command, key tip,
+	/// screen tip, small and large images, informativeness settings, and theme-coloured painting.
+	/// </summary>
+	[ToolboxItem(true)]
+	public partial class Control : System.Windows.Forms.Control, IControl
+	{
+		private string _commandName;
+		private Command _command;
+		private readonly ControlImageCollection _smallImages = new ControlImageCollection();
+		private readonly ControlImageCollection _largeImages = new ControlImageCollection();
+		private readonly ScreenTip _screenTip = new ScreenTip();
+
+		public Control()
+		{
+			SetStyle(ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint | ControlStyles.UserPaint | ControlStyles.ResizeRedraw | ControlStyles.SupportsTransparentBackColor, true);
+			_smallImages.Changed += Images_Changed;
+			_largeImages.Changed += Images_Changed;
+			SkinManager.ThemeChanged += SkinManager_ThemeChanged;
+			UseVisualThemeForBackground = true;
+		}
+
+		/// <summary>Whether the control was hidden itself, not only because a parent is hidden.</summary>
+		protected internal static bool IsHidden(System.Windows.Forms.Control control)
+		{
+			return !control.Visible && (control.Parent == null || control.Parent.Visible);
+		}
+
+		public string Id { get; set; }
+		public string KeyTip { get; set; }
+		public string DescriptionText { get; set; }
+		public string InformativenessMinimumLevel { get; set; }
+		public string InformativenessMaximumLevel { get; set; }
+		public string InformativenessFixedLevel { get; set; }
+		public bool UseVisualThemeForBackground { get; set; }
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ScreenTip ScreenTip
+		{
+			get { return _screenTip; }
+		}
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ControlImageCollection SmallImages
+		{
+			get { return _smallImages; }
+		}
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ControlImageCollection LargeImages
+		{
+			get { return _largeImages; }
+		}
+
+		/// <summary>The name of the registered command this control is bound to.</summary>
+		public string CommandName
+		{
+			get { return _commandName; }
+			set
+			{
+				_commandName = value;
+				CommandManager.CommandsChanged -= CommandManager_CommandsChanged;
+				if (string.IsNullOrEmpty(value))
+				{
+					Command = null;
+					return;
+				}
+				Command command = CommandManager.FindCommandByName(value);
+				if (command == null)
+					CommandManager.CommandsChanged += CommandManager_CommandsChanged;
+				SetCommand(command);
+			}
+		}
+
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public Command Command
+		{
+			get { return _command; }
+			set
+			{
+				_commandName = value == null ? null : value.Name;
+				SetCommand(value);
+			}
+		}
+
+		private void CommandManager_CommandsChanged(object sender, EventArgs e)
+		{
+			Command command = CommandManager.FindCommandByName(_commandName);
+			if (command != null)
+			{
+				CommandManager.CommandsChanged -= CommandManager_CommandsChanged;
+				SetCommand(command);
+			}
+		}
+
+		private void SetCommand(Command command)
+		{
+			if (_command == command)
+				return;
+			if (_command != null)
+			{
+				_command.DataChanged -= Command_DataChanged;
+				_command.EnabledChanged -= Command_EnabledChanged;
+			}
+			_command = command;
+			if (_command != null)
+			{
+				_command.DataChanged += Command_DataChanged;
+				_command.EnabledChanged += Command_EnabledChanged;
+				Enabled = _command.Enabled;
+				if (_command.Data != null)
+					OnCommandDataChanged(_command.Data);
+			}
+		}
+
+		private void Command_EnabledChanged(object sender, EventArgs e)
+		{
+			Enabled = _command.Enabled;
+		}
+
+		private void Command_DataChanged(object sender, CommandDataEventArgs e)
+		{
+			if (e.Invoker != this)
+				OnCommandDataChanged(_command.Data);
+		}
+
+		/// <summary>Shows the bound command's new data in the control.</summary>
+		protected virtual void OnCommandDataChanged(object data)
+		{
+		}
+
+		/// <summary>Executes the bound command on behalf of this control.</summary>
+		protected void ExecuteCommand()
+		{
+			if (_command != null)
+				_command.Execute(this);
+		}
+
+		/// <summary>Writes a value into the bound command's data on behalf of this control.</summary>
+		protected void SetCommandData(object value)
+		{
+			if (_command != null)
+				_command.SetData(value, this);
+		}
+
+		private void Images_Changed(object sender, EventArgs e)
+		{
+			OnImagesChanged();
+		}
+
+		protected virtual void OnImagesChanged()
+		{
+			Invalidate();
+		}
+
+		private void SkinManager_ThemeChanged(object sender, EventArgs e)
+		{
+			OnThemeChanged();
+		}
+
+		/// <summary>Called when a theme loads; repaints with the theme's colours.</summary>
+		protected virtual void OnThemeChanged()
+		{
+			Invalidate();
+		}
+
+		/// <summary>The theme colours controls paint with.</summary>
+		protected static ThemePalette Palette
+		{
+			get { return SkinManager.Palette; }
+		}
+
+		protected override void OnPaintBackground(PaintEventArgs e)
+		{
+			PaintBackground(e);
+		}
+
+		protected virtual void PaintBackground(PaintEventArgs e)
+		{
+			if (UseVisualThemeForBackground)
+			{
+				using (Brush brush = new SolidBrush(Palette.Background))
+					e.Graphics.FillRectangle(brush, ClientRectangle);
+			}
+			else
+			{
+				base.OnPaintBackground(e);
+			}
+		}
+
+		protected override void OnPaint(PaintEventArgs e)
+		{
+			base.OnPaint(e);
+			OnPaintForeground(e);
+		}
+
+		protected virtual void OnPaintForeground(PaintEventArgs e)
+		{
+		}
+
+		protected override void Dispose(bool disposing)
+		{
+			if (disposing)
+			{
+				SkinManager.ThemeChanged -= SkinManager_ThemeChanged;
+				CommandManager.CommandsChanged -= CommandManager_CommandsChanged;
+				SetCommand(null);
+			}
+			base.Dispose(disposing);
+		}
+	}
+}

@@ -1,0 +1,411 @@
+// Stand-in for the Elegant.Ui library (not in the repository): popups, popup menus, the
+// application menu and drop-down buttons.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum PopupPlacementMode
+	{
+		Bottom,
+		Right,
+		Left,
+		Top,
+		Absolute,
+	}
+
+	public enum SizeToContentMode
+	{
+		None,
+		Width,
+		Height,
+		WidthAndHeight,
+	}
+
+	/// <summary>
+	/// A control shown in a window of its own above the others, placed beside the control that
+	/// opens it, and hidden when the user works elsewhere.
+	/// </summary>
+	public partial class Popup : Control, ISupportInitialize
+	{
+		private static readonly List<Popup> _shownPopups = new List<Popup>();
+		private ToolStripDropDown _host;
+		private ToolStripControlHost _hostItem;
+
+		public Popup()
+		{
+			base.Visible = false;
+			UseVisualThemeForBackground = true;
+		}
+
+		public bool AutoCloseOnHide { get; set; }
+		public bool HideByClickingOnParentControl { get; set; }
+		public PopupPlacementMode PlacementMode { get; set; }
+		public Size PlacementOffset { get; set; }
+		public SizeToContentMode SizeToContentMode { get; set; }
+
+		/// <summary>The control that opened the popup.</summary>
+		public System.Windows.Forms.Control PlacementControl { get; private set; }
+
+		public bool IsShown
+		{
+			get { return _host != null && _host.Visible; }
+		}
+
+		public event EventHandler Showing;
+		public event EventHandler Hidden;
+
+		/// <summary>The size the popup takes when shown.</summary>
+		protected virtual Size MeasureContent()
+		{
+			return Size;
+		}
+
+		/// <summary>Shows the popup beside <paramref name="placementControl"/> as PlacementMode says.</summary>
+		public void Show(System.Windows.Forms.Control placementControl)
+		{
+			PlacementControl = placementControl;
+			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : new Point(r.Left, r.Bottom);
+			Show(placementControl, location + PlacementOffset);
+		}
+
+		public void Show(System.Windows.Forms.Control owner, Point screenLocation)
+		{
+			PlacementControl = owner;
+			OnShowing(EventArgs.Empty);
+			if (_host == null)
+			{
+				_host = new ToolStripDropDown { AutoSize = false, Padding = Padding.Empty, DropShadowEnabled = false };
+				_hostItem = new ToolStripControlHost(this) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty };
+				_host.Items.Add(_hostItem);
+				_host.Closing += Host_Closing;
+				_host.Closed += Host_Closed;
+			}
+			Size size = MeasureContent();
+			base.Visible = true;
+			_hostItem.Size = size;
+			_host.Size = size;
+			_shownPopups.Add(this);
+			_host.Show(screenLocation);
+			PerformLayout();
+		}
+
+		private void Host_Closing(object sender, ToolStripDropDownClosingEventArgs e)
+		{
+			// A popup stays open while a popup opened from it is open.
+			if (e.CloseReason != ToolStripDropDownCloseReason.CloseCalled && _shownPopups.Exists(p => p != this && p.GetParentPopup() == this))
+				e.Cancel = true;
+		}
+
+		private void Host_Closed(object sender, ToolStripDropDownClosedEventArgs e)
+		{
+			_shownPopups.Remove(this);
+			OnHidden(EventArgs.Empty);
+		}
+
+		protected virtual void OnShowing(EventArgs e)
+		{
+			Showing?.Invoke(this, e);
+		}
+
+		public new void Hide()
+		{
+			foreach (Popup child in _shownPopups.FindAll(p => p.GetParentPopup() == this))
+				child.Hide();
+			if (_host != null && _host.Visible)
+				_host.Close(ToolStripDropDownCloseReason.CloseCalled);
+		}
+
+		protected virtual void OnHidden(EventArgs e)
+		{
+			Hidden?.Invoke(this, e);
+		}
+
+		/// <summary>Hides this popup and the popups that opened it.</summary>
+		public void HideAll()
+		{
+			Popup parent = GetParentPopup();
+			Hide();
+			if (parent != null)
+				parent.HideAll();
+		}
+
+		/// <summary>The popup that holds the control that opened this one, if any.</summary>
+		public Popup GetParentPopup()
+		{
+			for (System.Windows.Forms.Control c = PlacementControl; c != null; c = c.Parent)
+			{
+				if (c is Popup && c != this)
+					return (Popup)c;
+			}
+			return null;
+		}
+
+		public void BeginInit()
+		{
+		}
+
+		public void EndInit()
+		{
+		}
+
+		protected override void Dispose(bool disposing)
+		{
+			if (disposing && _host != null)
+			{
+				_shownPopups.Remove(this);
+				ToolStripDropDown host = _host;
+				_host = null;
+				host.Dispose();
+			}
+			base.Dispose(disposing);
+		}
+	}
+
+	/// <summary>A popup that lists its items one under another.</summary>
+	public partial class PopupMenu : Popup
+	{
+		public PopupMenu()
+		{
+			Padding = new Padding(2);
+		}
+
+		/// <summary>The items of the menu.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ControlCollection Items
+		{
+			get { return Controls; }
+		}
+
+		protected override Size MeasureContent()
+		{
+			int width = 100, height = Padding.Vertical;
+			foreach (System.Windows.Forms.Control item in Items)
+			{
+				Size size = item.GetPreferredSize(Size.Empty);
+				width = Math.Max(width, Math.Max(size.Width, item.Width) + Padding.Horizontal);
+				height += Math.Max(item.Height, 22);
+			}
+			return new Size(width, Math.Max(height, 10));
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			int y = Padding.Top;
+			foreach (System.Windows.Forms.Control item in Items)
+			{
+				int height = Math.Max(item.Height, 22);
+				item.SetBounds(Padding.Left, y, Width - Padding.Horizontal, height);
+				y += height;
+			}
+		}
+
+		protected override void OnControlAdded(ControlEventArgs e)
+		{
+			base.OnControlAdded(e);
+			e.Control.Click += Item_Click;
+		}
+
+		protected override void OnControlRemoved(ControlEventArgs e)
+		{
+			e.Control.Click -= Item_Click;
+			base.OnControlRemoved(e);
+		}
+
+		private void Item_Click(object sender, EventArgs e)
+		{
+			// A click on an item that opens no popup of its own closes the menu chain.
+			if (!(sender is DropDown))
+				HideAll();
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			using (Pen pen = new Pen(Palette.Border))
+				e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+		}
+	}
+
+	/// <summary>The right pane of the application menu, opened by a drop-down of the menu.</summary>
+	public partial class ApplicationMenuRightPanePopupMenu : PopupMenu
+	{
+	}
+
+	/// <summary>
+	/// The menu that the ribbon's application button opens: its items on the left, a right pane,
+	/// and the Options and Exit buttons at the bottom.
+	/// </summary>
+	public partial class ApplicationMenu : Popup
+	{
+		private readonly System.Windows.Forms.Panel _itemsPanel = new System.Windows.Forms.Panel();
+		private readonly System.Windows.Forms.Panel _rightPane = new System.Windows.Forms.Panel();
+		private readonly Button _exitButton = new Button();
+		private readonly Button _optionsButton = new Button();
+		private System.Windows.Forms.Control _rightPaneControl;
+
+		public ApplicationMenu()
+		{
+			_itemsPanel.BackColor = Color.Transparent;
+			_rightPane.BackColor = Color.White;
+			_exitButton.Name = "ExitButton";
+			_exitButton.Text = "Exit";
+			_exitButton.Click += (sender, e) => { HideAll(); OnExitButtonClick(EventArgs.Empty); };
+			_optionsButton.Name = "OptionsButton";
+			_optionsButton.Text = "Options";
+			_optionsButton.Click += (sender, e) => { HideAll(); OnOptionsButtonClick(EventArgs.Empty); };
+			_itemsPanel.ControlAdded += (sender, e) => e.Control.Click += Item_Click;
+			Controls.Add(_itemsPanel);
+			Controls.Add(_rightPane);
+			Controls.Add(_optionsButton);
+			Controls.Add(_exitButton);
+		}
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ControlCollection Items
+		{
+			get { return _itemsPanel.Controls; }
+		}
+
+		public System.Windows.Forms.Control RightPaneControl
+		{
+			get { return _rightPaneControl; }
+			set
+			{
+				if (_rightPaneControl != null)
+					_rightPane.Controls.Remove(_rightPaneControl);
+				_rightPaneControl = value;
+				if (value != null)
+				{
+					value.Dock = DockStyle.Fill;
+					_rightPane.Controls.Add(value);
+				}
+			}
+		}
+
+		public string ExitButtonCommandName
+		{
+			get { return _exitButton.CommandName; }
+			set { _exitButton.CommandName = value; }
+		}
+
+		public string OptionsButtonCommandName
+		{
+			get { return _optionsButton.CommandName; }
+			set { _optionsButton.CommandName = value; }
+		}
+
+		public ControlImageCollection ExitButtonImages
+		{
+			get { return _exitButton.SmallImages; }
+		}
+
+		public ControlImageCollection OptionsButtonImages
+		{
+			get { return _optionsButton.SmallImages; }
+		}
+
+		public event EventHandler ExitButtonClick;
+		public event EventHandler OptionsButtonClick;
+
+		protected virtual void OnExitButtonClick(EventArgs e)
+		{
+			ExitButtonClick?.Invoke(this, e);
+		}
+
+		protected virtual void OnOptionsButtonClick(EventArgs e)
+		{
+			OptionsButtonClick?.Invoke(this, e);
+		}
+
+		private void Item_Click(object sender, EventArgs e)
+		{
+			if (!(sender is DropDown))
+				HideAll();
+		}
+
+		private int ItemsWidth
+		{
+			get
+			{
+				int width = 160;
+				foreach (System.Windows.Forms.Control item in Items)
+					width = Math.Max(width, item.GetPreferredSize(Size.Empty).Width + 40);
+				return width;
+			}
+		}
+
+		protected override Size MeasureContent()
+		{
+			int height = 0;
+			foreach (System.Windows.Forms.Control item in Items)
+				height += item.Height > 0 ? item.Height : 38;
+			return new Size(ItemsWidth + 300 + 8, Math.Max(height, 200) + 40);
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			int itemsWidth = ItemsWidth;
+			_itemsPanel.SetBounds(4, 4, itemsWidth, Height - 40);
+			_rightPane.SetBounds(itemsWidth + 4, 4, Width - itemsWidth - 8, Height - 40);
+			int y = 0;
+			foreach (System.Windows.Forms.Control item in Items)
+			{
+				int height = item.Height > 0 ? item.Height : 38;
+				item.SetBounds(0, y, itemsWidth, height);
+				y += height;
+			}
+			_exitButton.SetBounds(Width - 84, Height - 32, 80, 26);
+			_optionsButton.SetBounds(Width - 172, Height - 32, 84, 26);
+		}
+	}
+
+	/// <summary>A button that opens its popup.</summary>
+	public partial class DropDown : Button
+	{
+		public Popup Popup { get; set; }
+		public bool TogglePopupByClickWhenOpen { get; set; }
+
+		protected override void OnClick(EventArgs e)
+		{
+			base.OnClick(e);
+			if (Popup == null)
+				return;
+			if (Popup.IsShown)
+				Popup.Hide();
+			else
+				Popup.Show(this);
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			base.OnPaintForeground(e);
+			int x = Width - 10, y = Height / 2 - 1;
+			using (Brush brush = new SolidBrush(Palette.Foreground))
+				e.Graphics.FillPolygon(brush, new[] { new Point(x, y), new Point(x + 6, y), new Point(x + 3, y + 3) });
+		}
+	}
+
+	/// <summary>A list of recently used documents, for the application menu's right pane.</summary>
+	public partial class RecentDocumentsControl : Control
+	{
+		private readonly ListBox _list = new ListBox();
+
+		public RecentDocumentsControl()
+		{
+			_list.Dock = DockStyle.Fill;
+			_list.BorderStyle = BorderStyle.None;
+			Controls.Add(_list);
+		}
+
+		public ListBox.ObjectCollection Items
+		{
+			get { return _list.Items; }
+		}
+	}
+}

@@ -1,0 +1,511 @@
+// Stand-in for the Elegant.Ui library (not in the repository): the ribbon, its tab pages and groups.
+using System;
+using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum RibbonGroupButtonInformativenessLevel
+	{
+		Normal,
+		SmallImage,
+		SmallImageWithText,
+		LargeImageWithText,
+	}
+
+	public class RibbonTabPageCollection : Collection<RibbonTabPage>
+	{
+		private readonly Ribbon _owner;
+
+		internal RibbonTabPageCollection(Ribbon owner)
+		{
+			_owner = owner;
+		}
+
+		public void AddRange(RibbonTabPage[] pages)
+		{
+			foreach (RibbonTabPage page in pages)
+				Add(page);
+		}
+
+		protected override void InsertItem(int index, RibbonTabPage item)
+		{
+			base.InsertItem(index, item);
+			_owner.OnTabPageAdded(item);
+		}
+
+		protected override void RemoveItem(int index)
+		{
+			RibbonTabPage page = this[index];
+			base.RemoveItem(index);
+			_owner.OnTabPageRemoved(page);
+		}
+	}
+
+	public class QuickAccessToolbarControlCollection : Collection<IControl>
+	{
+		private readonly Ribbon _owner;
+
+		internal QuickAccessToolbarControlCollection(Ribbon owner)
+		{
+			_owner = owner;
+		}
+
+		public void AddRange(IControl[] controls)
+		{
+			foreach (IControl control in controls)
+				Add(control);
+		}
+
+		protected override void InsertItem(int index, IControl item)
+		{
+			base.InsertItem(index, item);
+			_owner.OnQuickAccessToolbarChanged();
+		}
+
+		protected override void RemoveItem(int index)
+		{
+			base.RemoveItem(index);
+			_owner.OnQuickAccessToolbarChanged();
+		}
+	}
+
+	/// <summary>
+	/// The ribbon: an application button that opens the application menu, a quick access toolbar,
+	/// tab headers and the current tab page with its groups.
+	/// </summary>
+	public partial class Ribbon : Control, ISupportInitialize
+	{
+		private const int ToolbarHeight = 24;
+		private const int HeaderHeight = 24;
+		private const int ApplicationButtonWidth = 54;
+		private readonly RibbonTabPageCollection _tabPages;
+		private readonly QuickAccessToolbarControlCollection _quickAccessToolbarControls;
+		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
+		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
+		private RibbonTabPage _currentTabPage;
+
+		public Ribbon()
+		{
+			_tabPages = new RibbonTabPageCollection(this);
+			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
+			_quickAccessToolbar.BackColor = Color.Transparent;
+			_quickAccessToolbar.WrapContents = false;
+			_quickAccessToolbar.Padding = new Padding(0);
+			Controls.Add(_quickAccessToolbar);
+			UseVisualThemeForBackground = true;
+			Height = 154;
+		}
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabPageCollection TabPages
+		{
+			get { return _tabPages; }
+		}
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public QuickAccessToolbarControlCollection QuickAccessToolbarControls
+		{
+			get { return _quickAccessToolbarControls; }
+		}
+
+		/// <summary>What the quick access toolbar shows: copies bound to the same commands.</summary>
+		public System.Windows.Forms.Control.ControlCollection QuickAccessToolbarItems
+		{
+			get { return _quickAccessToolbar.Controls; }
+		}
+
+		public ControlImageCollection ApplicationButtonImages
+		{
+			get { return _applicationButtonImages; }
+		}
+
+		public string ApplicationButtonKeyTip { get; set; }
+		public Popup ApplicationButtonPopup { get; set; }
+
+		public RibbonTabPage CurrentTabPage
+		{
+			get { return _currentTabPage; }
+			set
+			{
+				if (_currentTabPage == value)
+					return;
+				_currentTabPage = value;
+				foreach (RibbonTabPage page in _tabPages)
+					page.Visible = page == value;
+				PerformLayout();
+				Invalidate();
+				OnCurrentTabPageChanged(EventArgs.Empty);
+			}
+		}
+
+		public event EventHandler CurrentTabPageChanged;
+
+		protected virtual void OnCurrentTabPageChanged(EventArgs e)
+		{
+			CurrentTabPageChanged?.Invoke(this, e);
+		}
+
+		internal void OnTabPageAdded(RibbonTabPage page)
+		{
+			page.Ribbon = this;
+			page.Visible = page == _currentTabPage;
+			Controls.Add(page);
+			if (_currentTabPage == null)
+				CurrentTabPage = page;
+			PerformLayout();
+			Invalidate();
+		}
+
+		internal void OnTabPageRemoved(RibbonTabPage page)
+		{
+			Controls.Remove(page);
+			if (_currentTabPage == page)
+				CurrentTabPage = _tabPages.Count > 0 ? _tabPages[0] : null;
+			Invalidate();
+		}
+
+		private bool _initializing;
+
+		internal void OnQuickAccessToolbarChanged()
+		{
+			if (!_initializing)
+				RebuildQuickAccessToolbar();
+		}
+
+		private void RebuildQuickAccessToolbar()
+		{
+			foreach (System.Windows.Forms.Control item in _quickAccessToolbar.Controls)
+				item.Dispose();
+			_quickAccessToolbar.Controls.Clear();
+			foreach (IControl control in _quickAccessToolbarControls)
+			{
+				System.Windows.Forms.Control copy = CreateQuickAccessToolbarCopy(control);
+				if (copy != null)
+					_quickAccessToolbar.Controls.Add(copy);
+			}
+		}
+
+		/// <summary>
+		/// A control has one parent, and the originals sit in the groups, so the toolbar shows a
+		/// copy of each, bound to the same command.
+		/// </summary>
+		private static System.Windows.Forms.Control CreateQuickAccessToolbarCopy(IControl original)
+		{
+			Control source = original as Control;
+			if (source == null)
+				return null;
+			Control copy = (Control)Activator.CreateInstance(source.GetType(), true);
+			copy.Name = source.Name + "QuickAccessToolbarCopy";
+			copy.Text = source.Text;
+			foreach (ControlImage image in source.SmallImages.Images)
+				copy.SmallImages.Images.Add(image);
+			copy.Margin = new Padding(1);
+			if (source is ComboBox)
+			{
+				ComboBox sourceComboBox = (ComboBox)source, comboBox = (ComboBox)copy;
+				comboBox.DrawMode = sourceComboBox.DrawMode;
+				comboBox.ItemHeight = sourceComboBox.ItemHeight;
+				comboBox.Editable = sourceComboBox.Editable;
+				comboBox.ItemsSource = sourceComboBox;
+				comboBox.Size = new Size(110, 22);
+			}
+			else
+			{
+				copy.Size = new Size(22, 22);
+				copy.Text = "";
+				if (source is Button && source.Command == null)
+					copy.Click += (sender, e) => ((Button)source).PerformClick();
+			}
+			copy.CommandName = source.CommandName;
+			copy.ScreenTip.Caption = source.Text;
+			return copy;
+		}
+
+		private Rectangle ApplicationButtonBounds
+		{
+			get { return new Rectangle(2, ToolbarHeight, ApplicationButtonWidth - 4, HeaderHeight); }
+		}
+
+		private Rectangle GetTabHeaderBounds(int index)
+		{
+			int x = ApplicationButtonWidth + 4;
+			using (Graphics g = CreateGraphics())
+			{
+				for (int i = 0; i < _tabPages.Count; i++)
+				{
+					int width = TextRenderer.MeasureText(g, _tabPages[i].Text ?? "", Font).Width + 16;
+					if (i == index)
+						return new Rectangle(x, ToolbarHeight, width, HeaderHeight);
+					if (_tabPages[i].Visible || _tabPages[i] == _currentTabPage || IsTabPageShown(_tabPages[i]))
+						x += width;
+				}
+			}
+			return Rectangle.Empty;
+		}
+
+		/// <summary>Whether the page has a header: every page but a hidden contextual one.</summary>
+		protected virtual bool IsTabPageShown(RibbonTabPage page)
+		{
+			return true;
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			_quickAccessToolbar.SetBounds(ApplicationButtonWidth, 1, Math.Max(0, Width - ApplicationButtonWidth), ToolbarHeight - 1);
+			foreach (RibbonTabPage page in _tabPages)
+				page.SetBounds(0, ToolbarHeight + HeaderHeight, Width, Math.Max(0, Height - ToolbarHeight - HeaderHeight));
+		}
+
+		protected override void OnMouseClick(MouseEventArgs e)
+		{
+			base.OnMouseClick(e);
+			if (e.Button != MouseButtons.Left)
+				return;
+			if (ApplicationButtonBounds.Contains(e.Location))
+			{
+				ShowApplicationMenu();
+				return;
+			}
+			for (int i = 0; i < _tabPages.Count; i++)
+			{
+				if (IsTabPageShown(_tabPages[i]) && GetTabHeaderBounds(i).Contains(e.Location))
+				{
+					CurrentTabPage = _tabPages[i];
+					return;
+				}
+			}
+		}
+
+		/// <summary>Opens the application menu below the application button, as its click does.</summary>
+		public void ShowApplicationMenu()
+		{
+			if (ApplicationButtonPopup == null)
+				return;
+			Rectangle r = ApplicationButtonBounds;
+			ApplicationButtonPopup.Show(this, PointToScreen(new Point(r.Left, r.Bottom)));
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Graphics g = e.Graphics;
+			using (Brush caption = new SolidBrush(Palette.Caption))
+				g.FillRectangle(caption, 0, 0, Width, ToolbarHeight + HeaderHeight);
+			Rectangle app = ApplicationButtonBounds;
+			using (Brush brush = new SolidBrush(ControlPaint.Dark(Palette.Caption)))
+				g.FillRectangle(brush, app);
+			Image image = _applicationButtonImages.GetImage("Normal");
+			if (image != null)
+				g.DrawImage(image, new Rectangle(app.Left + (app.Width - 20) / 2, app.Top + 2, 20, 20));
+			for (int i = 0; i < _tabPages.Count; i++)
+			{
+				if (!IsTabPageShown(_tabPages[i]))
+					continue;
+				Rectangle r = GetTabHeaderBounds(i);
+				if (_tabPages[i] == _currentTabPage)
+				{
+					using (Brush brush = new SolidBrush(Palette.Background))
+						g.FillRectangle(brush, r);
+					using (Pen pen = new Pen(Palette.Border))
+						g.DrawRectangle(pen, r.Left, r.Top, r.Width - 1, r.Height);
+				}
+				TextRenderer.DrawText(g, _tabPages[i].Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+			}
+			using (Pen pen = new Pen(Palette.Border))
+				g.DrawLine(pen, 0, Height - 1, Width, Height - 1);
+		}
+
+		public void BeginInit()
+		{
+			_initializing = true;
+		}
+
+		public void EndInit()
+		{
+			_initializing = false;
+			RebuildQuickAccessToolbar();
+		}
+	}
+
+	/// <summary>A page of the ribbon; it lays out its groups from left to right.</summary>
+	public partial class RibbonTabPage : Control, ISupportInitialize
+	{
+		public RibbonTabPage()
+		{
+			UseVisualThemeForBackground = true;
+		}
+
+		[Browsable(false)]
+		public Ribbon Ribbon { get; internal set; }
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			int x = 4;
+			foreach (System.Windows.Forms.Control control in Controls)
+			{
+				if (IsHidden(control))
+					continue;
+				int width = control is RibbonGroup ? ((RibbonGroup)control).GetPreferredSize(Size.Empty).Width : control.Width;
+				control.SetBounds(x, 3, width, Math.Max(0, Height - 6));
+				x += width + 2;
+			}
+		}
+
+		protected override void OnControlAdded(ControlEventArgs e)
+		{
+			base.OnControlAdded(e);
+			PerformLayout();
+		}
+
+		public void BeginInit()
+		{
+		}
+
+		public void EndInit()
+		{
+		}
+	}
+
+	/// <summary>
+	/// A group of the ribbon: it lays out its controls in columns (a tall control takes a column of
+	/// its own, shorter ones stack three to a column) above its caption.
+	/// </summary>
+	public partial class RibbonGroup : Control, ISupportInitialize
+	{
+		private const int CaptionHeight = 18;
+		private const int RowHeight = 24;
+		private readonly Dictionary<System.Windows.Forms.Control, string> _layoutGroupNames = new Dictionary<System.Windows.Forms.Control, string>();
+
+		public RibbonGroup()
+		{
+			UseVisualThemeForBackground = true;
+		}
+
+		public bool DialogLauncherButtonVisible { get; set; }
+		public string DialogLauncherButtonCommandName { get; set; }
+
+		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
+		{
+			_layoutGroupNames[control] = name;
+		}
+
+		public string GetLayoutGroupName(System.Windows.Forms.Control control)
+		{
+			string name;
+			return _layoutGroupNames.TryGetValue(control, out name) ? name : null;
+		}
+
+		private static bool IsTall(System.Windows.Forms.Control control)
+		{
+			Control elegant = control as Control;
+			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
+				return true;
+			return control.Height > RowHeight * 2 - 4;
+		}
+
+		private static Size GetItemSize(System.Windows.Forms.Control control)
+		{
+			if (control is Separator)
+				return new Size(2, 0);
+			Size preferred = control.GetPreferredSize(Size.Empty);
+			int width = control.Width > 0 && !control.AutoSize ? control.Width : preferred.Width;
+			if (control is ToggleButton || control is Button && !(control is DropDown))
+			{
+				Control elegant = (Control)control;
+				if (elegant.SmallImages.GetImage("Normal") != null && (elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
+					width = RowHeight - 2;
+			}
+			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
+		}
+
+		/// <summary>Lays the controls out and returns the width they take.</summary>
+		private int LayoutItems(bool apply)
+		{
+			int contentHeight = Math.Max(RowHeight, Height - CaptionHeight - 2);
+			int x = 4, row = 0, columnWidth = 0;
+			foreach (System.Windows.Forms.Control control in Controls)
+			{
+				if (IsHidden(control))
+					continue;
+				Size size = GetItemSize(control);
+				if (IsTall(control) || control is Separator)
+				{
+					if (row > 0)
+					{
+						x += columnWidth + 2;
+						row = 0;
+						columnWidth = 0;
+					}
+					int width = control is Separator ? 2 : size.Width;
+					if (apply)
+						control.SetBounds(x + (control is Separator ? 2 : 0), 2, width, contentHeight - 4);
+					x += width + (control is Separator ? 6 : 2);
+					continue;
+				}
+				if (apply)
+					control.SetBounds(x, 2 + row * RowHeight, size.Width, Math.Min(size.Height, RowHeight - 2));
+				columnWidth = Math.Max(columnWidth, size.Width);
+				row++;
+				if (row == 3 || 2 + (row + 1) * RowHeight > contentHeight + 2)
+				{
+					x += columnWidth + 2;
+					row = 0;
+					columnWidth = 0;
+				}
+			}
+			if (row > 0)
+				x += columnWidth + 2;
+			return x + 2;
+		}
+
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			int captionWidth = TextRenderer.MeasureText(Text ?? "", Font).Width + 12;
+			return new Size(Math.Max(LayoutItems(false), captionWidth), Height);
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			LayoutItems(true);
+			if (Parent != null && Width != GetPreferredSize(Size.Empty).Width)
+				Parent.PerformLayout();
+		}
+
+		protected override void OnControlAdded(ControlEventArgs e)
+		{
+			base.OnControlAdded(e);
+			PerformLayout();
+		}
+
+		protected override void OnControlRemoved(ControlEventArgs e)
+		{
+			base.OnControlRemoved(e);
+			_layoutGroupNames.Remove(e.Control);
+			PerformLayout();
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Rectangle caption = new Rectangle(0, Height - CaptionHeight, Width, CaptionHeight);
+			using (Brush brush = new SolidBrush(Palette.Caption))
+				e.Graphics.FillRectangle(brush, caption);
+			TextRenderer.DrawText(e.Graphics, Text, Font, caption, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+			using (Pen pen = new Pen(Palette.Border))
+				e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+		}
+
+		public void BeginInit()
+		{
+		}
+
+		public void EndInit()
+		{
+		}
+	}
+}

@@ -1,0 +1,177 @@
+// Stand-in for the Elegant.Ui library (not in the repository): themes. A theme here is a plain
+// colour palette; the theme assemblies of the repository register what they hold when their theme loads.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum EmbeddedTheme
+	{
+		Baby,
+		LunaBlue,
+		LunaGray,
+		Classic,
+		FluentBlue,
+		Office2007Blue,
+		Office2007Black,
+		Office2007Silver,
+		Office2010Blue,
+		Office2010Silver,
+		Office2010Black,
+		Office2010TechnicalPreview,
+		Office2010Tp = Office2010TechnicalPreview,
+		Windows7,
+		System,
+		SystemTheme = System,
+		Windows = System,
+		Office2013AzureWhite,
+		Office2013AzureLightGrey,
+		Office2013AzureGrey,
+		Office2013AzureDarkGrey,
+		Office2013GreenWhite,
+		Office2013GreenLightGrey,
+		Office2013GreenGrey,
+		Office2013GreenDarkGrey,
+		Office2013OrangeWhite,
+		Office2013OrangeLightGrey,
+		Office2013OrangeGrey,
+		Office2013OrangeDarkGrey,
+		Office2013RedWhite,
+		Office2013RedLightGrey,
+		Office2013RedGrey,
+		Office2013RedDarkGrey,
+	}
+
+	[Flags]
+	public enum Product
+	{
+		Ribbon = 1,
+		RibbonUI = Ribbon,
+		Bars = 2,
+		NavigationBar = 4,
+		AllComponents = Ribbon | Bars | NavigationBar,
+	}
+
+	/// <summary>The colours that controls paint with under the current theme.</summary>
+	public class ThemePalette
+	{
+		public ThemePalette(Color background, Color foreground, Color border, Color hover, Color pressed, Color caption)
+		{
+			Background = background;
+			Foreground = foreground;
+			Border = border;
+			Hover = hover;
+			Pressed = pressed;
+			Caption = caption;
+		}
+
+		public Color Background { get; private set; }
+		public Color Foreground { get; private set; }
+		public Color Border { get; private set; }
+		public Color Hover { get; private set; }
+		public Color Pressed { get; private set; }
+		/// <summary>The colour of the ribbon's tab strip and of group captions.</summary>
+		public Color Caption { get; private set; }
+	}
+
+	public static partial class SkinManager
+	{
+		private static EmbeddedTheme _currentTheme = EmbeddedTheme.Office2007Blue;
+		private static bool _themeLoaded;
+
+		public static EmbeddedTheme DefaultTheme { get; set; } = EmbeddedTheme.Office2007Blue;
+
+		/// <summary>The theme loaded last, or the default theme while none was loaded.</summary>
+		public static EmbeddedTheme CurrentTheme
+		{
+			get { return _themeLoaded ? _currentTheme : DefaultTheme; }
+		}
+
+		public static ThemePalette Palette
+		{
+			get { return GetPalette(CurrentTheme); }
+		}
+
+		public static event EventHandler ThemeChanged;
+		public static event CollectionChangeEventHandler Changed;
+
+		public static void LoadEmbeddedTheme(EmbeddedTheme theme, Product product)
+		{
+			LoadEmbeddedTheme(theme, product, true);
+		}
+
+		public static void LoadEmbeddedTheme(EmbeddedTheme theme, Product product, bool refresh)
+		{
+			_currentTheme = theme;
+			_themeLoaded = true;
+			OnThemeLoaded(theme, product);
+			Changed?.Invoke(null, new CollectionChangeEventArgs(CollectionChangeAction.Refresh, null));
+			ThemeChanged?.Invoke(null, EventArgs.Empty);
+			if (refresh)
+			{
+				foreach (Form form in Application.OpenForms)
+					form.Refresh();
+			}
+		}
+
+		/// <summary>Where the theme assemblies of the repository register what they hold.</summary>
+		static partial void OnThemeLoaded(EmbeddedTheme theme, Product product);
+
+		public static ThemePalette GetPalette(EmbeddedTheme theme)
+		{
+			string name = theme.ToString();
+			if (theme == EmbeddedTheme.Baby)
+				return new ThemePalette(Color.FromArgb(255, 240, 245), Color.FromArgb(90, 40, 70), Color.FromArgb(230, 160, 190), Color.FromArgb(255, 220, 235), Color.FromArgb(245, 185, 210), Color.FromArgb(250, 215, 230));
+			if (theme == EmbeddedTheme.LunaGray || theme == EmbeddedTheme.Office2007Black || theme == EmbeddedTheme.Office2010Black)
+				return new ThemePalette(Color.FromArgb(83, 83, 83), Color.White, Color.FromArgb(40, 40, 40), Color.FromArgb(255, 230, 160), Color.FromArgb(250, 190, 100), Color.FromArgb(55, 55, 55));
+			if (theme == EmbeddedTheme.Office2007Silver || theme == EmbeddedTheme.Office2010Silver)
+				return new ThemePalette(Color.FromArgb(232, 235, 240), Color.FromArgb(40, 40, 60), Color.FromArgb(170, 175, 185), Color.FromArgb(255, 230, 160), Color.FromArgb(250, 190, 100), Color.FromArgb(210, 215, 222));
+			if (theme == EmbeddedTheme.System || theme == EmbeddedTheme.Classic)
+				return new ThemePalette(SystemColors.Control, SystemColors.ControlText, SystemColors.ControlDark, SystemColors.ControlLight, SystemColors.ControlDarkDark, SystemColors.ControlLight);
+			if (name.StartsWith("Office2013"))
+			{
+				Color accent = name.Contains("Azure") ? Color.FromArgb(43, 87, 154) : name.Contains("Green") ? Color.FromArgb(33, 115, 70) : name.Contains("Orange") ? Color.FromArgb(210, 71, 38) : Color.FromArgb(164, 55, 58);
+				Color background = name.EndsWith("DarkGrey") ? Color.FromArgb(198, 198, 198) : name.EndsWith("LightGrey") ? Color.FromArgb(243, 243, 243) : name.EndsWith("Grey") ? Color.FromArgb(225, 225, 225) : Color.White;
+				return new ThemePalette(background, Color.FromArgb(68, 68, 68), Color.FromArgb(171, 171, 171), Color.FromArgb(213, 225, 242), Color.FromArgb(163, 189, 227), accent);
+			}
+			return new ThemePalette(Color.FromArgb(191, 219, 255), Color.FromArgb(21, 66, 139), Color.FromArgb(141, 178, 227), Color.FromArgb(255, 231, 162), Color.FromArgb(251, 182, 96), Color.FromArgb(173, 209, 255));
+		}
+	}
+
+	public static class ProcessDpiAwareSettings
+	{
+		public static bool IsProcessDpiAware { get; set; }
+	}
+
+	/// <summary>Plain stand-in: the library's saved control states; nothing is kept here.</summary>
+	public static class PersistentStateManager
+	{
+		public static void SaveToIsolatedStorageForDomain()
+		{
+		}
+
+		public static void LoadFromIsolatedStorageForDomain()
+		{
+		}
+	}
+
+	/// <summary>
+	/// Plain stand-in: skins the frame of a form. The window keeps its own frame here.
+	/// </summary>
+	public partial class FormFrameSkinner : Component
+	{
+		public FormFrameSkinner()
+		{
+		}
+
+		public FormFrameSkinner(Form form)
+		{
+			Form = form;
+		}
+
+		public Form Form { get; set; }
+	}
+}
