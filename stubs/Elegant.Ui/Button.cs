@@ -50,6 +50,12 @@ namespace Elegant.Ui
 			get { return _mouseDown; }
 		}
 
+		/// <summary>The state whose paint information the skin gives.</summary>
+		protected virtual Enum CurrentState
+		{
+			get { return (ButtonState)Enum.Parse(typeof(ButtonState), StateName); }
+		}
+
 		/// <summary>The state name under which the images and the look are chosen.</summary>
 		protected virtual string StateName
 		{
@@ -126,9 +132,16 @@ namespace Elegant.Ui
 			get { return _mouseDown; }
 		}
 
+		protected override Skin CreateDefaultSkin()
+		{
+			return new ButtonSkin();
+		}
+
 		protected override void PaintBackground(PaintEventArgs e)
 		{
 			base.PaintBackground(e);
+			if (PaintSkinGlyph(e.Graphics, CurrentState))
+				return;
 			Color fill = DrawsPressed ? Palette.Pressed : _hovered && Enabled ? Palette.Hover : Color.Empty;
 			if (fill.IsEmpty)
 				return;
@@ -240,6 +253,11 @@ namespace Elegant.Ui
 		protected override bool DrawsPressed
 		{
 			get { return _pressed || IsMouseDown; }
+		}
+
+		protected override Enum CurrentState
+		{
+			get { return (ToggleButtonState)Enum.Parse(typeof(ToggleButtonState), StateName); }
 		}
 
 		protected override void OnCommandDataChanged(object data)

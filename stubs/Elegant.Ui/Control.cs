@@ -183,10 +183,57 @@ namespace Elegant.Ui
 			OnThemeChanged();
 		}
 
-		/// <summary>Called when a theme loads; repaints with the theme's colours.</summary>
+		/// <summary>Called when a theme loads; takes the skin anew and repaints with the theme's colours.</summary>
 		protected virtual void OnThemeChanged()
 		{
+			_skin = null;
 			Invalidate();
+		}
+
+		private Skin _skin;
+
+		/// <summary>The name under which the control's skin is registered.</summary>
+		public virtual string ContextId
+		{
+			get { return GetType().Name; }
+		}
+
+		/// <summary>The control's skin: the one registered under its ContextId, taken when first needed.</summary>
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public Skin Skin
+		{
+			get
+			{
+				if (_skin == null)
+					OnSkinChanged(EventArgs.Empty);
+				return _skin;
+			}
+			protected set { _skin = value; }
+		}
+
+		public event EventHandler SkinChanged;
+
+		/// <summary>Takes the skin registered under ContextId; subclasses adjust it after this.</summary>
+		protected virtual void OnSkinChanged(EventArgs e)
+		{
+			_skin = SkinManager.GetSkin(ContextId) ?? CreateDefaultSkin();
+			SkinChanged?.Invoke(this, e);
+		}
+
+		protected virtual Skin CreateDefaultSkin()
+		{
+			return new Skin();
+		}
+
+		/// <summary>Paints the background glyph that the skin names for the state; false when there is none.</summary>
+		protected bool PaintSkinGlyph(Graphics g, Enum state)
+		{
+			Skin skin = Skin;
+			Glyph glyph;
+			if (skin == null || !skin.HasPaintInformation(state.ToString()) || !SkinManager.TryGetGlyph(skin.GetPaintInformation(state).BackgroundGlyphName, out glyph) || glyph == null)
+				return false;
+			glyph.Render(this, g, ClientRectangle, false);
+			return true;
 		}
 
 		/// <summary>The theme colours controls paint with.</summary>

@@ -120,6 +120,79 @@ namespace Elegant.Ui
 		/// <summary>Where the theme assemblies of the repository register what they hold.</summary>
 		static partial void OnThemeLoaded(EmbeddedTheme theme, Product product);
 
+		private static readonly List<string> _products = new List<string>();
+		private static readonly Dictionary<string, Glyph> _glyphs = new Dictionary<string, Glyph>();
+		private static readonly Dictionary<string, Skin> _skins = new Dictionary<string, Skin>();
+
+		public static void AddProduct(string name)
+		{
+			if (!_products.Contains(name))
+				_products.Add(name);
+		}
+
+		public static bool ContainsProduct(string name)
+		{
+			return _products.Contains(name);
+		}
+
+		/// <summary>Creates a glyph of the given type, registers it under the name and returns it.</summary>
+		public static Glyph AddNewGlyph(string product, Type glyphType, string name)
+		{
+			Glyph glyph = (Glyph)Activator.CreateInstance(glyphType, true);
+			glyph.Name = name;
+			_glyphs[name] = glyph;
+			return glyph;
+		}
+
+		public static void AddGlyph(string name, Glyph glyph)
+		{
+			glyph.Name = name;
+			_glyphs[name] = glyph;
+		}
+
+		public static bool TryGetGlyph(string name, out Glyph glyph)
+		{
+			return _glyphs.TryGetValue(name ?? "", out glyph);
+		}
+
+		/// <summary>The glyph registered under the name, or null.</summary>
+		public static Glyph GetGlyph(string name)
+		{
+			Glyph glyph;
+			return TryGetGlyph(name, out glyph) ? glyph : null;
+		}
+
+		/// <summary>Creates a skin of the given type, registers it under the name and returns it.</summary>
+		public static Skin AddNewSkin(string product, Type skinType, string name)
+		{
+			Skin skin = (Skin)Activator.CreateInstance(skinType, true);
+			skin.Name = name;
+			_skins[name] = skin;
+			return skin;
+		}
+
+		public static void AddSkin(string name, Skin skin)
+		{
+			skin.Name = name;
+			_skins[name] = skin;
+		}
+
+		/// <summary>The skin registered under the name, or null.</summary>
+		public static Skin GetSkin(string name)
+		{
+			Skin skin;
+			return _skins.TryGetValue(name ?? "", out skin) ? skin : null;
+		}
+
+		/// <summary>The skin registered under the name, or a new skin of the type when there is none.</summary>
+		public static Skin GetSkin(string name, Type skinType)
+		{
+			Skin skin = GetSkin(name);
+			if (skin == null || !skinType.IsInstanceOfType(skin))
+				skin = AddNewSkin(null, skinType, name);
+			return skin;
+		}
+
 		public static ThemePalette GetPalette(EmbeddedTheme theme)
 		{
 			string name = theme.ToString();

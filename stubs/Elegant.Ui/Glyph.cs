@@ -1,0 +1,139 @@
+// Stand-in for the Elegant.Ui library (not in the repository): glyphs, the pictures that skins
+// paint controls with.
+using System;
+using System.Drawing;
+using System.Drawing.Drawing2D;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	/// <summary>Something that paints itself into a rectangle of a control.</summary>
+	[Serializable]
+	public partial class Glyph : IDisposable
+	{
+		/// <summary>A glyph that paints nothing.</summary>
+		public static readonly Glyph Empty = new Glyph();
+
+		public string Name { get; set; }
+
+		/// <summary>The size the glyph is drawn best at; empty when it has none.</summary>
+		public virtual Size DesiredSize
+		{
+			get { return Size.Empty; }
+		}
+
+		public void Render(System.Windows.Forms.Control control, Graphics g, Rectangle bounds)
+		{
+			Render(control, g, bounds, false);
+		}
+
+		public virtual void Render(System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection)
+		{
+		}
+
+		/// <summary>Paints onto a device context; here through a Graphics made from it.</summary>
+		public virtual void Render(System.Windows.Forms.Control control, IntPtr hdc, Rectangle bounds)
+		{
+			using (Graphics g = Graphics.FromHdc(hdc))
+				Render(control, g, bounds, false);
+		}
+
+		public virtual void Dispose()
+		{
+		}
+	}
+
+	public enum GlyphAlignment
+	{
+		Stretch,
+		Center,
+	}
+
+	/// <summary>
+	/// A glyph that draws a bitmap 9-sliced: the corners given by <see cref="Padding"/> keep their
+	/// size, the edges and the middle stretch. With DockStyle.None or Fill the bitmap is drawn whole.
+	/// </summary>
+	[Serializable]
+	public partial class TextureGlyph : Glyph
+	{
+		public TextureGlyph()
+		{
+			InterpolationMode = InterpolationMode.NearestNeighbor;
+		}
+
+		public TextureGlyph(Image texture)
+			: this(texture, Padding.Empty)
+		{
+		}
+
+		public TextureGlyph(Image texture, Padding padding)
+			: this()
+		{
+			Texture = texture;
+			Padding = padding;
+		}
+
+		public TextureGlyph(Image texture, Padding padding, DockStyle dock)
+			: this(texture, padding)
+		{
+			Dock = dock;
+		}
+
+		public TextureGlyph(string name, Image texture, Padding padding)
+			: this(texture, padding)
+		{
+			Name = name;
+		}
+
+		public Image Texture { get; set; }
+		public Padding Padding { get; set; }
+		public DockStyle Dock { get; set; }
+		public GlyphAlignment Alignment { get; set; }
+		public InterpolationMode InterpolationMode { get; set; }
+
+		public override Size DesiredSize
+		{
+			get { return Texture == null ? Size.Empty : Texture.Size; }
+		}
+
+		public override void Render(System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection)
+		{
+			if (Texture == null || bounds.Width <= 0 || bounds.Height <= 0)
+				return;
+			InterpolationMode oldMode = g.InterpolationMode;
+			g.InterpolationMode = InterpolationMode;
+			try
+			{
+				if (Alignment == GlyphAlignment.Center)
+				{
+					g.DrawImage(Texture, new Rectangle(bounds.Left + (bounds.Width - Texture.Width) / 2, bounds.Top + (bounds.Height - Texture.Height) / 2, Texture.Width, Texture.Height));
+					return;
+				}
+				Padding p = Padding;
+				int w = Texture.Width, h = Texture.Height;
+				int[] sx = { 0, p.Left, w - p.Right, w };
+				int[] sy = { 0, p.Top, h - p.Bottom, h };
+				int[] dx = { bounds.Left, bounds.Left + p.Left, bounds.Right - p.Right, bounds.Right };
+				int[] dy = { bounds.Top, bounds.Top + p.Top, bounds.Bottom - p.Bottom, bounds.Bottom };
+				using (System.Drawing.Imaging.ImageAttributes attributes = new System.Drawing.Imaging.ImageAttributes())
+				{
+					attributes.SetWrapMode(WrapMode.TileFlipXY);
+					for (int row = 0; row < 3; row++)
+					{
+						for (int column = 0; column < 3; column++)
+						{
+							Rectangle source = Rectangle.FromLTRB(sx[column], sy[row], sx[column + 1], sy[row + 1]);
+							Rectangle target = Rectangle.FromLTRB(dx[column], dy[row], dx[column + 1], dy[row + 1]);
+							if (source.Width > 0 && source.Height > 0 && target.Width > 0 && target.Height > 0)
+								g.DrawImage(Texture, target, source.X, source.Y, source.Width, source.Height, GraphicsUnit.Pixel, attributes);
+						}
+					}
+				}
+			}
+			finally
+			{
+				g.InterpolationMode = oldMode;
+			}
+		}
+	}
+}
