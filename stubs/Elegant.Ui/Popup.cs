@@ -84,6 +84,9 @@ namespace Elegant.Ui
 				_host.Items.Add(_hostItem);
 				_host.Closing += Host_Closing;
 				_host.Closed += Host_Closed;
+				// Mono's finalizer of a control host fails on a host that was never disposed.
+				GC.SuppressFinalize(_host);
+				GC.SuppressFinalize(_hostItem);
 			}
 			Size size = MeasureContent();
 			base.Visible = true;
