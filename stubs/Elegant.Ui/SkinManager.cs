@@ -117,8 +117,75 @@ namespace Elegant.Ui
 			}
 		}
 
-		/// <summary>Where the theme assemblies of the repository register what they hold.</summary>
-		static partial void OnThemeLoaded(EmbeddedTheme theme, Product product);
+		/// <summary>The theme assemblies of the repository, by the theme and product they belong to.</summary>
+		private static readonly List<ThemeAssembly> _themeAssemblies = new List<ThemeAssembly>
+		{
+			new ThemeAssembly(EmbeddedTheme.System, Product.AllComponents, "Elegant.Ui.Common.Theme.System"),
+			new ThemeAssembly(EmbeddedTheme.Office2013OrangeDarkGrey, Product.AllComponents, "Elegant.Ui.Common.Theme.Office2013OrangeDarkGrey"),
+			new ThemeAssembly(EmbeddedTheme.Office2013OrangeDarkGrey, Product.NavigationBar, "Elegant.Ui.NavigationBar.Theme.Office2013OrangeDarkGrey"),
+		};
+
+		private static readonly Dictionary<Type, object> _paintManagerFactories = new Dictionary<Type, object>();
+
+		private class ThemeAssembly
+		{
+			public ThemeAssembly(EmbeddedTheme theme, Product product, string name)
+			{
+				Theme = theme;
+				Product = product;
+				Name = name;
+			}
+
+			public EmbeddedTheme Theme;
+			public Product Product;
+			public string Name;
+		}
+
+		/// <summary>
+		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
+		/// what they hold: glyphs under their type names, skins under the control names they serve
+		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint-manager factory
+		/// under the interfaces it implements. Glyphs, skins and factories of other themes go.
+		/// </summary>
+		private static void OnThemeLoaded(EmbeddedTheme theme, Product product)
+		{
+			_paintManagerFactories.Clear();
+			string folder = System.IO.Path.GetDirectoryName(typeof(SkinManager).Assembly.Location);
+			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
+			{
+				string path = System.IO.Path.Combine(folder, themeAssembly.Name + ".dll");
+				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || !System.IO.File.Exists(path))
+					continue;
+				foreach (Type type in System.Reflection.Assembly.LoadFrom(path).GetTypes())
+				{
+					if (type.IsAbstract || type.IsGenericTypeDefinition || type.GetConstructor(Type.EmptyTypes) == null)
+						continue;
+					if (typeof(Glyph).IsAssignableFrom(type))
+						AddGlyph(type.Name, (Glyph)Activator.CreateInstance(type));
+					else if (typeof(Skin).IsAssignableFrom(type))
+						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
+					else if (type.Name.EndsWith("PaintManagerFactory"))
+					{
+						object factory = Activator.CreateInstance(type);
+						foreach (Type factoryInterface in type.GetInterfaces())
+							_paintManagerFactories[factoryInterface] = factory;
+					}
+				}
+			}
+		}
+
+		private static string SkinName(string typeName, EmbeddedTheme theme)
+		{
+			string name = typeName.StartsWith(theme.ToString()) ? typeName.Substring(theme.ToString().Length) : typeName;
+			return name.EndsWith("Skin") ? name.Substring(0, name.Length - 4) : name;
+		}
+
+		/// <summary>The paint-manager factory of the current theme that implements the interface, or null.</summary>
+		public static T GetPaintManagerFactory<T>() where T : class
+		{
+			object factory;
+			return _paintManagerFactories.TryGetValue(typeof(T), out factory) ? (T)factory : null;
+		}
 
 		private static readonly List<string> _products = new List<string>();
 		private static readonly Dictionary<string, Glyph> _glyphs = new Dictionary<string, Glyph>();
