@@ -145,7 +145,7 @@ namespace Elegant.Ui
 		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
 		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint-manager factory
-		/// under the interfaces it implements. Glyphs, skins and factories of other themes go.
+		/// under the interfaces it implements. The factories of the theme before go.
 		/// </summary>
 		private static void OnThemeLoaded(EmbeddedTheme theme, Product product)
 		{
