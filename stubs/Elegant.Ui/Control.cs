@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the base of the Elegant controls.
 using System;
+using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
@@ -13,6 +14,44 @@ namespace Elegant.Ui
 		string CommandName { get; set; }
 		Command Command { get; set; }
 		string Text { get; set; }
+	}
+
+	/// <summary>An input event that the control's ancestors see before the control itself.</summary>
+	public class PreviewEventArgs : EventArgs
+	{
+		public PreviewEventArgs(System.Windows.Forms.Control target)
+		{
+			Target = target;
+		}
+
+		/// <summary>The control the event is meant for.</summary>
+		public System.Windows.Forms.Control Target { get; private set; }
+
+		/// <summary>Set to keep the event from the controls after this one and from the target.</summary>
+		public bool Handled { get; set; }
+	}
+
+	/// <summary>A mouse event seen beforehand; X and Y are relative to the control whose handler runs.</summary>
+	public class PreviewMouseEventArgs : PreviewEventArgs
+	{
+		public PreviewMouseEventArgs(System.Windows.Forms.Control target, MouseButtons button, int clicks, int x, int y)
+			: base(target)
+		{
+			Button = button;
+			Clicks = clicks;
+			X = x;
+			Y = y;
+		}
+
+		public MouseButtons Button { get; private set; }
+		public int Clicks { get; private set; }
+		public int X { get; internal set; }
+		public int Y { get; internal set; }
+
+		public Point Location
+		{
+			get { return new Point(X, Y); }
+		}
 	}
 
 	public class ScreenTip
@@ -58,6 +97,39 @@ namespace Elegant.Ui
 		public string InformativenessMaximumLevel { get; set; }
 		public string InformativenessFixedLevel { get; set; }
 		public bool UseVisualThemeForBackground { get; set; }
+
+		/// <summary>Whether the text takes the theme's colour rather than ForeColor.</summary>
+		public bool UseVisualThemeForForeground { get; set; } = true;
+
+		/// <summary>The colour the control's text paints with.</summary>
+		protected Color TextColor
+		{
+			get { return UseVisualThemeForForeground ? Palette.Foreground : ForeColor; }
+		}
+
+		/// <summary>The large image of the normal state.</summary>
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public Image DefaultLargeImage
+		{
+			get { return _largeImages.GetImage("Normal"); }
+			set { _largeImages.SetImage("Normal", value); }
+		}
+
+		/// <summary>The small image of the normal state.</summary>
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public Image DefaultSmallImage
+		{
+			get { return _smallImages.GetImage("Normal"); }
+			set { _smallImages.SetImage("Normal", value); }
+		}
+
+		/// <summary>The menu that a right click on the control opens.</summary>
+		public ContextMenu ContextPopupMenu { get; set; }
+
+		public new void SetStyle(ControlStyles flag, bool value)
+		{
+			base.SetStyle(flag, value);
+		}
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public ScreenTip ScreenTip
@@ -268,6 +340,161 @@ namespace Elegant.Ui
 
 		protected virtual void OnPaintForeground(PaintEventArgs e)
 		{
+		}
+
+		public event EventHandler<PreviewMouseEventArgs> PreviewMouseDown;
+		public event EventHandler<PreviewMouseEventArgs> PreviewMouseUp;
+		public event EventHandler<PreviewMouseEventArgs> PreviewMouseMove;
+		public event EventHandler<PreviewMouseEventArgs> PreviewMouseClick;
+		public event EventHandler<PreviewMouseEventArgs> PreviewMouseDoubleClick;
+		public event EventHandler<PreviewEventArgs> PreviewMouseEnter;
+		public event EventHandler<PreviewEventArgs> PreviewMouseLeave;
+
+		protected virtual void OnPreviewMouseDown(PreviewMouseEventArgs e)
+		{
+			PreviewMouseDown?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseUp(PreviewMouseEventArgs e)
+		{
+			PreviewMouseUp?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseMove(PreviewMouseEventArgs e)
+		{
+			PreviewMouseMove?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseClick(PreviewMouseEventArgs e)
+		{
+			PreviewMouseClick?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseDoubleClick(PreviewMouseEventArgs e)
+		{
+			PreviewMouseDoubleClick?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseEnter(PreviewEventArgs e)
+		{
+			PreviewMouseEnter?.Invoke(this, e);
+		}
+
+		protected virtual void OnPreviewMouseLeave(PreviewEventArgs e)
+		{
+			PreviewMouseLeave?.Invoke(this, e);
+		}
+
+		private static Control _pressTarget;
+		private bool _mouseInside;
+
+		/// <summary>
+		/// Mouse messages go first, as preview events, to the Elegant controls from the outermost
+		/// ancestor down to this control; a handled one does not reach the control itself.
+		/// </summary>
+		protected override void WndProc(ref Message m)
+		{
+			if (!PreviewMouseMessage(m))
+				base.WndProc(ref m);
+		}
+
+		private bool PreviewMouseMessage(Message m)
+		{
+			if (m.Msg == 0x2A3)
+			{
+				_mouseInside = false;
+				return Preview(new PreviewEventArgs(this), (c, e) => c.OnPreviewMouseLeave(e));
+			}
+			if (m.Msg < 0x200 || m.Msg > 0x209)
+				return false;
+			int kind = m.Msg == 0x200 ? 0 : (m.Msg - 0x201) % 3;
+			int keys = (int)(long)m.WParam;
+			MouseButtons button = m.Msg == 0x200 ? ((keys & 1) != 0 ? MouseButtons.Left : (keys & 2) != 0 ? MouseButtons.Right : (keys & 0x10) != 0 ? MouseButtons.Middle : MouseButtons.None)
+				: m.Msg <= 0x203 ? MouseButtons.Left : m.Msg <= 0x206 ? MouseButtons.Right : MouseButtons.Middle;
+			int lParam = (int)(long)m.LParam;
+			PreviewMouseEventArgs args = new PreviewMouseEventArgs(this, button, kind == 2 ? 2 : 1, (short)(lParam & 0xFFFF), (short)(lParam >> 16));
+			if (m.Msg == 0x200)
+			{
+				if (!_mouseInside)
+				{
+					_mouseInside = true;
+					Preview(new PreviewEventArgs(this), (c, e) => c.OnPreviewMouseEnter(e));
+				}
+				return Preview(args, (c, e) => c.OnPreviewMouseMove((PreviewMouseEventArgs)e));
+			}
+			if (kind == 0)
+			{
+				_pressTarget = this;
+				return Preview(args, (c, e) => c.OnPreviewMouseDown((PreviewMouseEventArgs)e));
+			}
+			if (kind == 2)
+				return Preview(args, (c, e) => c.OnPreviewMouseDoubleClick((PreviewMouseEventArgs)e));
+			bool handled = Preview(args, (c, e) => c.OnPreviewMouseUp((PreviewMouseEventArgs)e));
+			if (button == MouseButtons.Right)
+				ShowContextPopupMenu(new Point((short)(lParam & 0xFFFF), (short)(lParam >> 16)));
+			if (_pressTarget == this && ClientRectangle.Contains((short)(lParam & 0xFFFF), (short)(lParam >> 16)))
+			{
+				args = new PreviewMouseEventArgs(this, button, 1, (short)(lParam & 0xFFFF), (short)(lParam >> 16));
+				handled |= Preview(args, (c, e) => c.OnPreviewMouseClick((PreviewMouseEventArgs)e));
+			}
+			_pressTarget = null;
+			return handled;
+		}
+
+		/// <summary>Opens the context menu of this control or of its nearest ancestor that has one.</summary>
+		private void ShowContextPopupMenu(Point location)
+		{
+			for (System.Windows.Forms.Control c = this; c != null; c = c.Parent)
+			{
+				Control owner = c as Control;
+				if (owner != null && owner.ContextPopupMenu != null)
+				{
+					owner.ContextPopupMenu.Show(owner, PointToScreen(location));
+					return;
+				}
+			}
+		}
+
+		/// <summary>Paints what the parent shows behind this control, for controls that let it show through.</summary>
+		protected void PaintParentBackground(PaintEventArgs e)
+		{
+			if (Parent == null)
+				return;
+			System.Drawing.Drawing2D.GraphicsState state = e.Graphics.Save();
+			e.Graphics.TranslateTransform(-Left, -Top);
+			PaintEventArgs parentArgs = new PaintEventArgs(e.Graphics, new Rectangle(Location, Size));
+			InvokePaintBackground(Parent, parentArgs);
+			InvokePaint(Parent, parentArgs);
+			e.Graphics.Restore(state);
+		}
+
+		/// <summary>Raises a preview on the Elegant ancestors and then this control, each with its own coordinates.</summary>
+		private bool Preview(PreviewEventArgs e, Action<Control, PreviewEventArgs> raise)
+		{
+			List<Control> chain = new List<Control>();
+			List<Point> offsets = new List<Point>();
+			Point offset = Point.Empty;
+			for (System.Windows.Forms.Control c = this; c != null && !(c is Form); c = c.Parent)
+			{
+				if (c is Control)
+				{
+					chain.Insert(0, (Control)c);
+					offsets.Insert(0, offset);
+				}
+				offset.Offset(c.Left, c.Top);
+			}
+			PreviewMouseEventArgs mouse = e as PreviewMouseEventArgs;
+			Point location = mouse == null ? Point.Empty : mouse.Location;
+			for (int i = 0; i < chain.Count && !e.Handled; i++)
+			{
+				if (mouse != null)
+				{
+					mouse.X = location.X + offsets[i].X;
+					mouse.Y = location.Y + offsets[i].Y;
+				}
+				raise(chain[i], e);
+			}
+			return e.Handled;
 		}
 
 		protected override void Dispose(bool disposing)

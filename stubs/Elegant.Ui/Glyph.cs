@@ -14,6 +14,19 @@ namespace Elegant.Ui
 		/// <summary>A glyph that paints nothing.</summary>
 		public static readonly Glyph Empty = new Glyph();
 
+		private readonly Color _color = Color.Empty;
+
+		public Glyph()
+		{
+		}
+
+		/// <summary>A glyph that fills its bounds with one colour.</summary>
+		public Glyph(Color color, string name)
+		{
+			_color = color;
+			Name = name;
+		}
+
 		public string Name { get; set; }
 
 		/// <summary>The size the glyph is drawn best at; empty when it has none.</summary>
@@ -29,6 +42,10 @@ namespace Elegant.Ui
 
 		public virtual void Render(System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection)
 		{
+			if (_color.A == 0)
+				return;
+			using (Brush brush = new SolidBrush(_color))
+				g.FillRectangle(brush, bounds);
 		}
 
 		/// <summary>Paints onto a device context; here through a Graphics made from it.</summary>

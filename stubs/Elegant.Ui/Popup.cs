@@ -15,6 +15,7 @@ namespace Elegant.Ui
 		Left,
 		Top,
 		Absolute,
+		BottomRight,
 	}
 
 	public enum SizeToContentMode
@@ -42,6 +43,7 @@ namespace Elegant.Ui
 		}
 
 		public bool AutoCloseOnHide { get; set; }
+		public bool KeepPopupsWithOffsetPlacementWithinPlacementArea { get; set; }
 		public bool HideByClickingOnParentControl { get; set; }
 		public PopupPlacementMode PlacementMode { get; set; }
 		public Size PlacementOffset { get; set; }
@@ -69,7 +71,8 @@ namespace Elegant.Ui
 		{
 			PlacementControl = placementControl;
 			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
-			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : new Point(r.Left, r.Bottom);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top)
+				: PlacementMode == PopupPlacementMode.BottomRight ? new Point(r.Right - MeasureContent().Width, r.Bottom) : new Point(r.Left, r.Bottom);
 			Show(placementControl, location + PlacementOffset);
 		}
 
@@ -177,6 +180,12 @@ namespace Elegant.Ui
 			Padding = new Padding(2);
 		}
 
+		public PopupMenu(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
 		/// <summary>The items of the menu.</summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public ControlCollection Items
@@ -231,6 +240,16 @@ namespace Elegant.Ui
 		{
 			using (Pen pen = new Pen(Palette.Border))
 				e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+		}
+	}
+
+	/// <summary>The menu that a right click on a control opens; its items can read which control that was.</summary>
+	public partial class ContextMenu : PopupMenu
+	{
+		/// <summary>The control the menu was opened on.</summary>
+		public System.Windows.Forms.Control ContextMenuControl
+		{
+			get { return PlacementControl; }
 		}
 	}
 

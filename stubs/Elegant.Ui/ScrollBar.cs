@@ -1,10 +1,39 @@
 // Stand-in for the Elegant.Ui library (not in the repository): scroll bars.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
+	/// <summary>Paints the parts of a scroll bar in place of its own plain look.</summary>
+	public interface IScrollBarPaintManager : IDisposable
+	{
+		void PaintButton(ScrollBarButton control, Graphics g);
+		void PaintThumb(ScrollBarThumb control, Graphics g);
+		void PaintTrack(ScrollBarTrack control, Graphics g);
+		void PaintScrollBar(ScrollBarBase control, Graphics g);
+	}
+
+	/// <summary>A part of a scroll bar as its paint manager sees it: its size and whether the mouse is over it.</summary>
+	[ToolboxItem(false)]
+	public abstract partial class ScrollBarPart : Control
+	{
+		public bool Hovered { get; internal set; }
+	}
+
+	public partial class ScrollBarButton : ScrollBarPart
+	{
+	}
+
+	public partial class ScrollBarThumb : ScrollBarPart
+	{
+	}
+
+	public partial class ScrollBarTrack : ScrollBarPart
+	{
+	}
+
 	/// <summary>
 	/// A scroll bar with WinForms' rules: Value runs from Minimum to Maximum - LargeChange + 1.
 	/// Its arrows step by SmallChange, the track by LargeChange, and the thumb can be dragged.
@@ -17,6 +46,13 @@ namespace Elegant.Ui
 		private int _smallChange = 1;
 		private int _largeChange = 10;
 		private int _dragOffset = -1;
+		private Point _mouse = new Point(-1, -1);
+		private readonly ScrollBarButton _previousButton = new ScrollBarButton();
+		private readonly ScrollBarButton _nextButton = new ScrollBarButton();
+		private readonly ScrollBarThumb _thumb = new ScrollBarThumb();
+		private readonly ScrollBarTrack _track = new ScrollBarTrack();
+
+		public IScrollBarPaintManager CustomPaintManager { get; set; }
 
 		protected abstract bool IsVertical { get; }
 
@@ -139,6 +175,9 @@ namespace Elegant.Ui
 		protected override void OnMouseMove(MouseEventArgs e)
 		{
 			base.OnMouseMove(e);
+			_mouse = e.Location;
+			if (CustomPaintManager != null)
+				Invalidate();
 			if (_dragOffset < 0)
 				return;
 			int track = Math.Max(1, Length - 2 * Thickness - (IsVertical ? ThumbBounds.Height : ThumbBounds.Width));
@@ -153,6 +192,24 @@ namespace Elegant.Ui
 			_dragOffset = -1;
 		}
 
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			base.OnMouseLeave(e);
+			_mouse = new Point(-1, -1);
+			Invalidate();
+		}
+
+		/// <summary>Paints a part through the paint manager, the part's bounds at the origin.</summary>
+		private void PaintPart(Graphics g, ScrollBarPart part, Rectangle bounds, Action<Graphics> paint)
+		{
+			part.Bounds = bounds;
+			part.Hovered = bounds.Contains(_mouse);
+			System.Drawing.Drawing2D.GraphicsState state = g.Save();
+			g.TranslateTransform(bounds.Left, bounds.Top);
+			paint(g);
+			g.Restore(state);
+		}
+
 		protected override void OnEnabledChanged(EventArgs e)
 		{
 			base.OnEnabledChanged(e);
@@ -162,6 +219,17 @@ namespace Elegant.Ui
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
 			Graphics g = e.Graphics;
+			IScrollBarPaintManager paintManager = CustomPaintManager;
+			if (paintManager != null)
+			{
+				paintManager.PaintScrollBar(this, g);
+				PaintPart(g, _track, ClientRectangle, pg => paintManager.PaintTrack(_track, pg));
+				PaintPart(g, _previousButton, PreviousButtonBounds, pg => paintManager.PaintButton(_previousButton, pg));
+				PaintPart(g, _nextButton, NextButtonBounds, pg => paintManager.PaintButton(_nextButton, pg));
+				if (Enabled)
+					PaintPart(g, _thumb, ThumbBounds, pg => paintManager.PaintThumb(_thumb, pg));
+				return;
+			}
 			g.FillRectangle(SystemBrushes.ControlLight, ClientRectangle);
 			PaintArrowButton(g, PreviousButtonBounds, false);
 			PaintArrowButton(g, NextButtonBounds, true);

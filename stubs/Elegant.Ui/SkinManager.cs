@@ -95,7 +95,7 @@ namespace Elegant.Ui
 			get { return GetPalette(CurrentTheme); }
 		}
 
-		public static event EventHandler ThemeChanged;
+		public static event ThemeChangedEventHandler ThemeChanged;
 		public static event CollectionChangeEventHandler Changed;
 
 		public static void LoadEmbeddedTheme(EmbeddedTheme theme, Product product)
@@ -109,7 +109,7 @@ namespace Elegant.Ui
 			_themeLoaded = true;
 			OnThemeLoaded(theme, product);
 			Changed?.Invoke(null, new CollectionChangeEventArgs(CollectionChangeAction.Refresh, null));
-			ThemeChanged?.Invoke(null, EventArgs.Empty);
+			ThemeChanged?.Invoke(null, new ThemeChangedEventArgs(theme));
 			if (refresh)
 			{
 				foreach (Form form in Application.OpenForms)
@@ -172,6 +172,22 @@ namespace Elegant.Ui
 					}
 				}
 			}
+		}
+
+		private static readonly ICommonPaintManagerFactory _paletteCommonPaintManagerFactory = new PaletteCommonPaintManagerFactory();
+
+		/// <summary>
+		/// The paint-manager factory of the current theme for a product: for Bars the common one
+		/// (a plain one with the palette's colours when the theme has none), for NavigationBar the
+		/// navigation bar's, or null.
+		/// </summary>
+		public static object GetPaintManagerFactory(Product product)
+		{
+			if ((product & Product.NavigationBar) != 0)
+				return GetPaintManagerFactory<INavigationBarPaintManagerFactory>();
+			if ((product & Product.Bars) != 0)
+				return GetPaintManagerFactory<ICommonPaintManagerFactory>() ?? _paletteCommonPaintManagerFactory;
+			return null;
 		}
 
 		private static string SkinName(string typeName, EmbeddedTheme theme)
@@ -278,6 +294,53 @@ namespace Elegant.Ui
 				return new ThemePalette(background, Color.FromArgb(68, 68, 68), Color.FromArgb(171, 171, 171), Color.FromArgb(213, 225, 242), Color.FromArgb(163, 189, 227), accent);
 			}
 			return new ThemePalette(Color.FromArgb(191, 219, 255), Color.FromArgb(21, 66, 139), Color.FromArgb(141, 178, 227), Color.FromArgb(255, 231, 162), Color.FromArgb(251, 182, 96), Color.FromArgb(173, 209, 255));
+		}
+	}
+
+	public delegate void ThemeChangedEventHandler(object sender, ThemeChangedEventArgs e);
+
+	public class ThemeChangedEventArgs : EventArgs
+	{
+		public ThemeChangedEventArgs(EmbeddedTheme theme)
+		{
+			Theme = theme;
+		}
+
+		public EmbeddedTheme Theme { get; private set; }
+	}
+
+	/// <summary>The colours that the bars of a theme share.</summary>
+	public interface ICommonPaintManager
+	{
+		Color BackgroundColor { get; }
+		Color ForegroundColor { get; }
+	}
+
+	public interface ICommonPaintManagerFactory : IDisposable
+	{
+		ICommonPaintManager CommonPaintManager { get; }
+	}
+
+	/// <summary>The common colours of a theme that has no factory of its own: its palette's.</summary>
+	internal class PaletteCommonPaintManagerFactory : ICommonPaintManagerFactory, ICommonPaintManager
+	{
+		public ICommonPaintManager CommonPaintManager
+		{
+			get { return this; }
+		}
+
+		public Color BackgroundColor
+		{
+			get { return SkinManager.Palette.Background; }
+		}
+
+		public Color ForegroundColor
+		{
+			get { return SkinManager.Palette.Foreground; }
+		}
+
+		public void Dispose()
+		{
 		}
 	}
 
