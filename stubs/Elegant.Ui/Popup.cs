@@ -32,8 +32,7 @@ namespace Elegant.Ui
 	public partial class Popup : Control, ISupportInitialize
 	{
 		private static readonly List<Popup> _shownPopups = new List<Popup>();
-		private ToolStripDropDown _host;
-		private ToolStripControlHost _hostItem;
+		private PopupHostForm _host;
 
 		public Popup()
 		{
@@ -78,36 +77,18 @@ namespace Elegant.Ui
 			PlacementControl = owner;
 			OnShowing(EventArgs.Empty);
 			if (_host == null)
-			{
-				_host = new ToolStripDropDown { AutoSize = false, Padding = Padding.Empty, DropShadowEnabled = false };
-				_hostItem = new ToolStripControlHost(this) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty };
-				_host.Items.Add(_hostItem);
-				_host.Closing += Host_Closing;
-				_host.Closed += Host_Closed;
-				// Mono's finalizer of a control host fails on a host that was never disposed.
-				GC.SuppressFinalize(_host);
-				GC.SuppressFinalize(_hostItem);
-			}
+				_host = new PopupHostForm(this);
 			Size size = MeasureContent();
 			base.Visible = true;
-			_hostItem.Size = size;
-			_host.Size = size;
-			_shownPopups.Add(this);
-			_host.Show(screenLocation);
+			Dock = DockStyle.Fill;
+			_host.ClientSize = size;
+			_host.Location = screenLocation;
+			Form ownerForm = owner == null ? null : owner.FindForm();
+			_host.Owner = ownerForm is PopupHostForm ? ownerForm.Owner : ownerForm;
+			if (!_shownPopups.Contains(this))
+				_shownPopups.Add(this);
+			_host.Show();
 			PerformLayout();
-		}
-
-		private void Host_Closing(object sender, ToolStripDropDownClosingEventArgs e)
-		{
-			// A popup stays open while a popup opened from it is open.
-			if (e.CloseReason != ToolStripDropDownCloseReason.CloseCalled && _shownPopups.Exists(p => p != this && p.GetParentPopup() == this))
-				e.Cancel = true;
-		}
-
-		private void Host_Closed(object sender, ToolStripDropDownClosedEventArgs e)
-		{
-			_shownPopups.Remove(this);
-			OnHidden(EventArgs.Empty);
 		}
 
 		protected virtual void OnShowing(EventArgs e)
@@ -120,7 +101,11 @@ namespace Elegant.Ui
 			foreach (Popup child in _shownPopups.FindAll(p => p.GetParentPopup() == this))
 				child.Hide();
 			if (_host != null && _host.Visible)
-				_host.Close(ToolStripDropDownCloseReason.CloseCalled);
+			{
+				_host.Hide();
+				_shownPopups.Remove(this);
+				OnHidden(EventArgs.Empty);
+			}
 		}
 
 		protected virtual void OnHidden(EventArgs e)
@@ -161,11 +146,35 @@ namespace Elegant.Ui
 			if (disposing && _host != null)
 			{
 				_shownPopups.Remove(this);
-				ToolStripDropDown host = _host;
+				PopupHostForm host = _host;
 				_host = null;
+				host.Controls.Remove(this);
 				host.Dispose();
 			}
 			base.Dispose(disposing);
+		}
+
+		/// <summary>The borderless window a popup is shown in; it hides the popup when the user
+		/// works elsewhere, unless a popup opened from this one is open.</summary>
+		private class PopupHostForm : Form
+		{
+			private readonly Popup _popup;
+
+			public PopupHostForm(Popup popup)
+			{
+				_popup = popup;
+				FormBorderStyle = FormBorderStyle.None;
+				ShowInTaskbar = false;
+				StartPosition = FormStartPosition.Manual;
+				Controls.Add(popup);
+			}
+
+			protected override void OnDeactivate(EventArgs e)
+			{
+				base.OnDeactivate(e);
+				if (!_shownPopups.Exists(p => p != _popup && p.GetParentPopup() == _popup))
+					_popup.Hide();
+			}
 		}
 	}
 
