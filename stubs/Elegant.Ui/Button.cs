@@ -336,6 +336,8 @@ namespace Elegant.Ui
 
 	public partial class Label : Control
 	{
+		public ContentAlignment TextAlignment { get; set; }
+
 		protected override void OnTextChanged(EventArgs e)
 		{
 			Invalidate();

@@ -8,12 +8,27 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
-	/// <summary>An input control with an optional image and label left of its editor.</summary>
-	public abstract partial class InputControlWithLabel : Control
+	public enum ComboBoxState
+	{
+		Normal,
+		Hovered,
+		Focused,
+		Disabled,
+	}
+
+	public enum NumericUpDownState
+	{
+		Normal,
+		Hovered,
+		Focused,
+		Disabled,
+	}
+
+	/// <summary>A control with a label; the label area is as wide as its template text.</summary>
+	public abstract partial class ControlWithLabel : Control
 	{
 		private string _labelText;
 		private string _labelAreaWidthTemplate;
-		private int _textEditorWidth;
 
 		public string LabelText
 		{
@@ -26,6 +41,12 @@ namespace Elegant.Ui
 			get { return _labelAreaWidthTemplate; }
 			set { _labelAreaWidthTemplate = value; PerformLayout(); Invalidate(); }
 		}
+	}
+
+	/// <summary>An input control with an optional image and label left of its editor.</summary>
+	public abstract partial class InputControlWithLabel : ControlWithLabel
+	{
+		private int _textEditorWidth;
 
 		/// <summary>The width of the editor part; 0 gives the editor all the room.</summary>
 		public int TextEditorWidth
@@ -39,9 +60,9 @@ namespace Elegant.Ui
 			get
 			{
 				int width = SmallImages.GetImage("Normal") != null ? 20 : 0;
-				string template = string.IsNullOrEmpty(_labelAreaWidthTemplate) ? _labelText : _labelAreaWidthTemplate;
-				if (!string.IsNullOrEmpty(template) || !string.IsNullOrEmpty(_labelText))
-					width += Math.Max(TextRenderer.MeasureText(template ?? "", Font).Width, TextRenderer.MeasureText(_labelText ?? "", Font).Width) + 4;
+				string template = string.IsNullOrEmpty(LabelAreaWidthTemplate) ? LabelText : LabelAreaWidthTemplate;
+				if (!string.IsNullOrEmpty(template) || !string.IsNullOrEmpty(LabelText))
+					width += Math.Max(TextRenderer.MeasureText(template ?? "", Font).Width, TextRenderer.MeasureText(LabelText ?? "", Font).Width) + 4;
 				return width;
 			}
 		}
@@ -66,8 +87,8 @@ namespace Elegant.Ui
 				e.Graphics.DrawImage(image, new Rectangle(0, (Height - 16) / 2, 16, 16));
 				x = 20;
 			}
-			if (!string.IsNullOrEmpty(_labelText))
-				TextRenderer.DrawText(e.Graphics, _labelText, Font, new Rectangle(x, 0, EditorBounds.Left - x, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+			if (!string.IsNullOrEmpty(LabelText))
+				TextRenderer.DrawText(e.Graphics, LabelText, Font, new Rectangle(x, 0, EditorBounds.Left - x, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
 			base.OnPaintForeground(e);
 		}
 	}

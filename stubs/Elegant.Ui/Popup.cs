@@ -15,6 +15,7 @@ namespace Elegant.Ui
 		Left,
 		Top,
 		Absolute,
+		Custom,
 	}
 
 	public enum SizeToContentMode
@@ -42,6 +43,7 @@ namespace Elegant.Ui
 		}
 
 		public bool AutoCloseOnHide { get; set; }
+		public bool KeepPopupsWithOffsetPlacementWithinPlacementArea { get; set; }
 		public bool HideByClickingOnParentControl { get; set; }
 		public PopupPlacementMode PlacementMode { get; set; }
 		public Size PlacementOffset { get; set; }
@@ -237,6 +239,14 @@ namespace Elegant.Ui
 	/// <summary>The right pane of the application menu, opened by a drop-down of the menu.</summary>
 	public partial class ApplicationMenuRightPanePopupMenu : PopupMenu
 	{
+		public ApplicationMenuRightPanePopupMenu()
+		{
+		}
+
+		public ApplicationMenuRightPanePopupMenu(IContainer container)
+		{
+			container.Add(this);
+		}
 	}
 
 	/// <summary>
@@ -267,6 +277,15 @@ namespace Elegant.Ui
 			Controls.Add(_optionsButton);
 			Controls.Add(_exitButton);
 		}
+
+		public ApplicationMenu(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
+		/// <summary>The least height of the items and right pane.</summary>
+		public int ContentMinimumHeight { get; set; }
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public ControlCollection Items

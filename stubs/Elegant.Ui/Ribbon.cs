@@ -16,6 +16,18 @@ namespace Elegant.Ui
 		LargeImageWithText,
 	}
 
+	public enum RibbonApplicationButtonStyle
+	{
+		Office2007,
+		Office2010,
+	}
+
+	public enum QuickAccessToolbarPlacementMode
+	{
+		AboveRibbon,
+		BelowRibbon,
+	}
+
 	public class RibbonTabPageCollection : Collection<RibbonTabPage>
 	{
 		private readonly Ribbon _owner;
@@ -124,6 +136,8 @@ namespace Elegant.Ui
 		}
 
 		public string ApplicationButtonKeyTip { get; set; }
+		public RibbonApplicationButtonStyle ApplicationButtonStyle { get; set; }
+		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
 		public Popup ApplicationButtonPopup { get; set; }
 
 		public RibbonTabPage CurrentTabPage
@@ -380,6 +394,7 @@ namespace Elegant.Ui
 		private const int CaptionHeight = 18;
 		private const int RowHeight = 24;
 		private readonly Dictionary<System.Windows.Forms.Control, string> _layoutGroupNames = new Dictionary<System.Windows.Forms.Control, string>();
+		private readonly Dictionary<System.Windows.Forms.Control, Keys> _shortcutKeys = new Dictionary<System.Windows.Forms.Control, Keys>();
 
 		public RibbonGroup()
 		{
@@ -392,6 +407,11 @@ namespace Elegant.Ui
 		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
 		{
 			_layoutGroupNames[control] = name;
+		}
+
+		public void SetShortcutKeys(System.Windows.Forms.Control control, Keys keys)
+		{
+			_shortcutKeys[control] = keys;
 		}
 
 		public string GetLayoutGroupName(System.Windows.Forms.Control control)
@@ -487,6 +507,7 @@ namespace Elegant.Ui
 		{
 			base.OnControlRemoved(e);
 			_layoutGroupNames.Remove(e.Control);
+			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
 

@@ -313,5 +313,28 @@ namespace Elegant.Ui
 		}
 
 		public Form Form { get; set; }
+
+		public bool AllowGlass { get; set; } = true;
+
+		/// <summary>Glass needs the Windows desktop compositor, which is not here, so it is never on.</summary>
+		public bool GlassEnabled
+		{
+			get { return false; }
+		}
+	}
+
+	/// <summary>Plain stand-in: the shadow around a skinned form's frame. The window system draws its own here.</summary>
+	public partial class FormFrameShadow
+	{
+		public FormFrameShadow(FormFrameSkinner skinner)
+		{
+			Skinner = skinner;
+		}
+
+		public FormFrameSkinner Skinner { get; private set; }
+
+		public void ShowShadow()
+		{
+		}
 	}
 }

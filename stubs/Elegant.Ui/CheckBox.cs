@@ -1,0 +1,88 @@
+// Stand-in for the Elegant.Ui library (not in the repository): the check box.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum CheckBoxState
+	{
+		Normal,
+		Hovered,
+		Pressed,
+		Disabled,
+	}
+
+	/// <summary>A check box with an image and text; a click flips Checked, which is the bound command's data.</summary>
+	public partial class CheckBox : Control
+	{
+		private bool _checked;
+
+		public bool Checked
+		{
+			get { return _checked; }
+			set
+			{
+				if (_checked == value)
+					return;
+				_checked = value;
+				Invalidate();
+				SetCommandData(value);
+				CheckedChanged?.Invoke(this, EventArgs.Empty);
+			}
+		}
+
+		public event EventHandler CheckedChanged;
+
+		protected override void OnClick(EventArgs e)
+		{
+			Checked = !Checked;
+			base.OnClick(e);
+		}
+
+		protected override void OnCommandDataChanged(object data)
+		{
+			if (data is bool)
+				Checked = (bool)data;
+		}
+
+		protected override void OnTextChanged(EventArgs e)
+		{
+			Invalidate();
+			base.OnTextChanged(e);
+		}
+
+		protected override void OnEnabledChanged(EventArgs e)
+		{
+			Invalidate();
+			base.OnEnabledChanged(e);
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Rectangle box = new Rectangle(2, (Height - 13) / 2, 12, 12);
+			e.Graphics.FillRectangle(Enabled ? SystemBrushes.Window : SystemBrushes.Control, box);
+			using (Pen pen = new Pen(Palette.Border))
+				e.Graphics.DrawRectangle(pen, box);
+			if (_checked)
+			{
+				using (Pen pen = new Pen(Enabled ? Palette.Foreground : SystemColors.GrayText, 2))
+					e.Graphics.DrawLines(pen, new[] { new Point(box.Left + 2, box.Top + 6), new Point(box.Left + 5, box.Top + 9), new Point(box.Left + 10, box.Top + 3) });
+			}
+			int x = box.Right + 4;
+			Image image = SmallImages.GetImage("Normal");
+			if (image != null)
+			{
+				e.Graphics.DrawImage(image, new Rectangle(x, (Height - 16) / 2, 16, 16));
+				x += 20;
+			}
+			TextRenderer.DrawText(e.Graphics, Text, Font, new Rectangle(x, 0, Math.Max(0, Width - x), Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+		}
+
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			Size text = TextRenderer.MeasureText(Text ?? "", Font);
+			return new Size(text.Width + 20 + (SmallImages.GetImage("Normal") != null ? 20 : 0), Math.Max(22, text.Height + 6));
+		}
+	}
+}

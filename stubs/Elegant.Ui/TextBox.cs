@@ -1,0 +1,55 @@
+// Stand-in for the Elegant.Ui library (not in the repository): the text box.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace Elegant.Ui
+{
+	public enum TextBoxState
+	{
+		Normal,
+		Hovered,
+		Focused,
+		Disabled,
+	}
+
+	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data.</summary>
+	public partial class TextBox : InputControlWithLabel
+	{
+		private readonly System.Windows.Forms.TextBox _editor = new System.Windows.Forms.TextBox();
+
+		public TextBox()
+		{
+			_editor.BorderStyle = BorderStyle.FixedSingle;
+			_editor.TextChanged += (sender, e) => OnTextChanged(e);
+			_editor.KeyDown += Editor_KeyDown;
+			_editor.Validated += (sender, e) => SetCommandData(_editor.Text);
+			Controls.Add(_editor);
+			Size = new Size(120, 22);
+		}
+
+		public override string Text
+		{
+			get { return _editor.Text; }
+			set { _editor.Text = value ?? ""; }
+		}
+
+		private void Editor_KeyDown(object sender, KeyEventArgs e)
+		{
+			if (e.KeyCode == Keys.Enter)
+				SetCommandData(_editor.Text);
+		}
+
+		protected override void OnCommandDataChanged(object data)
+		{
+			_editor.Text = data == null ? "" : data.ToString();
+		}
+
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			Rectangle r = EditorBounds;
+			_editor.SetBounds(r.Left, r.Top + Math.Max(0, (r.Height - _editor.PreferredHeight) / 2), r.Width, _editor.PreferredHeight);
+		}
+	}
+}
