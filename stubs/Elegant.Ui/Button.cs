@@ -14,6 +14,15 @@ namespace Elegant.Ui
 		Pressed,
 		Disabled,
 		Focused,
+		ThreeStateNormal,
+		ThreeStateHovered,
+		ThreeStatePressed,
+		ThreeStatePartiallyPressed,
+		ThreeStateDisabled,
+		Checked,
+		CheckedHovered,
+		CheckedFocused,
+		CheckedPressed,
 	}
 
 	public enum ToggleButtonState
