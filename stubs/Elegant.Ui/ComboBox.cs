@@ -15,6 +15,10 @@ namespace Elegant.Ui
 		private string _labelAreaWidthTemplate;
 		private int _textEditorWidth;
 
+		/// <summary>Kept only: the hint text an empty editor would show, and its style.</summary>
+		public string BannerText { get; set; }
+		public FontStyle BannerTextStyle { get; set; }
+
 		public string LabelText
 		{
 			get { return _labelText; }

@@ -30,6 +30,8 @@ namespace Elegant.Ui
 
 		public Command Command { get; private set; }
 		public System.Windows.Forms.Control Invoker { get; private set; }
+		/// <summary>The data before the change.</summary>
+		public object OldData { get; internal set; }
 	}
 
 	/// <summary>
@@ -92,9 +94,10 @@ namespace Elegant.Ui
 		{
 			if (Equals(_data, value))
 				return;
+			object oldData = _data;
 			_data = value;
 			OnPropertyChanged("Data");
-			CommandDataEventArgs e = new CommandDataEventArgs(this, invoker);
+			CommandDataEventArgs e = new CommandDataEventArgs(this, invoker) { OldData = oldData };
 			DataChanged?.Invoke(this, e);
 			CommandManager.OnCommandDataChanged(e);
 		}

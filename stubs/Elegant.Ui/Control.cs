@@ -51,6 +51,12 @@ namespace Elegant.Ui
 			return !control.Visible && (control.Parent == null || control.Parent.Visible);
 		}
 
+		/// <summary>Whether the code runs inside a designer.</summary>
+		public static bool IsInDesignMode
+		{
+			get { return LicenseManager.UsageMode == LicenseUsageMode.Designtime; }
+		}
+
 		public string Id { get; set; }
 		public string KeyTip { get; set; }
 		public string DescriptionText { get; set; }

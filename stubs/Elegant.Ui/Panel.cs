@@ -7,5 +7,11 @@ namespace Elegant.Ui
 		{
 			UseVisualThemeForBackground = false;
 		}
+
+		/// <summary>Plain: whether the panel wants a window of its own.</summary>
+		public virtual bool ShouldCreateHandle
+		{
+			get { return true; }
+		}
 	}
 }

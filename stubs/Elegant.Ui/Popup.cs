@@ -15,6 +15,8 @@ namespace Elegant.Ui
 		Left,
 		Top,
 		Absolute,
+		CustomWithOffset,
+		Manual,
 	}
 
 	public enum SizeToContentMode
@@ -46,6 +48,25 @@ namespace Elegant.Ui
 		public PopupPlacementMode PlacementMode { get; set; }
 		public Size PlacementOffset { get; set; }
 		public SizeToContentMode SizeToContentMode { get; set; }
+		public bool KeepPopupsWithOffsetPlacementWithinPlacementArea { get; set; }
+		private System.Windows.Forms.Control _child;
+
+		/// <summary>The control the popup shows, filling it; with SizeToContentMode the popup takes its preferred size.</summary>
+		public System.Windows.Forms.Control Child
+		{
+			get { return _child; }
+			set
+			{
+				if (_child != null)
+					Controls.Remove(_child);
+				_child = value;
+				if (value != null)
+				{
+					value.Dock = DockStyle.Fill;
+					Controls.Add(value);
+				}
+			}
+		}
 
 		/// <summary>The control that opened the popup.</summary>
 		public System.Windows.Forms.Control PlacementControl { get; private set; }
@@ -61,6 +82,11 @@ namespace Elegant.Ui
 		/// <summary>The size the popup takes when shown.</summary>
 		protected virtual Size MeasureContent()
 		{
+			if (_child != null && SizeToContentMode != SizeToContentMode.None)
+			{
+				Size size = _child.GetPreferredSize(Size.Empty);
+				return new Size(SizeToContentMode == SizeToContentMode.Height ? Width : size.Width, SizeToContentMode == SizeToContentMode.Width ? Height : size.Height);
+			}
 			return Size;
 		}
 
@@ -69,13 +95,14 @@ namespace Elegant.Ui
 		{
 			PlacementControl = placementControl;
 			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
-			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : new Point(r.Left, r.Bottom);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : PlacementMode == PopupPlacementMode.Top ? new Point(r.Left, r.Top - MeasureContent().Height) : new Point(r.Left, r.Bottom);
 			Show(placementControl, location + PlacementOffset);
 		}
 
 		public void Show(System.Windows.Forms.Control owner, Point screenLocation)
 		{
 			PlacementControl = owner;
+			OnShowing();
 			OnShowing(EventArgs.Empty);
 			if (_host == null)
 			{
@@ -108,6 +135,17 @@ namespace Elegant.Ui
 		{
 			_shownPopups.Remove(this);
 			OnHidden(EventArgs.Empty);
+			OnHidingAnimationStopped();
+		}
+
+		/// <summary>Called before the popup shows.</summary>
+		protected virtual void OnShowing()
+		{
+		}
+
+		/// <summary>Called when the popup has gone (there is no hiding animation here).</summary>
+		protected virtual void OnHidingAnimationStopped()
+		{
 		}
 
 		protected virtual void OnShowing(EventArgs e)
@@ -143,6 +181,17 @@ namespace Elegant.Ui
 			for (System.Windows.Forms.Control c = PlacementControl; c != null; c = c.Parent)
 			{
 				if (c is Popup && c != this)
+					return (Popup)c;
+			}
+			return null;
+		}
+
+		/// <summary>The popup that holds <paramref name="control"/>, if any.</summary>
+		public static Popup GetParentPopup(System.Windows.Forms.Control control)
+		{
+			for (System.Windows.Forms.Control c = control; c != null; c = c.Parent)
+			{
+				if (c is Popup)
 					return (Popup)c;
 			}
 			return null;
@@ -372,6 +421,8 @@ namespace Elegant.Ui
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
+		/// <summary>Manual: the popup's own PlacementMode places it.</summary>
+		public PopupPlacementMode PopupPlacementMode { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
 
 		protected override void OnClick(EventArgs e)

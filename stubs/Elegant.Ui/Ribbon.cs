@@ -16,13 +16,32 @@ namespace Elegant.Ui
 		LargeImageWithText,
 	}
 
+	public enum QuickAccessToolbarPlacementMode
+	{
+		Above,
+		BelowRibbon,
+	}
+
+	public enum RibbonContextualTabGroupColor
+	{
+		Green,
+		Orange,
+		FromColor,
+	}
+
 	public class RibbonTabPageCollection : Collection<RibbonTabPage>
 	{
 		private readonly Ribbon _owner;
+		private readonly RibbonContextualTabGroup _group;
 
 		internal RibbonTabPageCollection(Ribbon owner)
 		{
 			_owner = owner;
+		}
+
+		internal RibbonTabPageCollection(RibbonContextualTabGroup group)
+		{
+			_group = group;
 		}
 
 		public void AddRange(RibbonTabPage[] pages)
@@ -34,14 +53,19 @@ namespace Elegant.Ui
 		protected override void InsertItem(int index, RibbonTabPage item)
 		{
 			base.InsertItem(index, item);
-			_owner.OnTabPageAdded(item);
+			item.ContextualTabGroup = _group;
+			Ribbon owner = _owner ?? _group.Ribbon;
+			if (owner != null)
+				owner.OnTabPageAdded(item);
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			RibbonTabPage page = this[index];
 			base.RemoveItem(index);
-			_owner.OnTabPageRemoved(page);
+			Ribbon owner = _owner ?? _group.Ribbon;
+			if (owner != null)
+				owner.OnTabPageRemoved(page);
 		}
 	}
 
@@ -87,9 +111,11 @@ namespace Elegant.Ui
 		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
 		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
 		private RibbonTabPage _currentTabPage;
+		private readonly ListWithEvents<RibbonContextualTabGroup> _contextualTabGroups = new ListWithEvents<RibbonContextualTabGroup>();
 
 		public Ribbon()
 		{
+			_contextualTabGroups.Changed += ContextualTabGroups_Changed;
 			_tabPages = new RibbonTabPageCollection(this);
 			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
 			_quickAccessToolbar.BackColor = Color.Transparent;
@@ -118,6 +144,46 @@ namespace Elegant.Ui
 			get { return _quickAccessToolbar.Controls; }
 		}
 
+		/// <summary>The groups of tab pages that show only while their group is visible.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ListWithEvents<RibbonContextualTabGroup> ContextualTabGroups
+		{
+			get { return _contextualTabGroups; }
+		}
+
+		public bool ApplicationButtonVisible { get; set; } = true;
+		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
+
+		/// <summary>The pages of the ribbon, then those of its contextual groups.</summary>
+		private List<RibbonTabPage> AllTabPages
+		{
+			get
+			{
+				List<RibbonTabPage> pages = new List<RibbonTabPage>(_tabPages);
+				foreach (RibbonContextualTabGroup group in _contextualTabGroups)
+					pages.AddRange(group.TabPages);
+				return pages;
+			}
+		}
+
+		private void ContextualTabGroups_Changed(object sender, EventArgs e)
+		{
+			foreach (RibbonContextualTabGroup group in _contextualTabGroups)
+			{
+				if (group.Ribbon == this)
+					continue;
+				group.Ribbon = this;
+				foreach (RibbonTabPage page in group.TabPages)
+					OnTabPageAdded(page);
+			}
+		}
+
+		internal void OnContextualTabGroupVisibleChanged()
+		{
+			PerformLayout();
+			Invalidate();
+		}
+
 		public ControlImageCollection ApplicationButtonImages
 		{
 			get { return _applicationButtonImages; }
@@ -134,7 +200,7 @@ namespace Elegant.Ui
 				if (_currentTabPage == value)
 					return;
 				_currentTabPage = value;
-				foreach (RibbonTabPage page in _tabPages)
+				foreach (RibbonTabPage page in AllTabPages)
 					page.Visible = page == value;
 				PerformLayout();
 				Invalidate();
@@ -235,12 +301,12 @@ namespace Elegant.Ui
 			int x = ApplicationButtonWidth + 4;
 			using (Graphics g = CreateGraphics())
 			{
-				for (int i = 0; i < _tabPages.Count; i++)
+				for (int i = 0; i < AllTabPages.Count; i++)
 				{
-					int width = TextRenderer.MeasureText(g, _tabPages[i].Text ?? "", Font).Width + 16;
+					int width = TextRenderer.MeasureText(g, AllTabPages[i].Text ?? "", Font).Width + 16;
 					if (i == index)
 						return new Rectangle(x, ToolbarHeight, width, HeaderHeight);
-					if (_tabPages[i].Visible || _tabPages[i] == _currentTabPage || IsTabPageShown(_tabPages[i]))
+					if (AllTabPages[i].Visible || AllTabPages[i] == _currentTabPage || IsTabPageShown(AllTabPages[i]))
 						x += width;
 				}
 			}
@@ -250,14 +316,14 @@ namespace Elegant.Ui
 		/// <summary>Whether the page has a header: every page but a hidden contextual one.</summary>
 		protected virtual bool IsTabPageShown(RibbonTabPage page)
 		{
-			return true;
+			return page.ContextualTabGroup == null || page.ContextualTabGroup.Visible;
 		}
 
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
 			_quickAccessToolbar.SetBounds(ApplicationButtonWidth, 1, Math.Max(0, Width - ApplicationButtonWidth), ToolbarHeight - 1);
-			foreach (RibbonTabPage page in _tabPages)
+			foreach (RibbonTabPage page in AllTabPages)
 				page.SetBounds(0, ToolbarHeight + HeaderHeight, Width, Math.Max(0, Height - ToolbarHeight - HeaderHeight));
 		}
 
@@ -271,11 +337,11 @@ namespace Elegant.Ui
 				ShowApplicationMenu();
 				return;
 			}
-			for (int i = 0; i < _tabPages.Count; i++)
+			for (int i = 0; i < AllTabPages.Count; i++)
 			{
-				if (IsTabPageShown(_tabPages[i]) && GetTabHeaderBounds(i).Contains(e.Location))
+				if (IsTabPageShown(AllTabPages[i]) && GetTabHeaderBounds(i).Contains(e.Location))
 				{
-					CurrentTabPage = _tabPages[i];
+					CurrentTabPage = AllTabPages[i];
 					return;
 				}
 			}
@@ -301,19 +367,24 @@ namespace Elegant.Ui
 			Image image = _applicationButtonImages.GetImage("Normal");
 			if (image != null)
 				g.DrawImage(image, new Rectangle(app.Left + (app.Width - 20) / 2, app.Top + 2, 20, 20));
-			for (int i = 0; i < _tabPages.Count; i++)
+			for (int i = 0; i < AllTabPages.Count; i++)
 			{
-				if (!IsTabPageShown(_tabPages[i]))
+				if (!IsTabPageShown(AllTabPages[i]))
 					continue;
 				Rectangle r = GetTabHeaderBounds(i);
-				if (_tabPages[i] == _currentTabPage)
+				if (AllTabPages[i] == _currentTabPage)
 				{
 					using (Brush brush = new SolidBrush(Palette.Background))
 						g.FillRectangle(brush, r);
 					using (Pen pen = new Pen(Palette.Border))
 						g.DrawRectangle(pen, r.Left, r.Top, r.Width - 1, r.Height);
 				}
-				TextRenderer.DrawText(g, _tabPages[i].Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+				if (AllTabPages[i].ContextualTabGroup != null)
+				{
+					using (Brush brush = new SolidBrush(AllTabPages[i].ContextualTabGroup.Color == RibbonContextualTabGroupColor.Orange ? Color.Orange : Color.LightGreen))
+						g.FillRectangle(brush, r.Left, r.Top, r.Width, 4);
+				}
+				TextRenderer.DrawText(g, AllTabPages[i].Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
 			}
 			using (Pen pen = new Pen(Palette.Border))
 				g.DrawLine(pen, 0, Height - 1, Width, Height - 1);
@@ -341,6 +412,10 @@ namespace Elegant.Ui
 
 		[Browsable(false)]
 		public Ribbon Ribbon { get; internal set; }
+
+		/// <summary>The contextual group the page belongs to, if any.</summary>
+		[Browsable(false)]
+		public RibbonContextualTabGroup ContextualTabGroup { get; internal set; }
 
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
@@ -400,8 +475,15 @@ namespace Elegant.Ui
 			return _layoutGroupNames.TryGetValue(control, out name) ? name : null;
 		}
 
+		/// <summary>Plain: whether the control is spread over the group's height.</summary>
+		public void SetVerticallyDistributed(System.Windows.Forms.Control control, bool value)
+		{
+		}
+
 		private static bool IsTall(System.Windows.Forms.Control control)
 		{
+			if (control is Gallery)
+				return true;
 			Control elegant = control as Control;
 			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
@@ -506,6 +588,49 @@ namespace Elegant.Ui
 
 		public void EndInit()
 		{
+		}
+	}
+
+	/// <summary>Tab pages of the ribbon that show, under a caption, only while the group is visible.</summary>
+	public partial class RibbonContextualTabGroup : Component
+	{
+		private readonly RibbonTabPageCollection _tabPages;
+		private bool _visible;
+
+		public RibbonContextualTabGroup()
+		{
+			_tabPages = new RibbonTabPageCollection(this);
+		}
+
+		public RibbonContextualTabGroup(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
+		public string Caption { get; set; }
+		public RibbonContextualTabGroupColor Color { get; set; }
+
+		[Browsable(false)]
+		public Ribbon Ribbon { get; internal set; }
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabPageCollection TabPages
+		{
+			get { return _tabPages; }
+		}
+
+		public bool Visible
+		{
+			get { return _visible; }
+			set
+			{
+				if (_visible == value)
+					return;
+				_visible = value;
+				if (Ribbon != null)
+					Ribbon.OnContextualTabGroupVisibleChanged();
+			}
 		}
 	}
 }

@@ -313,5 +313,29 @@ namespace Elegant.Ui
 		}
 
 		public Form Form { get; set; }
+
+		/// <summary>How far the glass frame reaches into the form; kept, as there is no glass here.</summary>
+		public Padding GlassMargins { get; set; }
+
+		/// <summary>Whether the frame shows glass: never here.</summary>
+		public bool GlassEnabled
+		{
+			get { return false; }
+		}
+
+		public event EventHandler GlassEnabledChanged;
+	}
+
+	/// <summary>Plain stand-in: a component that lets the user pick a theme at design time.</summary>
+	public partial class ThemeSelector : Component
+	{
+		public ThemeSelector()
+		{
+		}
+
+		public ThemeSelector(IContainer container)
+		{
+			container.Add(this);
+		}
 	}
 }
