@@ -1,5 +1,5 @@
-// Stand-in for the Elegant.Ui library (not in the repository): galleries, their items and
-// categories, and the list with change events that they keep them in.
+// Stand-in for the Elegant.Ui library (not in the repository): galleries, their items, item
+// categories, category filters and the popup that shows all items.
 using System;
 using System.Collections.Generic;
 using System.Collections.ObjectModel;
@@ -9,153 +9,179 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
-	/// <summary>A list that raises Changed when items are added, removed or replaced.</summary>
-	public partial class ListWithEvents<T> : Collection<T>
+	/// <summary>A list that tells when it changes.</summary>
+	public class ListWithEvents<T> : Collection<T>
 	{
 		public event EventHandler Changed;
 
-		public void AddRange(IEnumerable<T> items)
+		public void AddRange(T[] items)
 		{
 			foreach (T item in items)
-				Items.Add(item);
-			OnChanged();
+				Add(item);
 		}
 
 		protected override void InsertItem(int index, T item)
 		{
 			base.InsertItem(index, item);
-			OnChanged();
+			Changed?.Invoke(this, EventArgs.Empty);
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			base.RemoveItem(index);
-			OnChanged();
+			Changed?.Invoke(this, EventArgs.Empty);
 		}
 
 		protected override void SetItem(int index, T item)
 		{
 			base.SetItem(index, item);
-			OnChanged();
+			Changed?.Invoke(this, EventArgs.Empty);
 		}
 
 		protected override void ClearItems()
 		{
 			base.ClearItems();
-			OnChanged();
-		}
-
-		protected virtual void OnChanged()
-		{
 			Changed?.Invoke(this, EventArgs.Empty);
 		}
 	}
 
+	public enum GalleryInteractionMode
+	{
+		SelectSingleItem,
+		SelectionPersistent,
+		Hover,
+		KeyboardAndMouse,
+		PopupMode,
+	}
+
+	public enum GalleryPopupResizeMode
+	{
+		FixedSize,
+		Vertically,
+		WidthOnly,
+		Both,
+		VerticalAndHorizontal,
+	}
+
+	public enum GalleryItemHeightMeasurementMode
+	{
+		AllItems,
+		AllItemCategories,
+		SingleColumn,
+		FirstContainerFromTopLeftCorner,
+		MaximumImageHeightAndText,
+		ExplicitWithText,
+		ExplicitWithoutText,
+		NoContent,
+	}
+
 	public enum GalleryItemDrawMode
 	{
-		Image,
+		Normal,
 		SizeByItems,
 	}
 
-	public enum GalleryInteractionMode
-	{
-		Hover,
-		SelectionPersistent,
-	}
-
-	/// <summary>A named group of gallery items.</summary>
-	public partial class GalleryItemCategory
-	{
-		public GalleryItemCategory(string name, string text, bool collapsed = false, bool visible = true, Image image = null, string description = null)
-		{
-			Name = name;
-			Text = text;
-			Visible = visible;
-		}
-
-		public string Name { get; set; }
-		public string Text { get; set; }
-		public bool Visible { get; set; }
-	}
-
-	/// <summary>An item of a gallery: an image, a text and the name of its category.</summary>
-	public partial class GalleryItem
+	public class GalleryItem
 	{
 		public GalleryItem(Image image, string text, string categoryName)
+			: this(image, null, text, categoryName)
+		{
+		}
+
+		public GalleryItem(Image image, object tag, string text, string categoryName)
 		{
 			Image = image;
+			Tag = tag;
 			Text = text;
 			CategoryName = categoryName;
 		}
 
 		public Image Image { get; set; }
+		public object Tag { get; set; }
 		public string Text { get; set; }
 		public string CategoryName { get; set; }
+
+		public override string ToString()
+		{
+			return Text ?? "";
+		}
 	}
 
-	public class GalleryDrawItemEventArgs : EventArgs
+	public class GalleryItemCategory
 	{
-		public GalleryDrawItemEventArgs(Graphics graphics, object item, Rectangle bounds, Rectangle contentBounds)
+		public GalleryItemCategory(string name, string text)
 		{
-			Graphics = graphics;
+			Name = name;
+			Text = text;
+		}
+
+		public GalleryItemCategory(string name, string text, bool hidden, bool showHeader, Image image)
+			: this(name, text)
+		{
+		}
+
+		public GalleryItemCategory(string name, string text, bool hidden, bool showHeader, Image image, object tag)
+			: this(name, text)
+		{
+		}
+
+		public string Name { get; set; }
+		public string Text { get; set; }
+	}
+
+	/// <summary>A named choice of the categories whose items the gallery's popup shows.</summary>
+	public class GalleryItemCategoryFilter
+	{
+		public GalleryItemCategoryFilter(string text, string[] categoryNames)
+		{
+			Text = text;
+			CategoryNames = categoryNames;
+		}
+
+		public string Text { get; set; }
+		public string[] CategoryNames { get; set; }
+
+		public override string ToString()
+		{
+			return Text;
+		}
+	}
+
+	public class GalleryItemEventArgs : EventArgs
+	{
+		public GalleryItemEventArgs(GalleryItem item)
+		{
 			Item = item;
-			Bounds = bounds;
-			ContentBounds = contentBounds;
 		}
 
-		public Graphics Graphics { get; private set; }
-		public object Item { get; private set; }
-		public Rectangle Bounds { get; private set; }
-		public Rectangle ContentBounds { get; private set; }
-	}
-
-	public class GalleryHoveredItemChangedEventArgs : EventArgs
-	{
-		public GalleryHoveredItemChangedEventArgs(object oldValue, object newValue)
-		{
-			OldValue = oldValue;
-			NewValue = newValue;
-		}
-
-		public object OldValue { get; private set; }
-		public object NewValue { get; private set; }
-	}
-
-	public class GalleryItemClickEventArgs : EventArgs
-	{
-		public GalleryItemClickEventArgs(object item)
-		{
-			Item = item;
-		}
-
-		public object Item { get; private set; }
+		public GalleryItem Item { get; private set; }
 	}
 
 	/// <summary>
-	/// Items in a grid of ItemWidth x ItemHeight cells. In the ribbon it shows as many rows as fit,
-	/// with buttons on the right that scroll the rows and open a popup holding every item.
-	/// Hovering and clicking an item raise the hovered-item and item-click notifications.
+	/// A grid of items. In the ribbon it shows the items that fit in one row and a button that
+	/// opens its popup with all the items by category; in its drop-down form it is a button that
+	/// opens the popup. Clicking an item selects it and executes the bound command with the item
+	/// as data.
 	/// </summary>
 	public partial class Gallery : Control, ISupportInitialize
 	{
-		private const int ButtonsWidth = 14;
-		private readonly ListWithEvents<object> _items = new ListWithEvents<object>();
+		private const int ArrowWidth = 14;
+		private readonly ListWithEvents<GalleryItem> _items = new ListWithEvents<GalleryItem>();
 		private readonly ListWithEvents<GalleryItemCategory> _itemCategories = new ListWithEvents<GalleryItemCategory>();
+		private readonly ListWithEvents<GalleryItemCategoryFilter> _itemCategoryFilters = new ListWithEvents<GalleryItemCategoryFilter>();
 		private readonly GalleryPopup _popup;
-		private readonly ToolTip _toolTip = new ToolTip();
-		private object _hoveredItem;
-		private int _firstRow;
+		private GalleryItem _selectedItem;
 
 		public Gallery()
 		{
 			_popup = new GalleryPopup(this);
-			_items.Changed += (sender, e) => { _firstRow = 0; Invalidate(); };
 			ItemWidth = 40;
 			ItemHeight = 40;
+			_items.Changed += (sender, e) => Invalidate();
 		}
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
-		public ListWithEvents<object> Items
+		public ListWithEvents<GalleryItem> Items
 		{
 			get { return _items; }
 		}
@@ -166,163 +192,109 @@ namespace Elegant.Ui
 			get { return _itemCategories; }
 		}
 
-		/// <summary>The popup that shows every item.</summary>
-		public Popup Popup
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public ListWithEvents<GalleryItemCategoryFilter> ItemCategoryFilters
+		{
+			get { return _itemCategoryFilters; }
+		}
+
+		/// <summary>The popup that shows all items, with menu items of its own below them.</summary>
+		public GalleryPopup Popup
 		{
 			get { return _popup; }
 		}
 
 		public int ItemWidth { get; set; }
 		public int ItemHeight { get; set; }
+		public Padding ItemContentPadding { get; set; }
+		public Color ItemContentBackgroundColor { get; set; }
+		public int MinimumItemsInRowCount { get; set; }
 		public int MaximumItemsInRowCount { get; set; }
-		public GalleryItemDrawMode ItemDrawMode { get; set; }
+		public int PopupMinimumItemsInRowCount { get; set; }
+		public GalleryPopupResizeMode PopupResizeMode { get; set; }
 		public GalleryInteractionMode InteractionMode { get; set; }
-		public Size AutoScrollMinSize { get; set; }
-		/// <summary>The property of an item whose value is its tooltip.</summary>
-		public string ItemTooltipTextPropertyName { get; set; }
-		public object SelectedItem { get; set; }
+		public GalleryItemDrawMode ItemDrawMode { get; set; }
+		public bool ItemCategoryFilterEnabled { get; set; }
+		public string ItemCategoryNamePropertyName { get; set; }
+		public GalleryItemCategoryFilter SelectedItemCategoryFilter { get; set; }
 
-		public object HoveredItem
+		public GalleryItem SelectedItem
 		{
-			get { return _hoveredItem; }
+			get { return _selectedItem; }
+			set
+			{
+				if (_selectedItem == value)
+					return;
+				_selectedItem = value;
+				Invalidate();
+				SelectedItemChanged?.Invoke(this, EventArgs.Empty);
+			}
 		}
 
-		public event EventHandler<GalleryHoveredItemChangedEventArgs> HoveredItemChanged;
-		public event EventHandler<GalleryItemClickEventArgs> ItemClick;
+		public event EventHandler SelectedItemChanged;
+		public event EventHandler<GalleryItemEventArgs> ItemClick;
 
-		protected virtual void OnHoveredItemChanged(GalleryHoveredItemChangedEventArgs e)
+		/// <summary>Whether the gallery shows as a drop-down button instead of a row of items.</summary>
+		public bool IsDropDown
 		{
-			HoveredItemChanged?.Invoke(this, e);
+			get
+			{
+				string level = InformativenessFixedLevel ?? InformativenessMaximumLevel;
+				return level != null && level.IndexOf(":DropDown", StringComparison.Ordinal) >= 0;
+			}
 		}
 
-		protected virtual void OnItemClick(GalleryItemClickEventArgs e)
+		/// <summary>The items the popup shows: those of the selected category filter, if any.</summary>
+		public List<GalleryItem> GetFilteredItems()
+		{
+			List<GalleryItem> items = new List<GalleryItem>();
+			foreach (GalleryItem item in _items)
+			{
+				if (SelectedItemCategoryFilter == null || Array.IndexOf(SelectedItemCategoryFilter.CategoryNames, item.CategoryName) >= 0)
+					items.Add(item);
+			}
+			return items;
+		}
+
+		private int ItemsInRow
+		{
+			get
+			{
+				int count = Math.Max(1, (Width - ArrowWidth - 4) / Math.Max(1, ItemWidth));
+				return MaximumItemsInRowCount > 0 ? Math.Min(count, MaximumItemsInRowCount) : count;
+			}
+		}
+
+		private Rectangle GetItemBounds(int index)
+		{
+			return new Rectangle(2 + index * ItemWidth, 2, ItemWidth, Math.Min(ItemHeight, Height - 4));
+		}
+
+		/// <summary>Chooses an item as a user's click does.</summary>
+		public void ClickItem(GalleryItem item)
+		{
+			if (InteractionMode != GalleryInteractionMode.Hover)
+				SelectedItem = item;
+			OnItemClick(new GalleryItemEventArgs(item));
+			if (Command != null)
+			{
+				SetCommandData(item);
+				ExecuteCommand();
+			}
+		}
+
+		protected virtual void OnItemClick(GalleryItemEventArgs e)
 		{
 			ItemClick?.Invoke(this, e);
 		}
 
-		/// <summary>Draws an item: its image fitted into the cell.</summary>
-		protected virtual void OnDrawItem(GalleryDrawItemEventArgs e)
+		/// <summary>Opens the popup below the gallery, or closes it when it is open.</summary>
+		public void TogglePopup()
 		{
-			GalleryItem item = e.Item as GalleryItem;
-			if (item == null || item.Image == null)
-				return;
-			Rectangle r = e.ContentBounds;
-			float k = Math.Max(1f, Math.Max((float)item.Image.Width / r.Width, (float)item.Image.Height / r.Height));
-			Size size = new Size((int)(item.Image.Width / k), (int)(item.Image.Height / k));
-			e.Graphics.DrawImage(item.Image, new Rectangle(r.Left + (r.Width - size.Width) / 2, r.Top + (r.Height - size.Height) / 2, size.Width, size.Height));
-		}
-
-		internal void SetHoveredItem(object item, System.Windows.Forms.Control host)
-		{
-			if (_hoveredItem == item)
-				return;
-			object old = _hoveredItem;
-			_hoveredItem = item;
-			host.Invalidate();
-			string tip = null;
-			if (item != null && !string.IsNullOrEmpty(ItemTooltipTextPropertyName))
-			{
-				System.Reflection.PropertyInfo property = item.GetType().GetProperty(ItemTooltipTextPropertyName);
-				tip = property == null ? null : property.GetValue(item, null) as string;
-			}
-			_toolTip.SetToolTip(host, tip);
-			OnHoveredItemChanged(new GalleryHoveredItemChangedEventArgs(old, item));
-		}
-
-		internal void ClickItem(object item)
-		{
-			if (InteractionMode == GalleryInteractionMode.SelectionPersistent)
-				SelectedItem = item;
-			OnItemClick(new GalleryItemClickEventArgs(item));
-		}
-
-		/// <summary>The cells of the items, from the first row shown, laid out in the given width.</summary>
-		internal List<KeyValuePair<object, Rectangle>> GetItemBounds(int width, int firstRow)
-		{
-			List<KeyValuePair<object, Rectangle>> cells = new List<KeyValuePair<object, Rectangle>>();
-			int columns = GetColumnCount(width);
-			for (int i = firstRow * columns; i < _items.Count; i++)
-				cells.Add(new KeyValuePair<object, Rectangle>(_items[i], new Rectangle((i % columns) * ItemWidth, (i / columns - firstRow) * ItemHeight, ItemWidth, ItemHeight)));
-			return cells;
-		}
-
-		internal int GetColumnCount(int width)
-		{
-			int columns = Math.Max(1, width / Math.Max(1, ItemWidth));
-			return MaximumItemsInRowCount > 0 ? Math.Min(columns, MaximumItemsInRowCount) : columns;
-		}
-
-		internal object HitTest(int width, int firstRow, Point point)
-		{
-			foreach (KeyValuePair<object, Rectangle> cell in GetItemBounds(width, firstRow))
-			{
-				if (cell.Value.Contains(point))
-					return cell.Key;
-			}
-			return null;
-		}
-
-		internal void PaintItems(Graphics g, int width, int height, int firstRow, System.Windows.Forms.Control host)
-		{
-			foreach (KeyValuePair<object, Rectangle> cell in GetItemBounds(width, firstRow))
-			{
-				if (cell.Value.Top >= height)
-					break;
-				Rectangle r = cell.Value;
-				if (cell.Key == _hoveredItem || cell.Key == SelectedItem && SelectedItem != null)
-				{
-					using (Brush brush = new SolidBrush(cell.Key == _hoveredItem ? Palette.Hover : Palette.Pressed))
-						g.FillRectangle(brush, r);
-				}
-				OnDrawItem(new GalleryDrawItemEventArgs(g, cell.Key, r, Rectangle.Inflate(r, -3, -3)));
-			}
-		}
-
-		private int ItemsAreaWidth
-		{
-			get { return Math.Max(1, Width - ButtonsWidth); }
-		}
-
-		private int RowCount
-		{
-			get
-			{
-				int columns = GetColumnCount(ItemsAreaWidth);
-				return (_items.Count + columns - 1) / columns;
-			}
-		}
-
-		protected override void OnPaintForeground(PaintEventArgs e)
-		{
-			PaintItems(e.Graphics, ItemsAreaWidth, Height, _firstRow, this);
-			int x = ItemsAreaWidth, third = Height / 3;
-			using (Pen pen = new Pen(Palette.Border))
-			{
-				e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
-				e.Graphics.DrawLine(pen, x, 0, x, Height);
-				e.Graphics.DrawLine(pen, x, third, Width, third);
-				e.Graphics.DrawLine(pen, x, 2 * third, Width, 2 * third);
-			}
-			using (Brush brush = new SolidBrush(Enabled ? Palette.Foreground : SystemColors.GrayText))
-			{
-				int cx = x + ButtonsWidth / 2;
-				e.Graphics.FillPolygon(brush, new[] { new Point(cx - 3, third / 2 + 2), new Point(cx + 4, third / 2 + 2), new Point(cx, third / 2 - 2) });
-				e.Graphics.FillPolygon(brush, new[] { new Point(cx - 3, third + third / 2 - 1), new Point(cx + 4, third + third / 2 - 1), new Point(cx, third + third / 2 + 3) });
-				e.Graphics.FillRectangle(brush, cx - 3, 2 * third + third / 2 - 3, 7, 1);
-				e.Graphics.FillPolygon(brush, new[] { new Point(cx - 3, 2 * third + third / 2), new Point(cx + 4, 2 * third + third / 2), new Point(cx, 2 * third + third / 2 + 4) });
-			}
-		}
-
-		protected override void OnMouseMove(MouseEventArgs e)
-		{
-			base.OnMouseMove(e);
-			SetHoveredItem(e.X < ItemsAreaWidth ? HitTest(ItemsAreaWidth, _firstRow, e.Location) : null, this);
-		}
-
-		protected override void OnMouseLeave(EventArgs e)
-		{
-			base.OnMouseLeave(e);
-			SetHoveredItem(null, this);
+			if (_popup.IsShown)
+				_popup.Hide();
+			else
+				_popup.Show(this, PointToScreen(new Point(0, IsDropDown ? Height : 0)));
 		}
 
 		protected override void OnMouseClick(MouseEventArgs e)
@@ -330,21 +302,62 @@ namespace Elegant.Ui
 			base.OnMouseClick(e);
 			if (e.Button != MouseButtons.Left)
 				return;
-			if (e.X < ItemsAreaWidth)
+			if (IsDropDown || e.X >= Width - ArrowWidth)
 			{
-				object item = HitTest(ItemsAreaWidth, _firstRow, e.Location);
-				if (item != null)
-					ClickItem(item);
+				TogglePopup();
 				return;
 			}
-			int button = e.Y * 3 / Math.Max(1, Height);
-			if (button == 0)
-				_firstRow = Math.Max(0, _firstRow - 1);
-			else if (button == 1)
-				_firstRow = Math.Max(0, Math.Min(RowCount - 1, _firstRow + 1));
-			else
-				_popup.Show(this);
-			Invalidate();
+			for (int i = 0; i < Math.Min(ItemsInRow, _items.Count); i++)
+			{
+				if (GetItemBounds(i).Contains(e.Location))
+				{
+					ClickItem(_items[i]);
+					return;
+				}
+			}
+		}
+
+		/// <summary>Paints an item: its background when selected, its image and its text.</summary>
+		internal void PaintItem(Graphics g, GalleryItem item, Rectangle bounds)
+		{
+			if (item == _selectedItem)
+			{
+				using (Brush brush = new SolidBrush(Palette.Pressed))
+					g.FillRectangle(brush, bounds);
+			}
+			Rectangle content = new Rectangle(bounds.Left + ItemContentPadding.Left, bounds.Top + ItemContentPadding.Top, bounds.Width - ItemContentPadding.Horizontal, bounds.Height - ItemContentPadding.Vertical);
+			Rectangle textBounds = content;
+			if (item.Image != null)
+			{
+				Size size = new Size(Math.Min(item.Image.Width, content.Width), Math.Min(item.Image.Height, content.Height));
+				g.DrawImage(item.Image, new Rectangle(content.Left + (content.Width - size.Width) / 2, content.Top, size.Width, size.Height));
+				textBounds = Rectangle.FromLTRB(content.Left, content.Top + size.Height, content.Right, content.Bottom);
+			}
+			if (!string.IsNullOrEmpty(item.Text) && textBounds.Height > 6)
+				TextRenderer.DrawText(g, item.Text, Font, textBounds, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.WordBreak | TextFormatFlags.EndEllipsis);
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			Graphics g = e.Graphics;
+			using (Pen pen = new Pen(Palette.Border))
+			{
+				if (IsDropDown)
+				{
+					Image image = (Height >= 40 ? LargeImages : SmallImages).GetImage("Normal") ?? SmallImages.GetImage("Normal");
+					if (image != null)
+						g.DrawImage(image, new Rectangle((Width - Math.Min(image.Width, 32)) / 2, 3, Math.Min(image.Width, 32), Math.Min(image.Height, 32)));
+					TextRenderer.DrawText(g, Text, Font, new Rectangle(0, 36, Width, Height - 36), Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.WordBreak);
+					return;
+				}
+				g.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+				for (int i = 0; i < Math.Min(ItemsInRow, _items.Count); i++)
+					PaintItem(g, _items[i], GetItemBounds(i));
+				g.DrawLine(pen, Width - ArrowWidth, 0, Width - ArrowWidth, Height);
+			}
+			int x = Width - ArrowWidth + 3, y = Height - 8;
+			using (Brush brush = new SolidBrush(Palette.Foreground))
+				g.FillPolygon(brush, new[] { new Point(x, y), new Point(x + 7, y), new Point(x + 3, y + 4) });
 		}
 
 		public void BeginInit()
@@ -358,58 +371,136 @@ namespace Elegant.Ui
 		protected override void Dispose(bool disposing)
 		{
 			if (disposing)
-			{
 				_popup.Dispose();
-				_toolTip.Dispose();
-			}
 			base.Dispose(disposing);
 		}
+	}
 
-		/// <summary>The popup of a gallery: every item, below the gallery, at the gallery's width.</summary>
-		private class GalleryPopup : Popup
+	/// <summary>
+	/// The popup of a gallery: all its items (of the selected category filter) by category in rows,
+	/// and the menu items of its own below them.
+	/// </summary>
+	public partial class GalleryPopup : PopupMenu
+	{
+		private const int HeaderHeight = 20;
+		private readonly Gallery _gallery;
+
+		public GalleryPopup(Gallery gallery)
 		{
-			private readonly Gallery _gallery;
+			_gallery = gallery;
+		}
 
-			public GalleryPopup(Gallery gallery)
+		public Gallery Gallery
+		{
+			get { return _gallery; }
+		}
+
+		private int Columns
+		{
+			get { return Math.Max(Math.Max(1, _gallery.PopupMinimumItemsInRowCount), _gallery.MaximumItemsInRowCount > 0 ? _gallery.MaximumItemsInRowCount : 5); }
+		}
+
+		/// <summary>The items with their bounds, and the category headers, as they are laid out.</summary>
+		private List<KeyValuePair<object, Rectangle>> LayoutGrid()
+		{
+			List<KeyValuePair<object, Rectangle>> cells = new List<KeyValuePair<object, Rectangle>>();
+			List<GalleryItem> items = _gallery.GetFilteredItems();
+			List<string> categories = new List<string>();
+			foreach (GalleryItem item in items)
 			{
-				_gallery = gallery;
+				if (!categories.Contains(item.CategoryName))
+					categories.Add(item.CategoryName);
 			}
-
-			protected override Size MeasureContent()
+			int y = 2;
+			foreach (string category in categories)
 			{
-				int columns = _gallery.GetColumnCount(Math.Max(_gallery.Width, _gallery.ItemWidth * Math.Max(1, _gallery.MaximumItemsInRowCount)));
-				int rows = Math.Max(1, (_gallery.Items.Count + columns - 1) / columns);
-				return new Size(columns * _gallery.ItemWidth + 2, Math.Min(rows * _gallery.ItemHeight, 600) + 2);
+				GalleryItemCategory header = null;
+				foreach (GalleryItemCategory c in _gallery.ItemCategories)
+				{
+					if (c.Name == category)
+						header = c;
+				}
+				if (header != null)
+				{
+					cells.Add(new KeyValuePair<object, Rectangle>(header, new Rectangle(2, y, Columns * _gallery.ItemWidth, HeaderHeight)));
+					y += HeaderHeight;
+				}
+				int column = 0;
+				foreach (GalleryItem item in items)
+				{
+					if (item.CategoryName != category)
+						continue;
+					if (column == Columns)
+					{
+						column = 0;
+						y += _gallery.ItemHeight;
+					}
+					cells.Add(new KeyValuePair<object, Rectangle>(item, new Rectangle(2 + column * _gallery.ItemWidth, y, _gallery.ItemWidth, _gallery.ItemHeight)));
+					column++;
+				}
+				if (column > 0)
+					y += _gallery.ItemHeight;
 			}
+			return cells;
+		}
 
-			protected override void OnPaintForeground(PaintEventArgs e)
+		private int GridHeight
+		{
+			get
 			{
-				_gallery.PaintItems(e.Graphics, Width - 2, Height, 0, this);
-				using (Pen pen = new Pen(Palette.Border))
-					e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+				int bottom = 0;
+				foreach (KeyValuePair<object, Rectangle> cell in LayoutGrid())
+					bottom = Math.Max(bottom, cell.Value.Bottom);
+				return bottom + 2;
 			}
+		}
 
-			protected override void OnMouseMove(MouseEventArgs e)
-			{
-				base.OnMouseMove(e);
-				_gallery.SetHoveredItem(_gallery.HitTest(Width - 2, 0, e.Location), this);
-			}
+		protected override Size MeasureContent()
+		{
+			Size menu = base.MeasureContent();
+			int gridHeight = Math.Min(GridHeight, 400);
+			return new Size(Math.Max(menu.Width, Columns * _gallery.ItemWidth + 4), gridHeight + (Items.Count > 0 ? menu.Height : 0));
+		}
 
-			protected override void OnMouseLeave(EventArgs e)
-			{
-				base.OnMouseLeave(e);
-				_gallery.SetHoveredItem(null, this);
-			}
+		protected override void OnLayout(LayoutEventArgs levent)
+		{
+			base.OnLayout(levent);
+			int top = Math.Min(GridHeight, 400);
+			foreach (System.Windows.Forms.Control item in Items)
+				item.Top += top;
+		}
 
-			protected override void OnMouseClick(MouseEventArgs e)
+		protected override void OnMouseClick(MouseEventArgs e)
+		{
+			base.OnMouseClick(e);
+			foreach (KeyValuePair<object, Rectangle> cell in LayoutGrid())
 			{
-				base.OnMouseClick(e);
-				object item = _gallery.HitTest(Width - 2, 0, e.Location);
-				if (item == null)
+				if (cell.Key is GalleryItem && cell.Value.Contains(e.Location))
+				{
+					HideAll();
+					_gallery.ClickItem((GalleryItem)cell.Key);
 					return;
-				Hide();
-				_gallery.ClickItem(item);
+				}
 			}
+		}
+
+		protected override void OnPaintForeground(PaintEventArgs e)
+		{
+			foreach (KeyValuePair<object, Rectangle> cell in LayoutGrid())
+			{
+				GalleryItemCategory header = cell.Key as GalleryItemCategory;
+				if (header != null)
+				{
+					using (Brush brush = new SolidBrush(Palette.Caption))
+						e.Graphics.FillRectangle(brush, cell.Value);
+					TextRenderer.DrawText(e.Graphics, header.Text, Font, cell.Value, Palette.Foreground, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+				}
+				else
+				{
+					_gallery.PaintItem(e.Graphics, (GalleryItem)cell.Key, cell.Value);
+				}
+			}
+			base.OnPaintForeground(e);
 		}
 	}
 }

@@ -16,17 +16,24 @@ namespace Elegant.Ui
 		LargeImageWithText,
 	}
 
-	public enum QuickAccessToolbarPlacementMode
-	{
-		Above,
-		BelowRibbon,
-	}
-
 	public enum RibbonContextualTabGroupColor
 	{
 		Green,
 		Orange,
 		FromColor,
+	}
+
+	public enum RibbonApplicationButtonStyle
+	{
+		Office2007,
+		Office2010,
+	}
+
+	public enum QuickAccessToolbarPlacementMode
+	{
+		Above,
+		AboveRibbon,
+		BelowRibbon,
 	}
 
 	public class RibbonTabPageCollection : Collection<RibbonTabPage>
@@ -152,7 +159,6 @@ namespace Elegant.Ui
 		}
 
 		public bool ApplicationButtonVisible { get; set; } = true;
-		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
 
 		/// <summary>The pages of the ribbon, then those of its contextual groups.</summary>
 		private List<RibbonTabPage> AllTabPages
@@ -190,6 +196,8 @@ namespace Elegant.Ui
 		}
 
 		public string ApplicationButtonKeyTip { get; set; }
+		public RibbonApplicationButtonStyle ApplicationButtonStyle { get; set; }
+		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
 		public Popup ApplicationButtonPopup { get; set; }
 
 		public RibbonTabPage CurrentTabPage
@@ -455,6 +463,7 @@ namespace Elegant.Ui
 		private const int CaptionHeight = 18;
 		private const int RowHeight = 24;
 		private readonly Dictionary<System.Windows.Forms.Control, string> _layoutGroupNames = new Dictionary<System.Windows.Forms.Control, string>();
+		private readonly Dictionary<System.Windows.Forms.Control, Keys> _shortcutKeys = new Dictionary<System.Windows.Forms.Control, Keys>();
 
 		public RibbonGroup()
 		{
@@ -467,6 +476,11 @@ namespace Elegant.Ui
 		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
 		{
 			_layoutGroupNames[control] = name;
+		}
+
+		public void SetShortcutKeys(System.Windows.Forms.Control control, Keys keys)
+		{
+			_shortcutKeys[control] = keys;
 		}
 
 		public string GetLayoutGroupName(System.Windows.Forms.Control control)
@@ -569,6 +583,7 @@ namespace Elegant.Ui
 		{
 			base.OnControlRemoved(e);
 			_layoutGroupNames.Remove(e.Control);
+			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
 

@@ -314,10 +314,12 @@ namespace Elegant.Ui
 
 		public Form Form { get; set; }
 
+		public bool AllowGlass { get; set; } = true;
+
 		/// <summary>How far the glass frame reaches into the form; kept, as there is no glass here.</summary>
 		public Padding GlassMargins { get; set; }
 
-		/// <summary>Whether the frame shows glass: never here.</summary>
+		/// <summary>Glass needs the Windows desktop compositor, which is not here, so it is never on.</summary>
 		public bool GlassEnabled
 		{
 			get { return false; }
@@ -336,6 +338,21 @@ namespace Elegant.Ui
 		public ThemeSelector(IContainer container)
 		{
 			container.Add(this);
+		}
+	}
+
+	/// <summary>Plain stand-in: the shadow around a skinned form's frame. The window system draws its own here.</summary>
+	public partial class FormFrameShadow
+	{
+		public FormFrameShadow(FormFrameSkinner skinner)
+		{
+			Skinner = skinner;
+		}
+
+		public FormFrameSkinner Skinner { get; private set; }
+
+		public void ShowShadow()
+		{
 		}
 	}
 }

@@ -1,11 +1,19 @@
-// Stand-in for the Elegant.Ui library (not in the repository): the text box with a label.
+// Stand-in for the Elegant.Ui library (not in the repository): the text box.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
-	/// <summary>A text box with a label; its text is the bound command's data, and its editor's keys are its own.</summary>
+	public enum TextBoxState
+	{
+		Normal,
+		Hovered,
+		Focused,
+		Disabled,
+	}
+
+	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data.</summary>
 	public partial class TextBox : InputControlWithLabel
 	{
 		private readonly System.Windows.Forms.TextBox _editor = new System.Windows.Forms.TextBox();
@@ -13,10 +21,9 @@ namespace Elegant.Ui
 		public TextBox()
 		{
 			_editor.BorderStyle = BorderStyle.FixedSingle;
-			_editor.TextChanged += Editor_TextChanged;
-			_editor.KeyDown += (sender, e) => OnKeyDown(e);
-			_editor.KeyPress += (sender, e) => OnKeyPress(e);
-			_editor.KeyUp += (sender, e) => OnKeyUp(e);
+			_editor.TextChanged += (sender, e) => OnTextChanged(e);
+			_editor.KeyDown += Editor_KeyDown;
+			_editor.Validated += (sender, e) => SetCommandData(_editor.Text);
 			Controls.Add(_editor);
 			Size = new Size(120, 22);
 		}
@@ -24,13 +31,13 @@ namespace Elegant.Ui
 		public override string Text
 		{
 			get { return _editor.Text; }
-			set { _editor.Text = value; }
+			set { _editor.Text = value ?? ""; }
 		}
 
-		private void Editor_TextChanged(object sender, EventArgs e)
+		private void Editor_KeyDown(object sender, KeyEventArgs e)
 		{
-			SetCommandData(_editor.Text);
-			OnTextChanged(e);
+			if (e.KeyCode == Keys.Enter)
+				SetCommandData(_editor.Text);
 		}
 
 		protected override void OnCommandDataChanged(object data)
