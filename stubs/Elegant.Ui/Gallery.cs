@@ -78,6 +78,7 @@ namespace Elegant.Ui
 	public enum GalleryItemDrawMode
 	{
 		Normal,
+		Image,
 		SizeByItems,
 	}
 
@@ -147,14 +148,42 @@ namespace Elegant.Ui
 		}
 	}
 
-	public class GalleryItemEventArgs : EventArgs
+	public class GalleryItemClickEventArgs : EventArgs
 	{
-		public GalleryItemEventArgs(GalleryItem item)
+		public GalleryItemClickEventArgs(GalleryItem item)
 		{
 			Item = item;
 		}
 
 		public GalleryItem Item { get; private set; }
+	}
+
+	public class GalleryHoveredItemChangedEventArgs : EventArgs
+	{
+		public GalleryHoveredItemChangedEventArgs(GalleryItem oldValue, GalleryItem newValue)
+		{
+			OldValue = oldValue;
+			NewValue = newValue;
+		}
+
+		public GalleryItem OldValue { get; private set; }
+		public GalleryItem NewValue { get; private set; }
+	}
+
+	public class GalleryDrawItemEventArgs : EventArgs
+	{
+		public GalleryDrawItemEventArgs(Graphics graphics, GalleryItem item, Rectangle bounds, Rectangle contentBounds)
+		{
+			Graphics = graphics;
+			Item = item;
+			Bounds = bounds;
+			ContentBounds = contentBounds;
+		}
+
+		public Graphics Graphics { get; private set; }
+		public GalleryItem Item { get; private set; }
+		public Rectangle Bounds { get; private set; }
+		public Rectangle ContentBounds { get; private set; }
 	}
 
 	/// <summary>
@@ -166,7 +195,8 @@ namespace Elegant.Ui
 	public partial class Gallery : Control, ISupportInitialize
 	{
 		private const int ArrowWidth = 14;
-		private readonly ListWithEvents<GalleryItem> _items = new ListWithEvents<GalleryItem>();
+		private readonly ListWithEvents<object> _items = new ListWithEvents<object>();
+		private readonly ToolTip _toolTip = new ToolTip();
 		private readonly ListWithEvents<GalleryItemCategory> _itemCategories = new ListWithEvents<GalleryItemCategory>();
 		private readonly ListWithEvents<GalleryItemCategoryFilter> _itemCategoryFilters = new ListWithEvents<GalleryItemCategoryFilter>();
 		private readonly GalleryPopup _popup;
@@ -181,7 +211,7 @@ namespace Elegant.Ui
 		}
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
-		public ListWithEvents<GalleryItem> Items
+		public ListWithEvents<object> Items
 		{
 			get { return _items; }
 		}
@@ -217,6 +247,60 @@ namespace Elegant.Ui
 		public bool ItemCategoryFilterEnabled { get; set; }
 		public string ItemCategoryNamePropertyName { get; set; }
 		public GalleryItemCategoryFilter SelectedItemCategoryFilter { get; set; }
+		public Size AutoScrollMinSize { get; set; }
+		/// <summary>The property of an item whose value is the item's tooltip.</summary>
+		public string ItemTooltipTextPropertyName { get; set; }
+		private GalleryItem _hoveredItem;
+
+		/// <summary>The item under the mouse, in the gallery or its popup.</summary>
+		public GalleryItem HoveredItem
+		{
+			get { return _hoveredItem; }
+		}
+
+		public event EventHandler<GalleryHoveredItemChangedEventArgs> HoveredItemChanged;
+
+		protected virtual void OnHoveredItemChanged(GalleryHoveredItemChangedEventArgs e)
+		{
+			HoveredItemChanged?.Invoke(this, e);
+		}
+
+		/// <summary>Sets the item under the mouse of <paramref name="host"/> (the gallery or its popup) and shows its tooltip.</summary>
+		internal void SetHoveredItem(GalleryItem item, System.Windows.Forms.Control host)
+		{
+			if (_hoveredItem == item)
+				return;
+			GalleryItem old = _hoveredItem;
+			_hoveredItem = item;
+			host.Invalidate();
+			System.Reflection.PropertyInfo property = item == null || string.IsNullOrEmpty(ItemTooltipTextPropertyName) ? null : item.GetType().GetProperty(ItemTooltipTextPropertyName);
+			_toolTip.SetToolTip(host, property == null ? null : property.GetValue(item, null) as string);
+			OnHoveredItemChanged(new GalleryHoveredItemChangedEventArgs(old, item));
+		}
+
+		/// <summary>Draws an item's content; the gallery's own drawing is PaintItem's image and text.</summary>
+		protected virtual void OnDrawItem(GalleryDrawItemEventArgs e)
+		{
+			PaintItemContent(e.Graphics, e.Item, e.ContentBounds);
+		}
+
+		protected override void OnMouseMove(MouseEventArgs e)
+		{
+			base.OnMouseMove(e);
+			GalleryItem hovered = null;
+			for (int i = 0; !IsDropDown && i < Math.Min(ItemsInRow, _items.Count); i++)
+			{
+				if (GetItemBounds(i).Contains(e.Location))
+					hovered = (GalleryItem)_items[i];
+			}
+			SetHoveredItem(hovered, this);
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			base.OnMouseLeave(e);
+			SetHoveredItem(null, this);
+		}
 
 		public GalleryItem SelectedItem
 		{
@@ -232,7 +316,7 @@ namespace Elegant.Ui
 		}
 
 		public event EventHandler SelectedItemChanged;
-		public event EventHandler<GalleryItemEventArgs> ItemClick;
+		public event EventHandler<GalleryItemClickEventArgs> ItemClick;
 
 		/// <summary>Whether the gallery shows as a drop-down button instead of a row of items.</summary>
 		public bool IsDropDown
@@ -275,7 +359,7 @@ namespace Elegant.Ui
 		{
 			if (InteractionMode != GalleryInteractionMode.Hover)
 				SelectedItem = item;
-			OnItemClick(new GalleryItemEventArgs(item));
+			OnItemClick(new GalleryItemClickEventArgs(item));
 			if (Command != null)
 			{
 				SetCommandData(item);
@@ -283,7 +367,7 @@ namespace Elegant.Ui
 			}
 		}
 
-		protected virtual void OnItemClick(GalleryItemEventArgs e)
+		protected virtual void OnItemClick(GalleryItemClickEventArgs e)
 		{
 			ItemClick?.Invoke(this, e);
 		}
@@ -311,7 +395,7 @@ namespace Elegant.Ui
 			{
 				if (GetItemBounds(i).Contains(e.Location))
 				{
-					ClickItem(_items[i]);
+					ClickItem((GalleryItem)_items[i]);
 					return;
 				}
 			}
@@ -320,12 +404,17 @@ namespace Elegant.Ui
 		/// <summary>Paints an item: its background when selected, its image and its text.</summary>
 		internal void PaintItem(Graphics g, GalleryItem item, Rectangle bounds)
 		{
-			if (item == _selectedItem)
+			if (item == _selectedItem || item == _hoveredItem)
 			{
-				using (Brush brush = new SolidBrush(Palette.Pressed))
+				using (Brush brush = new SolidBrush(item == _hoveredItem ? Palette.Hover : Palette.Pressed))
 					g.FillRectangle(brush, bounds);
 			}
 			Rectangle content = new Rectangle(bounds.Left + ItemContentPadding.Left, bounds.Top + ItemContentPadding.Top, bounds.Width - ItemContentPadding.Horizontal, bounds.Height - ItemContentPadding.Vertical);
+			OnDrawItem(new GalleryDrawItemEventArgs(g, item, bounds, Rectangle.Inflate(content, -2, -2)));
+		}
+
+		private void PaintItemContent(Graphics g, GalleryItem item, Rectangle content)
+		{
 			Rectangle textBounds = content;
 			if (item.Image != null)
 			{
@@ -352,7 +441,7 @@ namespace Elegant.Ui
 				}
 				g.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
 				for (int i = 0; i < Math.Min(ItemsInRow, _items.Count); i++)
-					PaintItem(g, _items[i], GetItemBounds(i));
+					PaintItem(g, (GalleryItem)_items[i], GetItemBounds(i));
 				g.DrawLine(pen, Width - ArrowWidth, 0, Width - ArrowWidth, Height);
 			}
 			int x = Width - ArrowWidth + 3, y = Height - 8;
@@ -371,7 +460,10 @@ namespace Elegant.Ui
 		protected override void Dispose(bool disposing)
 		{
 			if (disposing)
+			{
 				_popup.Dispose();
+				_toolTip.Dispose();
+			}
 			base.Dispose(disposing);
 		}
 	}
@@ -468,6 +560,28 @@ namespace Elegant.Ui
 			int top = Math.Min(GridHeight, 400);
 			foreach (System.Windows.Forms.Control item in Items)
 				item.Top += top;
+		}
+
+		private GalleryItem HitTest(Point point)
+		{
+			foreach (KeyValuePair<object, Rectangle> cell in LayoutGrid())
+			{
+				if (cell.Key is GalleryItem && cell.Value.Contains(point))
+					return (GalleryItem)cell.Key;
+			}
+			return null;
+		}
+
+		protected override void OnMouseMove(MouseEventArgs e)
+		{
+			base.OnMouseMove(e);
+			_gallery.SetHoveredItem(HitTest(e.Location), this);
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			base.OnMouseLeave(e);
+			_gallery.SetHoveredItem(null, this);
 		}
 
 		protected override void OnMouseClick(MouseEventArgs e)
