@@ -769,7 +769,6 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A group of a navigation bar: a header with title and images, and a content control.</summary>
-	[ToolboxItem(false)]
 	public partial class NavigationBarGroup : Component
 	{
 		private System.Windows.Forms.Control _contentControl;
@@ -880,7 +879,6 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>The content of a group that lists items one under another.</summary>
-	[ToolboxItem(false)]
 	public partial class NavigationBarGroupItemsContainer : Control, ISupportInitialize
 	{
 		private static readonly INavigationBarGroupItemsContainerPaintManager _plainPaintManager = new PlainNavigationBarGroupItemsContainerPaintManager();
@@ -993,7 +991,6 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>An item of a container: a click selects it in the bar.</summary>
-	[ToolboxItem(false)]
 	public partial class NavigationBarItem : Control
 	{
 		private bool _selected;
@@ -1128,7 +1125,6 @@ namespace Elegant.Ui
 
 	/// <summary>The strip at the bottom of an Outlook-mode bar: the icons of the groups without a header row,
 	/// and a drop-down that shows or hides groups and header rows.</summary>
-	[ToolboxItem(false)]
 	public partial class NavigationBarOutlookIconBar : Control
 	{
 		private readonly GroupedNavigationBar _bar;
@@ -1221,7 +1217,6 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>The drop-down of the Outlook icon bar: more or fewer header rows, and which groups show.</summary>
-	[ToolboxItem(false)]
 	public partial class NavigationBarOutlookIconBarDropDown : DropDown
 	{
 		private readonly GroupedNavigationBar _bar;

@@ -16,7 +16,6 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A part of a scroll bar as its paint manager sees it: its size and whether the mouse is over it.</summary>
-	[ToolboxItem(false)]
 	public abstract partial class ScrollBarPart : Control
 	{
 		public bool Hovered { get; internal set; }

@@ -34,6 +34,39 @@ namespace Elegant.Ui
 			set { _editor.Text = value ?? ""; }
 		}
 
+		/// <summary>Whether the text runs over several lines; the editor then takes the control's height.</summary>
+		public bool Multiline
+		{
+			get { return _editor.Multiline; }
+			set
+			{
+				_editor.Multiline = value;
+				_editor.ScrollBars = value ? ScrollBars.Both : ScrollBars.None;
+				PerformLayout();
+			}
+		}
+
+		public bool WordWrap
+		{
+			get { return _editor.WordWrap; }
+			set { _editor.WordWrap = value; }
+		}
+
+		public int TextLength
+		{
+			get { return _editor.TextLength; }
+		}
+
+		public void Select(int start, int length)
+		{
+			_editor.Select(start, length);
+		}
+
+		public void ScrollToCaret()
+		{
+			_editor.ScrollToCaret();
+		}
+
 		private void Editor_KeyDown(object sender, KeyEventArgs e)
 		{
 			if (e.KeyCode == Keys.Enter)
@@ -49,7 +82,10 @@ namespace Elegant.Ui
 		{
 			base.OnLayout(levent);
 			Rectangle r = EditorBounds;
-			_editor.SetBounds(r.Left, r.Top + Math.Max(0, (r.Height - _editor.PreferredHeight) / 2), r.Width, _editor.PreferredHeight);
+			if (Multiline)
+				_editor.Bounds = r;
+			else
+				_editor.SetBounds(r.Left, r.Top + Math.Max(0, (r.Height - _editor.PreferredHeight) / 2), r.Width, _editor.PreferredHeight);
 		}
 	}
 }
