@@ -15,7 +15,7 @@ namespace Elegant.Ui.Common.Theme.System {
             ControlPaint.DrawButton(
                 g,
                 bounds,
-                ButtonState.Normal
+                global::System.Windows.Forms.ButtonState.Normal
             );
         }
 

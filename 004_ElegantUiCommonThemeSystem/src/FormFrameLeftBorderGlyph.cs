@@ -24,7 +24,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// <summary>
         /// Does nothing unless the control is a FormFrameLeftBorder.
         /// </summary>
-        public override void Render(Control control, IntPtr hdc, Rectangle bounds) {
+        public override void Render(global::System.Windows.Forms.Control control, IntPtr hdc, Rectangle bounds) {
 
             FormFrameLeftBorder formFrameLeftBorder = control as FormFrameLeftBorder;
             if (formFrameLeftBorder == null) {

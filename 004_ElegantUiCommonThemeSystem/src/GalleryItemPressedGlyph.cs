@@ -50,7 +50,7 @@ namespace Elegant.Ui.Common.Theme.System
             ControlPaint.DrawButton(
                 g,
                 bounds,
-                ButtonState.Pushed);
+                global::System.Windows.Forms.ButtonState.Pushed);
         }
     }
 }

@@ -4,6 +4,7 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+  using ButtonState = global::System.Windows.Forms.ButtonState;
   /// <summary>
   /// Popup menu background: the themed path paints the fill and then the border in that order, so
   /// the border stays on top of the fill.

@@ -4,6 +4,7 @@ using System.Windows.Forms;
 using System.Windows.Forms.VisualStyles;
 
 namespace Elegant.Ui.Common.Theme.System {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// Disabled left arrow of a horizontal scroll bar. The classic version uses
     /// ButtonState.Inactive.

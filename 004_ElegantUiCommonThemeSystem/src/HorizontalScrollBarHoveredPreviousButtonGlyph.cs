@@ -6,6 +6,7 @@ using Elegant.Ui.Common.Theme.System;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+  using ButtonState = global::System.Windows.Forms.ButtonState;
   /// <summary>
   /// Defines the Elegant theme glyph for horizontal scrollbar hovered previous button.
   /// </summary>

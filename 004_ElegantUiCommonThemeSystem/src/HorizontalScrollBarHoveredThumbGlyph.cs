@@ -47,7 +47,7 @@ namespace Elegant.Ui.Common.Theme.System
 		{
 			// In classic mode the hovered thumb looks the same as a normal one, because no hot
 			// button state is used.
-			ControlPaint.DrawButton( g, bounds, ButtonState.Normal );
+			ControlPaint.DrawButton( g, bounds, global::System.Windows.Forms.ButtonState.Normal );
 		}
 
 		#endregion

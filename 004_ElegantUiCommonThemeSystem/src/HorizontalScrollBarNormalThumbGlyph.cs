@@ -12,7 +12,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// Thumb of a horizontal scroll bar in the normal state. The classic fallback draws a
         /// raised button.
         /// </summary>
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "SCROLLBAR");
             if (themeHandle != IntPtr.Zero) {
@@ -37,7 +37,7 @@ namespace Elegant.Ui.Common.Theme.System {
             ControlPaint.DrawButton(
                 g,
                 bounds,
-                ButtonState.Normal
+                global::System.Windows.Forms.ButtonState.Normal
             );
         }
     }

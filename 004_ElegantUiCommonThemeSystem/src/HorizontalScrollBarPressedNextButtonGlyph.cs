@@ -64,7 +64,7 @@ namespace Elegant.Ui.Common.Theme.System
 		{
 			// The arrow direction is fixed to Right, and the RTL layout is handled only by the
 			// transform.
-			ControlPaint.DrawScrollButton( g, bounds, ScrollButton.Right, ButtonState.Pushed );
+			ControlPaint.DrawScrollButton( g, bounds, ScrollButton.Right, global::System.Windows.Forms.ButtonState.Pushed );
 		}
 
 		#endregion

@@ -21,7 +21,7 @@ namespace Elegant.Ui.Common.Theme.System {
         }
 
         protected void RenderNonThemed(Graphics g, Rectangle bounds) {
-            ControlPaint.DrawScrollButton(g, bounds, ScrollButton.Left, ButtonState.Pushed);
+            ControlPaint.DrawScrollButton(g, bounds, ScrollButton.Left, global::System.Windows.Forms.ButtonState.Pushed);
         }
     }
 }

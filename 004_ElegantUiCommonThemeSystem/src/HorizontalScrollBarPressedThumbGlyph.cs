@@ -26,7 +26,7 @@ namespace Elegant.Ui.Common.Theme.System
 
         protected void RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            ControlPaint.DrawButton(g, bounds, ButtonState.Normal);
+            ControlPaint.DrawButton(g, bounds, global::System.Windows.Forms.ButtonState.Normal);
         }
     }
 }

@@ -11,7 +11,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// <summary>
         /// Draws the track area before the thumb, using the lower track part of the horizontal bar.
         /// </summary>
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "SCROLLBAR");
             if (themeHandle != IntPtr.Zero) {

@@ -8,7 +8,7 @@ namespace Elegant.Ui.Common.Theme.System {
     [Serializable]
     public class HorizontalScrollBarPreviousPressedTrackGlyph : Glyph {
 
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "SCROLLBAR");
             if (themeHandle != IntPtr.Zero) {

@@ -34,7 +34,7 @@ namespace Elegant.Ui.Common.Theme.System {
         }
 
         protected void RenderNonThemed(Graphics g, Rectangle bounds) {
-            ControlPaint.DrawScrollButton(g, bounds, ScrollButton.Right, ButtonState.Normal);
+            ControlPaint.DrawScrollButton(g, bounds, ScrollButton.Right, global::System.Windows.Forms.ButtonState.Normal);
         }
     }
 }

@@ -12,7 +12,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// The background is drawn first and then the borders, each over the full bounds. Drawing
         /// the background second would cover the borders.
         /// </summary>
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "MENU");
             if (themeHandle != IntPtr.Zero) {
@@ -45,7 +45,7 @@ namespace Elegant.Ui.Common.Theme.System {
             }
         }
 
-        protected virtual void RenderNonThemed(Control control, Graphics g, Rectangle bounds) {
+        protected virtual void RenderNonThemed(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds) {
 
             // The theme can be on while the "MENU" class yields no handle. In that case a flat
             // window-coloured menu with a dark one-pixel outline is drawn.

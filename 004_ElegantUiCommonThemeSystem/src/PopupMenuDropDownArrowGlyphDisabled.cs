@@ -12,7 +12,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// Submenu arrow of a disabled menu item. The classic fallback draws a bitmap at the
         /// top-left corner of bounds.
         /// </summary>
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "MENU");
             if (themeHandle != IntPtr.Zero) {

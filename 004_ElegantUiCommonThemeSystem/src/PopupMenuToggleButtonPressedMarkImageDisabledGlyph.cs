@@ -11,7 +11,7 @@ namespace Elegant.Ui.Common.Theme.System {
     [Serializable]
     public class PopupMenuToggleButtonPressedMarkImageDisabledGlyph : PopupMenuToggleButtonPressedMarkImageGlyphBase {
 
-        protected override void RenderNonThemed(Graphics g, Rectangle bounds, Control control) {
+        protected override void RenderNonThemed(Graphics g, Rectangle bounds, global::System.Windows.Forms.Control control) {
             g.DrawImage(Properties.Resources.CheckmarkDisabled, bounds.Location);
         }
 

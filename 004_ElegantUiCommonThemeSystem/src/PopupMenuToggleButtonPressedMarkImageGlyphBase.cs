@@ -13,7 +13,7 @@ namespace Elegant.Ui.Common.Theme.System {
     [Serializable]
     public abstract class PopupMenuToggleButtonPressedMarkImageGlyphBase : Glyph {
 
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "MENU");
             if (themeHandle != IntPtr.Zero) {
@@ -118,7 +118,7 @@ namespace Elegant.Ui.Common.Theme.System {
                 RenderNonThemed(g, bounds, control);
             }
         }
-        protected abstract void RenderNonThemed(Graphics g, Rectangle bounds, Control control);
+        protected abstract void RenderNonThemed(Graphics g, Rectangle bounds, global::System.Windows.Forms.Control control);
 
         #region DesiredSize
 

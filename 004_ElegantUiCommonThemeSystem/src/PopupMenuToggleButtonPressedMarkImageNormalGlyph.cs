@@ -8,7 +8,7 @@ namespace Elegant.Ui.Common.Theme.System {
     [Serializable]
     public class PopupMenuToggleButtonPressedMarkImageNormalGlyph : PopupMenuToggleButtonPressedMarkImageGlyphBase {
 
-        protected override void RenderNonThemed(Graphics g, Rectangle bounds, Control control) {
+        protected override void RenderNonThemed(Graphics g, Rectangle bounds, global::System.Windows.Forms.Control control) {
             g.DrawImage(Properties.Resources.Checkmark, bounds.Location);
         }
 

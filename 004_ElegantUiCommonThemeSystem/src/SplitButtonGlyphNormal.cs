@@ -13,7 +13,7 @@ namespace Elegant.Ui.Common.Theme.System
     {
         protected override void RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            ControlPaint.DrawButton(g, bounds, ButtonState.Normal);
+            ControlPaint.DrawButton(g, bounds, global::System.Windows.Forms.ButtonState.Normal);
         }
 
         protected override UxThemeState ThemeState { get { return UxThemeState.Normal; } }

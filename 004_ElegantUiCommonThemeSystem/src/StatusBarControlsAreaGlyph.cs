@@ -12,7 +12,7 @@ namespace Elegant.Ui.Common.Theme.System {
     [Serializable]
     public class StatusBarControlsAreaGlyph : Glyph {
 
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             g.FillRectangle(
                 SystemBrushes.Control,
                 bounds

@@ -17,7 +17,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// <summary>
         /// Returns false when the control has no parent.
         /// </summary>
-        internal static bool IntersectsWithParentDisplayRectangle(Control control) {
+        internal static bool IntersectsWithParentDisplayRectangle(global::System.Windows.Forms.Control control) {
             if (control.Parent != null) {
                 Rectangle displayRectangle = control.Parent.DisplayRectangle;
                 return control.Bounds.IntersectsWith(displayRectangle);
@@ -30,7 +30,7 @@ namespace Elegant.Ui.Common.Theme.System {
 
         #region RenderThemed
 
-        protected override void RenderThemed(Control control, IntPtr themeHandle, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        protected override void RenderThemed(global::System.Windows.Forms.Control control, IntPtr themeHandle, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             // The selected tab is grown 2 pixels down so it covers the pane's top edge and joins
             // it.
@@ -49,7 +49,7 @@ namespace Elegant.Ui.Common.Theme.System {
 
         #region RenderNonThemed
 
-        protected override void RenderNonThemed(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        protected override void RenderNonThemed(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             // In classic drawing the tab grows only 1 pixel down, to match the classic pane
             // border.

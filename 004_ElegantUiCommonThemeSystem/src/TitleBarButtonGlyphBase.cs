@@ -3,6 +3,7 @@ using System.Windows.Forms;
 using System.Windows.Forms.VisualStyles;
 
 namespace Elegant.Ui.Common.Theme.System {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// Caption button glyph. It maps frame button states to classic and themed states.
     /// </summary>

@@ -8,6 +8,7 @@ using System.Xml.Serialization;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+	using ButtonState = global::System.Windows.Forms.ButtonState;
 	/// <summary>
 	/// Up arrow button of a vertical scroll bar in the disabled state.
 	/// </summary>

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// System theme vertical scroll bar hovered previous button glyph.  
     /// </summary>

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+  using ButtonState = global::System.Windows.Forms.ButtonState;
   /// <summary>
   /// Defines the Elegant theme glyph for vertical scrollbar hovered thumb.
   /// </summary>

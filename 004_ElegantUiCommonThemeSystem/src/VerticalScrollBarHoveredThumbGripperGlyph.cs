@@ -12,7 +12,7 @@ namespace Elegant.Ui.Common.Theme.System {
         /// Draws the gripper only when a "SCROLLBAR" theme exists. With no theme nothing is drawn
         /// at all.
         /// </summary>
-        public override void Render(Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
+        public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "SCROLLBAR");
             if (themeHandle != IntPtr.Zero) {

@@ -4,6 +4,7 @@ using System.Windows.Forms;
 using System.Windows.Forms.VisualStyles;
 
 namespace Elegant.Ui.Common.Theme.System {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// Down arrow button of a vertical scroll bar. Subclasses give the theme state and the classic
     /// ButtonState.

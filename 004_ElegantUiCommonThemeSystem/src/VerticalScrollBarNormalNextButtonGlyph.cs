@@ -3,6 +3,7 @@ using System;
 using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
 
     /// <summary>
     /// Down-arrow button of a vertical scroll bar in the normal state.

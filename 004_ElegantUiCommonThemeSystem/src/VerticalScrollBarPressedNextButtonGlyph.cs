@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// Draws a pressed down arrow. The classic fallback draws it as a pushed button.
     /// </summary>

@@ -3,6 +3,7 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     /// <summary>
     /// Classic thumbs stay raised even when pressed, so ButtonState is Normal.
     /// </summary>

@@ -9,6 +9,7 @@ using System.Xml.Serialization;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+	using ButtonState = global::System.Windows.Forms.ButtonState;
 	/// <summary>
 	/// Up arrow button of a vertical scroll bar. Subclasses supply the theme state and the classic
 	/// button state.

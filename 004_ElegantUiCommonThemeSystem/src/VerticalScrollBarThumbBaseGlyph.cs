@@ -6,6 +6,7 @@ using Elegant.Ui.Externals.WindowsUxTheme;
 
 namespace Elegant.Ui.Common.Theme.System
 {
+    using ButtonState = global::System.Windows.Forms.ButtonState;
     [Serializable]
     public abstract class VerticalScrollBarThumbBaseGlyph : Glyph
     {

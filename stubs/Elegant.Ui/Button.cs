@@ -56,6 +56,11 @@ namespace Elegant.Ui
 			get { return (ButtonState)Enum.Parse(typeof(ButtonState), StateName); }
 		}
 
+		public override Enum State
+		{
+			get { return CurrentState; }
+		}
+
 		/// <summary>The state name under which the images and the look are chosen.</summary>
 		protected virtual string StateName
 		{
@@ -126,6 +131,16 @@ namespace Elegant.Ui
 				OnClick(EventArgs.Empty);
 		}
 
+		/// <summary>The state of the theme's button glyph: a pressed toggle button looks pressed, a focused one default.</summary>
+		private string GlyphStateName
+		{
+			get
+			{
+				string state = StateName;
+				return state.EndsWith("Disabled") ? "Disabled" : DrawsPressed ? "Pressed" : state == "Normal" && Focused ? "Default" : state;
+			}
+		}
+
 		/// <summary>Whether the button draws its pressed look.</summary>
 		protected virtual bool DrawsPressed
 		{
@@ -140,7 +155,7 @@ namespace Elegant.Ui
 		protected override void PaintBackground(PaintEventArgs e)
 		{
 			base.PaintBackground(e);
-			if (PaintSkinGlyph(e.Graphics, CurrentState))
+			if (PaintSkinGlyph(e.Graphics, CurrentState) || PaintThemeGlyph(e.Graphics, "ButtonGlyph" + GlyphStateName, ClientRectangle))
 				return;
 			Color fill = DrawsPressed ? Palette.Pressed : _hovered && Enabled ? Palette.Hover : Color.Empty;
 			if (fill.IsEmpty)

@@ -51,6 +51,58 @@ namespace Elegant.Ui
 			return !control.Visible && (control.Parent == null || control.Parent.Visible);
 		}
 
+		/// <summary>The horizontal shift glyphs add on a right-to-left control; no window is mirrored here.</summary>
+		public const int RtlCorrectionOffset = 0;
+
+		private static System.Windows.Forms.Control _invisibleDummyWindow;
+
+		/// <summary>A hidden window to measure and query themes with when no control is at hand.</summary>
+		public static System.Windows.Forms.Control InvisibleDummyWindow
+		{
+			get
+			{
+				if (_invisibleDummyWindow == null)
+				{
+					_invisibleDummyWindow = new System.Windows.Forms.Control();
+					_invisibleDummyWindow.CreateControl();
+				}
+				return _invisibleDummyWindow;
+			}
+		}
+
+		/// <summary>The screen's scale against 96 dpi.</summary>
+		public static SizeF ScaleFactor
+		{
+			get
+			{
+				using (Graphics g = InvisibleDummyWindow.CreateGraphics())
+					return new SizeF(g.DpiX / 96f, g.DpiY / 96f);
+			}
+		}
+
+		/// <summary>
+		/// The bounds in the coordinates of the nearest parent that has a window; every control
+		/// has its own window here, so they stay as they are.
+		/// </summary>
+		public static Rectangle RectangleToWindowfulParent(System.Windows.Forms.Control control, Rectangle bounds)
+		{
+			return bounds;
+		}
+
+		/// <summary>The control's state for its skin, such as ButtonState.Hovered; null where it has none.</summary>
+		[Browsable(false)]
+		public virtual Enum State
+		{
+			get { return null; }
+		}
+
+		/// <summary>Whether the mouse is over the control.</summary>
+		[Browsable(false)]
+		public bool Hovered
+		{
+			get { return IsHandleCreated && ClientRectangle.Contains(PointToClient(MousePosition)); }
+		}
+
 		public string Id { get; set; }
 		public string KeyTip { get; set; }
 		public string DescriptionText { get; set; }
@@ -233,6 +285,17 @@ namespace Elegant.Ui
 			if (skin == null || !skin.HasPaintInformation(state.ToString()) || !SkinManager.TryGetGlyph(skin.GetPaintInformation(state).BackgroundGlyphName, out glyph) || glyph == null)
 				return false;
 			glyph.Render(this, g, ClientRectangle, false);
+			return true;
+		}
+
+		/// <summary>Paints the glyph the current theme registered under the name; false when it has none.</summary>
+		protected bool PaintThemeGlyph(Graphics g, string glyphName, Rectangle bounds)
+		{
+			Glyph glyph = SkinManager.GetGlyph(glyphName);
+			if (glyph == null)
+				return false;
+			if (bounds.Width > 0 && bounds.Height > 0)
+				glyph.Render(this, g, bounds, false);
 			return true;
 		}
 

@@ -43,15 +43,10 @@ namespace Elegant.Ui
 		}
 	}
 
-	public enum GlyphAlignment
-	{
-		Stretch,
-		Center,
-	}
-
 	/// <summary>
 	/// A glyph that draws a bitmap 9-sliced: the corners given by <see cref="Padding"/> keep their
-	/// size, the edges and the middle stretch. With DockStyle.None or Fill the bitmap is drawn whole.
+	/// size, the edges and the middle stretch. With GlyphAlignment DockStyle.Fill the bitmap is
+	/// stretched whole over the bounds.
 	/// </summary>
 	[Serializable]
 	public partial class TextureGlyph : Glyph
@@ -76,7 +71,7 @@ namespace Elegant.Ui
 		public TextureGlyph(Image texture, Padding padding, DockStyle dock)
 			: this(texture, padding)
 		{
-			Dock = dock;
+			GlyphAlignment = dock;
 		}
 
 		public TextureGlyph(string name, Image texture, Padding padding)
@@ -85,10 +80,14 @@ namespace Elegant.Ui
 			Name = name;
 		}
 
+		public TextureGlyph(string name, Padding padding, Image texture)
+			: this(name, texture, padding)
+		{
+		}
+
 		public Image Texture { get; set; }
 		public Padding Padding { get; set; }
-		public DockStyle Dock { get; set; }
-		public GlyphAlignment Alignment { get; set; }
+		public DockStyle GlyphAlignment { get; set; }
 		public InterpolationMode InterpolationMode { get; set; }
 
 		public override Size DesiredSize
@@ -104,9 +103,9 @@ namespace Elegant.Ui
 			g.InterpolationMode = InterpolationMode;
 			try
 			{
-				if (Alignment == GlyphAlignment.Center)
+				if (GlyphAlignment == DockStyle.Fill)
 				{
-					g.DrawImage(Texture, new Rectangle(bounds.Left + (bounds.Width - Texture.Width) / 2, bounds.Top + (bounds.Height - Texture.Height) / 2, Texture.Width, Texture.Height));
+					g.DrawImage(Texture, bounds);
 					return;
 				}
 				Padding p = Padding;

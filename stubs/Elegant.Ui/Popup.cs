@@ -369,10 +369,22 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A button that opens its popup.</summary>
+	public enum DropDownState
+	{
+		Closed,
+		Dropping,
+		Open,
+	}
+
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
+
+		public bool IsPopupOpen
+		{
+			get { return Popup != null && Popup.IsShown; }
+		}
 
 		protected override void OnClick(EventArgs e)
 		{

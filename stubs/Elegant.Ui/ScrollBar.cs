@@ -17,6 +17,18 @@ namespace Elegant.Ui
 		private int _smallChange = 1;
 		private int _largeChange = 10;
 		private int _dragOffset = -1;
+		private Part _hoveredPart;
+		private Part _pressedPart;
+
+		private enum Part
+		{
+			None,
+			PreviousButton,
+			PreviousTrack,
+			Thumb,
+			NextTrack,
+			NextButton,
+		}
 
 		protected abstract bool IsVertical { get; }
 
@@ -124,13 +136,15 @@ namespace Elegant.Ui
 				return;
 			int position = IsVertical ? e.Y : e.X;
 			Rectangle thumb = ThumbBounds;
-			if (PreviousButtonBounds.Contains(e.Location))
+			_pressedPart = PartAt(e.Location);
+			Invalidate();
+			if (_pressedPart == Part.PreviousButton)
 				ScrollBy(-_smallChange, ScrollEventType.SmallDecrement);
-			else if (NextButtonBounds.Contains(e.Location))
+			else if (_pressedPart == Part.NextButton)
 				ScrollBy(_smallChange, ScrollEventType.SmallIncrement);
-			else if (thumb.Contains(e.Location))
+			else if (_pressedPart == Part.Thumb)
 				_dragOffset = position - (IsVertical ? thumb.Top : thumb.Left);
-			else if (position < (IsVertical ? thumb.Top : thumb.Left))
+			else if (_pressedPart == Part.PreviousTrack)
 				ScrollBy(-_largeChange, ScrollEventType.LargeDecrement);
 			else
 				ScrollBy(_largeChange, ScrollEventType.LargeIncrement);
@@ -139,6 +153,11 @@ namespace Elegant.Ui
 		protected override void OnMouseMove(MouseEventArgs e)
 		{
 			base.OnMouseMove(e);
+			if (PartAt(e.Location) != _hoveredPart)
+			{
+				_hoveredPart = PartAt(e.Location);
+				Invalidate();
+			}
 			if (_dragOffset < 0)
 				return;
 			int track = Math.Max(1, Length - 2 * Thickness - (IsVertical ? ThumbBounds.Height : ThumbBounds.Width));
@@ -151,6 +170,58 @@ namespace Elegant.Ui
 		{
 			base.OnMouseUp(e);
 			_dragOffset = -1;
+			_pressedPart = Part.None;
+			Invalidate();
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			base.OnMouseLeave(e);
+			_hoveredPart = Part.None;
+			Invalidate();
+		}
+
+		private Part PartAt(Point point)
+		{
+			int position = IsVertical ? point.Y : point.X;
+			Rectangle thumb = ThumbBounds;
+			if (PreviousButtonBounds.Contains(point))
+				return Part.PreviousButton;
+			if (NextButtonBounds.Contains(point))
+				return Part.NextButton;
+			if (thumb.Contains(point))
+				return Part.Thumb;
+			return position < (IsVertical ? thumb.Top : thumb.Left) ? Part.PreviousTrack : Part.NextTrack;
+		}
+
+		/// <summary>The part's state in the theme's glyph names.</summary>
+		private string PartState(Part part)
+		{
+			return !Enabled ? "Disabled" : _pressedPart == part ? "Pressed" : _hoveredPart == part ? "Hovered" : "Normal";
+		}
+
+		/// <summary>
+		/// Paints the buttons, the track on both sides of the thumb and the thumb with the current
+		/// theme's scroll-bar glyphs for their state; false when the theme has none. A disabled
+		/// scroll bar shows no thumb.
+		/// </summary>
+		private bool PaintThemeGlyphs(Graphics g)
+		{
+			string prefix = IsVertical ? "VerticalScrollBar" : "HorizontalScrollBar";
+			if (SkinManager.GetGlyph(prefix + "NormalThumbGlyph") == null)
+				return false;
+			Rectangle thumb = Enabled ? ThumbBounds : Oriented(Length - Thickness, 0);
+			Rectangle previous = PreviousButtonBounds, next = NextButtonBounds;
+			PaintThemeGlyph(g, prefix + "Previous" + PartState(Part.PreviousTrack) + "TrackGlyph", IsVertical ? Rectangle.FromLTRB(0, previous.Bottom, Width, thumb.Top) : Rectangle.FromLTRB(previous.Right, 0, thumb.Left, Height));
+			PaintThemeGlyph(g, prefix + "Next" + PartState(Part.NextTrack) + "TrackGlyph", IsVertical ? Rectangle.FromLTRB(0, thumb.Bottom, Width, next.Top) : Rectangle.FromLTRB(thumb.Right, 0, next.Left, Height));
+			PaintThemeGlyph(g, prefix + PartState(Part.PreviousButton) + "PreviousButtonGlyph", previous);
+			PaintThemeGlyph(g, prefix + PartState(Part.NextButton) + "NextButtonGlyph", next);
+			if (Enabled)
+			{
+				PaintThemeGlyph(g, prefix + PartState(Part.Thumb) + "ThumbGlyph", thumb);
+				PaintThemeGlyph(g, prefix + PartState(Part.Thumb) + "ThumbGripperGlyph", thumb);
+			}
+			return true;
 		}
 
 		protected override void OnEnabledChanged(EventArgs e)
@@ -162,6 +233,8 @@ namespace Elegant.Ui
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
 			Graphics g = e.Graphics;
+			if (PaintThemeGlyphs(g))
+				return;
 			g.FillRectangle(SystemBrushes.ControlLight, ClientRectangle);
 			PaintArrowButton(g, PreviousButtonBounds, false);
 			PaintArrowButton(g, NextButtonBounds, true);

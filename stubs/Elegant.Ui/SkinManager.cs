@@ -126,6 +126,9 @@ namespace Elegant.Ui
 		};
 
 		private static readonly Dictionary<Type, object> _paintManagerFactories = new Dictionary<Type, object>();
+		private static readonly Dictionary<Type, object> _paintManagers = new Dictionary<Type, object>();
+		private static readonly List<string> _themeGlyphNames = new List<string>();
+		private static readonly List<string> _themeSkinNames = new List<string>();
 
 		private class ThemeAssembly
 		{
@@ -144,12 +147,20 @@ namespace Elegant.Ui
 		/// <summary>
 		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
-		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint-manager factory
-		/// under the interfaces it implements. The factories of the theme before go.
+		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint manager and
+		/// paint-manager factory under the interfaces it implements. What the theme assemblies of
+		/// the theme before registered goes.
 		/// </summary>
 		private static void OnThemeLoaded(EmbeddedTheme theme, Product product)
 		{
 			_paintManagerFactories.Clear();
+			_paintManagers.Clear();
+			foreach (string name in _themeGlyphNames)
+				_glyphs.Remove(name);
+			foreach (string name in _themeSkinNames)
+				_skins.Remove(name);
+			_themeGlyphNames.Clear();
+			_themeSkinNames.Clear();
 			string folder = System.IO.Path.GetDirectoryName(typeof(SkinManager).Assembly.Location);
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
@@ -161,14 +172,21 @@ namespace Elegant.Ui
 					if (type.IsAbstract || type.IsGenericTypeDefinition || type.GetConstructor(Type.EmptyTypes) == null)
 						continue;
 					if (typeof(Glyph).IsAssignableFrom(type))
-						AddGlyph(type.Name, (Glyph)Activator.CreateInstance(type));
-					else if (typeof(Skin).IsAssignableFrom(type))
-						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
-					else if (type.Name.EndsWith("PaintManagerFactory"))
 					{
-						object factory = Activator.CreateInstance(type);
-						foreach (Type factoryInterface in type.GetInterfaces())
-							_paintManagerFactories[factoryInterface] = factory;
+						AddGlyph(type.Name, (Glyph)Activator.CreateInstance(type));
+						_themeGlyphNames.Add(type.Name);
+					}
+					else if (typeof(Skin).IsAssignableFrom(type))
+					{
+						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
+						_themeSkinNames.Add(SkinName(type.Name, theme));
+					}
+					else if (type.Name.EndsWith("PaintManagerFactory") || type.Name.EndsWith("PaintManager"))
+					{
+						Dictionary<Type, object> registry = type.Name.EndsWith("Factory") ? _paintManagerFactories : _paintManagers;
+						object instance = Activator.CreateInstance(type);
+						foreach (Type implemented in type.GetInterfaces())
+							registry[implemented] = instance;
 					}
 				}
 			}
@@ -185,6 +203,13 @@ namespace Elegant.Ui
 		{
 			object factory;
 			return _paintManagerFactories.TryGetValue(typeof(T), out factory) ? (T)factory : null;
+		}
+
+		/// <summary>The paint manager of the current theme that implements the interface, or null.</summary>
+		public static T GetPaintManager<T>() where T : class
+		{
+			object paintManager;
+			return _paintManagers.TryGetValue(typeof(T), out paintManager) ? (T)paintManager : null;
 		}
 
 		private static readonly List<string> _products = new List<string>();

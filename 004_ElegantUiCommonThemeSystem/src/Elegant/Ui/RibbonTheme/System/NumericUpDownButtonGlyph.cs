@@ -10,6 +10,7 @@ using System.Xml.Serialization;
 
 namespace Elegant.Ui.RibbonTheme.System
 {
+	using ButtonState = global::System.Windows.Forms.ButtonState;
 	[Serializable]
 	public class NumericUpDownButtonGlyph : Glyph
 	{
