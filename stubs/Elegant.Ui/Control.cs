@@ -103,6 +103,12 @@ namespace Elegant.Ui
 			get { return IsHandleCreated && ClientRectangle.Contains(PointToClient(MousePosition)); }
 		}
 
+		/// <summary>Whether the code runs inside a designer.</summary>
+		public static bool IsInDesignMode
+		{
+			get { return LicenseManager.UsageMode == LicenseUsageMode.Designtime; }
+		}
+
 		public string Id { get; set; }
 		public string KeyTip { get; set; }
 		public string DescriptionText { get; set; }

@@ -15,6 +15,9 @@ namespace Elegant.Ui
 		Left,
 		Top,
 		Absolute,
+		Custom,
+		CustomWithOffset,
+		Manual,
 	}
 
 	public enum SizeToContentMode
@@ -32,8 +35,7 @@ namespace Elegant.Ui
 	public partial class Popup : Control, ISupportInitialize
 	{
 		private static readonly List<Popup> _shownPopups = new List<Popup>();
-		private ToolStripDropDown _host;
-		private ToolStripControlHost _hostItem;
+		private PopupHostForm _host;
 
 		public Popup()
 		{
@@ -42,10 +44,29 @@ namespace Elegant.Ui
 		}
 
 		public bool AutoCloseOnHide { get; set; }
+		public bool KeepPopupsWithOffsetPlacementWithinPlacementArea { get; set; }
 		public bool HideByClickingOnParentControl { get; set; }
 		public PopupPlacementMode PlacementMode { get; set; }
 		public Size PlacementOffset { get; set; }
 		public SizeToContentMode SizeToContentMode { get; set; }
+		private System.Windows.Forms.Control _child;
+
+		/// <summary>The control the popup shows, filling it; with SizeToContentMode the popup takes its preferred size.</summary>
+		public System.Windows.Forms.Control Child
+		{
+			get { return _child; }
+			set
+			{
+				if (_child != null)
+					Controls.Remove(_child);
+				_child = value;
+				if (value != null)
+				{
+					value.Dock = DockStyle.Fill;
+					Controls.Add(value);
+				}
+			}
+		}
 
 		/// <summary>The control that opened the popup.</summary>
 		public System.Windows.Forms.Control PlacementControl { get; private set; }
@@ -61,6 +82,11 @@ namespace Elegant.Ui
 		/// <summary>The size the popup takes when shown.</summary>
 		protected virtual Size MeasureContent()
 		{
+			if (_child != null && SizeToContentMode != SizeToContentMode.None)
+			{
+				Size size = _child.GetPreferredSize(Size.Empty);
+				return new Size(SizeToContentMode == SizeToContentMode.Height ? Width : size.Width, SizeToContentMode == SizeToContentMode.Width ? Height : size.Height);
+			}
 			return Size;
 		}
 
@@ -69,45 +95,28 @@ namespace Elegant.Ui
 		{
 			PlacementControl = placementControl;
 			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
-			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : new Point(r.Left, r.Bottom);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : PlacementMode == PopupPlacementMode.Top ? new Point(r.Left, r.Top - MeasureContent().Height) : new Point(r.Left, r.Bottom);
 			Show(placementControl, location + PlacementOffset);
 		}
 
 		public void Show(System.Windows.Forms.Control owner, Point screenLocation)
 		{
 			PlacementControl = owner;
+			OnShowing();
 			OnShowing(EventArgs.Empty);
 			if (_host == null)
-			{
-				_host = new ToolStripDropDown { AutoSize = false, Padding = Padding.Empty, DropShadowEnabled = false };
-				_hostItem = new ToolStripControlHost(this) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty };
-				_host.Items.Add(_hostItem);
-				_host.Closing += Host_Closing;
-				_host.Closed += Host_Closed;
-				// Mono's finalizer of a control host fails on a host that was never disposed.
-				GC.SuppressFinalize(_host);
-				GC.SuppressFinalize(_hostItem);
-			}
+				_host = new PopupHostForm(this);
 			Size size = MeasureContent();
 			base.Visible = true;
-			_hostItem.Size = size;
-			_host.Size = size;
-			_shownPopups.Add(this);
-			_host.Show(screenLocation);
+			Dock = DockStyle.Fill;
+			_host.ClientSize = size;
+			_host.Location = screenLocation;
+			Form ownerForm = owner == null ? null : owner.FindForm();
+			_host.Owner = ownerForm is PopupHostForm ? ownerForm.Owner : ownerForm;
+			if (!_shownPopups.Contains(this))
+				_shownPopups.Add(this);
+			_host.Show();
 			PerformLayout();
-		}
-
-		private void Host_Closing(object sender, ToolStripDropDownClosingEventArgs e)
-		{
-			// A popup stays open while a popup opened from it is open.
-			if (e.CloseReason != ToolStripDropDownCloseReason.CloseCalled && _shownPopups.Exists(p => p != this && p.GetParentPopup() == this))
-				e.Cancel = true;
-		}
-
-		private void Host_Closed(object sender, ToolStripDropDownClosedEventArgs e)
-		{
-			_shownPopups.Remove(this);
-			OnHidden(EventArgs.Empty);
 		}
 
 		protected virtual void OnShowing(EventArgs e)
@@ -120,7 +129,22 @@ namespace Elegant.Ui
 			foreach (Popup child in _shownPopups.FindAll(p => p.GetParentPopup() == this))
 				child.Hide();
 			if (_host != null && _host.Visible)
-				_host.Close(ToolStripDropDownCloseReason.CloseCalled);
+			{
+				_host.Hide();
+				_shownPopups.Remove(this);
+				OnHidden(EventArgs.Empty);
+				OnHidingAnimationStopped();
+			}
+		}
+
+		/// <summary>Called before the popup shows.</summary>
+		protected virtual void OnShowing()
+		{
+		}
+
+		/// <summary>Called when the popup has gone (there is no hiding animation here).</summary>
+		protected virtual void OnHidingAnimationStopped()
+		{
 		}
 
 		protected virtual void OnHidden(EventArgs e)
@@ -148,6 +172,17 @@ namespace Elegant.Ui
 			return null;
 		}
 
+		/// <summary>The popup that holds <paramref name="control"/>, if any.</summary>
+		public static Popup GetParentPopup(System.Windows.Forms.Control control)
+		{
+			for (System.Windows.Forms.Control c = control; c != null; c = c.Parent)
+			{
+				if (c is Popup)
+					return (Popup)c;
+			}
+			return null;
+		}
+
 		public void BeginInit()
 		{
 		}
@@ -161,11 +196,35 @@ namespace Elegant.Ui
 			if (disposing && _host != null)
 			{
 				_shownPopups.Remove(this);
-				ToolStripDropDown host = _host;
+				PopupHostForm host = _host;
 				_host = null;
+				host.Controls.Remove(this);
 				host.Dispose();
 			}
 			base.Dispose(disposing);
+		}
+
+		/// <summary>The borderless window a popup is shown in; it hides the popup when the user
+		/// works elsewhere, unless a popup opened from this one is open.</summary>
+		private class PopupHostForm : Form
+		{
+			private readonly Popup _popup;
+
+			public PopupHostForm(Popup popup)
+			{
+				_popup = popup;
+				FormBorderStyle = FormBorderStyle.None;
+				ShowInTaskbar = false;
+				StartPosition = FormStartPosition.Manual;
+				Controls.Add(popup);
+			}
+
+			protected override void OnDeactivate(EventArgs e)
+			{
+				base.OnDeactivate(e);
+				if (!_shownPopups.Exists(p => p != _popup && p.GetParentPopup() == _popup))
+					_popup.Hide();
+			}
 		}
 	}
 
@@ -237,6 +296,14 @@ namespace Elegant.Ui
 	/// <summary>The right pane of the application menu, opened by a drop-down of the menu.</summary>
 	public partial class ApplicationMenuRightPanePopupMenu : PopupMenu
 	{
+		public ApplicationMenuRightPanePopupMenu()
+		{
+		}
+
+		public ApplicationMenuRightPanePopupMenu(IContainer container)
+		{
+			container.Add(this);
+		}
 	}
 
 	/// <summary>
@@ -267,6 +334,15 @@ namespace Elegant.Ui
 			Controls.Add(_optionsButton);
 			Controls.Add(_exitButton);
 		}
+
+		public ApplicationMenu(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
+		/// <summary>The least height of the items and right pane.</summary>
+		public int ContentMinimumHeight { get; set; }
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public ControlCollection Items
@@ -379,6 +455,8 @@ namespace Elegant.Ui
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
+		/// <summary>Manual: the popup's own PlacementMode places it.</summary>
+		public PopupPlacementMode PopupPlacementMode { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
 
 		public bool IsPopupOpen

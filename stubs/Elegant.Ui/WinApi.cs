@@ -1,6 +1,6 @@
-// Stand-in for the Elegant.Ui library (not in the repository): the Windows API declarations.
-// No call reaches a Windows DLL here: the GDI functions are harmless no-ops (only the form-frame
-// glyphs name them, and the stand-in's FormFrameSkinner paints no frame).
+// Stand-in for the Elegant.Ui library (not in the repository): the Windows API helpers. No call
+// reaches a Windows DLL here; messages are managed no-ops, and so are the GDI functions (only the
+// form-frame glyphs name them, and the stand-in's FormFrameSkinner paints no frame).
 using System;
 using System.Drawing;
 using System.Runtime.InteropServices;
@@ -9,6 +9,17 @@ namespace Elegant.Ui
 {
 	public static partial class WinApi
 	{
+		public enum WindowMessage
+		{
+			WM_SETREDRAW = 0x000B,
+		}
+
+		/// <summary>A no-op here: the control repaints when WinForms lays it out.</summary>
+		public static IntPtr SendMessage(IntPtr hWnd, int msg, IntPtr wParam, IntPtr lParam)
+		{
+			return IntPtr.Zero;
+		}
+
 		public const int PS_SOLID = 0;
 		public const int EDGE_SUNKEN = 0x000A;
 		public const int BF_RIGHT = 0x0004, BF_BOTTOM = 0x0008, BF_TOPLEFT = 0x0003, BF_BOTTOMRIGHT = 0x000C;
