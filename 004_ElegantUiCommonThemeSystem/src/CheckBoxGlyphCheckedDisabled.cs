@@ -21,7 +21,7 @@ namespace Elegant.Ui.Common.Theme.System
 		protected override void RenderNonThemed(Graphics g, Rectangle bounds) {
 			// The classic renderer draws at its own glyph size, placed at the top-left corner of
 			// the bounds, so only the location is used.
-			CheckBoxRenderer.DrawCheckBox(g, bounds.Location, CheckBoxState.CheckedDisabled);
+			CheckBoxRenderer.DrawCheckBox(g, bounds.Location, global::System.Windows.Forms.VisualStyles.CheckBoxState.CheckedDisabled);
 		}
 
 		#endregion Methods

@@ -24,7 +24,7 @@ namespace Elegant.Ui.Common.Theme.System
         {
             // Only the location is used; the renderer draws the check box at its own standard
             // size, ignoring the bounds size.
-            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , CheckBoxState.CheckedHot );
+            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , global::System.Windows.Forms.VisualStyles.CheckBoxState.CheckedHot );
         }
 
         #endregion

@@ -24,7 +24,7 @@ namespace Elegant.Ui.Common.Theme.System
         {
             // The check box is drawn at its standard size at the bounds location, and the bounds
             // size is ignored.
-            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , CheckBoxState.CheckedNormal );
+            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , global::System.Windows.Forms.VisualStyles.CheckBoxState.CheckedNormal );
         }
 
         #endregion

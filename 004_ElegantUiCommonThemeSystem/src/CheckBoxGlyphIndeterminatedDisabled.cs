@@ -14,7 +14,7 @@ namespace Elegant.Ui.Common.Theme.System
     {
         protected override void RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, CheckBoxState.MixedDisabled);
+            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, global::System.Windows.Forms.VisualStyles.CheckBoxState.MixedDisabled);
         }
 
         protected override UxThemeState ThemeState { get { return UxThemeState.CBIndeterminatedDisabled; } }

@@ -23,7 +23,7 @@ namespace Elegant.Ui.Common.Theme.System
         protected override void RenderNonThemed( Graphics g, Rectangle bounds )
         {
             // Only the location is used, so the renderer draws the check box at its standard size.
-            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , CheckBoxState.MixedHot );
+            CheckBoxRenderer.DrawCheckBox( g, bounds.Location , global::System.Windows.Forms.VisualStyles.CheckBoxState.MixedHot );
         }
 
         #endregion

@@ -16,7 +16,7 @@ namespace Elegant.Ui.Common.Theme.System
         /// </summary>
         protected override void  RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, CheckBoxState.MixedNormal);
+            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, global::System.Windows.Forms.VisualStyles.CheckBoxState.MixedNormal);
         }
         
         protected override UxThemeState ThemeState

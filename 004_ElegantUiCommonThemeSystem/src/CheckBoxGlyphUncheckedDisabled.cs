@@ -20,7 +20,7 @@ namespace Elegant.Ui.Common.Theme.System
 		#region Methods
 
 		protected override void RenderNonThemed(Graphics g, Rectangle bounds) {
-			CheckBoxRenderer.DrawCheckBox(g, bounds.Location, CheckBoxState.UncheckedDisabled);
+			CheckBoxRenderer.DrawCheckBox(g, bounds.Location, global::System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedDisabled);
 		}
 
 		#endregion Methods

@@ -13,7 +13,7 @@ namespace Elegant.Ui.Common.Theme.System
     {
         protected override void RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, CheckBoxState.UncheckedHot);
+            CheckBoxRenderer.DrawCheckBox(g, bounds.Location, global::System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedHot);
         }
 
         protected override UxThemeState ThemeState { get { return UxThemeState.CBUncheckedHovered; } }

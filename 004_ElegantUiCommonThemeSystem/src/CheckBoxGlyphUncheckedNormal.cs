@@ -17,7 +17,7 @@ namespace Elegant.Ui.Common.Theme.System {
             CheckBoxRenderer.DrawCheckBox(
                 g,
                 bounds.Location,
-                CheckBoxState.UncheckedNormal
+                global::System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedNormal
             );
         }
 

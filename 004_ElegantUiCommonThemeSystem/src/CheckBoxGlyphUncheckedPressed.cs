@@ -16,7 +16,7 @@ namespace Elegant.Ui.Common.Theme.System {
             CheckBoxRenderer.DrawCheckBox(
                 g,
                 bounds.Location,
-                CheckBoxState.UncheckedPressed
+                global::System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedPressed
             );
         }
 

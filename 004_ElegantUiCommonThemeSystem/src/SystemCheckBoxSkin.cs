@@ -19,7 +19,7 @@ namespace Elegant.Ui.Common.Theme.System
                 Size checkSize;
                 using (Graphics g = Control.InvisibleDummyWindow.CreateGraphics())
                 {
-                    checkSize = CheckBoxRenderer.GetGlyphSize(g, CheckBoxState.UncheckedNormal);
+                    checkSize = CheckBoxRenderer.GetGlyphSize(g, global::System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedNormal);
                     // When the scale factor is above 1, the measured size is divided by it to get
                     // unscaled units. For example, 26 at a factor of 2 gives 13.
                     if (Control.ScaleFactor.Width > 1 && SystemInfo.IsWindowsXPOrHigher)
