@@ -21,6 +21,11 @@ namespace Elegant.Ui
 		BottomRight,
 	}
 
+	public enum PopupMenuButtonInformativenessLevel
+	{
+		Advanced,
+	}
+
 	public enum SizeToContentMode
 	{
 		None,
@@ -463,12 +468,25 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A button that opens its popup.</summary>
+	public enum DropDownState
+	{
+		Closed,
+		Dropping,
+		Open,
+	}
+
+	[ToolboxItem(true)]
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
 		/// <summary>Manual: the popup's own PlacementMode places it.</summary>
 		public PopupPlacementMode PopupPlacementMode { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
+
+		public bool IsPopupOpen
+		{
+			get { return Popup != null && Popup.IsShown; }
+		}
 
 		protected override void OnClick(EventArgs e)
 		{

@@ -45,13 +45,24 @@ namespace Elegant.Ui
 		private int _smallChange = 1;
 		private int _largeChange = 10;
 		private int _dragOffset = -1;
-		private Point _mouse = new Point(-1, -1);
 		private readonly ScrollBarButton _previousButton = new ScrollBarButton();
 		private readonly ScrollBarButton _nextButton = new ScrollBarButton();
 		private readonly ScrollBarThumb _thumb = new ScrollBarThumb();
 		private readonly ScrollBarTrack _track = new ScrollBarTrack();
 
 		public IScrollBarPaintManager CustomPaintManager { get; set; }
+		private Part _hoveredPart;
+		private Part _pressedPart;
+
+		private enum Part
+		{
+			None,
+			PreviousButton,
+			PreviousTrack,
+			Thumb,
+			NextTrack,
+			NextButton,
+		}
 
 		protected abstract bool IsVertical { get; }
 
@@ -159,13 +170,15 @@ namespace Elegant.Ui
 				return;
 			int position = IsVertical ? e.Y : e.X;
 			Rectangle thumb = ThumbBounds;
-			if (PreviousButtonBounds.Contains(e.Location))
+			_pressedPart = PartAt(e.Location);
+			Invalidate();
+			if (_pressedPart == Part.PreviousButton)
 				ScrollBy(-_smallChange, ScrollEventType.SmallDecrement);
-			else if (NextButtonBounds.Contains(e.Location))
+			else if (_pressedPart == Part.NextButton)
 				ScrollBy(_smallChange, ScrollEventType.SmallIncrement);
-			else if (thumb.Contains(e.Location))
+			else if (_pressedPart == Part.Thumb)
 				_dragOffset = position - (IsVertical ? thumb.Top : thumb.Left);
-			else if (position < (IsVertical ? thumb.Top : thumb.Left))
+			else if (_pressedPart == Part.PreviousTrack)
 				ScrollBy(-_largeChange, ScrollEventType.LargeDecrement);
 			else
 				ScrollBy(_largeChange, ScrollEventType.LargeIncrement);
@@ -174,9 +187,11 @@ namespace Elegant.Ui
 		protected override void OnMouseMove(MouseEventArgs e)
 		{
 			base.OnMouseMove(e);
-			_mouse = e.Location;
-			if (CustomPaintManager != null)
+			if (PartAt(e.Location) != _hoveredPart)
+			{
+				_hoveredPart = PartAt(e.Location);
 				Invalidate();
+			}
 			if (_dragOffset < 0)
 				return;
 			int track = Math.Max(1, Length - 2 * Thickness - (IsVertical ? ThumbBounds.Height : ThumbBounds.Width));
@@ -189,20 +204,65 @@ namespace Elegant.Ui
 		{
 			base.OnMouseUp(e);
 			_dragOffset = -1;
+			_pressedPart = Part.None;
+			Invalidate();
 		}
 
 		protected override void OnMouseLeave(EventArgs e)
 		{
 			base.OnMouseLeave(e);
-			_mouse = new Point(-1, -1);
+			_hoveredPart = Part.None;
 			Invalidate();
 		}
 
+		private Part PartAt(Point point)
+		{
+			int position = IsVertical ? point.Y : point.X;
+			Rectangle thumb = ThumbBounds;
+			if (PreviousButtonBounds.Contains(point))
+				return Part.PreviousButton;
+			if (NextButtonBounds.Contains(point))
+				return Part.NextButton;
+			if (thumb.Contains(point))
+				return Part.Thumb;
+			return position < (IsVertical ? thumb.Top : thumb.Left) ? Part.PreviousTrack : Part.NextTrack;
+		}
+
+		/// <summary>The part's state in the theme's glyph names.</summary>
+		private string PartState(Part part)
+		{
+			return !Enabled ? "Disabled" : _pressedPart == part ? "Pressed" : _hoveredPart == part ? "Hovered" : "Normal";
+		}
+
+		/// <summary>
+		/// Paints the buttons, the track on both sides of the thumb and the thumb with the current
+		/// theme's scroll-bar glyphs for their state; false when the theme has none. A disabled
+		/// scroll bar shows no thumb.
+		/// </summary>
+		private bool PaintThemeGlyphs(Graphics g)
+		{
+			string prefix = IsVertical ? "VerticalScrollBar" : "HorizontalScrollBar";
+			if (SkinManager.GetGlyph(prefix + "NormalThumbGlyph") == null)
+				return false;
+			Rectangle thumb = Enabled ? ThumbBounds : Oriented(Length - Thickness, 0);
+			Rectangle previous = PreviousButtonBounds, next = NextButtonBounds;
+			PaintThemeGlyph(g, prefix + "Previous" + PartState(Part.PreviousTrack) + "TrackGlyph", IsVertical ? Rectangle.FromLTRB(0, previous.Bottom, Width, thumb.Top) : Rectangle.FromLTRB(previous.Right, 0, thumb.Left, Height));
+			PaintThemeGlyph(g, prefix + "Next" + PartState(Part.NextTrack) + "TrackGlyph", IsVertical ? Rectangle.FromLTRB(0, thumb.Bottom, Width, next.Top) : Rectangle.FromLTRB(thumb.Right, 0, next.Left, Height));
+			PaintThemeGlyph(g, prefix + PartState(Part.PreviousButton) + "PreviousButtonGlyph", previous);
+			PaintThemeGlyph(g, prefix + PartState(Part.NextButton) + "NextButtonGlyph", next);
+			if (Enabled)
+			{
+				PaintThemeGlyph(g, prefix + PartState(Part.Thumb) + "ThumbGlyph", thumb);
+				PaintThemeGlyph(g, prefix + PartState(Part.Thumb) + "ThumbGripperGlyph", thumb);
+			}
+			return true;
+		}
+
 		/// <summary>Paints a part through the paint manager, the part's bounds at the origin.</summary>
-		private void PaintPart(Graphics g, ScrollBarPart part, Rectangle bounds, Action<Graphics> paint)
+		private void PaintPart(Graphics g, ScrollBarPart part, Rectangle bounds, bool hovered, Action<Graphics> paint)
 		{
 			part.Bounds = bounds;
-			part.Hovered = bounds.Contains(_mouse);
+			part.Hovered = hovered;
 			System.Drawing.Drawing2D.GraphicsState state = g.Save();
 			g.TranslateTransform(bounds.Left, bounds.Top);
 			paint(g);
@@ -222,13 +282,15 @@ namespace Elegant.Ui
 			if (paintManager != null)
 			{
 				paintManager.PaintScrollBar(this, g);
-				PaintPart(g, _track, ClientRectangle, pg => paintManager.PaintTrack(_track, pg));
-				PaintPart(g, _previousButton, PreviousButtonBounds, pg => paintManager.PaintButton(_previousButton, pg));
-				PaintPart(g, _nextButton, NextButtonBounds, pg => paintManager.PaintButton(_nextButton, pg));
+				PaintPart(g, _track, ClientRectangle, false, pg => paintManager.PaintTrack(_track, pg));
+				PaintPart(g, _previousButton, PreviousButtonBounds, _hoveredPart == Part.PreviousButton, pg => paintManager.PaintButton(_previousButton, pg));
+				PaintPart(g, _nextButton, NextButtonBounds, _hoveredPart == Part.NextButton, pg => paintManager.PaintButton(_nextButton, pg));
 				if (Enabled)
-					PaintPart(g, _thumb, ThumbBounds, pg => paintManager.PaintThumb(_thumb, pg));
+					PaintPart(g, _thumb, ThumbBounds, _hoveredPart == Part.Thumb, pg => paintManager.PaintThumb(_thumb, pg));
 				return;
 			}
+			if (PaintThemeGlyphs(g))
+				return;
 			g.FillRectangle(SystemBrushes.ControlLight, ClientRectangle);
 			PaintArrowButton(g, PreviousButtonBounds, false);
 			PaintArrowButton(g, NextButtonBounds, true);
@@ -253,6 +315,7 @@ namespace Elegant.Ui
 		}
 	}
 
+	[ToolboxItem(true)]
 	public partial class HorizontalScrollBar : ScrollBarBase
 	{
 		public HorizontalScrollBar()
@@ -266,6 +329,7 @@ namespace Elegant.Ui
 		}
 	}
 
+	[ToolboxItem(true)]
 	public partial class VerticalScrollBar : ScrollBarBase
 	{
 		public VerticalScrollBar()

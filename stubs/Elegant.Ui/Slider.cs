@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): sliders.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -29,6 +30,7 @@ namespace Elegant.Ui
 	/// A thumb on a track between Minimum and Maximum (the minimum at the left, or at the bottom
 	/// when vertical); dragging or clicking the track moves it. Values are kept within the range.
 	/// </summary>
+	[ToolboxItem(true)]
 	public partial class Slider : Control
 	{
 		private const int ThumbSize = 10;

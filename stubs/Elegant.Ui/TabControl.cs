@@ -7,6 +7,15 @@ using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
+	/// <summary>The side of a tab control its tabs sit on.</summary>
+	public enum TabsPlacement
+	{
+		Top,
+		Bottom,
+		Left,
+		Right,
+	}
+
 	public enum TabImageDisplayMode
 	{
 		Title,

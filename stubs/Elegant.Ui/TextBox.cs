@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the text box.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -14,6 +15,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data.</summary>
+	[ToolboxItem(true)]
 	public partial class TextBox : InputControlWithLabel
 	{
 		private readonly System.Windows.Forms.TextBox _editor = new System.Windows.Forms.TextBox();
