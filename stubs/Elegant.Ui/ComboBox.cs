@@ -328,6 +328,12 @@ namespace Elegant.Ui
 				SelectedIndex = index;
 			else if (data != null && _editable)
 				_textBox.Text = data.ToString();
+			else if (data != null)
+			{
+				// A value that is not among the items shows as it is.
+				SelectedIndex = -1;
+				Invalidate();
+			}
 		}
 
 		private void TextBox_TextChanged(object sender, EventArgs e)
