@@ -1,6 +1,7 @@
 using System;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace Elegant.Ui.Samples.StyleComposerSample
@@ -23,8 +24,8 @@ namespace Elegant.Ui.Samples.StyleComposerSample
             Text = "Elegant Style Composer Sample";
             ClientSize = new Size(760, 420);
             StyleComboBox.Items.AddRange(Program.Styles.ToArray());
-            foreach (FontFamily family in FontFamily.Families)
-                FontFamilyComboBox.Items.Add(family.Name);
+            foreach (string familyName in FontFamily.Families.Select(family => family.Name).Distinct().OrderBy(name => name))
+                FontFamilyComboBox.Items.Add(familyName);
             foreach (float size in Program.FontSizes)
                 FontSizeComboBox.Items.Add(size);
 
