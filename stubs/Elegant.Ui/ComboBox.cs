@@ -67,6 +67,12 @@ namespace Elegant.Ui
 			}
 		}
 
+		/// <summary>The label area and the editor: TextEditorWidth, or 100 pixels when it is 0.</summary>
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			return new Size(LabelAreaWidth + (_textEditorWidth > 0 ? _textEditorWidth + 20 : 100), 22);
+		}
+
 		/// <summary>The part of the control the editor takes.</summary>
 		protected Rectangle EditorBounds
 		{

@@ -500,6 +500,10 @@ namespace Elegant.Ui
 		protected override void OnControlAdded(ControlEventArgs e)
 		{
 			base.OnControlAdded(e);
+			// A control added at run time takes its preferred width and a row's height (Mono has
+			// already made the window of one with no size 1 x 1 by now).
+			if (IsHandleCreated)
+				e.Control.Size = new Size(e.Control.GetPreferredSize(Size.Empty).Width, RowHeight - 2);
 			PerformLayout();
 		}
 
