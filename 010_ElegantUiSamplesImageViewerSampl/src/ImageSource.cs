@@ -6,9 +6,9 @@ namespace Elegant.Ui.Samples.ImageViewerSample
     /// <summary>
     /// Marks whether images come from the online search or the local disk.
     /// </summary>
-    enum ImageSource
+    enum WebImageCollectionSource
     {
-        Google,
+        Search,
         Local
     }
 }

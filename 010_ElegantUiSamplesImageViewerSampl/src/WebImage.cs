@@ -15,6 +15,16 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 		}
 	}
 
+	class WebImageDownloadProgressEventArgs : EventArgs
+	{
+		public readonly int ContentRead;
+
+		public WebImageDownloadProgressEventArgs(int contentRead)
+		{
+			this.ContentRead = contentRead;
+		}
+	}
+
 	class WebImage : IDisposable
 	{
 		private bool _Disposed;

@@ -250,6 +250,9 @@ namespace Elegant.Ui
 
 		protected override void OnPaintBackground(PaintEventArgs e)
 		{
+			// A see-through control first shows what its parent paints behind it.
+			if (BackColor.A < 255 && Parent != null)
+				base.OnPaintBackground(e);
 			PaintBackground(e);
 		}
 

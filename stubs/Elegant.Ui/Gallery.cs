@@ -557,6 +557,9 @@ namespace Elegant.Ui
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
+			// The menu's constructor lays out before the gallery is known.
+			if (_gallery == null)
+				return;
 			int top = Math.Min(GridHeight, 400);
 			foreach (System.Windows.Forms.Control item in Items)
 				item.Top += top;

@@ -301,7 +301,7 @@ namespace Elegant.Ui
 
 		private Rectangle ApplicationButtonBounds
 		{
-			get { return new Rectangle(2, ToolbarHeight, ApplicationButtonWidth - 4, HeaderHeight); }
+			get { return new Rectangle(2, ToolbarHeight, ApplicationButtonVisible ? ApplicationButtonWidth - 4 : 0, HeaderHeight); }
 		}
 
 		private Rectangle GetTabHeaderBounds(int index)

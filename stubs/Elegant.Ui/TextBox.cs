@@ -13,7 +13,7 @@ namespace Elegant.Ui
 		Disabled,
 	}
 
-	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data.</summary>
+	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data; the editor's keys raise its key events.</summary>
 	public partial class TextBox : InputControlWithLabel
 	{
 		private readonly System.Windows.Forms.TextBox _editor = new System.Windows.Forms.TextBox();
@@ -38,6 +38,8 @@ namespace Elegant.Ui
 		{
 			if (e.KeyCode == Keys.Enter)
 				SetCommandData(_editor.Text);
+			// The editor's keys are the text box's own.
+			OnKeyDown(e);
 		}
 
 		protected override void OnCommandDataChanged(object data)
