@@ -445,12 +445,24 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A button that opens its popup.</summary>
+	public enum DropDownState
+	{
+		Closed,
+		Dropping,
+		Open,
+	}
+
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
 		/// <summary>Manual: the popup's own PlacementMode places it.</summary>
 		public PopupPlacementMode PopupPlacementMode { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
+
+		public bool IsPopupOpen
+		{
+			get { return Popup != null && Popup.IsShown; }
+		}
 
 		protected override void OnClick(EventArgs e)
 		{
