@@ -108,6 +108,7 @@ namespace Elegant.Ui
 			_currentTheme = theme;
 			_themeLoaded = true;
 			OnThemeLoaded(theme, product);
+			AddPaletteGlyphs();
 			Changed?.Invoke(null, new CollectionChangeEventArgs(CollectionChangeAction.Refresh, null));
 			ThemeChanged?.Invoke(null, EventArgs.Empty);
 			if (refresh)
@@ -115,6 +116,24 @@ namespace Elegant.Ui
 				foreach (Form form in Application.OpenForms)
 					form.Refresh();
 			}
+		}
+
+		static SkinManager()
+		{
+			AddPaletteGlyphs();
+		}
+
+		/// <summary>
+		/// The glyphs every theme has under their library names, painted here in the palette's
+		/// colours: the popup menu's background (the background colour inside a border).
+		/// </summary>
+		private static void AddPaletteGlyphs()
+		{
+			Bitmap texture = new Bitmap(3, 3);
+			using (Graphics g = Graphics.FromImage(texture))
+				g.Clear(Palette.Border);
+			texture.SetPixel(1, 1, Palette.Background);
+			AddGlyph("PopupMenu.Normal.Background", new TextureGlyph(texture, new Padding(1)));
 		}
 
 		/// <summary>The theme assemblies of the repository, by the theme and product they belong to.</summary>
