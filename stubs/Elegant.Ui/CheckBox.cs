@@ -17,6 +17,8 @@ namespace Elegant.Ui
 	public partial class CheckBox : Control
 	{
 		private bool _checked;
+		private bool _hovered;
+		private bool _mouseDown;
 
 		public bool Checked
 		{
@@ -46,6 +48,46 @@ namespace Elegant.Ui
 				Checked = (bool)data;
 		}
 
+		protected override void OnMouseEnter(EventArgs e)
+		{
+			_hovered = true;
+			Invalidate();
+			base.OnMouseEnter(e);
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			_hovered = false;
+			_mouseDown = false;
+			Invalidate();
+			base.OnMouseLeave(e);
+		}
+
+		protected override void OnMouseDown(MouseEventArgs e)
+		{
+			_mouseDown = e.Button == MouseButtons.Left;
+			Invalidate();
+			base.OnMouseDown(e);
+		}
+
+		protected override void OnMouseUp(MouseEventArgs e)
+		{
+			_mouseDown = false;
+			Invalidate();
+			base.OnMouseUp(e);
+		}
+
+		protected override Skin CreateDefaultSkin()
+		{
+			return new CheckBoxSkin();
+		}
+
+		/// <summary>The state of the theme's check-box glyph, such as CheckedHovered.</summary>
+		private string GlyphStateName
+		{
+			get { return (_checked ? "Checked" : "Unchecked") + (!Enabled ? "Disabled" : _mouseDown ? "Pressed" : _hovered ? "Hovered" : "Normal"); }
+		}
+
 		protected override void OnTextChanged(EventArgs e)
 		{
 			Invalidate();
@@ -60,14 +102,19 @@ namespace Elegant.Ui
 
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
-			Rectangle box = new Rectangle(2, (Height - 13) / 2, 12, 12);
-			e.Graphics.FillRectangle(Enabled ? SystemBrushes.Window : SystemBrushes.Control, box);
-			using (Pen pen = new Pen(Palette.Border))
-				e.Graphics.DrawRectangle(pen, box);
-			if (_checked)
+			CheckBoxSkin skin = Skin as CheckBoxSkin;
+			Size checkSize = skin != null ? skin.CheckSize : new Size(13, 13);
+			Rectangle box = new Rectangle(2, (Height - checkSize.Height) / 2, checkSize.Width - 1, checkSize.Height - 1);
+			if (!PaintThemeGlyph(e.Graphics, "CheckBoxGlyph" + GlyphStateName, new Rectangle(box.Location, checkSize)))
 			{
-				using (Pen pen = new Pen(Enabled ? Palette.Foreground : SystemColors.GrayText, 2))
-					e.Graphics.DrawLines(pen, new[] { new Point(box.Left + 2, box.Top + 6), new Point(box.Left + 5, box.Top + 9), new Point(box.Left + 10, box.Top + 3) });
+				e.Graphics.FillRectangle(Enabled ? SystemBrushes.Window : SystemBrushes.Control, box);
+				using (Pen pen = new Pen(Palette.Border))
+					e.Graphics.DrawRectangle(pen, box);
+				if (_checked)
+				{
+					using (Pen pen = new Pen(Enabled ? Palette.Foreground : SystemColors.GrayText, 2))
+						e.Graphics.DrawLines(pen, new[] { new Point(box.Left + 2, box.Top + 6), new Point(box.Left + 5, box.Top + 9), new Point(box.Left + 10, box.Top + 3) });
+				}
 			}
 			int x = box.Right + 4;
 			Image image = SmallImages.GetImage("Normal");

@@ -178,8 +178,8 @@ namespace Elegant.Ui
 					}
 					else if (typeof(Skin).IsAssignableFrom(type))
 					{
-						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
-						_themeSkinNames.Add(SkinName(type.Name, theme));
+						AddSkin(SkinName(type.Name, themeAssembly), (Skin)Activator.CreateInstance(type));
+						_themeSkinNames.Add(SkinName(type.Name, themeAssembly));
 					}
 					else if (type.Name.EndsWith("PaintManagerFactory") || type.Name.EndsWith("PaintManager"))
 					{
@@ -192,9 +192,11 @@ namespace Elegant.Ui
 			}
 		}
 
-		private static string SkinName(string typeName, EmbeddedTheme theme)
+		/// <summary>The skin type's name less the theme's name (the assembly's last part) and "Skin".</summary>
+		private static string SkinName(string typeName, ThemeAssembly themeAssembly)
 		{
-			string name = typeName.StartsWith(theme.ToString()) ? typeName.Substring(theme.ToString().Length) : typeName;
+			string theme = themeAssembly.Name.Substring(themeAssembly.Name.LastIndexOf('.') + 1);
+			string name = typeName.StartsWith(theme) ? typeName.Substring(theme.Length) : typeName;
 			return name.EndsWith("Skin") ? name.Substring(0, name.Length - 4) : name;
 		}
 
