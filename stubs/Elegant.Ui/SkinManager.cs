@@ -145,7 +145,8 @@ namespace Elegant.Ui
 		}
 
 		/// <summary>
-		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
+		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme (or takes them
+		/// when the program has loaded them already) and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
 		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint manager and
 		/// paint-manager factory under the interfaces it implements. What the theme assemblies of
@@ -165,9 +166,10 @@ namespace Elegant.Ui
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
 				string path = System.IO.Path.Combine(folder, themeAssembly.Name + ".dll");
-				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || !System.IO.File.Exists(path))
+				System.Reflection.Assembly assembly = Array.Find(AppDomain.CurrentDomain.GetAssemblies(), loaded => loaded.GetName().Name == themeAssembly.Name);
+				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || assembly == null && !System.IO.File.Exists(path))
 					continue;
-				foreach (Type type in System.Reflection.Assembly.LoadFrom(path).GetTypes())
+				foreach (Type type in (assembly ?? System.Reflection.Assembly.LoadFrom(path)).GetTypes())
 				{
 					if (type.IsAbstract || type.IsGenericTypeDefinition || type.GetConstructor(Type.EmptyTypes) == null)
 						continue;
