@@ -164,7 +164,8 @@ namespace Elegant.Ui
 		}
 
 		/// <summary>
-		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
+		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme (or takes them
+		/// when the program has loaded them already) and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
 		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint manager and
 		/// paint-manager factory under the interfaces it implements. What the theme assemblies of
@@ -184,9 +185,10 @@ namespace Elegant.Ui
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
 				string path = System.IO.Path.Combine(folder, themeAssembly.Name + ".dll");
-				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || !System.IO.File.Exists(path))
+				System.Reflection.Assembly assembly = Array.Find(AppDomain.CurrentDomain.GetAssemblies(), loaded => loaded.GetName().Name == themeAssembly.Name);
+				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || assembly == null && !System.IO.File.Exists(path))
 					continue;
-				foreach (Type type in System.Reflection.Assembly.LoadFrom(path).GetTypes())
+				foreach (Type type in (assembly ?? System.Reflection.Assembly.LoadFrom(path)).GetTypes())
 				{
 					if (type.IsAbstract || type.IsGenericTypeDefinition || type.GetConstructor(Type.EmptyTypes) == null)
 						continue;
@@ -197,8 +199,8 @@ namespace Elegant.Ui
 					}
 					else if (typeof(Skin).IsAssignableFrom(type))
 					{
-						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
-						_themeSkinNames.Add(SkinName(type.Name, theme));
+						AddSkin(SkinName(type.Name, themeAssembly), (Skin)Activator.CreateInstance(type));
+						_themeSkinNames.Add(SkinName(type.Name, themeAssembly));
 					}
 					else if (type.Name.EndsWith("PaintManagerFactory") || type.Name.EndsWith("PaintManager"))
 					{
@@ -211,9 +213,11 @@ namespace Elegant.Ui
 			}
 		}
 
-		private static string SkinName(string typeName, EmbeddedTheme theme)
+		/// <summary>The skin type's name less the theme's name (the assembly's last part) and "Skin".</summary>
+		private static string SkinName(string typeName, ThemeAssembly themeAssembly)
 		{
-			string name = typeName.StartsWith(theme.ToString()) ? typeName.Substring(theme.ToString().Length) : typeName;
+			string theme = themeAssembly.Name.Substring(themeAssembly.Name.LastIndexOf('.') + 1);
+			string name = typeName.StartsWith(theme) ? typeName.Substring(theme.Length) : typeName;
 			return name.EndsWith("Skin") ? name.Substring(0, name.Length - 4) : name;
 		}
 
