@@ -108,6 +108,7 @@ namespace Elegant.Ui
 			_currentTheme = theme;
 			_themeLoaded = true;
 			OnThemeLoaded(theme, product);
+			AddPaletteGlyphs();
 			Changed?.Invoke(null, new CollectionChangeEventArgs(CollectionChangeAction.Refresh, null));
 			ThemeChanged?.Invoke(null, new ThemeChangedEventArgs(theme));
 			if (refresh)
@@ -115,6 +116,24 @@ namespace Elegant.Ui
 				foreach (Form form in Application.OpenForms)
 					form.Refresh();
 			}
+		}
+
+		static SkinManager()
+		{
+			AddPaletteGlyphs();
+		}
+
+		/// <summary>
+		/// The glyphs every theme has under their library names, painted here in the palette's
+		/// colours: the popup menu's background (the background colour inside a border).
+		/// </summary>
+		private static void AddPaletteGlyphs()
+		{
+			Bitmap texture = new Bitmap(3, 3);
+			using (Graphics g = Graphics.FromImage(texture))
+				g.Clear(Palette.Border);
+			texture.SetPixel(1, 1, Palette.Background);
+			AddGlyph("PopupMenu.Normal.Background", new TextureGlyph(texture, new Padding(1)));
 		}
 
 		/// <summary>The theme assemblies of the repository, by the theme and product they belong to.</summary>
@@ -145,7 +164,8 @@ namespace Elegant.Ui
 		}
 
 		/// <summary>
-		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
+		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme (or takes them
+		/// when the program has loaded them already) and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
 		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint manager and
 		/// paint-manager factory under the interfaces it implements. What the theme assemblies of
@@ -165,9 +185,10 @@ namespace Elegant.Ui
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
 				string path = System.IO.Path.Combine(folder, themeAssembly.Name + ".dll");
-				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || !System.IO.File.Exists(path))
+				System.Reflection.Assembly assembly = Array.Find(AppDomain.CurrentDomain.GetAssemblies(), loaded => loaded.GetName().Name == themeAssembly.Name);
+				if (themeAssembly.Theme != theme || (themeAssembly.Product & product) == 0 || assembly == null && !System.IO.File.Exists(path))
 					continue;
-				foreach (Type type in System.Reflection.Assembly.LoadFrom(path).GetTypes())
+				foreach (Type type in (assembly ?? System.Reflection.Assembly.LoadFrom(path)).GetTypes())
 				{
 					if (type.IsAbstract || type.IsGenericTypeDefinition || type.GetConstructor(Type.EmptyTypes) == null)
 						continue;
@@ -178,8 +199,8 @@ namespace Elegant.Ui
 					}
 					else if (typeof(Skin).IsAssignableFrom(type))
 					{
-						AddSkin(SkinName(type.Name, theme), (Skin)Activator.CreateInstance(type));
-						_themeSkinNames.Add(SkinName(type.Name, theme));
+						AddSkin(SkinName(type.Name, themeAssembly), (Skin)Activator.CreateInstance(type));
+						_themeSkinNames.Add(SkinName(type.Name, themeAssembly));
 					}
 					else if (type.Name.EndsWith("PaintManagerFactory") || type.Name.EndsWith("PaintManager"))
 					{
@@ -208,9 +229,11 @@ namespace Elegant.Ui
 			return null;
 		}
 
-		private static string SkinName(string typeName, EmbeddedTheme theme)
+		/// <summary>The skin type's name less the theme's name (the assembly's last part) and "Skin".</summary>
+		private static string SkinName(string typeName, ThemeAssembly themeAssembly)
 		{
-			string name = typeName.StartsWith(theme.ToString()) ? typeName.Substring(theme.ToString().Length) : typeName;
+			string theme = themeAssembly.Name.Substring(themeAssembly.Name.LastIndexOf('.') + 1);
+			string name = typeName.StartsWith(theme) ? typeName.Substring(theme.Length) : typeName;
 			return name.EndsWith("Skin") ? name.Substring(0, name.Length - 4) : name;
 		}
 
