@@ -208,11 +208,17 @@ namespace Elegant.Ui.Samples.CommandsSample.Tests
 		}
 
 		[Fact]
-		public void CloseInTheMenuExits()
+		public void CloseAndExitInTheMenuCloseTheWindow()
 		{
 			RunCommands(form =>
 			{
 				Press(form, "CloseOfAppMenuButton");
+				Assert.True(form.IsDisposed || !form.Visible);
+			});
+			RunCommands(form =>
+			{
+				ApplicationMenu menu = ProgramRunner.Field<ApplicationMenu>(form, "applicationMenu1");
+				ProgramRunner.Find<Button>(menu, "ExitButton").PerformClick();
 				Assert.True(form.IsDisposed || !form.Visible);
 			});
 		}
