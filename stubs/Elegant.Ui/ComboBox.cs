@@ -157,6 +157,7 @@ namespace Elegant.Ui
 		private object _dataSource;
 		private int _selectedIndex = -1;
 		private bool _editable = true;
+		private bool _typing;
 
 		public ComboBox()
 		{
@@ -164,6 +165,7 @@ namespace Elegant.Ui
 			_textBox.BorderStyle = BorderStyle.None;
 			_textBox.TextChanged += TextBox_TextChanged;
 			_textBox.KeyDown += TextBox_KeyDown;
+			_textBox.KeyPress += (sender, e) => _typing = !char.IsControl(e.KeyChar);
 			Controls.Add(_textBox);
 			_list.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed;
 			_list.BorderStyle = BorderStyle.None;
@@ -193,6 +195,14 @@ namespace Elegant.Ui
 		public string FormatString { get; set; }
 		public IFormatProvider FormatInfo { get; set; }
 		public object SelectedValue { get; set; }
+		public string DisplayMember { get; set; }
+		/// <summary>The largest height and the least width of the drop-down list; 0 leaves them to the items and the box.</summary>
+		public int DropDownHeight { get; set; }
+		public int DropDownWidth { get; set; }
+
+		public AutoCompleteMode AutoCompleteMode { get; set; }
+		public AutoCompleteSource AutoCompleteSource { get; set; }
+		public AutoCompleteStringCollection AutoCompleteCustomSource { get; set; }
 
 		public bool Editable
 		{
@@ -289,7 +299,8 @@ namespace Elegant.Ui
 
 		public virtual string GetItemText(object item)
 		{
-			return item == null ? "" : item.ToString();
+			PropertyDescriptor member = item == null || string.IsNullOrEmpty(DisplayMember) ? null : TypeDescriptor.GetProperties(item).Find(DisplayMember, true);
+			return item == null ? "" : Convert.ToString(member == null ? item : member.GetValue(item));
 		}
 
 		public int FindStringExact(string text)
@@ -328,7 +339,28 @@ namespace Elegant.Ui
 
 		private void TextBox_TextChanged(object sender, EventArgs e)
 		{
+			if (_typing)
+				AppendCompletion();
 			OnTextChanged(e);
+		}
+
+		/// <summary>After a typed character at the end, appends the rest of the first custom-source
+		/// string that starts with the text, selected, as AutoCompleteMode.Append does.</summary>
+		private void AppendCompletion()
+		{
+			_typing = false;
+			string typed = _textBox.Text;
+			if ((AutoCompleteMode & AutoCompleteMode.Append) == 0 || AutoCompleteSource != AutoCompleteSource.CustomSource || AutoCompleteCustomSource == null || _textBox.SelectionStart != typed.Length)
+				return;
+			foreach (string candidate in AutoCompleteCustomSource)
+			{
+				if (candidate.Length > typed.Length && candidate.StartsWith(typed, StringComparison.CurrentCultureIgnoreCase))
+				{
+					_textBox.Text = typed + candidate.Substring(typed.Length);
+					_textBox.Select(typed.Length, candidate.Length - typed.Length);
+					return;
+				}
+			}
 		}
 
 		private void TextBox_KeyDown(object sender, KeyEventArgs e)
@@ -376,7 +408,8 @@ namespace Elegant.Ui
 			if (SelectedIndex >= 0)
 				_list.SelectedIndex = SelectedIndex;
 			Rectangle r = EditorBounds;
-			_popup.Size = new Size(Math.Max(r.Width, 120), Math.Max(ItemHeight, Math.Min(Items.Count, MaxDropDownItems) * _list.ItemHeight) + 4);
+			int height = Math.Max(ItemHeight, Math.Min(Items.Count, MaxDropDownItems) * _list.ItemHeight) + 4;
+			_popup.Size = new Size(Math.Max(Math.Max(r.Width, 120), DropDownWidth), DropDownHeight > 0 ? Math.Min(DropDownHeight, Items.Count * _list.ItemHeight + 4) : height);
 			Point location = PointToScreen(new Point(r.Left, r.Bottom));
 			_popup.Show(this, location);
 		}

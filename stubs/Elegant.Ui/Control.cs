@@ -236,6 +236,19 @@ namespace Elegant.Ui
 			return true;
 		}
 
+		private static float _dpiScale;
+
+		/// <summary>Scales a size made for 96 dpi to the screen's dpi.</summary>
+		protected static Size ScaleSize(Size size)
+		{
+			if (_dpiScale == 0)
+			{
+				using (Graphics g = Graphics.FromHwnd(IntPtr.Zero))
+					_dpiScale = g.DpiY / 96f;
+			}
+			return new Size((int)Math.Round(size.Width * _dpiScale), (int)Math.Round(size.Height * _dpiScale));
+		}
+
 		/// <summary>The theme colours controls paint with.</summary>
 		protected static ThemePalette Palette
 		{

@@ -144,12 +144,13 @@ namespace Elegant.Ui
 		/// <summary>
 		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
-		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint-manager factory
+		/// (SystemCheckBoxSkin serves "CheckBox"; every theme has a Label skin in its colours), and one instance of each paint-manager factory
 		/// under the interfaces it implements. The factories of the theme before go.
 		/// </summary>
 		private static void OnThemeLoaded(EmbeddedTheme theme, Product product)
 		{
 			_paintManagerFactories.Clear();
+			AddSkin("Label", new Skins.LabelSkin());
 			string folder = System.IO.Path.GetDirectoryName(typeof(SkinManager).Assembly.Location);
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
