@@ -16,6 +16,8 @@ namespace Elegant.Ui
 		Top,
 		Absolute,
 		Custom,
+		CustomWithOffset,
+		Manual,
 	}
 
 	public enum SizeToContentMode
@@ -47,6 +49,24 @@ namespace Elegant.Ui
 		public PopupPlacementMode PlacementMode { get; set; }
 		public Size PlacementOffset { get; set; }
 		public SizeToContentMode SizeToContentMode { get; set; }
+		private System.Windows.Forms.Control _child;
+
+		/// <summary>The control the popup shows, filling it; with SizeToContentMode the popup takes its preferred size.</summary>
+		public System.Windows.Forms.Control Child
+		{
+			get { return _child; }
+			set
+			{
+				if (_child != null)
+					Controls.Remove(_child);
+				_child = value;
+				if (value != null)
+				{
+					value.Dock = DockStyle.Fill;
+					Controls.Add(value);
+				}
+			}
+		}
 
 		/// <summary>The control that opened the popup.</summary>
 		public System.Windows.Forms.Control PlacementControl { get; private set; }
@@ -62,6 +82,11 @@ namespace Elegant.Ui
 		/// <summary>The size the popup takes when shown.</summary>
 		protected virtual Size MeasureContent()
 		{
+			if (_child != null && SizeToContentMode != SizeToContentMode.None)
+			{
+				Size size = _child.GetPreferredSize(Size.Empty);
+				return new Size(SizeToContentMode == SizeToContentMode.Height ? Width : size.Width, SizeToContentMode == SizeToContentMode.Width ? Height : size.Height);
+			}
 			return Size;
 		}
 
@@ -70,13 +95,14 @@ namespace Elegant.Ui
 		{
 			PlacementControl = placementControl;
 			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
-			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : new Point(r.Left, r.Bottom);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : PlacementMode == PopupPlacementMode.Top ? new Point(r.Left, r.Top - MeasureContent().Height) : new Point(r.Left, r.Bottom);
 			Show(placementControl, location + PlacementOffset);
 		}
 
 		public void Show(System.Windows.Forms.Control owner, Point screenLocation)
 		{
 			PlacementControl = owner;
+			OnShowing();
 			OnShowing(EventArgs.Empty);
 			if (_host == null)
 				_host = new PopupHostForm(this);
@@ -107,7 +133,18 @@ namespace Elegant.Ui
 				_host.Hide();
 				_shownPopups.Remove(this);
 				OnHidden(EventArgs.Empty);
+				OnHidingAnimationStopped();
 			}
+		}
+
+		/// <summary>Called before the popup shows.</summary>
+		protected virtual void OnShowing()
+		{
+		}
+
+		/// <summary>Called when the popup has gone (there is no hiding animation here).</summary>
+		protected virtual void OnHidingAnimationStopped()
+		{
 		}
 
 		protected virtual void OnHidden(EventArgs e)
@@ -130,6 +167,17 @@ namespace Elegant.Ui
 			for (System.Windows.Forms.Control c = PlacementControl; c != null; c = c.Parent)
 			{
 				if (c is Popup && c != this)
+					return (Popup)c;
+			}
+			return null;
+		}
+
+		/// <summary>The popup that holds <paramref name="control"/>, if any.</summary>
+		public static Popup GetParentPopup(System.Windows.Forms.Control control)
+		{
+			for (System.Windows.Forms.Control c = control; c != null; c = c.Parent)
+			{
+				if (c is Popup)
 					return (Popup)c;
 			}
 			return null;
@@ -397,10 +445,24 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A button that opens its popup.</summary>
+	public enum DropDownState
+	{
+		Closed,
+		Dropping,
+		Open,
+	}
+
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
+		/// <summary>Manual: the popup's own PlacementMode places it.</summary>
+		public PopupPlacementMode PopupPlacementMode { get; set; }
 		public bool TogglePopupByClickWhenOpen { get; set; }
+
+		public bool IsPopupOpen
+		{
+			get { return Popup != null && Popup.IsShown; }
+		}
 
 		protected override void OnClick(EventArgs e)
 		{
