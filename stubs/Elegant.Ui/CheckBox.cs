@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the check box.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -14,6 +15,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A check box with an image and text; a click flips Checked, which is the bound command's data.</summary>
+	[ToolboxItem(true)]
 	public partial class CheckBox : Control
 	{
 		private bool _checked;

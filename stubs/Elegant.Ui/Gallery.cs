@@ -192,6 +192,7 @@ namespace Elegant.Ui
 	/// opens the popup. Clicking an item selects it and executes the bound command with the item
 	/// as data.
 	/// </summary>
+	[ToolboxItem(true)]
 	public partial class Gallery : Control, ISupportInitialize
 	{
 		private const int ArrowWidth = 14;

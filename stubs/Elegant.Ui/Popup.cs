@@ -18,6 +18,12 @@ namespace Elegant.Ui
 		Custom,
 		CustomWithOffset,
 		Manual,
+		BottomRight,
+	}
+
+	public enum PopupMenuButtonInformativenessLevel
+	{
+		Advanced,
 	}
 
 	public enum SizeToContentMode
@@ -95,7 +101,8 @@ namespace Elegant.Ui
 		{
 			PlacementControl = placementControl;
 			Rectangle r = placementControl.RectangleToScreen(placementControl.ClientRectangle);
-			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : PlacementMode == PopupPlacementMode.Top ? new Point(r.Left, r.Top - MeasureContent().Height) : new Point(r.Left, r.Bottom);
+			Point location = PlacementMode == PopupPlacementMode.Right ? new Point(r.Right, r.Top) : PlacementMode == PopupPlacementMode.Left ? new Point(r.Left - Width, r.Top) : PlacementMode == PopupPlacementMode.Top ? new Point(r.Left, r.Top - MeasureContent().Height)
+				: PlacementMode == PopupPlacementMode.BottomRight ? new Point(r.Right - MeasureContent().Width, r.Bottom) : new Point(r.Left, r.Bottom);
 			Show(placementControl, location + PlacementOffset);
 		}
 
@@ -236,6 +243,12 @@ namespace Elegant.Ui
 			Padding = new Padding(2);
 		}
 
+		public PopupMenu(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
 		/// <summary>The items of the menu.</summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public ControlCollection Items
@@ -290,6 +303,16 @@ namespace Elegant.Ui
 		{
 			using (Pen pen = new Pen(Palette.Border))
 				e.Graphics.DrawRectangle(pen, 0, 0, Width - 1, Height - 1);
+		}
+	}
+
+	/// <summary>The menu that a right click on a control opens; its items can read which control that was.</summary>
+	public partial class ContextMenu : PopupMenu
+	{
+		/// <summary>The control the menu was opened on.</summary>
+		public System.Windows.Forms.Control ContextMenuControl
+		{
+			get { return PlacementControl; }
 		}
 	}
 
@@ -452,6 +475,7 @@ namespace Elegant.Ui
 		Open,
 	}
 
+	[ToolboxItem(true)]
 	public partial class DropDown : Button
 	{
 		public Popup Popup { get; set; }
