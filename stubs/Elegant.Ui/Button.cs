@@ -29,7 +29,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A clickable control with an image and text; a click executes the bound command.</summary>
-	public partial class Button : Control
+	public partial class Button : Control, IButtonControl
 	{
 		private bool _hovered;
 		private bool _mouseDown;
@@ -115,6 +115,9 @@ namespace Elegant.Ui
 
 		protected override void OnClick(EventArgs e)
 		{
+			Form form = DialogResult != DialogResult.None ? FindForm() : null;
+			if (form != null)
+				form.DialogResult = DialogResult;
 			base.OnClick(e);
 			ExecuteCommand();
 		}
@@ -124,6 +127,16 @@ namespace Elegant.Ui
 		{
 			if (Enabled)
 				OnClick(EventArgs.Empty);
+		}
+
+		public FlatStyle FlatStyle { get; set; }
+
+		public bool UseVisualStyleBackColor { get; set; }
+
+		public DialogResult DialogResult { get; set; }
+
+		public void NotifyDefault(bool value)
+		{
 		}
 
 		/// <summary>Whether the button draws its pressed look.</summary>
@@ -336,6 +349,8 @@ namespace Elegant.Ui
 
 	public partial class Label : Control
 	{
+		public ContentAlignment TextAlign { get; set; }
+
 		protected override void OnTextChanged(EventArgs e)
 		{
 			Invalidate();

@@ -142,6 +142,15 @@ namespace Elegant.Ui
 			return null;
 		}
 
+		/// <summary>Disposes every registered command.</summary>
+		public static void UnregisterAllCommands()
+		{
+			Command[] commands = new Command[_commands.Count];
+			_commands.CopyTo(commands, 0);
+			foreach (Command command in commands)
+				command.Dispose();
+		}
+
 		internal static void Register(Command command)
 		{
 			_commands.Add(command);

@@ -1,0 +1,21 @@
+// Stand-in for the Elegant.Ui library (not in the repository): the assembly attribute naming the commands class.
+using System;
+
+namespace Elegant.Ui
+{
+	/// <summary>Names the class whose static Command fields are the application's commands.</summary>
+	[AttributeUsage(AttributeTargets.Assembly)]
+	public sealed class CommandSourceAttribute : Attribute
+	{
+		public CommandSourceAttribute(string sourceName, string sourceType)
+		{
+			SourceName = sourceName;
+			SourceType = sourceType;
+		}
+
+		public string SourceName { get; private set; }
+
+		/// <summary>The full name of the commands class.</summary>
+		public string SourceType { get; private set; }
+	}
+}

@@ -1,0 +1,7 @@
+namespace SampleProject
+{
+    // The form being designed, whose designer opens the Commands Designer.
+    public class MainForm : System.Windows.Forms.Form
+    {
+    }
+}
