@@ -29,14 +29,14 @@ namespace Elegant.Ui
             // 
             this.NameLabel.Location = new Point(12, 15);
             this.NameLabel.Name = "NameLabel";
-            this.NameLabel.Size = new Size(90, 20);
+            this.NameLabel.Size = new Size(100, 20);
             this.NameLabel.Text = "Command name:";
             // 
             // NameTextBox
             // 
-            this.NameTextBox.Location = new Point(105, 15);
+            this.NameTextBox.Location = new Point(115, 15);
             this.NameTextBox.Name = "NameTextBox";
-            this.NameTextBox.Size = new Size(195, 20);
+            this.NameTextBox.Size = new Size(185, 20);
             this.NameTextBox.TabIndex = 0;
             this.NameTextBox.TextChanged += new EventHandler(this.NameTextBox_TextChanged);
             // 

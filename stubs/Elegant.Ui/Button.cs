@@ -14,6 +14,15 @@ namespace Elegant.Ui
 		Pressed,
 		Disabled,
 		Focused,
+		ThreeStateNormal,
+		ThreeStateHovered,
+		ThreeStatePressed,
+		ThreeStatePartiallyPressed,
+		ThreeStateDisabled,
+		Checked,
+		CheckedHovered,
+		CheckedFocused,
+		CheckedPressed,
 	}
 
 	public enum ToggleButtonState
@@ -349,6 +358,8 @@ namespace Elegant.Ui
 
 	public partial class Label : Control
 	{
+		public ContentAlignment TextAlignment { get; set; }
+
 		public ContentAlignment TextAlign { get; set; }
 
 		protected override void OnTextChanged(EventArgs e)

@@ -30,13 +30,15 @@ namespace Elegant.Ui
 
 		public Command Command { get; private set; }
 		public System.Windows.Forms.Control Invoker { get; private set; }
+		/// <summary>The data before the change.</summary>
+		public object OldData { get; internal set; }
 	}
 
 	/// <summary>
 	/// A named command. It registers in <see cref="CommandManager.Commands"/> when created and
 	/// unregisters when disposed; controls bind to it by name.
 	/// </summary>
-	public partial class Command : IDisposable, INotifyPropertyChanged
+	public partial class Command : IDisposable
 	{
 		private object _data;
 		private bool _enabled = true;
@@ -63,7 +65,6 @@ namespace Elegant.Ui
 				if (_enabled == value)
 					return;
 				_enabled = value;
-				OnPropertyChanged("Enabled");
 				EnabledChanged?.Invoke(this, EventArgs.Empty);
 			}
 		}
@@ -71,7 +72,6 @@ namespace Elegant.Ui
 		public event CommandExecutedEventHandler Executed;
 		public event CommandDataEventHandler DataChanged;
 		public event EventHandler EnabledChanged;
-		public event PropertyChangedEventHandler PropertyChanged;
 
 		public void Execute()
 		{
@@ -92,16 +92,11 @@ namespace Elegant.Ui
 		{
 			if (Equals(_data, value))
 				return;
+			object oldData = _data;
 			_data = value;
-			OnPropertyChanged("Data");
-			CommandDataEventArgs e = new CommandDataEventArgs(this, invoker);
+			CommandDataEventArgs e = new CommandDataEventArgs(this, invoker) { OldData = oldData };
 			DataChanged?.Invoke(this, e);
 			CommandManager.OnCommandDataChanged(e);
-		}
-
-		private void OnPropertyChanged(string name)
-		{
-			PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(name));
 		}
 
 		public void Dispose()

@@ -7,6 +7,11 @@ namespace Elegant.Ui
 	[AttributeUsage(AttributeTargets.Assembly)]
 	public sealed class CommandSourceAttribute : Attribute
 	{
+		public CommandSourceAttribute(string sourceType)
+		{
+			SourceType = sourceType;
+		}
+
 		public CommandSourceAttribute(string sourceName, string sourceType)
 		{
 			SourceName = sourceName;

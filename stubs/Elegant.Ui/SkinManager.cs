@@ -313,5 +313,46 @@ namespace Elegant.Ui
 		}
 
 		public Form Form { get; set; }
+
+		public bool AllowGlass { get; set; } = true;
+
+		/// <summary>How far the glass frame reaches into the form; kept, as there is no glass here.</summary>
+		public Padding GlassMargins { get; set; }
+
+		/// <summary>Glass needs the Windows desktop compositor, which is not here, so it is never on.</summary>
+		public bool GlassEnabled
+		{
+			get { return false; }
+		}
+
+		public event EventHandler GlassEnabledChanged;
+	}
+
+	/// <summary>Plain stand-in: a component that lets the user pick a theme at design time.</summary>
+	public partial class ThemeSelector : Component
+	{
+		public ThemeSelector()
+		{
+		}
+
+		public ThemeSelector(IContainer container)
+		{
+			container.Add(this);
+		}
+	}
+
+	/// <summary>Plain stand-in: the shadow around a skinned form's frame. The window system draws its own here.</summary>
+	public partial class FormFrameShadow
+	{
+		public FormFrameShadow(FormFrameSkinner skinner)
+		{
+			Skinner = skinner;
+		}
+
+		public FormFrameSkinner Skinner { get; private set; }
+
+		public void ShowShadow()
+		{
+		}
 	}
 }

@@ -15,7 +15,7 @@ namespace EnvDTEHost
 		public static void Main(string[] args)
 		{
 			bool select = Array.IndexOf(args, "--select") >= 0;
-			string folder = args.Length > 0 && args[0] != "--select" ? args[0] : Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SampleProject");
+			string folder = args.Length > 0 && args[0] != "--select" ? args[0] : Path.Combine(Path.GetDirectoryName(typeof(Program).Assembly.Location), "SampleProject");
 			ServiceContainer services = new ServiceContainer();
 			services.AddService(typeof(EnvDTE.DTE), new HostDte(Path.Combine(folder, Path.GetFileName(folder) + ".csproj"), Path.GetFileName(folder), "MainForm.cs"));
 			Application.EnableVisualStyles();
