@@ -10,7 +10,7 @@ using Xunit;
 
 namespace Elegant.Ui.Tests
 {
-	public class CommandsDesignerTests
+	public class CommandsDesignerTests : IDisposable
 	{
 		private const string Attribute = "[assembly: Elegant.Ui.CommandSourceAttribute(\"Temp.ApplicationCommands\", \"Temp.ApplicationCommands\")]\n";
 		private const string Commands = Attribute + "namespace Temp\n{\n    public class ApplicationCommands\n    {\n" +
@@ -99,6 +99,12 @@ namespace Elegant.Ui.Tests
 		private static void Ok(CommandEditorForm form)
 		{
 			Click(form, "OkButton");
+		}
+
+		/// <summary>The designer leaves its commands registered; other test assemblies share the list.</summary>
+		public void Dispose()
+		{
+			CommandManager.UnregisterAllCommands();
 		}
 
 		[Fact]
