@@ -157,6 +157,7 @@ namespace Elegant.Ui
 	/// A combo box that draws its items itself (through <see cref="OnDrawItem"/>) in a drop-down
 	/// list; the selected item is the bound command's data.
 	/// </summary>
+	[ToolboxItem(true)]
 	public partial class ComboBox : InputControlWithLabel
 	{
 		private static readonly System.Windows.Forms.ComboBox _itemsOwner = new System.Windows.Forms.ComboBox();
@@ -490,9 +491,13 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A numeric up-down with a label; its value is the bound command's data.</summary>
+	[ToolboxItem(true)]
 	public partial class NumericUpDown : InputControlWithLabel, ISupportInitialize
 	{
 		private readonly System.Windows.Forms.NumericUpDown _editor = new System.Windows.Forms.NumericUpDown();
+
+		public Image EditorImage { get; set; }
+		public Size EditorImageSize { get; set; }
 
 		public NumericUpDown()
 		{

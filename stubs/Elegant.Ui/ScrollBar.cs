@@ -1,10 +1,38 @@
 // Stand-in for the Elegant.Ui library (not in the repository): scroll bars.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
+	/// <summary>Paints the parts of a scroll bar in place of its own plain look.</summary>
+	public interface IScrollBarPaintManager : IDisposable
+	{
+		void PaintButton(ScrollBarButton control, Graphics g);
+		void PaintThumb(ScrollBarThumb control, Graphics g);
+		void PaintTrack(ScrollBarTrack control, Graphics g);
+		void PaintScrollBar(ScrollBarBase control, Graphics g);
+	}
+
+	/// <summary>A part of a scroll bar as its paint manager sees it: its size and whether the mouse is over it.</summary>
+	public abstract partial class ScrollBarPart : Control
+	{
+		public bool Hovered { get; internal set; }
+	}
+
+	public partial class ScrollBarButton : ScrollBarPart
+	{
+	}
+
+	public partial class ScrollBarThumb : ScrollBarPart
+	{
+	}
+
+	public partial class ScrollBarTrack : ScrollBarPart
+	{
+	}
+
 	/// <summary>
 	/// A scroll bar with WinForms' rules: Value runs from Minimum to Maximum - LargeChange + 1.
 	/// Its arrows step by SmallChange, the track by LargeChange, and the thumb can be dragged.
@@ -17,6 +45,12 @@ namespace Elegant.Ui
 		private int _smallChange = 1;
 		private int _largeChange = 10;
 		private int _dragOffset = -1;
+		private readonly ScrollBarButton _previousButton = new ScrollBarButton();
+		private readonly ScrollBarButton _nextButton = new ScrollBarButton();
+		private readonly ScrollBarThumb _thumb = new ScrollBarThumb();
+		private readonly ScrollBarTrack _track = new ScrollBarTrack();
+
+		public IScrollBarPaintManager CustomPaintManager { get; set; }
 		private Part _hoveredPart;
 		private Part _pressedPart;
 
@@ -224,6 +258,17 @@ namespace Elegant.Ui
 			return true;
 		}
 
+		/// <summary>Paints a part through the paint manager, the part's bounds at the origin.</summary>
+		private void PaintPart(Graphics g, ScrollBarPart part, Rectangle bounds, bool hovered, Action<Graphics> paint)
+		{
+			part.Bounds = bounds;
+			part.Hovered = hovered;
+			System.Drawing.Drawing2D.GraphicsState state = g.Save();
+			g.TranslateTransform(bounds.Left, bounds.Top);
+			paint(g);
+			g.Restore(state);
+		}
+
 		protected override void OnEnabledChanged(EventArgs e)
 		{
 			base.OnEnabledChanged(e);
@@ -233,6 +278,17 @@ namespace Elegant.Ui
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
 			Graphics g = e.Graphics;
+			IScrollBarPaintManager paintManager = CustomPaintManager;
+			if (paintManager != null)
+			{
+				paintManager.PaintScrollBar(this, g);
+				PaintPart(g, _track, ClientRectangle, false, pg => paintManager.PaintTrack(_track, pg));
+				PaintPart(g, _previousButton, PreviousButtonBounds, _hoveredPart == Part.PreviousButton, pg => paintManager.PaintButton(_previousButton, pg));
+				PaintPart(g, _nextButton, NextButtonBounds, _hoveredPart == Part.NextButton, pg => paintManager.PaintButton(_nextButton, pg));
+				if (Enabled)
+					PaintPart(g, _thumb, ThumbBounds, _hoveredPart == Part.Thumb, pg => paintManager.PaintThumb(_thumb, pg));
+				return;
+			}
 			if (PaintThemeGlyphs(g))
 				return;
 			g.FillRectangle(SystemBrushes.ControlLight, ClientRectangle);
@@ -259,6 +315,7 @@ namespace Elegant.Ui
 		}
 	}
 
+	[ToolboxItem(true)]
 	public partial class HorizontalScrollBar : ScrollBarBase
 	{
 		public HorizontalScrollBar()
@@ -272,6 +329,7 @@ namespace Elegant.Ui
 		}
 	}
 
+	[ToolboxItem(true)]
 	public partial class VerticalScrollBar : ScrollBarBase
 	{
 		public VerticalScrollBar()
