@@ -73,6 +73,11 @@ Namespace Elegant.Ui.Samples.ControlsSample.Tests
                     Type(editor, prefix)
                     Assert.Equal(completed, editor.Text)
                     Assert.Equal(completed.Substring(prefix.Length), editor.SelectedText)
+                    ' Backspace deletes the appended part and appends nothing anew.
+                    GetType(System.Windows.Forms.Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(editor, New Object() {New KeyPressEventArgs(ChrW(8))})
+                    editor.SelectedText = ""
+                    Assert.Equal(prefix, editor.Text)
+                    Type(editor, completed.Substring(prefix.Length, 1))
                     GetType(System.Windows.Forms.Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(editor, New Object() {New KeyEventArgs(Keys.Enter)})
                     Assert.Equal(completed, DirectCast(combo.SelectedItem, FontFamily).Name)
                 End Sub)
