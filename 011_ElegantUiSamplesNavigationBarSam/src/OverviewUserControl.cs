@@ -376,7 +376,7 @@ namespace Elegant.Ui.Samples.NavigationBarSample
             this.navigationBarItem17 = new Elegant.Ui.NavigationBarItem();
             this.navigationBarItem18 = new Elegant.Ui.NavigationBarItem();
             this.navigationBarItem19 = new Elegant.Ui.NavigationBarItem();
-            this.centeringHorizontalStackPanel1 = new Elegant.Ui.CenteringHorizontalStackPanel();
+            this.centeringHorizontalStackPanel1 = new CenteringHorizontalStackPanel();
             this.NormalBehaviorToggleButton = new Elegant.Ui.ToggleButton();
             this.AccordionBehaviorToggleButton = new Elegant.Ui.ToggleButton();
             this.OutlookBehaviorToggleButton = new Elegant.Ui.ToggleButton();

@@ -1,6 +1,9 @@
 // Stand-in for the Elegant.Ui library (not in the repository): a plain container control.
+using System.ComponentModel;
+
 namespace Elegant.Ui
 {
+	[ToolboxItem(true)]
 	public partial class Panel : Control
 	{
 		public Panel()

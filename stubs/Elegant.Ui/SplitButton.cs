@@ -1,12 +1,14 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the split button, a button with a
 // drop-down part beside it.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
 	/// <summary>A button part that executes the command and a narrow drop-down part on its right.</summary>
+	[ToolboxItem(true)]
 	public partial class SplitButton : Control
 	{
 		private readonly Button _button = new Button();

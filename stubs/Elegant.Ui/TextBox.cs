@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the text box.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -14,6 +15,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A text box with a label; the text, committed by Enter or by leaving the box, is the bound command's data; the editor's keys raise its key events.</summary>
+	[ToolboxItem(true)]
 	public partial class TextBox : InputControlWithLabel
 	{
 		private readonly System.Windows.Forms.TextBox _editor = new System.Windows.Forms.TextBox();
@@ -34,6 +36,39 @@ namespace Elegant.Ui
 			set { _editor.Text = value ?? ""; }
 		}
 
+		/// <summary>Whether the text runs over several lines; the editor then takes the control's height.</summary>
+		public bool Multiline
+		{
+			get { return _editor.Multiline; }
+			set
+			{
+				_editor.Multiline = value;
+				_editor.ScrollBars = value ? ScrollBars.Both : ScrollBars.None;
+				PerformLayout();
+			}
+		}
+
+		public bool WordWrap
+		{
+			get { return _editor.WordWrap; }
+			set { _editor.WordWrap = value; }
+		}
+
+		public int TextLength
+		{
+			get { return _editor.TextLength; }
+		}
+
+		public void Select(int start, int length)
+		{
+			_editor.Select(start, length);
+		}
+
+		public void ScrollToCaret()
+		{
+			_editor.ScrollToCaret();
+		}
+
 		private void Editor_KeyDown(object sender, KeyEventArgs e)
 		{
 			if (e.KeyCode == Keys.Enter)
@@ -51,7 +86,10 @@ namespace Elegant.Ui
 		{
 			base.OnLayout(levent);
 			Rectangle r = EditorBounds;
-			_editor.SetBounds(r.Left, r.Top + Math.Max(0, (r.Height - _editor.PreferredHeight) / 2), r.Width, _editor.PreferredHeight);
+			if (Multiline)
+				_editor.Bounds = r;
+			else
+				_editor.SetBounds(r.Left, r.Top + Math.Max(0, (r.Height - _editor.PreferredHeight) / 2), r.Width, _editor.PreferredHeight);
 		}
 	}
 }
