@@ -39,7 +39,7 @@ namespace Elegant.Ui
 
 	/// <summary>A clickable control with an image and text; a click executes the bound command.</summary>
 	[ToolboxItem(true)]
-	public partial class Button : Control
+	public partial class Button : Control, IButtonControl
 	{
 		private bool _hovered;
 		private bool _mouseDown;
@@ -132,6 +132,9 @@ namespace Elegant.Ui
 
 		protected override void OnClick(EventArgs e)
 		{
+			Form form = DialogResult != DialogResult.None ? FindForm() : null;
+			if (form != null)
+				form.DialogResult = DialogResult;
 			base.OnClick(e);
 			ExecuteCommand();
 		}
@@ -141,6 +144,14 @@ namespace Elegant.Ui
 		{
 			if (Enabled)
 				OnClick(EventArgs.Empty);
+		}
+
+		public bool UseVisualStyleBackColor { get; set; }
+
+		public DialogResult DialogResult { get; set; }
+
+		public void NotifyDefault(bool value)
+		{
 		}
 
 		/// <summary>The state of the theme's button glyph: a pressed toggle button looks pressed, a focused one default.</summary>
@@ -366,6 +377,8 @@ namespace Elegant.Ui
 	public partial class Label : Control
 	{
 		public ContentAlignment TextAlignment { get; set; }
+
+		public ContentAlignment TextAlign { get; set; }
 
 		protected override void OnTextChanged(EventArgs e)
 		{
