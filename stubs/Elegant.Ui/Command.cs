@@ -38,7 +38,7 @@ namespace Elegant.Ui
 	/// A named command. It registers in <see cref="CommandManager.Commands"/> when created and
 	/// unregisters when disposed; controls bind to it by name.
 	/// </summary>
-	public partial class Command : IDisposable, INotifyPropertyChanged
+	public partial class Command : IDisposable
 	{
 		private object _data;
 		private bool _enabled = true;
@@ -65,7 +65,6 @@ namespace Elegant.Ui
 				if (_enabled == value)
 					return;
 				_enabled = value;
-				OnPropertyChanged("Enabled");
 				EnabledChanged?.Invoke(this, EventArgs.Empty);
 			}
 		}
@@ -73,7 +72,6 @@ namespace Elegant.Ui
 		public event CommandExecutedEventHandler Executed;
 		public event CommandDataEventHandler DataChanged;
 		public event EventHandler EnabledChanged;
-		public event PropertyChangedEventHandler PropertyChanged;
 
 		public void Execute()
 		{
@@ -96,15 +94,9 @@ namespace Elegant.Ui
 				return;
 			object oldData = _data;
 			_data = value;
-			OnPropertyChanged("Data");
 			CommandDataEventArgs e = new CommandDataEventArgs(this, invoker) { OldData = oldData };
 			DataChanged?.Invoke(this, e);
 			CommandManager.OnCommandDataChanged(e);
-		}
-
-		private void OnPropertyChanged(string name)
-		{
-			PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(name));
 		}
 
 		public void Dispose()
@@ -143,6 +135,15 @@ namespace Elegant.Ui
 					return command;
 			}
 			return null;
+		}
+
+		/// <summary>Disposes every registered command.</summary>
+		public static void UnregisterAllCommands()
+		{
+			Command[] commands = new Command[_commands.Count];
+			_commands.CopyTo(commands, 0);
+			foreach (Command command in commands)
+				command.Dispose();
 		}
 
 		internal static void Register(Command command)
