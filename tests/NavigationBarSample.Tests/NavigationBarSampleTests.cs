@@ -10,6 +10,16 @@ namespace Elegant.Ui.Samples.NavigationBarSample.Tests
 {
 	public class NavigationBarSampleTests
 	{
+		/// <summary>
+		/// The library loads the theme assembly of 007 from beside Elegant.Ui.dll or takes it when it is
+		/// already loaded. All test assemblies run in one process, where Elegant.Ui.dll may come from
+		/// another test's folder, so the one copied beside this program is loaded here.
+		/// </summary>
+		static NavigationBarSampleTests()
+		{
+			Assembly.LoadFrom(System.IO.Path.Combine(System.IO.Path.GetDirectoryName(typeof(MainForm).Assembly.Location), "Elegant.Ui.NavigationBar.Theme.Office2013OrangeDarkGrey.dll"));
+		}
+
 		private const int MouseMove = 0x200, LeftDown = 0x201, LeftUp = 0x202, LeftDoubleClick = 0x203, RightDown = 0x204, RightUp = 0x205;
 
 		/// <summary>Delivers a mouse message to a control as the message loop does.</summary>
