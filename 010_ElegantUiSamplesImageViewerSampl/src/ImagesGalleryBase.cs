@@ -6,7 +6,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 {
 	/// <summary>
 	/// A gallery of the thumbnails of a list of web images. Clicking an item makes its image the
-	/// current one; the gallery repaints when a thumbnail has arrived or the current image changed.
+	/// current one; the gallery and its popup repaint when a thumbnail has arrived or the current image changed.
 	/// </summary>
 	internal abstract class ImagesGalleryBase : Gallery
 	{
@@ -84,12 +84,14 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 			if (IsHandleCreated && !IsDisposed)
 			{
 				BeginInvoke(new Action(Invalidate));
+				BeginInvoke(new Action(Popup.Invalidate));
 			}
 		}
 
 		private void Program_CurrentImageEffectApplied(object sender, EventArgs e)
 		{
 			Invalidate();
+			Popup.Invalidate();
 		}
 	}
 }
