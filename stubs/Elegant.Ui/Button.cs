@@ -38,7 +38,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A clickable control with an image and text; a click executes the bound command.</summary>
-	public partial class Button : Control
+	public partial class Button : Control, IButtonControl
 	{
 		private bool _hovered;
 		private bool _mouseDown;
@@ -52,6 +52,26 @@ namespace Elegant.Ui
 		protected bool IsHovered
 		{
 			get { return _hovered; }
+		}
+
+		public TextImageRelation TextImageRelation { get; set; }
+		public ContentAlignment TextAlign { get; set; }
+
+		/// <summary>What the button's click gives its form as the dialog result.</summary>
+		public DialogResult DialogResult { get; set; }
+
+		void IButtonControl.NotifyDefault(bool value)
+		{
+		}
+
+		/// <summary>Whether the mouse is over the button.</summary>
+		public bool Hovered
+		{
+			get { return _hovered; }
+		}
+
+		protected virtual void OnHoveredChanged(EventArgs e)
+		{
 		}
 
 		protected bool IsMouseDown
@@ -82,6 +102,7 @@ namespace Elegant.Ui
 		{
 			_hovered = true;
 			Invalidate();
+			OnHoveredChanged(EventArgs.Empty);
 			base.OnMouseEnter(e);
 		}
 
@@ -90,6 +111,7 @@ namespace Elegant.Ui
 			_hovered = false;
 			_mouseDown = false;
 			Invalidate();
+			OnHoveredChanged(EventArgs.Empty);
 			base.OnMouseLeave(e);
 		}
 
@@ -124,6 +146,9 @@ namespace Elegant.Ui
 
 		protected override void OnClick(EventArgs e)
 		{
+			Form form = FindForm();
+			if (form != null && DialogResult != DialogResult.None)
+				form.DialogResult = DialogResult;
 			base.OnClick(e);
 			ExecuteCommand();
 		}
@@ -376,6 +401,8 @@ namespace Elegant.Ui
 	{
 		Vertical,
 		Horizontal,
+		SpanningMenus,
+		FillingHorizontal,
 	}
 
 	public partial class Separator : Control
@@ -386,7 +413,7 @@ namespace Elegant.Ui
 		{
 			using (Pen pen = new Pen(Palette.Border))
 			{
-				if (Orientation == SeparatorOrientation.Horizontal)
+				if (Orientation != SeparatorOrientation.Vertical)
 					e.Graphics.DrawLine(pen, 2, Height / 2, Width - 3, Height / 2);
 				else
 					e.Graphics.DrawLine(pen, Width / 2, 2, Width / 2, Height - 3);

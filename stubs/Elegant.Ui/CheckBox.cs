@@ -34,6 +34,15 @@ namespace Elegant.Ui
 
 		public event EventHandler CheckedChanged;
 
+		public bool ThreeState { get; set; }
+
+		/// <summary>Checked or not; Indeterminate shows as unchecked here.</summary>
+		public CheckState CheckState
+		{
+			get { return _checked ? CheckState.Checked : CheckState.Unchecked; }
+			set { Checked = value == CheckState.Checked; }
+		}
+
 		protected override void OnClick(EventArgs e)
 		{
 			Checked = !Checked;

@@ -186,6 +186,15 @@ namespace Elegant.Ui
 		internal ComboBox ItemsSource { get; set; }
 
 		public System.Windows.Forms.DrawMode DrawMode { get; set; }
+		public int DropDownWidth { get; set; }
+		public int DropDownHeight { get; set; }
+		public Size SelectedItemImageSize { get; set; }
+
+		/// <summary>The property of the items whose value is the text shown for them.</summary>
+		public string DisplayMember { get; set; }
+
+		/// <summary>The property of the items whose value is the image shown beside them.</summary>
+		public string ItemImagePropertyName { get; set; }
 		public int ItemHeight { get; set; }
 		public int MaxDropDownItems { get; set; } = 12;
 		public bool Sorted { get; set; }
@@ -482,6 +491,9 @@ namespace Elegant.Ui
 			get { return _editor.DecimalPlaces; }
 			set { _editor.DecimalPlaces = value; }
 		}
+
+		public Image EditorImage { get; set; }
+		public Size EditorImageSize { get; set; }
 
 		public event EventHandler ValueChanged;
 

@@ -1,5 +1,6 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the base of the Elegant controls.
 using System;
+using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
@@ -24,6 +25,66 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>
+	/// An informativeness level, named "Type:Value" (such as
+	/// "Elegant.Ui.RibbonGroupButtonInformativenessLevel:LargeImageWithText") as the designer code
+	/// writes it, or given as a level enum value.
+	/// </summary>
+	public sealed class InformativenessLevelName
+	{
+		private readonly string _name;
+
+		private InformativenessLevelName(string name)
+		{
+			_name = name;
+		}
+
+		/// <summary>The value part of the name, such as "LargeImageWithText".</summary>
+		public string Value
+		{
+			get { return _name.Substring(_name.LastIndexOf(':') + 1); }
+		}
+
+		public static implicit operator InformativenessLevelName(string name)
+		{
+			return name == null ? null : new InformativenessLevelName(name);
+		}
+
+		public static implicit operator InformativenessLevelName(Enum level)
+		{
+			return level == null ? null : new InformativenessLevelName(level.GetType().FullName + ":" + level);
+		}
+
+		public static implicit operator string(InformativenessLevelName level)
+		{
+			return level == null ? null : level._name;
+		}
+
+		public override string ToString()
+		{
+			return _name;
+		}
+	}
+
+	/// <summary>The informativeness level a layout gave a control, between its minimum and maximum.</summary>
+	public class ControlInformativeness
+	{
+		public ControlInformativeness(string level, int levelWeight, string minimumLevel, string maximumLevel)
+		{
+			Level = level;
+			LevelWeight = levelWeight;
+			MinimumLevel = minimumLevel;
+			MaximumLevel = maximumLevel;
+		}
+
+		public string Level { get; private set; }
+
+		/// <summary>How much the level shows, in percent of the most informative level.</summary>
+		public int LevelWeight { get; private set; }
+		public string MinimumLevel { get; private set; }
+		public string MaximumLevel { get; private set; }
+	}
+
+	/// <summary>
 	/// Base of the Elegant controls: a WinForms control with an Id, a bound command, key tip,
 	/// screen tip, small and large images, informativeness settings, and theme-coloured painting.
 	/// </summary>
@@ -35,6 +96,7 @@ namespace Elegant.Ui
 		private readonly ControlImageCollection _smallImages = new ControlImageCollection();
 		private readonly ControlImageCollection _largeImages = new ControlImageCollection();
 		private readonly ScreenTip _screenTip = new ScreenTip();
+		private readonly List<string> _informativenessExcludedLevels = new List<string>();
 
 		public Control()
 		{
@@ -52,11 +114,28 @@ namespace Elegant.Ui
 		}
 
 		public string Id { get; set; }
+
+		/// <summary>Whether the control's content is mirrored when it is right-to-left.</summary>
+		protected virtual bool FlipContentInRtlMode
+		{
+			get { return false; }
+		}
 		public string KeyTip { get; set; }
 		public string DescriptionText { get; set; }
-		public string InformativenessMinimumLevel { get; set; }
-		public string InformativenessMaximumLevel { get; set; }
-		public string InformativenessFixedLevel { get; set; }
+		public InformativenessLevelName InformativenessMinimumLevel { get; set; }
+		public InformativenessLevelName InformativenessMaximumLevel { get; set; }
+		public InformativenessLevelName InformativenessFixedLevel { get; set; }
+
+		/// <summary>The levels the layout must not give the control, as "Type:Value" names.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public List<string> InformativenessExcludedLevels
+		{
+			get { return _informativenessExcludedLevels; }
+		}
+
+		/// <summary>The level the layout gave the control; null while it was not laid out by one.</summary>
+		[Browsable(false)]
+		public ControlInformativeness Informativeness { get; internal set; }
 		public bool UseVisualThemeForBackground { get; set; }
 
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]

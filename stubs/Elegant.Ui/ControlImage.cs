@@ -70,6 +70,11 @@ namespace Elegant.Ui
 			get { return _images; }
 		}
 
+		public void AddRange(ControlImage[] images)
+		{
+			Images.AddRange(images);
+		}
+
 		public void SetImage(Enum state, Image image)
 		{
 			SetImage(state.ToString(), image);

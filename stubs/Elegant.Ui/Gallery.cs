@@ -20,6 +20,13 @@ namespace Elegant.Ui
 				Add(item);
 		}
 
+		/// <summary>Adds items given as objects, as designer code writes them.</summary>
+		public void AddRange(object[] items)
+		{
+			foreach (object item in items)
+				Add((T)item);
+		}
+
 		protected override void InsertItem(int index, T item)
 		{
 			base.InsertItem(index, item);
@@ -51,7 +58,7 @@ namespace Elegant.Ui
 		SelectionPersistent,
 		Hover,
 		KeyboardAndMouse,
-		PopupMode,
+		PopupMode1,
 	}
 
 	public enum GalleryPopupResizeMode
@@ -113,6 +120,11 @@ namespace Elegant.Ui
 		{
 			Name = name;
 			Text = text;
+		}
+
+		public GalleryItemCategory(string name, string text, bool hidden, bool showHeader)
+			: this(name, text)
+		{
 		}
 
 		public GalleryItemCategory(string name, string text, bool hidden, bool showHeader, Image image)

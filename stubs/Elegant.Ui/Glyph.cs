@@ -85,6 +85,18 @@ namespace Elegant.Ui
 			Name = name;
 		}
 
+		public TextureGlyph(string name, Padding padding, Image texture)
+			: this(name, texture, padding)
+		{
+		}
+
+		/// <summary>How the glyph fills its bounds; the same as Dock.</summary>
+		public DockStyle GlyphAlignment
+		{
+			get { return Dock; }
+			set { Dock = value; }
+		}
+
 		public Image Texture { get; set; }
 		public Padding Padding { get; set; }
 		public DockStyle Dock { get; set; }

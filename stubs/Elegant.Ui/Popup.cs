@@ -16,6 +16,24 @@ namespace Elegant.Ui
 		Top,
 		Absolute,
 		Custom,
+		Automatic,
+		BelowAlignedLeft,
+		BelowControlBeginning,
+		BelowLeft,
+		BelowRight,
+		BottomLeft,
+		FitToScreen,
+		FitToScreenIfNeeded,
+		MinimalOverlap,
+		RightAlignedTop,
+		RightCenter,
+		RightDown,
+		RightOfControl,
+		RightOfItem,
+		RightOfOwner,
+		RightOrTop,
+		RightTop,
+		Under,
 	}
 
 	public enum SizeToContentMode
@@ -40,6 +58,9 @@ namespace Elegant.Ui
 			base.Visible = false;
 			UseVisualThemeForBackground = true;
 		}
+
+		/// <summary>The direction of popups opened from now on.</summary>
+		public static RightToLeft DefaultRightToLeft { get; set; }
 
 		public bool AutoCloseOnHide { get; set; }
 		public bool KeepPopupsWithOffsetPlacementWithinPlacementArea { get; set; }
@@ -317,6 +338,11 @@ namespace Elegant.Ui
 				}
 			}
 		}
+
+		public string ExitButtonAccessibleName { get; set; }
+		public string ExitButtonAccessibleDescription { get; set; }
+		public string OptionsButtonAccessibleName { get; set; }
+		public string OptionsButtonAccessibleDescription { get; set; }
 
 		public string ExitButtonCommandName
 		{

@@ -20,6 +20,31 @@ namespace Elegant.Ui
 	{
 		Office2007,
 		Office2010,
+		Default,
+		Azure,
+		Brown,
+		Cyan,
+		DarkBlue,
+		Green,
+		Olive,
+		Orange,
+		Purple,
+		Rose,
+		Rust,
+		Violet,
+	}
+
+	public enum RibbonGroupGalleryInformativenessLevel
+	{
+		DropDownSmallImageWithText,
+		DropDownLargeImageWithText,
+		Expanded,
+	}
+
+	public enum RibbonContextualTabGroupColor
+	{
+		FromColor,
+		Orange,
 	}
 
 	public enum QuickAccessToolbarPlacementMode
@@ -31,10 +56,21 @@ namespace Elegant.Ui
 	public class RibbonTabPageCollection : Collection<RibbonTabPage>
 	{
 		private readonly Ribbon _owner;
+		private readonly RibbonContextualTabGroup _group;
 
 		internal RibbonTabPageCollection(Ribbon owner)
 		{
 			_owner = owner;
+		}
+
+		internal RibbonTabPageCollection(RibbonContextualTabGroup group)
+		{
+			_group = group;
+		}
+
+		private Ribbon Owner
+		{
+			get { return _owner ?? _group.Ribbon; }
 		}
 
 		public void AddRange(RibbonTabPage[] pages)
@@ -46,14 +82,89 @@ namespace Elegant.Ui
 		protected override void InsertItem(int index, RibbonTabPage item)
 		{
 			base.InsertItem(index, item);
-			_owner.OnTabPageAdded(item);
+			item.ContextualTabGroup = _group;
+			if (Owner != null)
+				Owner.OnTabPageAdded(item);
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			RibbonTabPage page = this[index];
 			base.RemoveItem(index);
-			_owner.OnTabPageRemoved(page);
+			if (Owner != null)
+				Owner.OnTabPageRemoved(page);
+		}
+	}
+
+	public class RibbonContextualTabGroupCollection : Collection<RibbonContextualTabGroup>
+	{
+		private readonly Ribbon _owner;
+
+		internal RibbonContextualTabGroupCollection(Ribbon owner)
+		{
+			_owner = owner;
+		}
+
+		public void AddRange(RibbonContextualTabGroup[] groups)
+		{
+			foreach (RibbonContextualTabGroup group in groups)
+				Add(group);
+		}
+
+		protected override void InsertItem(int index, RibbonContextualTabGroup item)
+		{
+			base.InsertItem(index, item);
+			item.Ribbon = _owner;
+			foreach (RibbonTabPage page in item.TabPages)
+				_owner.OnTabPageAdded(page);
+		}
+
+		public void SuspendLayout()
+		{
+			_owner.SuspendLayout();
+		}
+
+		public void ResumeLayout(bool performLayout)
+		{
+			_owner.ResumeLayout(performLayout);
+		}
+	}
+
+	/// <summary>A group of tab pages that the ribbon shows after its own pages while the group is visible.</summary>
+	public partial class RibbonContextualTabGroup : Control
+	{
+		private readonly RibbonTabPageCollection _tabPages;
+		private bool _visible = true;
+
+		public RibbonContextualTabGroup()
+		{
+			_tabPages = new RibbonTabPageCollection(this);
+		}
+
+		[Browsable(false)]
+		public Ribbon Ribbon { get; internal set; }
+
+		public string Caption { get; set; }
+		public RibbonContextualTabGroupColor Color { get; set; }
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabPageCollection TabPages
+		{
+			get { return _tabPages; }
+		}
+
+		/// <summary>Whether the ribbon shows the group's pages; a hidden group's current page gives way to the first page.</summary>
+		public new bool Visible
+		{
+			get { return _visible; }
+			set
+			{
+				if (_visible == value)
+					return;
+				_visible = value;
+				if (Ribbon != null)
+					Ribbon.OnContextualTabGroupVisibleChanged(this);
+			}
 		}
 	}
 
@@ -75,13 +186,15 @@ namespace Elegant.Ui
 		protected override void InsertItem(int index, IControl item)
 		{
 			base.InsertItem(index, item);
-			_owner.OnQuickAccessToolbarChanged();
+			if (_owner != null)
+				_owner.OnQuickAccessToolbarChanged();
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			base.RemoveItem(index);
-			_owner.OnQuickAccessToolbarChanged();
+			if (_owner != null)
+				_owner.OnQuickAccessToolbarChanged();
 		}
 	}
 
@@ -95,7 +208,13 @@ namespace Elegant.Ui
 		private const int HeaderHeight = 24;
 		private const int ApplicationButtonWidth = 54;
 		private readonly RibbonTabPageCollection _tabPages;
+		private readonly RibbonContextualTabGroupCollection _contextualTabGroups;
 		private readonly QuickAccessToolbarControlCollection _quickAccessToolbarControls;
+		private readonly QuickAccessToolbarControlCollection _frequentlyAddedToQuickAccessToolbarControls;
+		private readonly ControlImageCollection _helpButtonImages = new ControlImageCollection();
+		private readonly ScreenTip _applicationButtonScreenTipData = new ScreenTip();
+		private readonly Dictionary<Gallery, GalleryItemHeightMeasurementMode> _galleryItemHeightMeasurementModes = new Dictionary<Gallery, GalleryItemHeightMeasurementMode>();
+		private bool _minimized;
 		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
 		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
 		private RibbonTabPage _currentTabPage;
@@ -103,7 +222,9 @@ namespace Elegant.Ui
 		public Ribbon()
 		{
 			_tabPages = new RibbonTabPageCollection(this);
+			_contextualTabGroups = new RibbonContextualTabGroupCollection(this);
 			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
+			_frequentlyAddedToQuickAccessToolbarControls = new QuickAccessToolbarControlCollection(null);
 			_quickAccessToolbar.BackColor = Color.Transparent;
 			_quickAccessToolbar.WrapContents = false;
 			_quickAccessToolbar.Padding = new Padding(0);
@@ -135,6 +256,99 @@ namespace Elegant.Ui
 			get { return _applicationButtonImages; }
 		}
 
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonContextualTabGroupCollection ContextualTabGroups
+		{
+			get { return _contextualTabGroups; }
+		}
+
+		/// <summary>The controls the quick access toolbar's menu offers to add.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public QuickAccessToolbarControlCollection FrequentlyAddedToQuickAccessToolbarControls
+		{
+			get { return _frequentlyAddedToQuickAccessToolbarControls; }
+		}
+
+		public ControlImageCollection HelpButtonImages
+		{
+			get { return _helpButtonImages; }
+		}
+
+		public ScreenTip ApplicationButtonScreenTipData
+		{
+			get { return _applicationButtonScreenTipData; }
+		}
+
+		public string ApplicationButtonText { get; set; }
+		public string ApplicationButtonTextWidthTemplate { get; set; }
+		public string ApplicationButtonAccessibleName { get; set; }
+		public string ApplicationButtonAccessibleDescription { get; set; }
+		public bool ApplicationButtonAnimationEnabled { get; set; }
+		public string HelpButtonAccessibleName { get; set; }
+		public string HelpButtonAccessibleDescription { get; set; }
+		public bool HelpButtonVisible { get; set; }
+		public string MinimizeButtonAccessibleName { get; set; }
+		public string MinimizeButtonAccessibleDescription { get; set; }
+
+		public void SetGalleryItemHeightMeasurementMode(Gallery gallery, GalleryItemHeightMeasurementMode mode)
+		{
+			_galleryItemHeightMeasurementModes[gallery] = mode;
+		}
+
+		/// <summary>Whether only the tab headers show; a double click on a header switches it.</summary>
+		public bool Minimized
+		{
+			get { return _minimized; }
+			set
+			{
+				if (_minimized == value)
+					return;
+				_minimized = value;
+				Height = value ? ToolbarHeight + HeaderHeight + 2 : _expandedHeight;
+				PerformLayout();
+				Invalidate();
+				MinimizedChanged?.Invoke(this, EventArgs.Empty);
+			}
+		}
+
+		private int _expandedHeight = 154;
+
+		public event EventHandler MinimizedChanged;
+
+		protected override void OnSizeChanged(EventArgs e)
+		{
+			if (!_minimized)
+				_expandedHeight = Height;
+			base.OnSizeChanged(e);
+		}
+
+		protected override void OnMouseDoubleClick(MouseEventArgs e)
+		{
+			base.OnMouseDoubleClick(e);
+			if (e.Button == MouseButtons.Left && e.Y >= ToolbarHeight && e.Y < ToolbarHeight + HeaderHeight && !ApplicationButtonBounds.Contains(e.Location))
+				Minimized = !Minimized;
+		}
+
+		internal void OnContextualTabGroupVisibleChanged(RibbonContextualTabGroup group)
+		{
+			if (!group.Visible && group.TabPages.Contains(_currentTabPage))
+				CurrentTabPage = _tabPages.Count > 0 ? _tabPages[0] : null;
+			PerformLayout();
+			Invalidate();
+		}
+
+		/// <summary>The ribbon's own pages followed by those of its contextual tab groups.</summary>
+		private List<RibbonTabPage> AllTabPages
+		{
+			get
+			{
+				List<RibbonTabPage> pages = new List<RibbonTabPage>(_tabPages);
+				foreach (RibbonContextualTabGroup group in _contextualTabGroups)
+					pages.AddRange(group.TabPages);
+				return pages;
+			}
+		}
+
 		public string ApplicationButtonKeyTip { get; set; }
 		public RibbonApplicationButtonStyle ApplicationButtonStyle { get; set; }
 		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
@@ -148,7 +362,7 @@ namespace Elegant.Ui
 				if (_currentTabPage == value)
 					return;
 				_currentTabPage = value;
-				foreach (RibbonTabPage page in _tabPages)
+				foreach (RibbonTabPage page in AllTabPages)
 					page.Visible = page == value;
 				PerformLayout();
 				Invalidate();
@@ -244,34 +458,35 @@ namespace Elegant.Ui
 			get { return new Rectangle(2, ToolbarHeight, ApplicationButtonWidth - 4, HeaderHeight); }
 		}
 
-		private Rectangle GetTabHeaderBounds(int index)
+		private Rectangle GetTabHeaderBounds(RibbonTabPage page)
 		{
 			int x = ApplicationButtonWidth + 4;
 			using (Graphics g = CreateGraphics())
 			{
-				for (int i = 0; i < _tabPages.Count; i++)
+				foreach (RibbonTabPage other in AllTabPages)
 				{
-					int width = TextRenderer.MeasureText(g, _tabPages[i].Text ?? "", Font).Width + 16;
-					if (i == index)
+					if (!IsTabPageShown(other))
+						continue;
+					int width = TextRenderer.MeasureText(g, other.Text ?? "", Font).Width + 16;
+					if (other == page)
 						return new Rectangle(x, ToolbarHeight, width, HeaderHeight);
-					if (_tabPages[i].Visible || _tabPages[i] == _currentTabPage || IsTabPageShown(_tabPages[i]))
-						x += width;
+					x += width;
 				}
 			}
 			return Rectangle.Empty;
 		}
 
-		/// <summary>Whether the page has a header: every page but a hidden contextual one.</summary>
+		/// <summary>Whether the page has a header: every page but one of a hidden contextual tab group.</summary>
 		protected virtual bool IsTabPageShown(RibbonTabPage page)
 		{
-			return true;
+			return page.ContextualTabGroup == null || page.ContextualTabGroup.Visible;
 		}
 
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
 			_quickAccessToolbar.SetBounds(ApplicationButtonWidth, 1, Math.Max(0, Width - ApplicationButtonWidth), ToolbarHeight - 1);
-			foreach (RibbonTabPage page in _tabPages)
+			foreach (RibbonTabPage page in AllTabPages)
 				page.SetBounds(0, ToolbarHeight + HeaderHeight, Width, Math.Max(0, Height - ToolbarHeight - HeaderHeight));
 		}
 
@@ -285,11 +500,11 @@ namespace Elegant.Ui
 				ShowApplicationMenu();
 				return;
 			}
-			for (int i = 0; i < _tabPages.Count; i++)
+			foreach (RibbonTabPage page in AllTabPages)
 			{
-				if (IsTabPageShown(_tabPages[i]) && GetTabHeaderBounds(i).Contains(e.Location))
+				if (IsTabPageShown(page) && GetTabHeaderBounds(page).Contains(e.Location))
 				{
-					CurrentTabPage = _tabPages[i];
+					CurrentTabPage = page;
 					return;
 				}
 			}
@@ -315,19 +530,24 @@ namespace Elegant.Ui
 			Image image = _applicationButtonImages.GetImage("Normal");
 			if (image != null)
 				g.DrawImage(image, new Rectangle(app.Left + (app.Width - 20) / 2, app.Top + 2, 20, 20));
-			for (int i = 0; i < _tabPages.Count; i++)
+			foreach (RibbonTabPage page in AllTabPages)
 			{
-				if (!IsTabPageShown(_tabPages[i]))
+				if (!IsTabPageShown(page))
 					continue;
-				Rectangle r = GetTabHeaderBounds(i);
-				if (_tabPages[i] == _currentTabPage)
+				Rectangle r = GetTabHeaderBounds(page);
+				if (page.ContextualTabGroup != null)
+				{
+					using (Brush brush = new SolidBrush(page.ContextualTabGroup.Color == RibbonContextualTabGroupColor.Orange ? Color.Orange : Color.MediumSeaGreen))
+						g.FillRectangle(brush, r.Left, r.Top, r.Width, 3);
+				}
+				if (page == _currentTabPage)
 				{
 					using (Brush brush = new SolidBrush(Palette.Background))
 						g.FillRectangle(brush, r);
 					using (Pen pen = new Pen(Palette.Border))
 						g.DrawRectangle(pen, r.Left, r.Top, r.Width - 1, r.Height);
 				}
-				TextRenderer.DrawText(g, _tabPages[i].Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+				TextRenderer.DrawText(g, page.Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
 			}
 			using (Pen pen = new Pen(Palette.Border))
 				g.DrawLine(pen, 0, Height - 1, Width, Height - 1);
@@ -355,6 +575,10 @@ namespace Elegant.Ui
 
 		[Browsable(false)]
 		public Ribbon Ribbon { get; internal set; }
+
+		/// <summary>The contextual tab group the page belongs to, if any.</summary>
+		[Browsable(false)]
+		public RibbonContextualTabGroup ContextualTabGroup { get; internal set; }
 
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
@@ -401,8 +625,46 @@ namespace Elegant.Ui
 			UseVisualThemeForBackground = true;
 		}
 
+		private readonly ScreenTip _dialogLauncherButtonScreenTip = new ScreenTip();
+		private readonly Dictionary<System.Windows.Forms.Control, bool> _verticallyDistributed = new Dictionary<System.Windows.Forms.Control, bool>();
+		private readonly Dictionary<System.Windows.Forms.Control, bool> _flowBreaks = new Dictionary<System.Windows.Forms.Control, bool>();
+		private bool _expanded = true;
+
 		public bool DialogLauncherButtonVisible { get; set; }
+		public bool DialogLauncherButtonEnabled { get; set; } = true;
 		public string DialogLauncherButtonCommandName { get; set; }
+		public string DialogLauncherButtonKeyTip { get; set; }
+
+		public ScreenTip DialogLauncherButtonScreenTip
+		{
+			get { return _dialogLauncherButtonScreenTip; }
+		}
+
+		/// <summary>Whether the group shows its controls; a collapsed group is a button that opens them.</summary>
+		public bool Expanded
+		{
+			get { return _expanded; }
+			set
+			{
+				if (_expanded == value)
+					return;
+				_expanded = value;
+				PerformLayout();
+				Invalidate();
+			}
+		}
+
+		public void SetVerticallyDistributed(System.Windows.Forms.Control control, bool value)
+		{
+			_verticallyDistributed[control] = value;
+		}
+
+		/// <summary>Makes the control start a new column.</summary>
+		public void SetFlowBreak(System.Windows.Forms.Control control, bool value)
+		{
+			_flowBreaks[control] = value;
+			PerformLayout();
+		}
 
 		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
 		{
@@ -423,7 +685,7 @@ namespace Elegant.Ui
 		private static bool IsTall(System.Windows.Forms.Control control)
 		{
 			Control elegant = control as Control;
-			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
+			if (elegant != null && ((string)elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
 			return control.Height > RowHeight * 2 - 4;
 		}
@@ -437,7 +699,7 @@ namespace Elegant.Ui
 			if (control is ToggleButton || control is Button && !(control is DropDown))
 			{
 				Control elegant = (Control)control;
-				if (elegant.SmallImages.GetImage("Normal") != null && (elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
+				if (elegant.SmallImages.GetImage("Normal") != null && ((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
 					width = RowHeight - 2;
 			}
 			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
