@@ -113,6 +113,12 @@ namespace Elegant.Ui
 			return !control.Visible && (control.Parent == null || control.Parent.Visible);
 		}
 
+		/// <summary>Whether the code runs inside a designer.</summary>
+		public static bool IsInDesignMode
+		{
+			get { return LicenseManager.UsageMode == LicenseUsageMode.Designtime; }
+		}
+
 		public string Id { get; set; }
 
 		/// <summary>Whether the control's content is mirrored when it is right-to-left.</summary>

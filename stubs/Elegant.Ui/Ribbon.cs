@@ -16,6 +16,13 @@ namespace Elegant.Ui
 		LargeImageWithText,
 	}
 
+	public enum RibbonContextualTabGroupColor
+	{
+		Green,
+		Orange,
+		FromColor,
+	}
+
 	public enum RibbonApplicationButtonStyle
 	{
 		Office2007,
@@ -41,14 +48,30 @@ namespace Elegant.Ui
 		Expanded,
 	}
 
-	public enum RibbonContextualTabGroupColor
+	/// <summary>The contextual tab groups of a ribbon.</summary>
+	public class RibbonContextualTabGroupCollection : ListWithEvents<RibbonContextualTabGroup>
 	{
-		FromColor,
-		Orange,
+		private readonly Ribbon _owner;
+
+		internal RibbonContextualTabGroupCollection(Ribbon owner)
+		{
+			_owner = owner;
+		}
+
+		public void SuspendLayout()
+		{
+			_owner.SuspendLayout();
+		}
+
+		public void ResumeLayout(bool performLayout)
+		{
+			_owner.ResumeLayout(performLayout);
+		}
 	}
 
 	public enum QuickAccessToolbarPlacementMode
 	{
+		Above,
 		AboveRibbon,
 		BelowRibbon,
 	}
@@ -68,11 +91,6 @@ namespace Elegant.Ui
 			_group = group;
 		}
 
-		private Ribbon Owner
-		{
-			get { return _owner ?? _group.Ribbon; }
-		}
-
 		public void AddRange(RibbonTabPage[] pages)
 		{
 			foreach (RibbonTabPage page in pages)
@@ -83,88 +101,18 @@ namespace Elegant.Ui
 		{
 			base.InsertItem(index, item);
 			item.ContextualTabGroup = _group;
-			if (Owner != null)
-				Owner.OnTabPageAdded(item);
+			Ribbon owner = _owner ?? _group.Ribbon;
+			if (owner != null)
+				owner.OnTabPageAdded(item);
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			RibbonTabPage page = this[index];
 			base.RemoveItem(index);
-			if (Owner != null)
-				Owner.OnTabPageRemoved(page);
-		}
-	}
-
-	public class RibbonContextualTabGroupCollection : Collection<RibbonContextualTabGroup>
-	{
-		private readonly Ribbon _owner;
-
-		internal RibbonContextualTabGroupCollection(Ribbon owner)
-		{
-			_owner = owner;
-		}
-
-		public void AddRange(RibbonContextualTabGroup[] groups)
-		{
-			foreach (RibbonContextualTabGroup group in groups)
-				Add(group);
-		}
-
-		protected override void InsertItem(int index, RibbonContextualTabGroup item)
-		{
-			base.InsertItem(index, item);
-			item.Ribbon = _owner;
-			foreach (RibbonTabPage page in item.TabPages)
-				_owner.OnTabPageAdded(page);
-		}
-
-		public void SuspendLayout()
-		{
-			_owner.SuspendLayout();
-		}
-
-		public void ResumeLayout(bool performLayout)
-		{
-			_owner.ResumeLayout(performLayout);
-		}
-	}
-
-	/// <summary>A group of tab pages that the ribbon shows after its own pages while the group is visible.</summary>
-	public partial class RibbonContextualTabGroup : Control
-	{
-		private readonly RibbonTabPageCollection _tabPages;
-		private bool _visible = true;
-
-		public RibbonContextualTabGroup()
-		{
-			_tabPages = new RibbonTabPageCollection(this);
-		}
-
-		[Browsable(false)]
-		public Ribbon Ribbon { get; internal set; }
-
-		public string Caption { get; set; }
-		public RibbonContextualTabGroupColor Color { get; set; }
-
-		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
-		public RibbonTabPageCollection TabPages
-		{
-			get { return _tabPages; }
-		}
-
-		/// <summary>Whether the ribbon shows the group's pages; a hidden group's current page gives way to the first page.</summary>
-		public new bool Visible
-		{
-			get { return _visible; }
-			set
-			{
-				if (_visible == value)
-					return;
-				_visible = value;
-				if (Ribbon != null)
-					Ribbon.OnContextualTabGroupVisibleChanged(this);
-			}
+			Ribbon owner = _owner ?? _group.Ribbon;
+			if (owner != null)
+				owner.OnTabPageRemoved(page);
 		}
 	}
 
@@ -208,23 +156,25 @@ namespace Elegant.Ui
 		private const int HeaderHeight = 24;
 		private const int ApplicationButtonWidth = 54;
 		private readonly RibbonTabPageCollection _tabPages;
-		private readonly RibbonContextualTabGroupCollection _contextualTabGroups;
 		private readonly QuickAccessToolbarControlCollection _quickAccessToolbarControls;
+		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
+		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
+		private RibbonTabPage _currentTabPage;
+		private readonly RibbonContextualTabGroupCollection _contextualTabGroups;
 		private readonly QuickAccessToolbarControlCollection _frequentlyAddedToQuickAccessToolbarControls;
 		private readonly ControlImageCollection _helpButtonImages = new ControlImageCollection();
 		private readonly ScreenTip _applicationButtonScreenTipData = new ScreenTip();
 		private readonly Dictionary<Gallery, GalleryItemHeightMeasurementMode> _galleryItemHeightMeasurementModes = new Dictionary<Gallery, GalleryItemHeightMeasurementMode>();
 		private bool _minimized;
-		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
-		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
-		private RibbonTabPage _currentTabPage;
+		private int _expandedHeight = 154;
 
 		public Ribbon()
 		{
-			_tabPages = new RibbonTabPageCollection(this);
 			_contextualTabGroups = new RibbonContextualTabGroupCollection(this);
-			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
+			_contextualTabGroups.Changed += ContextualTabGroups_Changed;
 			_frequentlyAddedToQuickAccessToolbarControls = new QuickAccessToolbarControlCollection(null);
+			_tabPages = new RibbonTabPageCollection(this);
+			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
 			_quickAccessToolbar.BackColor = Color.Transparent;
 			_quickAccessToolbar.WrapContents = false;
 			_quickAccessToolbar.Padding = new Padding(0);
@@ -251,15 +201,50 @@ namespace Elegant.Ui
 			get { return _quickAccessToolbar.Controls; }
 		}
 
-		public ControlImageCollection ApplicationButtonImages
-		{
-			get { return _applicationButtonImages; }
-		}
-
+		/// <summary>The groups of tab pages that show only while their group is visible.</summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public RibbonContextualTabGroupCollection ContextualTabGroups
 		{
 			get { return _contextualTabGroups; }
+		}
+
+		public bool ApplicationButtonVisible { get; set; } = true;
+
+		/// <summary>The pages of the ribbon, then those of its contextual groups.</summary>
+		private List<RibbonTabPage> AllTabPages
+		{
+			get
+			{
+				List<RibbonTabPage> pages = new List<RibbonTabPage>(_tabPages);
+				foreach (RibbonContextualTabGroup group in _contextualTabGroups)
+					pages.AddRange(group.TabPages);
+				return pages;
+			}
+		}
+
+		private void ContextualTabGroups_Changed(object sender, EventArgs e)
+		{
+			foreach (RibbonContextualTabGroup group in _contextualTabGroups)
+			{
+				if (group.Ribbon == this)
+					continue;
+				group.Ribbon = this;
+				foreach (RibbonTabPage page in group.TabPages)
+					OnTabPageAdded(page);
+			}
+		}
+
+		internal void OnContextualTabGroupVisibleChanged()
+		{
+			if (_currentTabPage != null && !IsTabPageShown(_currentTabPage))
+				CurrentTabPage = _tabPages.Count > 0 ? _tabPages[0] : null;
+			PerformLayout();
+			Invalidate();
+		}
+
+		public ControlImageCollection ApplicationButtonImages
+		{
+			get { return _applicationButtonImages; }
 		}
 
 		/// <summary>The controls the quick access toolbar's menu offers to add.</summary>
@@ -311,8 +296,6 @@ namespace Elegant.Ui
 			}
 		}
 
-		private int _expandedHeight = 154;
-
 		public event EventHandler MinimizedChanged;
 
 		protected override void OnSizeChanged(EventArgs e)
@@ -327,26 +310,6 @@ namespace Elegant.Ui
 			base.OnMouseDoubleClick(e);
 			if (e.Button == MouseButtons.Left && e.Y >= ToolbarHeight && e.Y < ToolbarHeight + HeaderHeight && !ApplicationButtonBounds.Contains(e.Location))
 				Minimized = !Minimized;
-		}
-
-		internal void OnContextualTabGroupVisibleChanged(RibbonContextualTabGroup group)
-		{
-			if (!group.Visible && group.TabPages.Contains(_currentTabPage))
-				CurrentTabPage = _tabPages.Count > 0 ? _tabPages[0] : null;
-			PerformLayout();
-			Invalidate();
-		}
-
-		/// <summary>The ribbon's own pages followed by those of its contextual tab groups.</summary>
-		private List<RibbonTabPage> AllTabPages
-		{
-			get
-			{
-				List<RibbonTabPage> pages = new List<RibbonTabPage>(_tabPages);
-				foreach (RibbonContextualTabGroup group in _contextualTabGroups)
-					pages.AddRange(group.TabPages);
-				return pages;
-			}
 		}
 
 		public string ApplicationButtonKeyTip { get; set; }
@@ -458,25 +421,24 @@ namespace Elegant.Ui
 			get { return new Rectangle(2, ToolbarHeight, ApplicationButtonWidth - 4, HeaderHeight); }
 		}
 
-		private Rectangle GetTabHeaderBounds(RibbonTabPage page)
+		private Rectangle GetTabHeaderBounds(int index)
 		{
 			int x = ApplicationButtonWidth + 4;
 			using (Graphics g = CreateGraphics())
 			{
-				foreach (RibbonTabPage other in AllTabPages)
+				for (int i = 0; i < AllTabPages.Count; i++)
 				{
-					if (!IsTabPageShown(other))
-						continue;
-					int width = TextRenderer.MeasureText(g, other.Text ?? "", Font).Width + 16;
-					if (other == page)
+					int width = TextRenderer.MeasureText(g, AllTabPages[i].Text ?? "", Font).Width + 16;
+					if (i == index)
 						return new Rectangle(x, ToolbarHeight, width, HeaderHeight);
-					x += width;
+					if (AllTabPages[i].Visible || AllTabPages[i] == _currentTabPage || IsTabPageShown(AllTabPages[i]))
+						x += width;
 				}
 			}
 			return Rectangle.Empty;
 		}
 
-		/// <summary>Whether the page has a header: every page but one of a hidden contextual tab group.</summary>
+		/// <summary>Whether the page has a header: every page but a hidden contextual one.</summary>
 		protected virtual bool IsTabPageShown(RibbonTabPage page)
 		{
 			return page.ContextualTabGroup == null || page.ContextualTabGroup.Visible;
@@ -500,11 +462,11 @@ namespace Elegant.Ui
 				ShowApplicationMenu();
 				return;
 			}
-			foreach (RibbonTabPage page in AllTabPages)
+			for (int i = 0; i < AllTabPages.Count; i++)
 			{
-				if (IsTabPageShown(page) && GetTabHeaderBounds(page).Contains(e.Location))
+				if (IsTabPageShown(AllTabPages[i]) && GetTabHeaderBounds(i).Contains(e.Location))
 				{
-					CurrentTabPage = page;
+					CurrentTabPage = AllTabPages[i];
 					return;
 				}
 			}
@@ -530,24 +492,24 @@ namespace Elegant.Ui
 			Image image = _applicationButtonImages.GetImage("Normal");
 			if (image != null)
 				g.DrawImage(image, new Rectangle(app.Left + (app.Width - 20) / 2, app.Top + 2, 20, 20));
-			foreach (RibbonTabPage page in AllTabPages)
+			for (int i = 0; i < AllTabPages.Count; i++)
 			{
-				if (!IsTabPageShown(page))
+				if (!IsTabPageShown(AllTabPages[i]))
 					continue;
-				Rectangle r = GetTabHeaderBounds(page);
-				if (page.ContextualTabGroup != null)
-				{
-					using (Brush brush = new SolidBrush(page.ContextualTabGroup.Color == RibbonContextualTabGroupColor.Orange ? Color.Orange : Color.MediumSeaGreen))
-						g.FillRectangle(brush, r.Left, r.Top, r.Width, 3);
-				}
-				if (page == _currentTabPage)
+				Rectangle r = GetTabHeaderBounds(i);
+				if (AllTabPages[i] == _currentTabPage)
 				{
 					using (Brush brush = new SolidBrush(Palette.Background))
 						g.FillRectangle(brush, r);
 					using (Pen pen = new Pen(Palette.Border))
 						g.DrawRectangle(pen, r.Left, r.Top, r.Width - 1, r.Height);
 				}
-				TextRenderer.DrawText(g, page.Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
+				if (AllTabPages[i].ContextualTabGroup != null)
+				{
+					using (Brush brush = new SolidBrush(AllTabPages[i].ContextualTabGroup.Color == RibbonContextualTabGroupColor.Orange ? Color.Orange : Color.LightGreen))
+						g.FillRectangle(brush, r.Left, r.Top, r.Width, 4);
+				}
+				TextRenderer.DrawText(g, AllTabPages[i].Text, Font, r, Palette.Foreground, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter);
 			}
 			using (Pen pen = new Pen(Palette.Border))
 				g.DrawLine(pen, 0, Height - 1, Width, Height - 1);
@@ -576,7 +538,7 @@ namespace Elegant.Ui
 		[Browsable(false)]
 		public Ribbon Ribbon { get; internal set; }
 
-		/// <summary>The contextual tab group the page belongs to, if any.</summary>
+		/// <summary>The contextual group the page belongs to, if any.</summary>
 		[Browsable(false)]
 		public RibbonContextualTabGroup ContextualTabGroup { get; internal set; }
 
@@ -626,7 +588,6 @@ namespace Elegant.Ui
 		}
 
 		private readonly ScreenTip _dialogLauncherButtonScreenTip = new ScreenTip();
-		private readonly Dictionary<System.Windows.Forms.Control, bool> _verticallyDistributed = new Dictionary<System.Windows.Forms.Control, bool>();
 		private readonly Dictionary<System.Windows.Forms.Control, bool> _flowBreaks = new Dictionary<System.Windows.Forms.Control, bool>();
 		private bool _expanded = true;
 
@@ -654,11 +615,6 @@ namespace Elegant.Ui
 			}
 		}
 
-		public void SetVerticallyDistributed(System.Windows.Forms.Control control, bool value)
-		{
-			_verticallyDistributed[control] = value;
-		}
-
 		/// <summary>Makes the control start a new column.</summary>
 		public void SetFlowBreak(System.Windows.Forms.Control control, bool value)
 		{
@@ -682,10 +638,17 @@ namespace Elegant.Ui
 			return _layoutGroupNames.TryGetValue(control, out name) ? name : null;
 		}
 
+		/// <summary>Plain: whether the control is spread over the group's height.</summary>
+		public void SetVerticallyDistributed(System.Windows.Forms.Control control, bool value)
+		{
+		}
+
 		private static bool IsTall(System.Windows.Forms.Control control)
 		{
+			if (control is Gallery)
+				return true;
 			Control elegant = control as Control;
-			if (elegant != null && ((string)elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
+			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
 			return control.Height > RowHeight * 2 - 4;
 		}
@@ -699,7 +662,7 @@ namespace Elegant.Ui
 			if (control is ToggleButton || control is Button && !(control is DropDown))
 			{
 				Control elegant = (Control)control;
-				if (elegant.SmallImages.GetImage("Normal") != null && ((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
+				if (elegant.SmallImages.GetImage("Normal") != null && (elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
 					width = RowHeight - 2;
 			}
 			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
@@ -789,6 +752,49 @@ namespace Elegant.Ui
 
 		public void EndInit()
 		{
+		}
+	}
+
+	/// <summary>Tab pages of the ribbon that show, under a caption, only while the group is visible.</summary>
+	public partial class RibbonContextualTabGroup : Component
+	{
+		private readonly RibbonTabPageCollection _tabPages;
+		private bool _visible;
+
+		public RibbonContextualTabGroup()
+		{
+			_tabPages = new RibbonTabPageCollection(this);
+		}
+
+		public RibbonContextualTabGroup(IContainer container)
+			: this()
+		{
+			container.Add(this);
+		}
+
+		public string Caption { get; set; }
+		public RibbonContextualTabGroupColor Color { get; set; }
+
+		[Browsable(false)]
+		public Ribbon Ribbon { get; internal set; }
+
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabPageCollection TabPages
+		{
+			get { return _tabPages; }
+		}
+
+		public bool Visible
+		{
+			get { return _visible; }
+			set
+			{
+				if (_visible == value)
+					return;
+				_visible = value;
+				if (Ribbon != null)
+					Ribbon.OnContextualTabGroupVisibleChanged();
+			}
 		}
 	}
 }
