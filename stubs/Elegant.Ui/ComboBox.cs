@@ -302,7 +302,17 @@ namespace Elegant.Ui
 
 		public virtual string GetItemText(object item)
 		{
-			return item == null ? "" : item.ToString();
+			object text = GetItemProperty(item, DisplayMember);
+			return text == null ? item == null ? "" : item.ToString() : text.ToString();
+		}
+
+		/// <summary>The value of the named property of an item, or null.</summary>
+		private static object GetItemProperty(object item, string propertyName)
+		{
+			if (item == null || string.IsNullOrEmpty(propertyName))
+				return null;
+			PropertyDescriptor property = TypeDescriptor.GetProperties(item)[propertyName];
+			return property == null ? null : property.GetValue(item);
 		}
 
 		public int FindStringExact(string text)
@@ -419,7 +429,14 @@ namespace Elegant.Ui
 				e.PaintSelectedBackground();
 			else
 				e.PaintNormalBackground();
-			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, e.Bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+			Rectangle bounds = e.Bounds;
+			Image image = GetItemProperty(Items[e.ItemIndex], ItemImagePropertyName) as Image;
+			if (image != null)
+			{
+				e.Graphics.DrawImage(image, new Rectangle(bounds.Left + 2, bounds.Top + (bounds.Height - 16) / 2, 16, 16));
+				bounds = Rectangle.FromLTRB(bounds.Left + 20, bounds.Top, bounds.Right, bounds.Bottom);
+			}
+			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
 		}
 
 		/// <summary>Simulates the user choosing item <paramref name="index"/> from the drop-down list.</summary>

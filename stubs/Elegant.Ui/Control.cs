@@ -121,6 +121,37 @@ namespace Elegant.Ui
 
 		public string Id { get; set; }
 
+		private static SizeF _dpi;
+
+		/// <summary>The resolution of the screen.</summary>
+		public static SizeF Dpi
+		{
+			get
+			{
+				if (_dpi.IsEmpty)
+				{
+					using (Graphics g = Graphics.FromHwnd(IntPtr.Zero))
+						_dpi = new SizeF(g.DpiX, g.DpiY);
+				}
+				return _dpi;
+			}
+		}
+
+		/// <summary>Scales a size given at 96 DPI to the screen's resolution.</summary>
+		public Size ScaleSize(Size size)
+		{
+			return new Size(ContentScale.ScaleWidth(size.Width), ContentScale.ScaleHeight(size.Height));
+		}
+
+		/// <summary>
+		/// The rectangle in the coordinates of the nearest parent with a window of its own; every
+		/// control has its own window here, so it is the rectangle itself.
+		/// </summary>
+		public static Rectangle RectangleToWindowfulParent(System.Windows.Forms.Control control, Rectangle rectangle)
+		{
+			return rectangle;
+		}
+
 		/// <summary>Whether the control's content is mirrored when it is right-to-left.</summary>
 		protected virtual bool FlipContentInRtlMode
 		{

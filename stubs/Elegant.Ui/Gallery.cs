@@ -569,6 +569,8 @@ namespace Elegant.Ui
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
+			if (_gallery == null)
+				return;
 			int top = Math.Min(GridHeight, 400);
 			foreach (System.Windows.Forms.Control item in Items)
 				item.Top += top;

@@ -116,7 +116,7 @@ namespace Elegant.Ui
 			g.InterpolationMode = InterpolationMode;
 			try
 			{
-				if (Alignment == GlyphAlignment.Center)
+				if (Alignment == Elegant.Ui.GlyphAlignment.Center)
 				{
 					g.DrawImage(Texture, new Rectangle(bounds.Left + (bounds.Width - Texture.Width) / 2, bounds.Top + (bounds.Height - Texture.Height) / 2, Texture.Width, Texture.Height));
 					return;

@@ -648,7 +648,7 @@ namespace Elegant.Ui
 			if (control is Gallery)
 				return true;
 			Control elegant = control as Control;
-			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
+			if (elegant != null && ((string)elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
 			return control.Height > RowHeight * 2 - 4;
 		}
@@ -662,7 +662,7 @@ namespace Elegant.Ui
 			if (control is ToggleButton || control is Button && !(control is DropDown))
 			{
 				Control elegant = (Control)control;
-				if (elegant.SmallImages.GetImage("Normal") != null && (elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
+				if (elegant.SmallImages.GetImage("Normal") != null && ((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
 					width = RowHeight - 2;
 			}
 			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
@@ -759,7 +759,7 @@ namespace Elegant.Ui
 	public partial class RibbonContextualTabGroup : Component
 	{
 		private readonly RibbonTabPageCollection _tabPages;
-		private bool _visible;
+		private bool _visible = true;
 
 		public RibbonContextualTabGroup()
 		{

@@ -11,6 +11,13 @@ namespace Elegant.Ui
 			WM_SETREDRAW = 0x000B,
 		}
 
+		/// <summary>Deletes a font handle: forgets the font read from it; the handle itself belongs to its Font.</summary>
+		public static bool DeleteObject(IntPtr handle)
+		{
+			GdiUtilities.DeleteFont(handle);
+			return true;
+		}
+
 		/// <summary>A no-op here: the control repaints when WinForms lays it out.</summary>
 		public static IntPtr SendMessage(IntPtr hWnd, int msg, IntPtr wParam, IntPtr lParam)
 		{

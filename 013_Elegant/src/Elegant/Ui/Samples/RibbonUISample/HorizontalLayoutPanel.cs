@@ -7,7 +7,7 @@ namespace Elegant.Ui.Samples.RibbonUISample
 	[
 	ToolboxItem( true )
 	]
-	public class HorizontalLayoutPanel : ControlStrip
+	public partial class HorizontalLayoutPanel : ControlStrip
 	{
 		#region " Constructors "
 

@@ -606,7 +606,7 @@ namespace Elegant.Ui.Samples.RibbonUISample
 			this.TableOfContentsGroup.TabIndex = 0;
 			this.TableOfContentsGroup.Text = "Table of Contents";
 			this.TableOfContentsDropDown.CommandName = "TableOfContents";
-			((System.Windows.Forms.FlowLayoutPanel)this.TableOfContentsGroup).SetFlowBreak(this.TableOfContentsDropDown, true);
+			this.TableOfContentsGroup.SetFlowBreak(this.TableOfContentsDropDown, true);
 			this.TableOfContentsDropDown.Id = "1b929c3b-39fb-4152-bd24-2c559e4d58ad";
 			this.TableOfContentsDropDown.InformativenessFixedLevel = "Elegant.Ui.RibbonGroupButtonInformativenessLevel:LargeImageWithText";
 			this.TableOfContentsDropDown.KeyTip = "T";

@@ -1,6 +1,5 @@
 using System.ComponentModel;
 using System.Windows.Forms;
-using Elegant.Ui.Controls;
 using Elegant.Ui.Samples.RibbonUISample.Properties;
 
 namespace Elegant.Ui.Samples.RibbonUISample
@@ -103,6 +102,9 @@ namespace Elegant.Ui.Samples.RibbonUISample
             ((ISupportInitialize)(this.MatrixGallery.Popup)).EndInit();
             ((ISupportInitialize)(this.MatrixGallery)).EndInit();
             ((ISupportInitialize)(this.SampleRibbon)).EndInit();
+            this.SampleRibbon.ContextualTabGroups.ResumeLayout(false);
+            this.SampleRibbon.ResumeLayout(false);
+            this.SampleRibbon.PerformLayout();
             ((ISupportInitialize)(this.applicationMenu1)).EndInit();
             ((ISupportInitialize)(this.applicationMenuRightPanePopupMenu1)).EndInit();
             ((ISupportInitialize)(this.applicationMenuRightPanePopupMenu3)).EndInit();

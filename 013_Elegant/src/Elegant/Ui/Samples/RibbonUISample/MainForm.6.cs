@@ -4,7 +4,6 @@ using System.Linq;
 using System.Windows.Forms;
 using System.Drawing;
 using Elegant.Ui;
-using Elegant.Ui.Common;
 
 namespace Elegant.Ui.Samples.RibbonUISample
 {

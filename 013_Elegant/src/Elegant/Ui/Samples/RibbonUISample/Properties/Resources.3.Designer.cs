@@ -1441,5 +1441,15 @@ namespace Elegant.Ui.Samples.RibbonUISample.Properties {
                 return ((global::System.Drawing.Bitmap)(obj));
             }
         }
+        
+        /// <summary>
+        ///   Looks up a localized resource of type System.Drawing.Bitmap.
+        /// </summary>
+        internal static global::System.Drawing.Bitmap EncryptDocument_Large {
+            get {
+                object obj = ResourceManager.GetObject("EncryptDocument_Large", resourceCulture);
+                return ((global::System.Drawing.Bitmap)(obj));
+            }
+        }
     }
 }
