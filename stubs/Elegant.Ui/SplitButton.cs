@@ -1,4 +1,5 @@
-// Stand-in for the Elegant.Ui library (not in the repository): split buttons and menu buttons.
+// Stand-in for the Elegant.Ui library (not in the repository): the split button, a button with a
+// drop-down part beside it, and the menu button.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
@@ -6,76 +7,79 @@ using System.Windows.Forms;
 namespace Elegant.Ui
 {
 	/// <summary>
-	/// A button with two parts: a click on the button part executes the bound command, a click on
-	/// the arrow part opens the popup.
+	/// A button part that executes the split button's command and a narrow drop-down part on its
+	/// right that opens the popup. The button part shows the split button's text and images.
 	/// </summary>
-	public partial class SplitButton : Button
+	public partial class SplitButton : Control
 	{
-		private const int ArrowPartSize = 14;
-		private readonly ScreenTip _buttonScreenTip = new ScreenTip();
-		private readonly ScreenTip _dropDownScreenTip = new ScreenTip();
+		private readonly Button _button = new Button();
+		private readonly DropDown _dropDown = new DropDown();
 
-		public Popup Popup { get; set; }
-		public string DropDownKeyTip { get; set; }
+		public SplitButton()
+		{
+			_button.Click += (sender, e) => ExecuteCommand();
+			Controls.Add(_button);
+			Controls.Add(_dropDown);
+		}
+
+		public Button Button
+		{
+			get { return _button; }
+		}
+
+		public DropDown DropDown
+		{
+			get { return _dropDown; }
+		}
+
+		public Popup Popup
+		{
+			get { return _dropDown.Popup; }
+			set { _dropDown.Popup = value; }
+		}
+
+		public string DropDownKeyTip
+		{
+			get { return _dropDown.KeyTip; }
+			set { _dropDown.KeyTip = value; }
+		}
 
 		public ScreenTip ButtonScreenTip
 		{
-			get { return _buttonScreenTip; }
+			get { return _button.ScreenTip; }
 		}
 
 		public ScreenTip DropDownScreenTip
 		{
-			get { return _dropDownScreenTip; }
+			get { return _dropDown.ScreenTip; }
 		}
 
-		/// <summary>The arrow part: the bottom of a tall button, the right end of a small one.</summary>
-		private Rectangle ArrowPartBounds
+		protected override void OnTextChanged(EventArgs e)
 		{
-			get { return Height >= 40 ? new Rectangle(0, Height - ArrowPartSize - 4, Width, ArrowPartSize + 4) : new Rectangle(Width - ArrowPartSize, 0, ArrowPartSize, Height); }
+			_button.Text = Text;
+			base.OnTextChanged(e);
 		}
 
-		protected override void OnMouseClick(MouseEventArgs e)
+		protected override void OnImagesChanged()
 		{
-			if (e.Button == MouseButtons.Left && ArrowPartBounds.Contains(e.Location))
-				OpenPopup();
-			base.OnMouseClick(e);
+			CopyImages(SmallImages, _button.SmallImages);
+			CopyImages(LargeImages, _button.LargeImages);
+			base.OnImagesChanged();
 		}
 
-		protected override void OnClick(EventArgs e)
+		private static void CopyImages(ControlImageCollection from, ControlImageCollection to)
 		{
-			Point p = PointToClient(MousePosition);
-			if (MouseButtons == MouseButtons.None || !ArrowPartBounds.Contains(p))
-				base.OnClick(e);
+			to.Images.Clear();
+			foreach (ControlImage image in from.Images)
+				to.Images.Add(image);
 		}
 
-		/// <summary>Opens the popup below the button, or closes it when open, as the arrow part does.</summary>
-		public void OpenPopup()
+		protected override void OnLayout(LayoutEventArgs levent)
 		{
-			if (Popup == null)
-				return;
-			if (Popup.IsShown)
-				Popup.Hide();
-			else
-				Popup.Show(this);
-		}
-
-		protected override void OnPaintForeground(PaintEventArgs e)
-		{
-			base.OnPaintForeground(e);
-			Rectangle arrow = ArrowPartBounds;
-			using (Pen pen = new Pen(Palette.Border))
-			{
-				if (IsHovered)
-				{
-					if (Height >= 40)
-						e.Graphics.DrawLine(pen, 0, arrow.Top, Width, arrow.Top);
-					else
-						e.Graphics.DrawLine(pen, arrow.Left, 0, arrow.Left, Height);
-				}
-			}
-			int x = arrow.Left + arrow.Width / 2 - 3, y = arrow.Top + arrow.Height / 2 - 1;
-			using (Brush brush = new SolidBrush(Palette.Foreground))
-				e.Graphics.FillPolygon(brush, new[] { new Point(x, y), new Point(x + 6, y), new Point(x + 3, y + 3) });
+			base.OnLayout(levent);
+			int dropDownWidth = Math.Min(14, Width);
+			_button.SetBounds(0, 0, Width - dropDownWidth, Height);
+			_dropDown.SetBounds(Width - dropDownWidth, 0, dropDownWidth, Height);
 		}
 	}
 
