@@ -195,15 +195,6 @@ namespace Elegant.Ui
 			return new Size(ContentScale.ScaleWidth(size.Width), ContentScale.ScaleHeight(size.Height));
 		}
 
-		/// <summary>
-		/// The rectangle in the coordinates of the nearest parent with a window of its own; every
-		/// control has its own window here, so it is the rectangle itself.
-		/// </summary>
-		public static Rectangle RectangleToWindowfulParent(System.Windows.Forms.Control control, Rectangle rectangle)
-		{
-			return rectangle;
-		}
-
 		/// <summary>Whether the control's content is mirrored when it is right-to-left.</summary>
 		protected virtual bool FlipContentInRtlMode
 		{

@@ -1,6 +1,6 @@
-// Stand-in for the Elegant.Ui library (not in the repository): drawing helpers, the screen's
-// content scale and system facts. Text is drawn with Graphics here, not through GDI; a font handle
-// is read back into a Font through GDI+ (libgdiplus under Mono).
+// Stand-in for the Elegant.Ui library (not in the repository): the text drawing helpers. Text is
+// drawn with Graphics here, not through GDI; a font handle is read back into a Font through GDI+
+// (libgdiplus under Mono).
 using System;
 using System.Collections.Generic;
 using System.Drawing;
@@ -82,28 +82,6 @@ namespace Elegant.Ui
 		public static void DrawText(Graphics g, Rectangle bounds, IntPtr hfont, Color color, Interop.DRAWTEXTFLAGS flags, string text)
 		{
 			DrawText(g, bounds, hfont, color, (TextFormatFlags)flags, text);
-		}
-	}
-
-	/// <summary>Scales sizes given at 96 DPI to the screen's resolution.</summary>
-	public static partial class ContentScale
-	{
-		public static int ScaleWidth(int width)
-		{
-			return (int)Math.Round(width * Control.Dpi.Width / 96f);
-		}
-
-		public static int ScaleHeight(int height)
-		{
-			return (int)Math.Round(height * Control.Dpi.Height / 96f);
-		}
-	}
-
-	public static partial class SystemInfo
-	{
-		public static bool IsWindowsXPOrHigher
-		{
-			get { return Environment.OSVersion.Platform != PlatformID.Win32NT || Environment.OSVersion.Version >= new Version(5, 1); }
 		}
 	}
 }

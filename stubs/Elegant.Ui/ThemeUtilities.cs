@@ -6,7 +6,7 @@ using System.Drawing.Drawing2D;
 
 namespace Elegant.Ui
 {
-	public static class GdiUtilities
+	public static partial class GdiUtilities
 	{
 		/// <summary>The colour as a GDI COLORREF (0x00BBGGRR).</summary>
 		public static int ColorToRgb(Color color)
@@ -28,7 +28,7 @@ namespace Elegant.Ui
 	{
 		public static bool IsWindowsXPOrHigher
 		{
-			get { return Environment.OSVersion.Platform == PlatformID.Win32NT && Environment.OSVersion.Version >= new Version(5, 1); }
+			get { return Environment.OSVersion.Platform != PlatformID.Win32NT || Environment.OSVersion.Version >= new Version(5, 1); }
 		}
 	}
 
@@ -38,6 +38,11 @@ namespace Elegant.Ui
 		public static int ScaleWidth(int width)
 		{
 			return (int)Math.Round(width * Control.ScaleFactor.Width);
+		}
+
+		public static int ScaleHeight(int height)
+		{
+			return (int)Math.Round(height * Control.ScaleFactor.Height);
 		}
 	}
 }

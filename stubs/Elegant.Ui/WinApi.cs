@@ -106,11 +106,6 @@ namespace Elegant.Ui
 			return IntPtr.Zero;
 		}
 
-		public static bool DeleteObject(IntPtr gdiObject)
-		{
-			return true;
-		}
-
 		public static bool MoveToEx(IntPtr hdc, int x, int y, ref POINT previous)
 		{
 			return true;
