@@ -167,7 +167,7 @@ namespace Elegant.Ui
 		/// Loads the theme assemblies that lie beside Elegant.Ui.dll for the theme (or takes them
 		/// when the program has loaded them already) and registers
 		/// what they hold: glyphs under their type names, skins under the control names they serve
-		/// (SystemCheckBoxSkin serves "CheckBox"), and one instance of each paint manager and
+		/// (SystemCheckBoxSkin serves "CheckBox"; every theme has a Label skin in its colours), and one instance of each paint manager and
 		/// paint-manager factory under the interfaces it implements. What the theme assemblies of
 		/// the theme before registered goes.
 		/// </summary>
@@ -181,6 +181,7 @@ namespace Elegant.Ui
 				_skins.Remove(name);
 			_themeGlyphNames.Clear();
 			_themeSkinNames.Clear();
+			AddSkin("Label", new Skins.LabelSkin());
 			string folder = System.IO.Path.GetDirectoryName(typeof(SkinManager).Assembly.Location);
 			foreach (ThemeAssembly themeAssembly in _themeAssemblies)
 			{
