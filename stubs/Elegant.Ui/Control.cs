@@ -189,12 +189,6 @@ namespace Elegant.Ui
 			}
 		}
 
-		/// <summary>Scales a size given at 96 DPI to the screen's resolution.</summary>
-		public Size ScaleSize(Size size)
-		{
-			return new Size(ContentScale.ScaleWidth(size.Width), ContentScale.ScaleHeight(size.Height));
-		}
-
 		/// <summary>Whether the control's content is mirrored when it is right-to-left.</summary>
 		protected virtual bool FlipContentInRtlMode
 		{
