@@ -38,6 +38,7 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>A clickable control with an image and text; a click executes the bound command.</summary>
+	[ToolboxItem(true)]
 	public partial class Button : Control, IButtonControl
 	{
 		private bool _hovered;
@@ -48,6 +49,8 @@ namespace Elegant.Ui
 			SetStyle(ControlStyles.StandardClick | ControlStyles.StandardDoubleClick, false);
 			SetStyle(ControlStyles.StandardClick, true);
 		}
+
+		public FlatStyle FlatStyle { get; set; }
 
 		protected bool IsHovered
 		{
@@ -249,6 +252,7 @@ namespace Elegant.Ui
 
 	/// <summary>A button that stays pressed until clicked again or released by another button
 	/// of its radio group; its bound command's data is the pressed state.</summary>
+	[ToolboxItem(true)]
 	public partial class ToggleButton : Button
 	{
 		private static readonly List<ToggleButton> _liveButtons = new List<ToggleButton>();
@@ -383,6 +387,7 @@ namespace Elegant.Ui
 		}
 	}
 
+	[ToolboxItem(true)]
 	public partial class Label : Control
 	{
 		public ContentAlignment TextAlignment { get; set; }
@@ -396,17 +401,25 @@ namespace Elegant.Ui
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
 			Image image = SmallImages.GetImage("Normal");
-			Rectangle r = ClientRectangle;
+			Rectangle r = Rectangle.FromLTRB(Padding.Left, Padding.Top, Width - Padding.Right, Height - Padding.Bottom);
 			if (image != null)
 			{
 				e.Graphics.DrawImage(image, new Rectangle(r.Left, r.Top + (r.Height - 16) / 2, 16, 16));
 				r = Rectangle.FromLTRB(r.Left + 20, r.Top, r.Right, r.Bottom);
 			}
-			TextRenderer.DrawText(e.Graphics, Text, Font, r, Palette.Foreground, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+			// A label taller than a line wraps its text.
+			TextFormatFlags wrap = r.Height >= 2 * Font.Height ? TextFormatFlags.WordBreak : TextFormatFlags.SingleLine;
+			TextRenderer.DrawText(e.Graphics, Text, Font, r, TextColor, wrap | TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
 		}
 
+		/// <summary>One line of text; with a proposed width, the height the text takes wrapped to it.</summary>
 		public override Size GetPreferredSize(Size proposedSize)
 		{
+			if (proposedSize.Width > 0)
+			{
+				Size wrapped = TextRenderer.MeasureText(Text ?? "", Font, new Size(proposedSize.Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak);
+				return new Size(proposedSize.Width, wrapped.Height + Padding.Vertical + 4);
+			}
 			Size text = TextRenderer.MeasureText(Text ?? "", Font);
 			return new Size(text.Width + 4 + (SmallImages.GetImage("Normal") != null ? 20 : 0), Math.Max(20, text.Height + 4));
 		}
@@ -420,6 +433,7 @@ namespace Elegant.Ui
 		FillingHorizontal,
 	}
 
+	[ToolboxItem(true)]
 	public partial class Separator : Control
 	{
 		public SeparatorOrientation Orientation { get; set; }

@@ -1,6 +1,7 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the split button, a button with a
 // drop-down part beside it, and the menu button.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
@@ -10,6 +11,7 @@ namespace Elegant.Ui
 	/// A button part that executes the split button's command and a narrow drop-down part on its
 	/// right that opens the popup. The button part shows the split button's text and images.
 	/// </summary>
+	[ToolboxItem(true)]
 	public partial class SplitButton : Control
 	{
 		private readonly Button _button = new Button();
