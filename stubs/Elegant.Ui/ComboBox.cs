@@ -557,9 +557,6 @@ namespace Elegant.Ui
 			set { _editor.DecimalPlaces = value; }
 		}
 
-		public Image EditorImage { get; set; }
-		public Size EditorImageSize { get; set; }
-
 		public event EventHandler ValueChanged;
 
 		private void Editor_ValueChanged(object sender, EventArgs e)
