@@ -60,13 +60,6 @@ namespace Elegant.Ui
 		public TextImageRelation TextImageRelation { get; set; }
 		public ContentAlignment TextAlign { get; set; }
 
-		/// <summary>What the button's click gives its form as the dialog result.</summary>
-		public DialogResult DialogResult { get; set; }
-
-		void IButtonControl.NotifyDefault(bool value)
-		{
-		}
-
 		/// <summary>Whether the mouse is over the button.</summary>
 		public bool Hovered
 		{
@@ -154,8 +147,8 @@ namespace Elegant.Ui
 
 		protected override void OnClick(EventArgs e)
 		{
-			Form form = FindForm();
-			if (form != null && DialogResult != DialogResult.None)
+			Form form = DialogResult != DialogResult.None ? FindForm() : null;
+			if (form != null)
 				form.DialogResult = DialogResult;
 			base.OnClick(e);
 			ExecuteCommand();
@@ -166,6 +159,14 @@ namespace Elegant.Ui
 		{
 			if (Enabled)
 				OnClick(EventArgs.Empty);
+		}
+
+		public bool UseVisualStyleBackColor { get; set; }
+
+		public DialogResult DialogResult { get; set; }
+
+		public void NotifyDefault(bool value)
+		{
 		}
 
 		/// <summary>The state of the theme's button glyph: a pressed toggle button looks pressed, a focused one default.</summary>
@@ -391,6 +392,8 @@ namespace Elegant.Ui
 	public partial class Label : Control
 	{
 		public ContentAlignment TextAlignment { get; set; }
+
+		public ContentAlignment TextAlign { get; set; }
 
 		protected override void OnTextChanged(EventArgs e)
 		{
