@@ -57,6 +57,19 @@ namespace Elegant.Ui
 			get { return _hovered; }
 		}
 
+		public TextImageRelation TextImageRelation { get; set; }
+		public ContentAlignment TextAlign { get; set; }
+
+		/// <summary>Whether the mouse is over the button.</summary>
+		public bool Hovered
+		{
+			get { return _hovered; }
+		}
+
+		protected virtual void OnHoveredChanged(EventArgs e)
+		{
+		}
+
 		protected bool IsMouseDown
 		{
 			get { return _mouseDown; }
@@ -90,6 +103,7 @@ namespace Elegant.Ui
 		{
 			_hovered = true;
 			Invalidate();
+			OnHoveredChanged(EventArgs.Empty);
 			base.OnMouseEnter(e);
 		}
 
@@ -98,6 +112,7 @@ namespace Elegant.Ui
 			_hovered = false;
 			_mouseDown = false;
 			Invalidate();
+			OnHoveredChanged(EventArgs.Empty);
 			base.OnMouseLeave(e);
 		}
 
@@ -417,6 +432,8 @@ namespace Elegant.Ui
 	{
 		Vertical,
 		Horizontal,
+		SpanningMenus,
+		FillingHorizontal,
 	}
 
 	[ToolboxItem(true)]
@@ -428,7 +445,7 @@ namespace Elegant.Ui
 		{
 			using (Pen pen = new Pen(Palette.Border))
 			{
-				if (Orientation == SeparatorOrientation.Horizontal)
+				if (Orientation != SeparatorOrientation.Vertical)
 					e.Graphics.DrawLine(pen, 2, Height / 2, Width - 3, Height / 2);
 				else
 					e.Graphics.DrawLine(pen, Width / 2, 2, Width / 2, Height - 3);

@@ -14,6 +14,13 @@ namespace Elegant.Ui
 			WM_SETREDRAW = 0x000B,
 		}
 
+		/// <summary>Deletes a font handle: forgets the font read from it; the handle itself belongs to its Font.</summary>
+		public static bool DeleteObject(IntPtr handle)
+		{
+			GdiUtilities.DeleteFont(handle);
+			return true;
+		}
+
 		/// <summary>A no-op here: the control repaints when WinForms lays it out.</summary>
 		public static IntPtr SendMessage(IntPtr hWnd, int msg, IntPtr wParam, IntPtr lParam)
 		{
@@ -97,11 +104,6 @@ namespace Elegant.Ui
 		public static IntPtr SelectObject(IntPtr hdc, IntPtr gdiObject)
 		{
 			return IntPtr.Zero;
-		}
-
-		public static bool DeleteObject(IntPtr gdiObject)
-		{
-			return true;
 		}
 
 		public static bool MoveToEx(IntPtr hdc, int x, int y, ref POINT previous)
