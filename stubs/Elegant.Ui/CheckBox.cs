@@ -104,8 +104,7 @@ namespace Elegant.Ui
 
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
-			CheckBoxSkin skin = Skin as CheckBoxSkin;
-			Size checkSize = skin != null ? skin.CheckSize : new Size(13, 13);
+			Size checkSize = CheckSize;
 			Rectangle box = new Rectangle(2, (Height - checkSize.Height) / 2, checkSize.Width - 1, checkSize.Height - 1);
 			if (!PaintThemeGlyph(e.Graphics, "CheckBoxGlyph" + GlyphStateName, new Rectangle(box.Location, checkSize)))
 			{
@@ -131,7 +130,17 @@ namespace Elegant.Ui
 		public override Size GetPreferredSize(Size proposedSize)
 		{
 			Size text = TextRenderer.MeasureText(Text ?? "", Font);
-			return new Size(text.Width + 20 + (SmallImages.GetImage("Normal") != null ? 20 : 0), Math.Max(22, text.Height + 6));
+			return new Size(text.Width + CheckSize.Width + 7 + (SmallImages.GetImage("Normal") != null ? 20 : 0), Math.Max(22, text.Height + 6));
+		}
+
+		/// <summary>The size of the check mark box, as the skin gives it.</summary>
+		private Size CheckSize
+		{
+			get
+			{
+				CheckBoxSkin skin = Skin as CheckBoxSkin;
+				return skin != null ? skin.CheckSize : new Size(13, 13);
+			}
 		}
 	}
 }
