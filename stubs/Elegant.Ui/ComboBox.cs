@@ -199,6 +199,10 @@ namespace Elegant.Ui
 		internal ComboBox ItemsSource { get; set; }
 
 		public System.Windows.Forms.DrawMode DrawMode { get; set; }
+		public Size SelectedItemImageSize { get; set; }
+
+		/// <summary>The property of the items whose value is the image shown beside them.</summary>
+		public string ItemImagePropertyName { get; set; }
 		public int ItemHeight { get; set; }
 		public int MaxDropDownItems { get; set; } = 12;
 		public bool Sorted { get; set; }
@@ -312,6 +316,15 @@ namespace Elegant.Ui
 		{
 			PropertyDescriptor member = item == null || string.IsNullOrEmpty(DisplayMember) ? null : TypeDescriptor.GetProperties(item).Find(DisplayMember, true);
 			return item == null ? "" : Convert.ToString(member == null ? item : member.GetValue(item));
+		}
+
+		/// <summary>The value of the named property of an item, or null.</summary>
+		private static object GetItemProperty(object item, string propertyName)
+		{
+			if (item == null || string.IsNullOrEmpty(propertyName))
+				return null;
+			PropertyDescriptor property = TypeDescriptor.GetProperties(item)[propertyName];
+			return property == null ? null : property.GetValue(item);
 		}
 
 		public int FindStringExact(string text)
@@ -456,7 +469,14 @@ namespace Elegant.Ui
 				e.PaintSelectedBackground();
 			else
 				e.PaintNormalBackground();
-			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, e.Bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+			Rectangle bounds = e.Bounds;
+			Image image = GetItemProperty(Items[e.ItemIndex], ItemImagePropertyName) as Image;
+			if (image != null)
+			{
+				e.Graphics.DrawImage(image, new Rectangle(bounds.Left + 2, bounds.Top + (bounds.Height - 16) / 2, 16, 16));
+				bounds = Rectangle.FromLTRB(bounds.Left + 20, bounds.Top, bounds.Right, bounds.Bottom);
+			}
+			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
 		}
 
 		/// <summary>Simulates the user choosing item <paramref name="index"/> from the drop-down list.</summary>

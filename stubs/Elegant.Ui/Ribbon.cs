@@ -27,6 +27,46 @@ namespace Elegant.Ui
 	{
 		Office2007,
 		Office2010,
+		Default,
+		Azure,
+		Brown,
+		Cyan,
+		DarkBlue,
+		Green,
+		Olive,
+		Orange,
+		Purple,
+		Rose,
+		Rust,
+		Violet,
+	}
+
+	public enum RibbonGroupGalleryInformativenessLevel
+	{
+		DropDownSmallImageWithText,
+		DropDownLargeImageWithText,
+		Expanded,
+	}
+
+	/// <summary>The contextual tab groups of a ribbon.</summary>
+	public class RibbonContextualTabGroupCollection : ListWithEvents<RibbonContextualTabGroup>
+	{
+		private readonly Ribbon _owner;
+
+		internal RibbonContextualTabGroupCollection(Ribbon owner)
+		{
+			_owner = owner;
+		}
+
+		public void SuspendLayout()
+		{
+			_owner.SuspendLayout();
+		}
+
+		public void ResumeLayout(bool performLayout)
+		{
+			_owner.ResumeLayout(performLayout);
+		}
 	}
 
 	public enum QuickAccessToolbarPlacementMode
@@ -94,13 +134,15 @@ namespace Elegant.Ui
 		protected override void InsertItem(int index, IControl item)
 		{
 			base.InsertItem(index, item);
-			_owner.OnQuickAccessToolbarChanged();
+			if (_owner != null)
+				_owner.OnQuickAccessToolbarChanged();
 		}
 
 		protected override void RemoveItem(int index)
 		{
 			base.RemoveItem(index);
-			_owner.OnQuickAccessToolbarChanged();
+			if (_owner != null)
+				_owner.OnQuickAccessToolbarChanged();
 		}
 	}
 
@@ -118,11 +160,19 @@ namespace Elegant.Ui
 		private readonly FlowLayoutPanel _quickAccessToolbar = new FlowLayoutPanel();
 		private readonly ControlImageCollection _applicationButtonImages = new ControlImageCollection();
 		private RibbonTabPage _currentTabPage;
-		private readonly ListWithEvents<RibbonContextualTabGroup> _contextualTabGroups = new ListWithEvents<RibbonContextualTabGroup>();
+		private readonly RibbonContextualTabGroupCollection _contextualTabGroups;
+		private readonly QuickAccessToolbarControlCollection _frequentlyAddedToQuickAccessToolbarControls;
+		private readonly ControlImageCollection _helpButtonImages = new ControlImageCollection();
+		private readonly ScreenTip _applicationButtonScreenTipData = new ScreenTip();
+		private readonly Dictionary<Gallery, GalleryItemHeightMeasurementMode> _galleryItemHeightMeasurementModes = new Dictionary<Gallery, GalleryItemHeightMeasurementMode>();
+		private bool _minimized;
+		private int _expandedHeight = 154;
 
 		public Ribbon()
 		{
+			_contextualTabGroups = new RibbonContextualTabGroupCollection(this);
 			_contextualTabGroups.Changed += ContextualTabGroups_Changed;
+			_frequentlyAddedToQuickAccessToolbarControls = new QuickAccessToolbarControlCollection(null);
 			_tabPages = new RibbonTabPageCollection(this);
 			_quickAccessToolbarControls = new QuickAccessToolbarControlCollection(this);
 			_quickAccessToolbar.BackColor = Color.Transparent;
@@ -153,7 +203,7 @@ namespace Elegant.Ui
 
 		/// <summary>The groups of tab pages that show only while their group is visible.</summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
-		public ListWithEvents<RibbonContextualTabGroup> ContextualTabGroups
+		public RibbonContextualTabGroupCollection ContextualTabGroups
 		{
 			get { return _contextualTabGroups; }
 		}
@@ -186,6 +236,8 @@ namespace Elegant.Ui
 
 		internal void OnContextualTabGroupVisibleChanged()
 		{
+			if (_currentTabPage != null && !IsTabPageShown(_currentTabPage))
+				CurrentTabPage = _tabPages.Count > 0 ? _tabPages[0] : null;
 			PerformLayout();
 			Invalidate();
 		}
@@ -193,6 +245,71 @@ namespace Elegant.Ui
 		public ControlImageCollection ApplicationButtonImages
 		{
 			get { return _applicationButtonImages; }
+		}
+
+		/// <summary>The controls the quick access toolbar's menu offers to add.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public QuickAccessToolbarControlCollection FrequentlyAddedToQuickAccessToolbarControls
+		{
+			get { return _frequentlyAddedToQuickAccessToolbarControls; }
+		}
+
+		public ControlImageCollection HelpButtonImages
+		{
+			get { return _helpButtonImages; }
+		}
+
+		public ScreenTip ApplicationButtonScreenTipData
+		{
+			get { return _applicationButtonScreenTipData; }
+		}
+
+		public string ApplicationButtonText { get; set; }
+		public string ApplicationButtonTextWidthTemplate { get; set; }
+		public string ApplicationButtonAccessibleName { get; set; }
+		public string ApplicationButtonAccessibleDescription { get; set; }
+		public bool ApplicationButtonAnimationEnabled { get; set; }
+		public string HelpButtonAccessibleName { get; set; }
+		public string HelpButtonAccessibleDescription { get; set; }
+		public bool HelpButtonVisible { get; set; }
+		public string MinimizeButtonAccessibleName { get; set; }
+		public string MinimizeButtonAccessibleDescription { get; set; }
+
+		public void SetGalleryItemHeightMeasurementMode(Gallery gallery, GalleryItemHeightMeasurementMode mode)
+		{
+			_galleryItemHeightMeasurementModes[gallery] = mode;
+		}
+
+		/// <summary>Whether only the tab headers show; a double click on a header switches it.</summary>
+		public bool Minimized
+		{
+			get { return _minimized; }
+			set
+			{
+				if (_minimized == value)
+					return;
+				_minimized = value;
+				Height = value ? ToolbarHeight + HeaderHeight + 2 : _expandedHeight;
+				PerformLayout();
+				Invalidate();
+				MinimizedChanged?.Invoke(this, EventArgs.Empty);
+			}
+		}
+
+		public event EventHandler MinimizedChanged;
+
+		protected override void OnSizeChanged(EventArgs e)
+		{
+			if (!_minimized)
+				_expandedHeight = Height;
+			base.OnSizeChanged(e);
+		}
+
+		protected override void OnMouseDoubleClick(MouseEventArgs e)
+		{
+			base.OnMouseDoubleClick(e);
+			if (e.Button == MouseButtons.Left && e.Y >= ToolbarHeight && e.Y < ToolbarHeight + HeaderHeight && !ApplicationButtonBounds.Contains(e.Location))
+				Minimized = !Minimized;
 		}
 
 		public string ApplicationButtonKeyTip { get; set; }
@@ -470,8 +587,40 @@ namespace Elegant.Ui
 			UseVisualThemeForBackground = true;
 		}
 
+		private readonly ScreenTip _dialogLauncherButtonScreenTip = new ScreenTip();
+		private readonly Dictionary<System.Windows.Forms.Control, bool> _flowBreaks = new Dictionary<System.Windows.Forms.Control, bool>();
+		private bool _expanded = true;
+
 		public bool DialogLauncherButtonVisible { get; set; }
+		public bool DialogLauncherButtonEnabled { get; set; } = true;
 		public string DialogLauncherButtonCommandName { get; set; }
+		public string DialogLauncherButtonKeyTip { get; set; }
+
+		public ScreenTip DialogLauncherButtonScreenTip
+		{
+			get { return _dialogLauncherButtonScreenTip; }
+		}
+
+		/// <summary>Whether the group shows its controls; a collapsed group is a button that opens them.</summary>
+		public bool Expanded
+		{
+			get { return _expanded; }
+			set
+			{
+				if (_expanded == value)
+					return;
+				_expanded = value;
+				PerformLayout();
+				Invalidate();
+			}
+		}
+
+		/// <summary>Makes the control start a new column.</summary>
+		public void SetFlowBreak(System.Windows.Forms.Control control, bool value)
+		{
+			_flowBreaks[control] = value;
+			PerformLayout();
+		}
 
 		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
 		{
@@ -499,7 +648,7 @@ namespace Elegant.Ui
 			if (control is Gallery)
 				return true;
 			Control elegant = control as Control;
-			if (elegant != null && (elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
+			if (elegant != null && ((string)elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
 			return control.Height > RowHeight * 2 - 4;
 		}
@@ -513,7 +662,7 @@ namespace Elegant.Ui
 			if (control is ToggleButton || control is Button && !(control is DropDown))
 			{
 				Control elegant = (Control)control;
-				if (elegant.SmallImages.GetImage("Normal") != null && (elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
+				if (elegant.SmallImages.GetImage("Normal") != null && ((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
 					width = RowHeight - 2;
 			}
 			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
@@ -614,7 +763,7 @@ namespace Elegant.Ui
 	public partial class RibbonContextualTabGroup : Component
 	{
 		private readonly RibbonTabPageCollection _tabPages;
-		private bool _visible;
+		private bool _visible = true;
 
 		public RibbonContextualTabGroup()
 		{
