@@ -139,6 +139,8 @@ namespace Elegant.Ui
 			Dock = DockStyle.Fill;
 			_host.ClientSize = size;
 			_host.Location = screenLocation;
+			// A popup that sets no direction of its own takes the default direction.
+			_host.RightToLeft = DefaultRightToLeft;
 			Form ownerForm = owner == null ? null : owner.FindForm();
 			_host.Owner = ownerForm is PopupHostForm ? ownerForm.Owner : ownerForm;
 			if (!_shownPopups.Contains(this))

@@ -545,6 +545,7 @@ namespace Elegant.Ui
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
+			FitGroups();
 			int x = 4;
 			foreach (System.Windows.Forms.Control control in Controls)
 			{
@@ -554,6 +555,37 @@ namespace Elegant.Ui
 				control.SetBounds(x, 3, width, Math.Max(0, Height - 6));
 				x += width + 2;
 			}
+		}
+
+		/// <summary>
+		/// Reduces the groups, from the right, step by step until they fit the page: large controls
+		/// become small, then show their image only, then the group collapses.
+		/// </summary>
+		private void FitGroups()
+		{
+			if (Width <= 0)
+				return;
+			List<RibbonGroup> groups = new List<RibbonGroup>();
+			foreach (System.Windows.Forms.Control control in Controls)
+			{
+				if (control is RibbonGroup && !IsHidden(control))
+					groups.Add((RibbonGroup)control);
+			}
+			foreach (RibbonGroup group in groups)
+				group.Reduction = 0;
+			for (int step = 1; step <= RibbonGroup.CollapsedReduction && GetGroupsWidth(groups) > Width - 4; step++)
+			{
+				for (int i = groups.Count - 1; i >= 0 && GetGroupsWidth(groups) > Width - 4; i--)
+					groups[i].Reduction = step;
+			}
+		}
+
+		private static int GetGroupsWidth(List<RibbonGroup> groups)
+		{
+			int width = 4;
+			foreach (RibbonGroup group in groups)
+				width += group.GetPreferredSize(Size.Empty).Width + 2;
+			return width;
 		}
 
 		protected override void OnControlAdded(ControlEventArgs e)
@@ -643,29 +675,98 @@ namespace Elegant.Ui
 		{
 		}
 
-		private static bool IsTall(System.Windows.Forms.Control control)
+		internal const int CollapsedReduction = 3;
+		private int _reduction;
+
+		/// <summary>
+		/// How far the tab page reduced the group to fit: 0 not at all, 1 large controls are small,
+		/// 2 small controls show their image only, 3 the group is collapsed.
+		/// </summary>
+		internal int Reduction
+		{
+			get { return _reduction; }
+			set
+			{
+				if (_reduction == value)
+					return;
+				_reduction = value;
+				Expanded = value < CollapsedReduction;
+				PerformLayout();
+			}
+		}
+
+		/// <summary>Whether the control's level range (or fixed level) allows the level.</summary>
+		private static bool AllowsLevel(Control control, string level)
+		{
+			string fixedLevel = control.InformativenessFixedLevel, minimum = control.InformativenessMinimumLevel;
+			if (fixedLevel != null)
+				return fixedLevel.EndsWith(":" + level);
+			return minimum == null || !minimum.EndsWith("LargeImageWithText") || level == "LargeImageWithText";
+		}
+
+		private bool IsTall(System.Windows.Forms.Control control)
 		{
 			if (control is Gallery)
 				return true;
 			Control elegant = control as Control;
 			if (elegant != null && ((string)elegant.InformativenessMinimumLevel ?? "").EndsWith("LargeImageWithText"))
 				return true;
+			if (_reduction > 0 && elegant != null && AllowsLevel(elegant, "SmallImageWithText"))
+				return false;
 			return control.Height > RowHeight * 2 - 4;
 		}
 
-		private static Size GetItemSize(System.Windows.Forms.Control control)
+		/// <summary>Whether a small control shows its image only.</summary>
+		private bool IsImageOnly(System.Windows.Forms.Control control)
+		{
+			Control elegant = control as Control;
+			if (elegant == null || !(control is Button) || control is DropDown || IsTall(control) || elegant.SmallImages.GetImage("Normal") == null)
+				return false;
+			if (((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal"))
+				return true;
+			return _reduction >= 2 && AllowsLevel(elegant, "SmallImage") && !elegant.InformativenessExcludedLevels.Contains("Elegant.Ui.RibbonGroupButtonInformativenessLevel:SmallImage");
+		}
+
+		private Size GetItemSize(System.Windows.Forms.Control control)
 		{
 			if (control is Separator)
 				return new Size(2, 0);
 			Size preferred = control.GetPreferredSize(Size.Empty);
 			int width = control.Width > 0 && !control.AutoSize ? control.Width : preferred.Width;
-			if (control is ToggleButton || control is Button && !(control is DropDown))
-			{
-				Control elegant = (Control)control;
-				if (elegant.SmallImages.GetImage("Normal") != null && ((string)elegant.InformativenessMaximumLevel ?? "").EndsWith("Normal") && !IsTall(control))
-					width = RowHeight - 2;
-			}
+			if (IsImageOnly(control))
+				width = RowHeight - 2;
 			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
+		}
+
+		/// <summary>Records the level the layout gave the control, for those who show it.</summary>
+		private void SetInformativeness(Control control)
+		{
+			string type;
+			string[] levels;
+			string level;
+			if (control is Gallery)
+			{
+				type = "RibbonGroupGalleryInformativenessLevel";
+				levels = new[] { "DropDownSmallImageWithText", "DropDownLargeImageWithText", "Expanded" };
+				level = ((Gallery)control).IsDropDown ? "DropDownLargeImageWithText" : "Expanded";
+			}
+			else if (control is InputControlWithLabel)
+			{
+				type = control.GetType().Name + "InformativenessLevel";
+				levels = new[] { control.GetType().Name, control.GetType().Name + "WithImage", control.GetType().Name + "WithLabel", control.GetType().Name + "WithImageAndLabel" };
+				string given = control.InformativenessFixedLevel ?? control.InformativenessMaximumLevel;
+				level = given != null ? given.Substring(given.LastIndexOf(':') + 1) : levels[levels.Length - 1];
+			}
+			else
+			{
+				type = "RibbonGroupButtonInformativenessLevel";
+				levels = new[] { "SmallImage", "SmallImageWithText", "LargeImageWithText" };
+				level = IsTall(control) ? "LargeImageWithText" : IsImageOnly(control) ? "SmallImage" : "SmallImageWithText";
+			}
+			int index = Math.Max(0, Array.IndexOf(levels, level));
+			string minimum = control.InformativenessFixedLevel ?? control.InformativenessMinimumLevel ?? "Elegant.Ui." + type + ":" + levels[0];
+			string maximum = control.InformativenessFixedLevel ?? control.InformativenessMaximumLevel ?? "Elegant.Ui." + type + ":" + levels[levels.Length - 1];
+			control.Informativeness = new ControlInformativeness(level, (index + 1) * 100 / levels.Length, minimum, maximum);
 		}
 
 		/// <summary>Lays the controls out and returns the width they take.</summary>
@@ -677,6 +778,14 @@ namespace Elegant.Ui
 			{
 				if (IsHidden(control))
 					continue;
+				if (!_expanded)
+				{
+					if (apply)
+						control.SetBounds(0, 0, 0, 0);
+					continue;
+				}
+				if (apply && control is Control)
+					SetInformativeness((Control)control);
 				Size size = GetItemSize(control);
 				if (IsTall(control) || control is Separator)
 				{
