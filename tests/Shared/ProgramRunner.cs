@@ -20,7 +20,7 @@ namespace Elegant.Ui.Tests
 			Timer timer = new Timer { Interval = 50 };
 			timer.Tick += (sender, e) =>
 			{
-				TForm form = Application.OpenForms.OfType<TForm>().FirstOrDefault(f => f.Visible);
+				TForm form = Application.OpenForms.OfType<TForm>().FirstOrDefault(f => f.Visible && Application.MessageLoop);
 				if (form == null)
 				{
 					if (DateTime.Now > deadline)
