@@ -41,6 +41,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 		{
 			// The main window's controls cast SlideShow.Data to bool while they are built.
 			ApplicationCommands.SlideShow.Data = false;
+			// The search asks for ten images until the user sets another count.
 			if (ApplicationCommands.GoogleImageCount.Data == null)
 				ApplicationCommands.GoogleImageCount.Data = 10;
 
