@@ -231,13 +231,14 @@ namespace Elegant.Ui
 				}
 				else
 				{
-					g.DrawImage(image, new Rectangle(bounds.Left + 3, bounds.Top + (bounds.Height - size.Height) / 2, size.Width, size.Height));
-					textBounds = Rectangle.FromLTRB(bounds.Left + size.Width + 6, bounds.Top, bounds.Right, bounds.Bottom);
+					bool rtl = RightToLeft == RightToLeft.Yes;
+					g.DrawImage(image, new Rectangle(rtl ? bounds.Right - 3 - size.Width : bounds.Left + 3, bounds.Top + (bounds.Height - size.Height) / 2, size.Width, size.Height));
+					textBounds = rtl ? Rectangle.FromLTRB(bounds.Left, bounds.Top, bounds.Right - size.Width - 6, bounds.Bottom) : Rectangle.FromLTRB(bounds.Left + size.Width + 6, bounds.Top, bounds.Right, bounds.Bottom);
 				}
 			}
 			if (!string.IsNullOrEmpty(Text))
 			{
-				TextFormatFlags flags = TextFormatFlags.WordBreak | TextFormatFlags.EndEllipsis | (image != null && textBounds.Top > bounds.Top ? TextFormatFlags.HorizontalCenter : TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+				TextFormatFlags flags = TextFormatFlags.WordBreak | TextFormatFlags.EndEllipsis | (image != null && textBounds.Top > bounds.Top ? TextFormatFlags.HorizontalCenter : TextFormatFlags.VerticalCenter | (RightToLeft == RightToLeft.Yes ? TextFormatFlags.Right : TextFormatFlags.Left));
 				TextRenderer.DrawText(g, Text, Font, textBounds, textColor, flags);
 			}
 		}

@@ -552,7 +552,7 @@ namespace Elegant.Ui
 				if (IsHidden(control))
 					continue;
 				int width = control is RibbonGroup ? ((RibbonGroup)control).GetPreferredSize(Size.Empty).Width : control.Width;
-				control.SetBounds(x, 3, width, Math.Max(0, Height - 6));
+				control.SetBounds(MirroredLeft(this, x, width), 3, width, Math.Max(0, Height - 6));
 				x += width + 2;
 			}
 		}
@@ -578,6 +578,18 @@ namespace Elegant.Ui
 				for (int i = groups.Count - 1; i >= 0 && GetGroupsWidth(groups) > Width - 4; i--)
 					groups[i].Reduction = step;
 			}
+		}
+
+		/// <summary>The left of a child laid out from the left, mirrored in a right-to-left parent.</summary>
+		internal static int MirroredLeft(System.Windows.Forms.Control parent, int left, int width)
+		{
+			return parent.RightToLeft == RightToLeft.Yes ? parent.Width - left - width : left;
+		}
+
+		protected override void OnRightToLeftChanged(EventArgs e)
+		{
+			base.OnRightToLeftChanged(e);
+			PerformLayout();
 		}
 
 		private static int GetGroupsWidth(List<RibbonGroup> groups)
@@ -676,6 +688,13 @@ namespace Elegant.Ui
 		}
 
 		internal const int CollapsedReduction = 3;
+
+		protected override void OnRightToLeftChanged(EventArgs e)
+		{
+			base.OnRightToLeftChanged(e);
+			PerformLayout();
+		}
+
 		private int _reduction;
 
 		/// <summary>
@@ -797,12 +816,12 @@ namespace Elegant.Ui
 					}
 					int width = control is Separator ? 2 : size.Width;
 					if (apply)
-						control.SetBounds(x + (control is Separator ? 2 : 0), 2, width, contentHeight - 4);
+						control.SetBounds(RibbonTabPage.MirroredLeft(this, x + (control is Separator ? 2 : 0), width), 2, width, contentHeight - 4);
 					x += width + (control is Separator ? 6 : 2);
 					continue;
 				}
 				if (apply)
-					control.SetBounds(x, 2 + row * RowHeight, size.Width, Math.Min(size.Height, RowHeight - 2));
+					control.SetBounds(RibbonTabPage.MirroredLeft(this, x, size.Width), 2 + row * RowHeight, size.Width, Math.Min(size.Height, RowHeight - 2));
 				columnWidth = Math.Max(columnWidth, size.Width);
 				row++;
 				if (row == 3 || 2 + (row + 1) * RowHeight > contentHeight + 2)
