@@ -143,6 +143,11 @@ namespace Elegant.Ui
 			_host.Owner = ownerForm is PopupHostForm ? ownerForm.Owner : ownerForm;
 			if (!_shownPopups.Contains(this))
 				_shownPopups.Add(this);
+			if (!_outsideClickFilterAdded)
+			{
+				Application.AddMessageFilter(new OutsideClickFilter());
+				_outsideClickFilterAdded = true;
+			}
 			_host.Show();
 			PerformLayout();
 		}
@@ -230,6 +235,44 @@ namespace Elegant.Ui
 				host.Dispose();
 			}
 			base.Dispose(disposing);
+		}
+
+		[ThreadStatic]
+		private static bool _outsideClickFilterAdded;
+
+		/// <summary>Whether the control lies in the popup, in a popup opened from it, or in the control that opened it.</summary>
+		private static bool IsWithin(System.Windows.Forms.Control target, Popup popup)
+		{
+			for (System.Windows.Forms.Control c = target; c != null; c = c.Parent)
+			{
+				if (c == popup.PlacementControl)
+					return true;
+				for (Popup p = c as Popup; p != null; p = p.GetParentPopup())
+				{
+					if (p == popup)
+						return true;
+				}
+			}
+			return false;
+		}
+
+		/// <summary>Hides the open popups when the user presses a mouse button outside them.</summary>
+		private class OutsideClickFilter : IMessageFilter
+		{
+			public bool PreFilterMessage(ref Message m)
+			{
+				const int WM_LBUTTONDOWN = 0x201, WM_RBUTTONDOWN = 0x204, WM_NCLBUTTONDOWN = 0xA1;
+				if ((m.Msg == WM_LBUTTONDOWN || m.Msg == WM_RBUTTONDOWN || m.Msg == WM_NCLBUTTONDOWN) && _shownPopups.Count > 0)
+				{
+					System.Windows.Forms.Control target = System.Windows.Forms.Control.FromHandle(m.HWnd);
+					foreach (Popup popup in _shownPopups.ToArray())
+					{
+						if (popup.GetParentPopup() == null && !IsWithin(target, popup))
+							popup.Hide();
+					}
+				}
+				return false;
+			}
 		}
 
 		/// <summary>The borderless window a popup is shown in; it hides the popup when the user
