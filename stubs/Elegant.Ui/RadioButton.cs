@@ -21,14 +21,20 @@ namespace Elegant.Ui
 
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
-			Rectangle mark = new Rectangle(2, (Height - 12) / 2, 11, 11);
-			e.Graphics.FillEllipse(SystemBrushes.Window, mark);
-			using (Pen pen = new Pen(Palette.Border))
-				e.Graphics.DrawEllipse(pen, mark);
-			if (Pressed)
+			RadioButtonSkin skin = Skin as RadioButtonSkin;
+			Size checkSize = skin != null ? skin.CheckSize : new Size(12, 12);
+			Rectangle mark = new Rectangle(2, (Height - checkSize.Height) / 2, checkSize.Width - 1, checkSize.Height - 1);
+			string glyphState = (Pressed ? "Checked" : "Unchecked") + (!Enabled ? "Disabled" : IsMouseDown ? "Pressed" : IsHovered ? "Hovered" : "Normal");
+			if (!PaintThemeGlyph(e.Graphics, "RadioButtonGlyph" + glyphState, new Rectangle(mark.Location, checkSize)))
 			{
-				using (Brush brush = new SolidBrush(Palette.Foreground))
-					e.Graphics.FillEllipse(brush, mark.Left + 3, mark.Top + 3, 5, 5);
+				e.Graphics.FillEllipse(SystemBrushes.Window, mark);
+				using (Pen pen = new Pen(Palette.Border))
+					e.Graphics.DrawEllipse(pen, mark);
+				if (Pressed)
+				{
+					using (Brush brush = new SolidBrush(Palette.Foreground))
+						e.Graphics.FillEllipse(brush, mark.Left + 3, mark.Top + 3, 5, 5);
+				}
 			}
 			TextRenderer.DrawText(e.Graphics, Text, Font, new Rectangle(mark.Right + 4, 0, Width - mark.Right - 4, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
 		}
