@@ -432,7 +432,7 @@ namespace Elegant.Ui
 		private void ShowDropDown()
 		{
 			_list.Items.Clear();
-			_list.ItemHeight = Math.Max(1, Math.Min(255, ItemHeight));
+			_list.ItemHeight = Math.Max(Font.Height + 2, Math.Min(255, ItemHeight));
 			foreach (object item in Items)
 				_list.Items.Add(item);
 			if (SelectedIndex >= 0)
@@ -476,7 +476,7 @@ namespace Elegant.Ui
 				e.Graphics.DrawImage(image, new Rectangle(bounds.Left + 2, bounds.Top + (bounds.Height - 16) / 2, 16, 16));
 				bounds = Rectangle.FromLTRB(bounds.Left + 20, bounds.Top, bounds.Right, bounds.Bottom);
 			}
-			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.SingleLine);
 		}
 
 		/// <summary>Simulates the user choosing item <paramref name="index"/> from the drop-down list.</summary>

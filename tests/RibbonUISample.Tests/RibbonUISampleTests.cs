@@ -221,9 +221,12 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 		[Fact]
 		public void MinimizingTheRibbonRepaintsAndClosingSavesTheSettings()
 		{
+			Settings.Default.ApplicationButtonAnimationEnabled = true;
 			Run(form =>
 			{
 				Ribbon ribbon = Field<Ribbon>(form, "SampleRibbon");
+				Assert.True(ribbon.ApplicationButtonAnimationEnabled);
+				Settings.Default.ApplicationButtonAnimationEnabled = false;
 				int height = ribbon.Height;
 				ProgramRunner.Mouse(ribbon, "OnMouseDoubleClick", 200, 36);
 				Assert.True(ribbon.Minimized);
@@ -261,6 +264,44 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 				shapes.ClickItem((GalleryItem)shapes.Items[2]);
 				Assert.Same(shapes.Items[2], shapes.SelectedItem);
 				shapes.Popup.Hide();
+			});
+		}
+
+		[Fact]
+		public void HiddenButtonStylePickerLeavesNoGapInTheFormControlsRow()
+		{
+			Run(form =>
+			{
+				ComboBox themes = Field<ComboBox>(form, "VisualThemeComboBox");
+				ComboBox buttonStyles = Field<ComboBox>(form, "ApplicationButtonStyleComboBox");
+				CheckBox show = Field<CheckBox>(form, "ShowContextualTabsCheckBox");
+				int left = show.Left;
+				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2007BlueTheme));
+				Application.DoEvents();
+				Assert.Equal(left - buttonStyles.Margin.Horizontal - buttonStyles.Width, show.Left);
+				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2010TPTheme));
+				Application.DoEvents();
+				Assert.Equal(left, show.Left);
+			});
+		}
+
+		[Fact]
+		public void TopScrollButtonShowsOnlyOnceTheListIsScrolledAndScrollsBack()
+		{
+			Run(form =>
+			{
+				form.Size = new Size(1000, 500);
+				RibbonInformativenessIndicator indicator = form.Controls.OfType<RibbonInformativenessIndicator>().Single();
+				Control list = indicator.Controls.OfType<RibbonTabPageInformativenessIndicator>().Single();
+				RibbonInformativenessIndicatorScrollButton top = indicator.Controls.OfType<RibbonInformativenessIndicatorScrollButton>().Single(b => b.IsTop);
+				int start = list.Top;
+				Assert.True(top.Bounds.IsEmpty);
+				indicator.IncreaseScrollPosition(-30);
+				Assert.False(top.Bounds.IsEmpty);
+				ProgramRunner.Mouse(top, "OnMouseEnter", 0, 0);
+				Assert.True(WaitFor(() => list.Top == start));
+				ProgramRunner.Mouse(top, "OnMouseLeave", 0, 0);
+				Assert.True(top.Bounds.IsEmpty);
 			});
 		}
 	}
