@@ -522,6 +522,27 @@ namespace Elegant.Ui
 			}
 		}
 
+		private static ToolTip _screenTipWindow;
+
+		/// <summary>Shows the screen tip (caption, then text) below the control while the mouse rests on it.</summary>
+		protected override void OnMouseHover(EventArgs e)
+		{
+			base.OnMouseHover(e);
+			string tip = string.IsNullOrEmpty(_screenTip.Text) ? _screenTip.Caption : _screenTip.Caption + "\n" + _screenTip.Text;
+			if (string.IsNullOrEmpty(tip))
+				return;
+			if (_screenTipWindow == null)
+				_screenTipWindow = new ToolTip();
+			_screenTipWindow.Show(tip, this, 0, Height + 2, 5000);
+		}
+
+		protected override void OnMouseLeave(EventArgs e)
+		{
+			if (_screenTipWindow != null)
+				_screenTipWindow.Hide(this);
+			base.OnMouseLeave(e);
+		}
+
 		protected override void OnPaint(PaintEventArgs e)
 		{
 			base.OnPaint(e);
