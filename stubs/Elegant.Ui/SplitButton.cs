@@ -2,7 +2,6 @@
 // drop-down part beside it, and the menu button.
 using System;
 using System.ComponentModel;
-using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
