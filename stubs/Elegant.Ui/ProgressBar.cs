@@ -1,11 +1,13 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the progress bar.
 using System;
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
 	/// <summary>A bar filled in proportion of its value between its minimum and maximum.</summary>
+	[ToolboxItem(true)]
 	public partial class ProgressBar : Control
 	{
 		private int _minimum;

@@ -1,10 +1,12 @@
 // Stand-in for the Elegant.Ui library (not in the repository): the radio button.
+using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
 
 namespace Elegant.Ui
 {
 	/// <summary>A toggle button drawn as a round mark with text; one of its radio group is pressed.</summary>
+	[ToolboxItem(true)]
 	public partial class RadioButton : ToggleButton
 	{
 		protected override void OnClick(System.EventArgs e)
