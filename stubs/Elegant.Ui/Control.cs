@@ -596,6 +596,7 @@ namespace Elegant.Ui
 			PreviewMouseLeave?.Invoke(this, e);
 		}
 
+		private static readonly bool _isMono = Type.GetType("Mono.Runtime") != null;
 		private static Control _pressTarget;
 		private bool _mouseInside;
 
@@ -615,6 +616,12 @@ namespace Elegant.Ui
 			{
 				_mouseInside = false;
 				return Preview(new PreviewEventArgs(this), (c, e) => c.OnPreviewMouseLeave(e));
+			}
+			// Mono tells of the mouse coming in with a message of its own (0x401); Windows with the first move.
+			if (m.Msg == 0x401 && _isMono)
+			{
+				_mouseInside = true;
+				return Preview(new PreviewEventArgs(this), (c, e) => c.OnPreviewMouseEnter(e));
 			}
 			if (m.Msg < 0x200 || m.Msg > 0x209)
 				return false;
