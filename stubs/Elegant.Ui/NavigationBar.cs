@@ -782,8 +782,7 @@ namespace Elegant.Ui
 		public object Tag { get; set; }
 		public NavigationBarGroupContentSizeMode ContentSizeMode { get; set; }
 
-		[Browsable(false)]
-		public GroupedNavigationBar Bar { get; internal set; }
+		internal GroupedNavigationBar Bar { get; set; }
 
 		public System.Windows.Forms.Control ContentControl
 		{
@@ -1138,7 +1137,7 @@ namespace Elegant.Ui
 			Controls.Add(_dropDown);
 		}
 
-		public class IconButton
+		internal class IconButton
 		{
 			internal IconButton(NavigationBarGroup group, Rectangle bounds)
 			{

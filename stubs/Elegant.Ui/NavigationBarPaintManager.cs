@@ -137,7 +137,8 @@ namespace Elegant.Ui
 			Render(CaptionBackgroundGlyph, control, g, bounds);
 			Color color = Or(CaptionTextColor, SkinManager.Palette.Foreground);
 			Rectangle text = Rectangle.FromLTRB(bounds.Left + 6, bounds.Top, (minimizeButton.IsEmpty ? closeButton.IsEmpty ? bounds.Right : closeButton.Left : minimizeButton.Left) - 2, bounds.Bottom);
-			TextRenderer.DrawText(g, control.Text, control.HeaderFont, text, color, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+			if (!control.Minimized)
+				TextRenderer.DrawText(g, control.Text, control.HeaderFont, text, color, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
 			if (!minimizeButton.IsEmpty)
 			{
 				Render(hovered == NavigationBarHitTestResultType.MinimizeButton ? MinimizeButtonBackgroundHoveredGlyph : MinimizeButtonBackgroundNormalGlyph, control, g, minimizeButton);
@@ -163,9 +164,12 @@ namespace Elegant.Ui
 		public virtual void PaintMinimized(GroupedNavigationBar control, Graphics g, Rectangle bounds, string text, bool hovered)
 		{
 			Render(hovered ? MinimizedContentDropDownBackgroundHoveredGlyph : MinimizedContentDropDownBackgroundNormalGlyph, control, g, bounds);
-			using (StringFormat format = new StringFormat(StringFormatFlags.DirectionVertical))
-			using (Brush brush = new SolidBrush(Or(CaptionMinimizedContentDropDownTextColor, SkinManager.Palette.Foreground)))
-				g.DrawString(text ?? "", control.HeaderFont, brush, new RectangleF(bounds.Left + 4, bounds.Top + 4, bounds.Width - 4, bounds.Height - 8), format);
+			// The title runs down the strip.
+			System.Drawing.Drawing2D.GraphicsState state = g.Save();
+			g.TranslateTransform(bounds.Right - 4, bounds.Top + 4);
+			g.RotateTransform(90);
+			TextRenderer.DrawText(g, text, control.HeaderFont, new Rectangle(0, 0, bounds.Height - 8, bounds.Width - 8), Or(CaptionMinimizedContentDropDownTextColor, SkinManager.Palette.Foreground), TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.EndEllipsis);
+			g.Restore(state);
 		}
 
 		public virtual void PaintGroupHeader(GroupedNavigationBar control, Graphics g, NavigationBarGroup group, Rectangle bounds, bool hovered, bool outlook)
