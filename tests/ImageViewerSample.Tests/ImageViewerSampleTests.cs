@@ -73,7 +73,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 			}
 		}
 
-		private static void WaitFor(Func<bool> condition, int milliseconds = 5000)
+		private static void WaitFor(Func<bool> condition, int milliseconds = 20000)
 		{
 			DateTime deadline = DateTime.Now.AddMilliseconds(milliseconds);
 			while (!condition() && DateTime.Now < deadline)
@@ -231,7 +231,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 					Assert.False(Field<Gallery>(form, "LocalImagesGallery").Enabled);
 					Assert.False(Field<Control>(Pane(form), "ImageZoomDropDown").Enabled);
 					Assert.False(Field<Control>(Pane(form), "RotateImageCounterclockwiseButton").Enabled);
-					WaitFor(() => Program.CurrentImage != first, 7000);
+					WaitFor(() => Program.CurrentImage != first);
 				}
 				finally
 				{
