@@ -343,9 +343,16 @@ namespace Elegant.Ui
 			AutoSize = true;
 		}
 
-		private static int GetItemWidth(System.Windows.Forms.Control control)
+		/// <summary>Whether the group is at its tight level, where buttons with an image show the image only.</summary>
+		private bool IsTight
 		{
-			return control is Button && string.IsNullOrEmpty(control.Text) ? 22 : Math.Max(22, control.GetPreferredSize(Size.Empty).Width);
+			get { return ((string)InformativenessFixedLevel ?? (string)InformativenessMaximumLevel ?? "").EndsWith(":Tight"); }
+		}
+
+		private int GetItemWidth(System.Windows.Forms.Control control)
+		{
+			bool imageOnly = IsTight && control is Button && ((Button)control).SmallImages.GetImage("Normal") != null;
+			return control is Button && (string.IsNullOrEmpty(control.Text) || imageOnly) ? 22 : Math.Max(22, control.GetPreferredSize(Size.Empty).Width);
 		}
 
 		protected override void OnLayout(LayoutEventArgs levent)

@@ -545,6 +545,9 @@ namespace Elegant.Ui
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
+			// The groups' own layouts, which the fitting sets off, ask the page to lay out again.
+			if (_fitting)
+				return;
 			FitGroups();
 			int x = 4;
 			foreach (System.Windows.Forms.Control control in Controls)
@@ -561,10 +564,25 @@ namespace Elegant.Ui
 		/// Reduces the groups, from the right, step by step until they fit the page: large controls
 		/// become small, then show their image only, then the group collapses.
 		/// </summary>
+		private bool _fitting;
+
 		private void FitGroups()
 		{
 			if (Width <= 0)
 				return;
+			_fitting = true;
+			try
+			{
+				FitGroupsCore();
+			}
+			finally
+			{
+				_fitting = false;
+			}
+		}
+
+		private void FitGroupsCore()
+		{
 			List<RibbonGroup> groups = new List<RibbonGroup>();
 			foreach (System.Windows.Forms.Control control in Controls)
 			{
@@ -688,6 +706,19 @@ namespace Elegant.Ui
 		}
 
 		internal const int CollapsedReduction = 3;
+		private readonly Dictionary<System.Windows.Forms.Control, Size> _naturalSizes = new Dictionary<System.Windows.Forms.Control, Size>();
+
+		/// <summary>The size the control had when the group first laid it out, before any reduction.</summary>
+		private Size NaturalSize(System.Windows.Forms.Control control)
+		{
+			Size size;
+			if (!_naturalSizes.TryGetValue(control, out size))
+			{
+				size = control.Size;
+				_naturalSizes[control] = size;
+			}
+			return size;
+		}
 
 		protected override void OnRightToLeftChanged(EventArgs e)
 		{
@@ -732,7 +763,7 @@ namespace Elegant.Ui
 				return true;
 			if (_reduction > 0 && elegant != null && AllowsLevel(elegant, "SmallImageWithText"))
 				return false;
-			return control.Height > RowHeight * 2 - 4;
+			return NaturalSize(control).Height > RowHeight * 2 - 4;
 		}
 
 		/// <summary>Whether a small control shows its image only.</summary>
@@ -751,10 +782,10 @@ namespace Elegant.Ui
 			if (control is Separator)
 				return new Size(2, 0);
 			Size preferred = control.GetPreferredSize(Size.Empty);
-			int width = control.Width > 0 && !control.AutoSize ? control.Width : preferred.Width;
+			int width = NaturalSize(control).Width > 0 && !control.AutoSize ? NaturalSize(control).Width : preferred.Width;
 			if (IsImageOnly(control))
 				width = RowHeight - 2;
-			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
+			return new Size(Math.Max(width, 8), NaturalSize(control).Height > 0 ? NaturalSize(control).Height : RowHeight - 2);
 		}
 
 		/// <summary>Records the level the layout gave the control, for those who show it.</summary>
@@ -864,6 +895,7 @@ namespace Elegant.Ui
 		{
 			base.OnControlRemoved(e);
 			_layoutGroupNames.Remove(e.Control);
+			_naturalSizes.Remove(e.Control);
 			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
