@@ -708,16 +708,19 @@ namespace Elegant.Ui
 		internal const int CollapsedReduction = 3;
 		private readonly Dictionary<System.Windows.Forms.Control, Size> _naturalSizes = new Dictionary<System.Windows.Forms.Control, Size>();
 
-		/// <summary>The size the control had when the group first laid it out, before any reduction.</summary>
+		private bool _applying;
+
+		/// <summary>The size the control was last given by others than the group's layout, which reductions change.</summary>
 		private Size NaturalSize(System.Windows.Forms.Control control)
 		{
 			Size size;
-			if (!_naturalSizes.TryGetValue(control, out size))
-			{
-				size = control.Size;
-				_naturalSizes[control] = size;
-			}
-			return size;
+			return _naturalSizes.TryGetValue(control, out size) ? size : control.Size;
+		}
+
+		private void Control_SizeChanged(object sender, EventArgs e)
+		{
+			if (!_applying)
+				_naturalSizes[(System.Windows.Forms.Control)sender] = ((System.Windows.Forms.Control)sender).Size;
 		}
 
 		protected override void OnRightToLeftChanged(EventArgs e)
@@ -822,6 +825,20 @@ namespace Elegant.Ui
 		/// <summary>Lays the controls out and returns the width they take.</summary>
 		private int LayoutItems(bool apply)
 		{
+			bool applying = _applying;
+			_applying = apply;
+			try
+			{
+				return LayoutItemsCore(apply);
+			}
+			finally
+			{
+				_applying = applying;
+			}
+		}
+
+		private int LayoutItemsCore(bool apply)
+		{
 			int contentHeight = Math.Max(RowHeight, Height - CaptionHeight - 2);
 			int x = 4, row = 0, columnWidth = 0;
 			foreach (System.Windows.Forms.Control control in Controls)
@@ -830,8 +847,9 @@ namespace Elegant.Ui
 					continue;
 				if (!_expanded)
 				{
+					// A collapsed group keeps its controls, at their size, out of sight.
 					if (apply)
-						control.SetBounds(0, 0, 0, 0);
+						control.SetBounds(-10000, 2, GetItemSize(control).Width, Math.Min(GetItemSize(control).Height, RowHeight - 2));
 					continue;
 				}
 				if (apply && control is Control)
@@ -884,6 +902,8 @@ namespace Elegant.Ui
 		protected override void OnControlAdded(ControlEventArgs e)
 		{
 			base.OnControlAdded(e);
+			e.Control.SizeChanged += Control_SizeChanged;
+			_naturalSizes[e.Control] = e.Control.Size;
 			// A control added at run time takes its preferred width and a row's height (Mono has
 			// already made the window of one with no size 1 x 1 by now).
 			if (IsHandleCreated)
@@ -896,6 +916,7 @@ namespace Elegant.Ui
 			base.OnControlRemoved(e);
 			_layoutGroupNames.Remove(e.Control);
 			_naturalSizes.Remove(e.Control);
+			e.Control.SizeChanged -= Control_SizeChanged;
 			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
