@@ -545,6 +545,9 @@ namespace Elegant.Ui
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
+			// The groups' own layouts, which the fitting sets off, ask the page to lay out again.
+			if (_fitting)
+				return;
 			FitGroups();
 			int x = 4;
 			foreach (System.Windows.Forms.Control control in Controls)
@@ -561,10 +564,25 @@ namespace Elegant.Ui
 		/// Reduces the groups, from the right, step by step until they fit the page: large controls
 		/// become small, then show their image only, then the group collapses.
 		/// </summary>
+		private bool _fitting;
+
 		private void FitGroups()
 		{
 			if (Width <= 0)
 				return;
+			_fitting = true;
+			try
+			{
+				FitGroupsCore();
+			}
+			finally
+			{
+				_fitting = false;
+			}
+		}
+
+		private void FitGroupsCore()
+		{
 			List<RibbonGroup> groups = new List<RibbonGroup>();
 			foreach (System.Windows.Forms.Control control in Controls)
 			{
@@ -688,6 +706,22 @@ namespace Elegant.Ui
 		}
 
 		internal const int CollapsedReduction = 3;
+		private readonly Dictionary<System.Windows.Forms.Control, Size> _naturalSizes = new Dictionary<System.Windows.Forms.Control, Size>();
+
+		private bool _applying;
+
+		/// <summary>The size the control was last given by others than the group's layout, which reductions change.</summary>
+		private Size NaturalSize(System.Windows.Forms.Control control)
+		{
+			Size size;
+			return _naturalSizes.TryGetValue(control, out size) ? size : control.Size;
+		}
+
+		private void Control_SizeChanged(object sender, EventArgs e)
+		{
+			if (!_applying)
+				_naturalSizes[(System.Windows.Forms.Control)sender] = ((System.Windows.Forms.Control)sender).Size;
+		}
 
 		protected override void OnRightToLeftChanged(EventArgs e)
 		{
@@ -732,7 +766,7 @@ namespace Elegant.Ui
 				return true;
 			if (_reduction > 0 && elegant != null && AllowsLevel(elegant, "SmallImageWithText"))
 				return false;
-			return control.Height > RowHeight * 2 - 4;
+			return NaturalSize(control).Height > RowHeight * 2 - 4;
 		}
 
 		/// <summary>Whether a small control shows its image only.</summary>
@@ -751,10 +785,10 @@ namespace Elegant.Ui
 			if (control is Separator)
 				return new Size(2, 0);
 			Size preferred = control.GetPreferredSize(Size.Empty);
-			int width = control.Width > 0 && !control.AutoSize ? control.Width : preferred.Width;
+			int width = NaturalSize(control).Width > 0 && !control.AutoSize ? NaturalSize(control).Width : preferred.Width;
 			if (IsImageOnly(control))
 				width = RowHeight - 2;
-			return new Size(Math.Max(width, 8), control.Height > 0 ? control.Height : RowHeight - 2);
+			return new Size(Math.Max(width, 8), NaturalSize(control).Height > 0 ? NaturalSize(control).Height : RowHeight - 2);
 		}
 
 		/// <summary>Records the level the layout gave the control, for those who show it.</summary>
@@ -791,6 +825,20 @@ namespace Elegant.Ui
 		/// <summary>Lays the controls out and returns the width they take.</summary>
 		private int LayoutItems(bool apply)
 		{
+			bool applying = _applying;
+			_applying = apply;
+			try
+			{
+				return LayoutItemsCore(apply);
+			}
+			finally
+			{
+				_applying = applying;
+			}
+		}
+
+		private int LayoutItemsCore(bool apply)
+		{
 			int contentHeight = Math.Max(RowHeight, Height - CaptionHeight - 2);
 			int x = 4, row = 0, columnWidth = 0;
 			foreach (System.Windows.Forms.Control control in Controls)
@@ -799,8 +847,9 @@ namespace Elegant.Ui
 					continue;
 				if (!_expanded)
 				{
+					// A collapsed group keeps its controls, at their size, out of sight.
 					if (apply)
-						control.SetBounds(0, 0, 0, 0);
+						control.SetBounds(-10000, 2, GetItemSize(control).Width, Math.Min(GetItemSize(control).Height, RowHeight - 2));
 					continue;
 				}
 				if (apply && control is Control)
@@ -853,6 +902,8 @@ namespace Elegant.Ui
 		protected override void OnControlAdded(ControlEventArgs e)
 		{
 			base.OnControlAdded(e);
+			e.Control.SizeChanged += Control_SizeChanged;
+			_naturalSizes[e.Control] = e.Control.Size;
 			// A control added at run time takes its preferred width and a row's height (Mono has
 			// already made the window of one with no size 1 x 1 by now).
 			if (IsHandleCreated)
@@ -864,6 +915,8 @@ namespace Elegant.Ui
 		{
 			base.OnControlRemoved(e);
 			_layoutGroupNames.Remove(e.Control);
+			_naturalSizes.Remove(e.Control);
+			e.Control.SizeChanged -= Control_SizeChanged;
 			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
