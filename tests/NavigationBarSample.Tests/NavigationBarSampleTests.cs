@@ -200,7 +200,12 @@ namespace Elegant.Ui.Samples.NavigationBarSample.Tests
 				ContextMenu menu = (ContextMenu)wrapper.ContextPopupMenu;
 				Assert.Same(wrapper, menu.ContextMenuControl);
 				ProgramRunner.Click(menu.Items.OfType<Button>().Single(b => b.Text == "Properties"));
-				Assert.Same(ProgramRunner.Field<NavigationBarGroup>(toolbox, "PropertiesNavigationBarGroup"), ProgramRunner.Field<GroupedNavigationBar>(toolbox, "ToolboxContainerNavigationBar").ExpandedGroup);
+				GroupedNavigationBar container = ProgramRunner.Field<GroupedNavigationBar>(toolbox, "ToolboxContainerNavigationBar");
+				Assert.Same(ProgramRunner.Field<NavigationBarGroup>(toolbox, "PropertiesNavigationBarGroup"), container.ExpandedGroup);
+				container.ExpandedGroup = container.Groups[0];
+				Send(wrapper.TheControl, LeftDoubleClick, 3, 3);
+				Send(wrapper.TheControl, LeftUp, 3, 3);
+				Assert.Same(ProgramRunner.Field<NavigationBarGroup>(toolbox, "PropertiesNavigationBarGroup"), container.ExpandedGroup);
 				Send(wrapper.TheControl, RightDown, 3, 3);
 				Send(wrapper.TheControl, RightUp, 3, 3);
 				ProgramRunner.Click(menu.Items.OfType<Button>().Single(b => b.Text == "Delete"));
