@@ -189,22 +189,12 @@ namespace Elegant.Ui.Grid
 	{
 	}
 
-	public class CellStyleCollection : Collection<CellStyle>
+	public class CellStyleCollection : ListWithEvents<CellStyle>
 	{
-		public void AddRange(CellStyle[] styles)
-		{
-			foreach (CellStyle style in styles)
-				Add(style);
-		}
 	}
 
-	public class CellButtonStyleCollection : Collection<CellButtonStyle>
+	public class CellButtonStyleCollection : ListWithEvents<CellButtonStyle>
 	{
-		public void AddRange(CellButtonStyle[] styles)
-		{
-			foreach (CellButtonStyle style in styles)
-				Add(style);
-		}
 	}
 
 	/// <summary>A button inside a cell.</summary>
@@ -455,19 +445,13 @@ namespace Elegant.Ui.Grid
 		}
 	}
 
-	public class ColumnCollection : Collection<Column>
+	public class ColumnCollection : ListWithEvents<Column>
 	{
 		private readonly BoundGridControl _owner;
 
 		internal ColumnCollection(BoundGridControl owner)
 		{
 			_owner = owner;
-		}
-
-		public void AddRange(Column[] columns)
-		{
-			foreach (Column column in columns)
-				Add(column);
 		}
 
 		protected override void InsertItem(int index, Column item)

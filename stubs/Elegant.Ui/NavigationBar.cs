@@ -733,19 +733,13 @@ namespace Elegant.Ui
 	}
 
 	/// <summary>The groups of a bar; adding one hosts its content in the bar.</summary>
-	public class NavigationBarGroupCollection : Collection<NavigationBarGroup>
+	public class NavigationBarGroupCollection : ListWithEvents<NavigationBarGroup>
 	{
 		private readonly GroupedNavigationBar _owner;
 
 		internal NavigationBarGroupCollection(GroupedNavigationBar owner)
 		{
 			_owner = owner;
-		}
-
-		public void AddRange(NavigationBarGroup[] groups)
-		{
-			foreach (NavigationBarGroup group in groups)
-				Add(group);
 		}
 
 		protected override void InsertItem(int index, NavigationBarGroup item)

@@ -76,7 +76,7 @@ namespace Elegant.Ui
 		BelowRibbon,
 	}
 
-	public class RibbonTabPageCollection : Collection<RibbonTabPage>
+	public class RibbonTabPageCollection : ListWithEvents<RibbonTabPage>
 	{
 		private readonly Ribbon _owner;
 		private readonly RibbonContextualTabGroup _group;
@@ -89,12 +89,6 @@ namespace Elegant.Ui
 		internal RibbonTabPageCollection(RibbonContextualTabGroup group)
 		{
 			_group = group;
-		}
-
-		public void AddRange(RibbonTabPage[] pages)
-		{
-			foreach (RibbonTabPage page in pages)
-				Add(page);
 		}
 
 		protected override void InsertItem(int index, RibbonTabPage item)
@@ -116,19 +110,13 @@ namespace Elegant.Ui
 		}
 	}
 
-	public class QuickAccessToolbarControlCollection : Collection<IControl>
+	public class QuickAccessToolbarControlCollection : ListWithEvents<IControl>
 	{
 		private readonly Ribbon _owner;
 
 		internal QuickAccessToolbarControlCollection(Ribbon owner)
 		{
 			_owner = owner;
-		}
-
-		public void AddRange(IControl[] controls)
-		{
-			foreach (IControl control in controls)
-				Add(control);
 		}
 
 		protected override void InsertItem(int index, IControl item)
