@@ -14,11 +14,8 @@ namespace Elegant.Ui
 
 		public CommandSourceAttribute(string sourceName, string sourceType)
 		{
-			SourceName = sourceName;
 			SourceType = sourceType;
 		}
-
-		public string SourceName { get; private set; }
 
 		/// <summary>The full name of the commands class.</summary>
 		public string SourceType { get; private set; }

@@ -59,7 +59,6 @@ namespace Elegant.Ui
 		public string Caption { get; set; }
 		public string Text { get; set; }
 		public Image Image { get; set; }
-		public string FooterText { get; set; }
 	}
 
 	/// <summary>

@@ -17,8 +17,6 @@ namespace Elegant.Ui
 	/// <summary>Lays out its controls one after another in its flow direction.</summary>
 	public partial class ControlStrip : Control
 	{
-		private ControlStylesEx _stylesEx;
-
 		public FlowDirection FlowDirection { get; set; }
 
 		/// <summary>Whether the strip's controls get their window handles even when hidden.</summary>
@@ -29,12 +27,6 @@ namespace Elegant.Ui
 
 		public void SetStyleEx(ControlStylesEx style, bool value)
 		{
-			_stylesEx = value ? _stylesEx | style : _stylesEx & ~style;
-		}
-
-		public bool GetStyleEx(ControlStylesEx style)
-		{
-			return (_stylesEx & style) == style;
 		}
 
 		protected override void OnControlAdded(ControlEventArgs e)

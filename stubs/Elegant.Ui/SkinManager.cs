@@ -404,10 +404,6 @@ namespace Elegant.Ui
 		public static void SaveToIsolatedStorageForDomain()
 		{
 		}
-
-		public static void LoadFromIsolatedStorageForDomain()
-		{
-		}
 	}
 
 	/// <summary>

@@ -55,7 +55,8 @@ namespace Elegant.Ui.Samples.StyleComposerSample
             new Command(name).DataChanged += (sender, e) =>
             {
                 apply(e.Command.Data);
-                CurrentStyleChanged?.Invoke(null, EventArgs.Empty);
+                if (CurrentStyleChanged != null)
+                    CurrentStyleChanged(null, EventArgs.Empty);
             };
         }
 
