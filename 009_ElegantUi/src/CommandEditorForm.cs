@@ -36,9 +36,6 @@ namespace Elegant.Ui
         {
             if (disposing && components != null)
             {
-                // Under Mono a disposed BindingSource keeps listening to the list it was bound to,
-                // and the command list outlives the form.
-                CommandsBindingSource.DataSource = null;
                 components.Dispose();
             }
             base.Dispose(disposing);

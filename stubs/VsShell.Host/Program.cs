@@ -1,5 +1,5 @@
-// Example host of PackageToolbox (005): it does Visual Studio's part, siting the package with a service provider
-// that holds a toolbox, and raising the package's toolbox initialization and then its toolbox upgrade.
+// Example host of PackageToolbox (005): it does Visual Studio's part, proffering a toolbox through the package's
+// own service container, and raising the package's toolbox initialization and then its toolbox upgrade.
 using System;
 using System.Drawing.Design;
 using Microsoft.VisualStudio.Shell.Interop;
@@ -11,20 +11,8 @@ namespace VsShellHost
 		public static void Main(string[] args)
 		{
 			RecordingToolboxService toolbox = new RecordingToolboxService();
-			OleServiceProvider services = new OleServiceProvider();
-			services.AddService(typeof(IToolboxService), toolbox);
 			IVsPackage package = new PackageToolbox();
-			try
-			{
-				package.SetSite(services);
-			}
-			catch (System.IO.FileNotFoundException ex)
-			{
-				// Under Mono, siting fails for want of WPF (PresentationFramework), which the Shell package's
-				// threading helper loads; the toolbox is then proffered to the package's own service container.
-				Console.WriteLine("SetSite: " + ex.Message);
-				((System.ComponentModel.Design.IServiceContainer)package).AddService(typeof(IToolboxService), toolbox);
-			}
+			((System.ComponentModel.Design.IServiceContainer)package).AddService(typeof(IToolboxService), toolbox);
 			package.ResetDefaults((uint)__VSPKGRESETFLAGS.PKGRF_TOOLBOXITEMS);
 			Print("Toolbox initialized", toolbox);
 			package.ResetDefaults((uint)__VSPKGRESETFLAGS.PKGRF_TOOLBOXSETUP);

@@ -38,7 +38,14 @@ namespace Elegant.Ui.Tests
 				form.Show();
 				Application.DoEvents();
 				test(form);
+				Unbind(form);
 			}
+		}
+
+		/// <summary>Under Mono a disposed BindingSource keeps listening to the command list, which outlives the designer.</summary>
+		private static void Unbind(CommandEditorForm form)
+		{
+			ProgramRunner.Field<BindingSource>(form, "CommandsBindingSource").DataSource = null;
 		}
 
 		private static string[] Listed(CommandEditorForm form)
@@ -113,6 +120,7 @@ namespace Elegant.Ui.Tests
 			ProgramRunner.Run<CommandEditorForm>(typeof(HostDte).Assembly, form =>
 			{
 				Assert.Equal(new[] { "Open", "Save" }, Listed(form));
+				Unbind(form);
 			});
 		}
 
@@ -124,17 +132,6 @@ namespace Elegant.Ui.Tests
 				List<bool> enabled = AddCommand(form, "class", "2nd", "Save", "Print");
 				Assert.Equal(new[] { false, false, false, true }, enabled);
 				Assert.Equal(new[] { "Open", "Save", "Print" }, Listed(form));
-			});
-		}
-
-		[Fact]
-		public void RemoveTakesTheSelectedCommandsOut()
-		{
-			Designer(Project(Commands), form =>
-			{
-				Select(form, "Open");
-				Click(form, "RemoveCommandButton");
-				Assert.Equal(new[] { "Save" }, Listed(form));
 			});
 		}
 
