@@ -387,7 +387,10 @@ namespace Elegant.Ui.Grid
 		protected internal override void OnClick(Point location, Rectangle bounds, CellStyle style)
 		{
 			if (style.AllowEdit && Value is bool)
+			{
 				Value = !(bool)Value;
+				Row.Grid.Invalidate(bounds);
+			}
 		}
 	}
 

@@ -180,7 +180,12 @@ namespace Elegant.Ui.Samples.CommandsSample.Tests
 				Assert.Equal(3, DynamicGroup(form).Controls.Count);
 				Assert.Contains(Events(form).Rows.Cast<System.Data.DataRow>(), r => (string)r["CommandName"] == "AddButton" && (string)r["EventType"] == "Executed" && (string)r["Invoker"] == "");
 				Button addButton = ProgramRunner.Field<Button>(form, "AddButtonButton");
+				Application.DoEvents();
+				bool repainted = false;
+				grid.ModifyCellStyle += (sender, e) => repainted |= e.Cell is CheckBoxCell;
 				ClickFirstRow(grid, 23 + 155 + 25);
+				Application.DoEvents();
+				Assert.True(repainted);
 				Assert.False(ApplicationCommands.AddButton.Enabled);
 				Assert.False(addButton.Enabled);
 				ClickFirstRow(grid, 23 + 155 + 25);
