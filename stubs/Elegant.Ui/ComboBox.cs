@@ -514,7 +514,26 @@ namespace Elegant.Ui
 	[ToolboxItem(true)]
 	public partial class NumericUpDown : InputControlWithLabel, ISupportInitialize
 	{
-		private readonly System.Windows.Forms.NumericUpDown _editor = new System.Windows.Forms.NumericUpDown();
+		private readonly System.Windows.Forms.NumericUpDown _editor = new Editor();
+
+		/// <summary>
+		/// The editor, whose arrows take the focus when clicked, as in WinForms (Mono's leave it), so
+		/// that a binding writes the value back when the focus leaves.
+		/// </summary>
+		private class Editor : System.Windows.Forms.NumericUpDown
+		{
+			public override void UpButton()
+			{
+				Focus();
+				base.UpButton();
+			}
+
+			public override void DownButton()
+			{
+				Focus();
+				base.DownButton();
+			}
+		}
 
 		public Image EditorImage { get; set; }
 		public Size EditorImageSize { get; set; }

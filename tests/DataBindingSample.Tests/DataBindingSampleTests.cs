@@ -149,7 +149,9 @@ namespace Elegant.Ui.Samples.DataBindingSample.Tests
 				Edit(Field<TextBox>(form, "NameTextBox"), editor => editor.Text = "Alex Grove");
 				Edit(Field<TextBox>(form, "OccupationTextBox"), editor => editor.Text = "Tester");
 				Edit(Field<TextBox>(form, "HomepageTextBox"), editor => editor.Text = "grove.example");
-				Edit(Field<NumericUpDown>(form, "AgeNumericUpDown"), editor => ((System.Windows.Forms.NumericUpDown)editor).Value = 26);
+				var ageArrows = Field<NumericUpDown>(form, "AgeNumericUpDown").Controls[0].Controls.Cast<System.Windows.Forms.Control>().Single(c => !(c is System.Windows.Forms.TextBoxBase));
+				ProgramRunner.Mouse(ageArrows, "OnMouseDown", 2, 2);
+				ProgramRunner.Mouse(ageArrows, "OnMouseUp", 2, 2);
 				Edit(Field<CheckBox>(form, "MarriedCheckBox"), ProgramRunner.Click);
 				Press(form, "NextButton");
 				Press(form, "PreviousButton");
