@@ -124,8 +124,9 @@ namespace Elegant.Ui
 		}
 
 		/// <summary>
-		/// The glyphs every theme has under their library names, painted here in the palette's
-		/// colours: the popup menu's background (the background colour inside a border).
+		/// The glyphs and skins every theme has under their library names, painted here in the palette's
+		/// colours: the popup menu's background (the background colour inside a border), and the small
+		/// check box of checked list boxes (the "CheckBox.SmallImage" skin and a glyph per check state).
 		/// </summary>
 		private static void AddPaletteGlyphs()
 		{
@@ -134,6 +135,30 @@ namespace Elegant.Ui
 				g.Clear(Palette.Border);
 			texture.SetPixel(1, 1, Palette.Background);
 			AddGlyph("PopupMenu.Normal.Background", new TextureGlyph(texture, new Padding(1)));
+			AddSkin("CheckBox.SmallImage", new CheckBoxSkin());
+			foreach (string state in new[] { "Normal", "Hovered", "Checked", "CheckedHovered", "Indeterminated", "IndeterminatedHovered" })
+				AddGlyph("CheckBox.SmallImage." + state + ".Check", new TextureGlyph(SmallCheckBoxImage(state), Padding.Empty, DockStyle.Fill));
+		}
+
+		/// <summary>A small check box of the state: a check mark or a square in the text colour, on the hover colour when hovered.</summary>
+		private static Bitmap SmallCheckBoxImage(string state)
+		{
+			Bitmap image = new Bitmap(13, 13);
+			using (Graphics g = Graphics.FromImage(image))
+			using (Pen border = new Pen(Palette.Border))
+			using (Pen mark = new Pen(Palette.Foreground, 2))
+			{
+				g.Clear(state.EndsWith("Hovered") ? Palette.Hover : SystemColors.Window);
+				g.DrawRectangle(border, 0, 0, 12, 12);
+				if (state.StartsWith("Checked"))
+					g.DrawLines(mark, new[] { new Point(2, 6), new Point(5, 9), new Point(10, 3) });
+				else if (state.StartsWith("Indeterminated"))
+				{
+					using (Brush square = new SolidBrush(Palette.Foreground))
+						g.FillRectangle(square, 3, 3, 7, 7);
+				}
+			}
+			return image;
 		}
 
 		/// <summary>The theme assemblies of the repository, by the theme and product they belong to.</summary>
