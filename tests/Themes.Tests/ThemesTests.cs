@@ -1,8 +1,6 @@
-using System;
 using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
-using Elegant.Ui.Commnon.Theme.System;
 using Elegant.Ui.Common.Theme.Office2013OrangeDarkGrey;
 using Elegant.Ui.Common.Theme.System;
 using Elegant.Ui.Samples.CommandsSample;
@@ -13,22 +11,6 @@ namespace Elegant.Ui.Themes.Tests
 {
 	public class ThemesTests
 	{
-		/// <summary>Paints onto a transparent bitmap and tells how many pixels were painted.</summary>
-		private static int PaintedPixels(Action<Graphics> paint, int width = 40, int height = 20)
-		{
-			using (Bitmap bitmap = new Bitmap(width, height))
-			{
-				using (Graphics g = Graphics.FromImage(bitmap))
-					paint(g);
-				int painted = 0;
-				for (int x = 0; x < width; x++)
-					for (int y = 0; y < height; y++)
-						if (bitmap.GetPixel(x, y).A != 0)
-							painted++;
-				return painted;
-			}
-		}
-
 		/// <summary>Asserts that the control shows at the point what the theme's glyph paints in the bounds.</summary>
 		private static void AssertPaintedWith(System.Windows.Forms.Control control, string glyphName, Rectangle bounds, Point point)
 		{
@@ -66,25 +48,11 @@ namespace Elegant.Ui.Themes.Tests
 				Size checkSize = ((CheckBoxSkin)SkinManager.GetSkin("CheckBox")).CheckSize;
 				Point box = new Point(2, (checkBox.Height - checkSize.Height) / 2);
 				AssertPaintedWith(checkBox, "CheckBoxGlyphUncheckedNormal", new Rectangle(box, checkSize), box);
+				ProgramRunner.Click(checkBox);
+				AssertPaintedWith(checkBox, "CheckBoxGlyphCheckedNormal", new Rectangle(box, checkSize), box + new Size(6, 6));
 				VerticalScrollBar scrollBar = ProgramRunner.Field<Control>(form, "AllCommandsGridControl").Controls.OfType<VerticalScrollBar>().Single();
 				AssertPaintedWith(scrollBar, "VerticalScrollBarNormalPreviousButtonGlyph", new Rectangle(0, 0, scrollBar.Width, scrollBar.Width), new Point(scrollBar.Width - 1, scrollBar.Width - 1));
 			});
-		}
-
-		[Fact]
-		public void HelpersAndGlyphsPaintOntoABitmap()
-		{
-			using (var control = new System.Windows.Forms.Control())
-			using (var rightToLeft = new System.Windows.Forms.Control { RightToLeft = RightToLeft.Yes })
-			{
-				Rectangle bounds = new Rectangle(0, 0, 40, 20);
-				Assert.True(PaintedPixels(g => Border3DPainter.Draw(control, g, bounds, Border3DStyle.Sunken)) > 0);
-				Assert.True(PaintedPixels(g => Border3DPainter.Draw(rightToLeft, g, bounds, Border3DStyle.Raised, 2)) > 0);
-				Assert.True(PaintedPixels(g => BorderPainter.Draw(control, g, bounds, Color.Red, ButtonBorderStyle.Solid)) > 0);
-				Assert.True(PaintedPixels(g => new ButtonGlyphPressed().Render(control, g, bounds)) > 0);
-				Assert.True(PaintedPixels(g => new CheckBoxGlyphCheckedNormal().Render(control, g, new Rectangle(0, 0, 13, 13))) > 0);
-				Assert.True(PaintedPixels(g => new VerticalScrollBarNextNormalTrackGlyph().Render(control, g, bounds)) > 0);
-			}
 		}
 
 		[Fact]
@@ -96,6 +64,13 @@ namespace Elegant.Ui.Themes.Tests
 				var paintManager = SkinManager.GetPaintManager<ICheckedListBoxPaintManager>();
 				Assert.IsType<CheckedListBoxPaintManager>(paintManager);
 				Assert.Equal(2, paintManager.DistanceBetweenCheckBoxAndText);
+				Size checkSize = paintManager.GetItemCheckBoxSize(new CheckedListBox());
+				using (Bitmap bitmap = new Bitmap(checkSize.Width, checkSize.Height))
+				{
+					using (Graphics g = Graphics.FromImage(bitmap))
+						paintManager.PaintItemCheckBox(new CheckedListBox(), new CheckedListBoxItemControl(), "Item", 0, false, false, CheckState.Checked, g, new Rectangle(Point.Empty, checkSize));
+					Assert.Equal(SkinManager.Palette.Foreground.ToArgb(), bitmap.GetPixel(5, 9).ToArgb());
+				}
 				Assert.Null(SkinManager.GetGlyph("ButtonGlyphNormal"));
 
 				Pick(form, "SystemOfAppMenuToggleButton");
