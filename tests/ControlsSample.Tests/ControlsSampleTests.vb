@@ -84,11 +84,13 @@ Namespace Elegant.Ui.Samples.ControlsSample.Tests
         End Sub
 
         <Fact>
-        Public Sub ThemeLoadRecoloursTheCaption()
+        Public Sub PickingAThemeRecoloursTheCaption()
             RunSample(
                 Sub(form)
                     Try
-                        SkinManager.LoadEmbeddedTheme(EmbeddedTheme.Office2010Black, Product.AllComponents)
+                        Assert.Equal(SkinManager.CurrentTheme, form.ThemeComboBox.SelectedItem)
+                        form.ThemeComboBox.SelectedItem = EmbeddedTheme.Office2010Black
+                        Assert.Equal(EmbeddedTheme.Office2010Black, SkinManager.CurrentTheme)
                         Dim skin = DirectCast(SkinManager.GetSkin("Label"), LabelSkin)
                         Assert.Equal(SkinManager.GetPalette(EmbeddedTheme.Office2010Black).Foreground, skin.ForegroundColor)
                         Assert.Equal(skin.ForegroundColor, form.SampleGroupBox.ForeColor)
