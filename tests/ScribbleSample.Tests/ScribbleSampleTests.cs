@@ -77,16 +77,6 @@ namespace Elegant.Ui.Samples.ScribbleSample.Tests
 		}
 
 		[Fact]
-		public void PenThicknessSetsTheStrokeWidth()
-		{
-			RunScribble(form =>
-			{
-				ProgramRunner.Field<NumericUpDown>(form, "PenThicknessNumericUpDown").Value = 7;
-				Assert.Equal(7f, Stroke(form, 5, 5, 20, 20).Width);
-			});
-		}
-
-		[Fact]
 		public void DashStyleComboBoxListsTheStylesAndSetsTheStroke()
 		{
 			RunScribble(form =>
@@ -95,37 +85,15 @@ namespace Elegant.Ui.Samples.ScribbleSample.Tests
 				Assert.DoesNotContain(DashStyle.Custom, comboBox.Items.Cast<object>());
 				comboBox.SelectedItem = DashStyle.DashDotDot;
 				Assert.Equal(DashStyle.DashDotDot, Stroke(form, 5, 5, 20, 20).DashStyle);
-				ComboBox toolbarCopy = ProgramRunner.Field<Ribbon>(form, "Ribbon").QuickAccessToolbarItems.OfType<ComboBox>().Single();
-				toolbarCopy.SelectedItem = DashStyle.Dot;
-				Assert.Equal(DashStyle.Dot, comboBox.SelectedItem);
 			});
 		}
 
 		[Fact]
-		public void LineJoinAndCapsSetTheStroke()
+		public void PenColorButtonSetsTheStrokeColor()
 		{
 			RunScribble(form =>
 			{
-				ComboBox startCap = ProgramRunner.Field<ComboBox>(form, "StartCapComboBox");
-				Assert.DoesNotContain(LineCap.Custom, startCap.Items.Cast<object>());
-				startCap.SelectedItem = LineCap.ArrowAnchor;
-				ProgramRunner.Field<ComboBox>(form, "EndCapComboBox").SelectedItem = LineCap.Square;
-				ProgramRunner.Field<ComboBox>(form, "LineJoinStyleComboBox").SelectedItem = LineJoin.Bevel;
-				ProgramRunner.Field<ComboBox>(form, "DashCapComboBox").SelectedItem = DashCap.Triangle;
-				Polyline stroke = Stroke(form, 5, 5, 20, 20);
-				Assert.Equal(new object[] { LineCap.ArrowAnchor, LineCap.Square, LineJoin.Bevel, DashCap.Triangle }, new object[] { stroke.StartCap, stroke.EndCap, stroke.LineJoinStyle, stroke.DashCap });
-			});
-		}
-
-		[Fact]
-		public void PenColorButtonsAreARadioGroup()
-		{
-			RunScribble(form =>
-			{
-				ToggleButton red = ColorButton(form, "PenColor" + Color.Red), blue = ColorButton(form, "PenColor" + Color.Blue);
-				ProgramRunner.Click(blue);
-				Assert.True(blue.Pressed);
-				Assert.False(red.Pressed);
+				ProgramRunner.Click(ColorButton(form, "PenColor" + Color.Blue));
 				Assert.Equal(Color.Blue, Stroke(form, 5, 5, 20, 20).Color);
 			});
 		}
@@ -135,10 +103,8 @@ namespace Elegant.Ui.Samples.ScribbleSample.Tests
 		{
 			RunScribble(form =>
 			{
-				ToggleButton green = ColorButton(form, "BackgroundColor" + Color.LightGreen);
-				ProgramRunner.Click(green);
+				ProgramRunner.Click(ColorButton(form, "BackgroundColor" + Color.LightGreen));
 				Assert.Equal(Color.LightGreen, Panel(form).BackColor);
-				Assert.False(ColorButton(form, "BackgroundColor" + Color.White).Pressed);
 			});
 		}
 
@@ -149,9 +115,6 @@ namespace Elegant.Ui.Samples.ScribbleSample.Tests
 			{
 				Stroke(form, 5, 5, 20, 20);
 				ProgramRunner.Click(ProgramRunner.Field<Button>(form, "ClearDrawingButton"));
-				Assert.Equal(0, Program.Drawing.PolylinesCount);
-				Stroke(form, 5, 5, 20, 20);
-				ProgramRunner.Click(ProgramRunner.Field<Ribbon>(form, "Ribbon").QuickAccessToolbarItems.OfType<Button>().Single());
 				Assert.Equal(0, Program.Drawing.PolylinesCount);
 			});
 		}

@@ -59,7 +59,7 @@ namespace Elegant.Ui.Samples.StyleComposerSample.Tests
 			RunComposer(form =>
 			{
 				ComboBox styles = Combo(form, "StyleComboBox");
-				styles.SelectFromDropDown(styles.FindStringExact("Heading 3"));
+				styles.SelectedIndex = styles.FindStringExact("Heading 3");
 				System.Windows.Forms.Label sample = Sample(form);
 				Assert.Equal(new object[] { 14f, FontStyle.Bold, Color.DarkBlue, Color.White }, new object[] { sample.Font.Size, sample.Font.Style, sample.ForeColor, sample.BackColor });
 				Assert.True(ProgramRunner.Find<ToggleButton>(form, "BoldToggleButton").Pressed);
@@ -67,7 +67,7 @@ namespace Elegant.Ui.Samples.StyleComposerSample.Tests
 				Assert.Equal("", Program.CurrentStyle.Name);
 				// A change made after a preset goes when the next preset is picked.
 				Toggle(form, "Italic");
-				styles.SelectFromDropDown(styles.FindStringExact("Hyperlink"));
+				styles.SelectedIndex = styles.FindStringExact("Hyperlink");
 				Assert.Equal(FontStyle.Underline, sample.Font.Style);
 				Assert.False(ProgramRunner.Find<ToggleButton>(form, "ItalicToggleButton").Pressed);
 				Assert.False(Program.Styles.First(s => s.Name == "Heading 3").Italic);
@@ -81,8 +81,8 @@ namespace Elegant.Ui.Samples.StyleComposerSample.Tests
 			{
 				ComboBox families = Combo(form, "FontFamilyComboBox"), sizes = Combo(form, "FontSizeComboBox");
 				string family = families.Items.Cast<string>().First(name => name != Sample(form).Font.FontFamily.Name);
-				families.SelectFromDropDown(families.Items.IndexOf(family));
-				sizes.SelectFromDropDown(sizes.Items.IndexOf(20f));
+				families.SelectedIndex = families.Items.IndexOf(family);
+				sizes.SelectedIndex = sizes.Items.IndexOf(20f);
 				Toggle(form, "Bold");
 				Toggle(form, "Italic");
 				Toggle(form, "Underline");
