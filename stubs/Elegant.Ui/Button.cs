@@ -343,15 +343,10 @@ namespace Elegant.Ui
 			AutoSize = true;
 		}
 
-		/// <summary>Whether the group is at its tight level, where buttons with an image show the image only.</summary>
-		private bool IsTight
-		{
-			get { return ((string)InformativenessFixedLevel ?? (string)InformativenessMaximumLevel ?? "").EndsWith(":Tight"); }
-		}
-
+		/// <summary>The width a control takes in the group: a button with a small image shows the image only, in the ribbon as in the status bar.</summary>
 		private int GetItemWidth(System.Windows.Forms.Control control)
 		{
-			bool imageOnly = IsTight && control is Button && ((Button)control).SmallImages.GetImage("Normal") != null;
+			bool imageOnly = control is Button && ((Button)control).SmallImages.GetImage("Normal") != null;
 			return control is Button && (string.IsNullOrEmpty(control.Text) || imageOnly) ? 22 : Math.Max(22, control.GetPreferredSize(Size.Empty).Width);
 		}
 

@@ -71,20 +71,26 @@ namespace Elegant.Ui
 			}
 		}
 
-		/// <summary>The label area and the editor: TextEditorWidth, or 100 pixels when it is 0.</summary>
-		public override Size GetPreferredSize(Size proposedSize)
+		/// <summary>The editor's own width: TextEditorWidth, or 100 pixels when it is 0.</summary>
+		private int PreferredEditorWidth
 		{
-			return new Size(LabelAreaWidth + (_textEditorWidth > 0 ? _textEditorWidth + 20 : 100), 22);
+			get { return _textEditorWidth > 0 ? _textEditorWidth + 20 : 100; }
 		}
 
-		/// <summary>The part of the control the editor takes.</summary>
+		/// <summary>The label area and the editor.</summary>
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			return new Size(LabelAreaWidth + PreferredEditorWidth, 22);
+		}
+
+		/// <summary>The part of the control the editor takes: its own width (with TextEditorWidth 0, at
+		/// least all the room after the label); a control too narrow for both cuts the label, not the editor.</summary>
 		protected Rectangle EditorBounds
 		{
 			get
 			{
-				int left = LabelAreaWidth;
-				int width = _textEditorWidth > 0 ? Math.Min(_textEditorWidth + 20, Width - left) : Width - left;
-				return new Rectangle(Math.Max(0, Width - width), 0, Math.Max(width, 0), Height);
+				int width = Math.Min(Width, _textEditorWidth > 0 ? PreferredEditorWidth : Math.Max(PreferredEditorWidth, Width - LabelAreaWidth));
+				return new Rectangle(Width - width, 0, width, Height);
 			}
 		}
 
@@ -98,7 +104,7 @@ namespace Elegant.Ui
 				x = 20;
 			}
 			if (!string.IsNullOrEmpty(LabelText))
-				TextRenderer.DrawText(e.Graphics, LabelText, Font, new Rectangle(x, 0, EditorBounds.Left - x, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
+				TextRenderer.DrawText(e.Graphics, LabelText, Font, new Rectangle(x, 0, EditorBounds.Left - x, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.SingleLine | TextFormatFlags.EndEllipsis);
 			base.OnPaintForeground(e);
 		}
 	}
@@ -477,12 +483,6 @@ namespace Elegant.Ui
 				bounds = Rectangle.FromLTRB(bounds.Left + 20, bounds.Top, bounds.Right, bounds.Bottom);
 			}
 			TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.ItemIndex]), Font, bounds, e.TextColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left | TextFormatFlags.SingleLine);
-		}
-
-		/// <summary>Simulates the user choosing item <paramref name="index"/> from the drop-down list.</summary>
-		public void SelectFromDropDown(int index)
-		{
-			SelectedIndex = index;
 		}
 
 		protected override void OnPaintForeground(PaintEventArgs e)

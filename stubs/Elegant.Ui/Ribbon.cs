@@ -183,12 +183,6 @@ namespace Elegant.Ui
 			get { return _quickAccessToolbarControls; }
 		}
 
-		/// <summary>What the quick access toolbar shows: copies bound to the same commands.</summary>
-		public System.Windows.Forms.Control.ControlCollection QuickAccessToolbarItems
-		{
-			get { return _quickAccessToolbar.Controls; }
-		}
-
 		/// <summary>The groups of tab pages that show only while their group is visible.</summary>
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public RibbonContextualTabGroupCollection ContextualTabGroups
@@ -301,7 +295,33 @@ namespace Elegant.Ui
 		}
 
 		public string ApplicationButtonKeyTip { get; set; }
-		public RibbonApplicationButtonStyle ApplicationButtonStyle { get; set; }
+		public RibbonApplicationButtonStyle ApplicationButtonStyle
+		{
+			get { return _applicationButtonStyle; }
+			set { _applicationButtonStyle = value; Invalidate(); }
+		}
+
+		private RibbonApplicationButtonStyle _applicationButtonStyle;
+
+		/// <summary>The colour the style is named after, or the theme's for Office2007, Office2010 and Default.</summary>
+		private Color ApplicationButtonColor
+		{
+			get
+			{
+				switch (_applicationButtonStyle)
+				{
+					case RibbonApplicationButtonStyle.Azure:
+						return Color.FromArgb(0, 127, 255);
+					case RibbonApplicationButtonStyle.Rose:
+						return Color.FromArgb(255, 0, 127);
+					case RibbonApplicationButtonStyle.Rust:
+						return Color.FromArgb(183, 65, 14);
+				}
+				Color color = Color.FromName(_applicationButtonStyle.ToString());
+				return color.IsKnownColor ? color : ControlPaint.Dark(Palette.Caption);
+			}
+		}
+
 		public QuickAccessToolbarPlacementMode QuickAccessToolbarPlacementMode { get; set; }
 		public Popup ApplicationButtonPopup { get; set; }
 
@@ -475,7 +495,7 @@ namespace Elegant.Ui
 			using (Brush caption = new SolidBrush(Palette.Caption))
 				g.FillRectangle(caption, 0, 0, Width, ToolbarHeight + HeaderHeight);
 			Rectangle app = ApplicationButtonBounds;
-			using (Brush brush = new SolidBrush(ControlPaint.Dark(Palette.Caption)))
+			using (Brush brush = new SolidBrush(ApplicationButtonColor))
 				g.FillRectangle(brush, app);
 			Image image = _applicationButtonImages.GetImage("Normal");
 			if (image != null)
@@ -629,8 +649,6 @@ namespace Elegant.Ui
 	{
 		private const int CaptionHeight = 18;
 		private const int RowHeight = 24;
-		private readonly Dictionary<System.Windows.Forms.Control, string> _layoutGroupNames = new Dictionary<System.Windows.Forms.Control, string>();
-		private readonly Dictionary<System.Windows.Forms.Control, Keys> _shortcutKeys = new Dictionary<System.Windows.Forms.Control, Keys>();
 
 		public RibbonGroup()
 		{
@@ -672,20 +690,14 @@ namespace Elegant.Ui
 			PerformLayout();
 		}
 
+		/// <summary>Plain: the layout group the control shares with its neighbours.</summary>
 		public void SetLayoutGroupName(System.Windows.Forms.Control control, string name)
 		{
-			_layoutGroupNames[control] = name;
 		}
 
+		/// <summary>Plain: the keys that reach the control.</summary>
 		public void SetShortcutKeys(System.Windows.Forms.Control control, Keys keys)
 		{
-			_shortcutKeys[control] = keys;
-		}
-
-		public string GetLayoutGroupName(System.Windows.Forms.Control control)
-		{
-			string name;
-			return _layoutGroupNames.TryGetValue(control, out name) ? name : null;
 		}
 
 		/// <summary>Plain: whether the control is spread over the group's height.</summary>
@@ -773,7 +785,8 @@ namespace Elegant.Ui
 			if (control is Separator)
 				return new Size(2, 0);
 			Size preferred = control.GetPreferredSize(Size.Empty);
-			int width = NaturalSize(control).Width > 0 && !control.AutoSize ? NaturalSize(control).Width : preferred.Width;
+			// A labelled editor takes the room of its label and its editor, not the designer's width.
+			int width = NaturalSize(control).Width > 0 && !control.AutoSize && !(control is InputControlWithLabel) ? NaturalSize(control).Width : preferred.Width;
 			if (IsImageOnly(control))
 				width = RowHeight - 2;
 			return new Size(Math.Max(width, 8), NaturalSize(control).Height > 0 ? NaturalSize(control).Height : RowHeight - 2);
@@ -902,10 +915,8 @@ namespace Elegant.Ui
 		protected override void OnControlRemoved(ControlEventArgs e)
 		{
 			base.OnControlRemoved(e);
-			_layoutGroupNames.Remove(e.Control);
 			_naturalSizes.Remove(e.Control);
 			e.Control.SizeChanged -= Control_SizeChanged;
-			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
 		}
 

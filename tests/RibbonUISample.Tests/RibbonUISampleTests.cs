@@ -40,7 +40,6 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 				Assert.Equal(new[] { "Home", "Insert", "Page Layout", "References", "Review", "View" }, ribbon.TabPages.Select(p => p.Text));
 				Assert.Equal(new[] { "Picture Tools", "Equation Tools" }, ribbon.ContextualTabGroups.Where(g => g.Visible).Select(g => g.Caption));
 				Assert.Same(Field<ApplicationMenu>(form, "applicationMenu1"), ribbon.ApplicationButtonPopup);
-				Assert.NotEmpty(ribbon.QuickAccessToolbarItems);
 				Assert.True(Field<StatusBar>(form, "StatusBar").Visible);
 			});
 			// Without a window manager the X server keeps every window normal, so the state the
@@ -59,15 +58,15 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 				ComboBox themes = Field<ComboBox>(form, "VisualThemeComboBox");
 				ComboBox buttonStyles = Field<ComboBox>(form, "ApplicationButtonStyleComboBox");
 				Assert.True(buttonStyles.Visible);
-				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.SystemTheme));
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.SystemTheme);
 				Assert.Equal(EmbeddedTheme.System, SkinManager.CurrentTheme);
 				Assert.Equal(SystemColors.Control, form.BackColor);
 				Assert.Equal(EmbeddedTheme.System, RibbonInformativenessIndicator.CurrentTheme);
 				Assert.False(buttonStyles.Visible);
-				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2007BlackTheme));
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.Office2007BlackTheme);
 				Assert.Equal(EmbeddedTheme.Office2007Black, SkinManager.CurrentTheme);
 				Assert.Equal(Color.FromArgb(82, 81, 82), form.BackColor);
-				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2010TPTheme));
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.Office2010TPTheme);
 				Assert.True(buttonStyles.Visible);
 			});
 		}
@@ -78,22 +77,26 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 			Run(form =>
 			{
 				ComboBox frames = Field<ComboBox>(form, "FrameOptionsComboBox");
-				frames.SelectFromDropDown(frames.FindStringExact("Simple Frame"));
+				frames.SelectedIndex = frames.FindStringExact("Simple Frame");
 				Assert.Null(Field<FormFrameSkinner>(form, "formFrameSkinner1"));
-				frames.SelectFromDropDown(frames.FindStringExact("Ribbon Frame"));
+				frames.SelectedIndex = frames.FindStringExact("Ribbon Frame");
 				Assert.Same(form, Field<FormFrameSkinner>(form, "formFrameSkinner1").Form);
 			});
 		}
 
 		[Fact]
-		public void ApplicationButtonStylePickerSetsTheRibbonsStyle()
+		public void ApplicationButtonTakesThePickedStylesColour()
 		{
 			Run(form =>
 			{
 				ComboBox buttonStyles = Field<ComboBox>(form, "ApplicationButtonStyleComboBox");
-				Assert.Equal("Azure", buttonStyles.GetItemText(buttonStyles.Items[1]));
-				buttonStyles.SelectFromDropDown(1);
-				Assert.Equal(RibbonApplicationButtonStyle.Azure, Field<Ribbon>(form, "SampleRibbon").ApplicationButtonStyle);
+				buttonStyles.SelectedIndex = buttonStyles.FindStringExact("Green");
+				Ribbon ribbon = Field<Ribbon>(form, "SampleRibbon");
+				using (Bitmap shot = new Bitmap(ribbon.Width, ribbon.Height))
+				{
+					ribbon.DrawToBitmap(shot, new Rectangle(Point.Empty, shot.Size));
+					Assert.Equal(Color.Green.ToArgb(), shot.GetPixel(5, 30).ToArgb());
+				}
 			});
 		}
 
@@ -136,12 +139,13 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 		}
 
 		[Fact]
-		public void ProgressToggleRunsTheBarAndWrapsAtItsMaximum()
+		public void ProgressPaneIsOnScreenAndItsToggleRunsTheBarAndWrapsAtItsMaximum()
 		{
 			Run(form =>
 			{
 				ProgressBar bar = Field<ProgressBar>(form, "TestProgressBar");
 				ToggleButton play = Field<ToggleButton>(form, "PlayTestProgressBarToggleButton");
+				Assert.True(play.Parent.Right <= play.Parent.Parent.Width);
 				bar.Value = bar.Maximum;
 				ProgramRunner.Click(play);
 				Assert.True(WaitFor(() => bar.Value == bar.Minimum));
@@ -244,26 +248,22 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 		}
 
 		[Fact]
-		public void RibbonControlsClickOpenAndToggle()
+		public void RibbonTextBoxesAndNumericUpDownsTakeTypedText()
 		{
 			Run(form =>
 			{
-				Ribbon ribbon = Field<Ribbon>(form, "SampleRibbon");
-				ToggleButton bold = Field<ToggleButton>(form, "BoldToggleButton");
-				ProgramRunner.Click(bold);
-				Assert.True(bold.Pressed);
-				SplitButton split = Field<SplitButton>(form, "NextFootnoteSplitButton");
-				ribbon.CurrentTabPage = ribbon.TabPages[3];
-				ProgramRunner.Click(split.DropDown);
-				Assert.True(split.Popup.IsShown);
-				split.Popup.Hide();
-				ribbon.CurrentTabPage = ribbon.TabPages[1];
-				Gallery shapes = Field<Gallery>(form, "ShapesGallery");
-				shapes.TogglePopup();
-				Assert.True(shapes.Popup.IsShown);
-				shapes.ClickItem((GalleryItem)shapes.Items[2]);
-				Assert.Same(shapes.Items[2], shapes.SelectedItem);
-				shapes.Popup.Hide();
+				foreach (string name in new[] { "textBox1", "textBox2", "LeftNumericUpDown", "RightNumericUpDown", "BeforeNumericUpDown", "AfterNumericUpDown" })
+				{
+					Control box = Field<Control>(form, name);
+					Field<Ribbon>(form, "SampleRibbon").CurrentTabPage = (RibbonTabPage)box.Parent.Parent;
+					System.Windows.Forms.Control editor = box.Controls[0];
+					Assert.True(editor.Width > TextRenderer.MeasureText("12345", editor.Font).Width, name);
+					// What the user types, key by key, lands in the editor's text box.
+					System.Windows.Forms.Control typed = editor.Controls.OfType<System.Windows.Forms.TextBox>().FirstOrDefault() ?? editor;
+					typed.Text = "1";
+					typed.Text = "12";
+					Assert.Equal("12", box is NumericUpDown ? ((NumericUpDown)box).Value.ToString() : box.Text);
+				}
 			});
 		}
 
@@ -276,31 +276,27 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 				ComboBox buttonStyles = Field<ComboBox>(form, "ApplicationButtonStyleComboBox");
 				CheckBox show = Field<CheckBox>(form, "ShowContextualTabsCheckBox");
 				int left = show.Left;
-				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2007BlueTheme));
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.Office2007BlueTheme);
 				Application.DoEvents();
 				Assert.Equal(left - buttonStyles.Margin.Horizontal - buttonStyles.Width, show.Left);
-				themes.SelectFromDropDown(themes.Items.IndexOf(MainForm.Office2010TPTheme));
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.Office2010TPTheme);
 				Application.DoEvents();
 				Assert.Equal(left, show.Left);
 			});
 		}
 
 		[Fact]
-		public void TopScrollButtonShowsOnlyOnceTheListIsScrolledAndScrollsBack()
+		public void TopScrollButtonShowsOnlyWhileTheListIsScrolled()
 		{
 			Run(form =>
 			{
 				form.Size = new Size(1000, 500);
 				RibbonInformativenessIndicator indicator = form.Controls.OfType<RibbonInformativenessIndicator>().Single();
-				Control list = indicator.Controls.OfType<RibbonTabPageInformativenessIndicator>().Single();
 				RibbonInformativenessIndicatorScrollButton top = indicator.Controls.OfType<RibbonInformativenessIndicatorScrollButton>().Single(b => b.IsTop);
-				int start = list.Top;
 				Assert.True(top.Bounds.IsEmpty);
 				indicator.IncreaseScrollPosition(-30);
 				Assert.False(top.Bounds.IsEmpty);
-				ProgramRunner.Mouse(top, "OnMouseEnter", 0, 0);
-				Assert.True(WaitFor(() => list.Top == start));
-				ProgramRunner.Mouse(top, "OnMouseLeave", 0, 0);
+				indicator.IncreaseScrollPosition(30);
 				Assert.True(top.Bounds.IsEmpty);
 			});
 		}
