@@ -608,6 +608,13 @@ namespace Elegant.Ui
 		{
 			if (!PreviewMouseMessage(m))
 				base.WndProc(ref m);
+			// The right button's menu opens once the press has let go of the mouse, which the
+			// base handler does unless a preview kept the message from it.
+			if (m.Msg == 0x205)
+			{
+				Capture = false;
+				ShowContextPopupMenu((int)(long)m.LParam);
+			}
 		}
 
 		private bool PreviewMouseMessage(Message m)
@@ -648,8 +655,6 @@ namespace Elegant.Ui
 			if (kind == 2)
 				return Preview(args, (c, e) => c.OnPreviewMouseDoubleClick((PreviewMouseEventArgs)e));
 			bool handled = Preview(args, (c, e) => c.OnPreviewMouseUp((PreviewMouseEventArgs)e));
-			if (button == MouseButtons.Right)
-				ShowContextPopupMenu(new Point((short)(lParam & 0xFFFF), (short)(lParam >> 16)));
 			if (_pressTarget == this && ClientRectangle.Contains((short)(lParam & 0xFFFF), (short)(lParam >> 16)))
 			{
 				args = new PreviewMouseEventArgs(this, button, 1, (short)(lParam & 0xFFFF), (short)(lParam >> 16));
@@ -660,8 +665,9 @@ namespace Elegant.Ui
 		}
 
 		/// <summary>Opens the context menu of this control or of its nearest ancestor that has one.</summary>
-		private void ShowContextPopupMenu(Point location)
+		private void ShowContextPopupMenu(int lParam)
 		{
+			Point location = new Point((short)(lParam & 0xFFFF), (short)(lParam >> 16));
 			for (System.Windows.Forms.Control c = this; c != null; c = c.Parent)
 			{
 				Control owner = c as Control;

@@ -158,7 +158,7 @@ namespace Elegant.Ui
 		public Font GroupHeaderFont { get; set; }
 		public IGroupedNavigationBarPaintManager CustomPaintManager { get; set; }
 
-		/// <summary>The scroll bar of the groups in the Normal and Accordion modes.</summary>
+		/// <summary>The scroll bar of the groups in the Normal and Accordion modes, and of a tall open items container in the Outlook modes.</summary>
 		[Browsable(false)]
 		public VerticalScrollBar VScrollBar
 		{
@@ -547,7 +547,14 @@ namespace Elegant.Ui
 				}
 				if (_expandedGroup != null && _expandedGroup.ContentControl != null)
 				{
-					_expandedGroup.ContentControl.SetBounds(0, top, width, Math.Max(0, bottom - top));
+					// An items container taller than the space scrolls its items with the scroll bar.
+					NavigationBarGroupItemsContainer items = _expandedGroup.ContentControl as NavigationBarGroupItemsContainer;
+					int available = Math.Max(0, bottom - top), total = GetContentHeight(_expandedGroup, width);
+					scroll = items != null && total > available;
+					SetUpScrollBar(scroll, top, available, total);
+					if (items != null)
+						items.SetScrollOffset(_vScrollBar.Value);
+					_expandedGroup.ContentControl.SetBounds(0, top, scroll ? width - _vScrollBar.Width : width, available);
 					shown.Add(_expandedGroup.ContentControl);
 				}
 			}
@@ -560,16 +567,7 @@ namespace Elegant.Ui
 					total += headerHeight + (group.Expanded && group.ContentControl != null ? GetContentHeight(group, width) : 0);
 				scroll = total > available;
 				int contentWidth = scroll ? width - _vScrollBar.Width : width;
-				if (scroll)
-				{
-					_vScrollBar.SetBounds(width - _vScrollBar.Width, top, _vScrollBar.Width, available);
-					_vScrollBar.Maximum = total - 1;
-					_vScrollBar.LargeChange = Math.Max(1, available);
-				}
-				else
-				{
-					_vScrollBar.Value = 0;
-				}
+				SetUpScrollBar(scroll, top, available, total);
 				int y = top - _vScrollBar.Value;
 				foreach (NavigationBarGroup group in visible)
 				{
@@ -578,6 +576,8 @@ namespace Elegant.Ui
 					if (group.Expanded && group.ContentControl != null)
 					{
 						int height = GetContentHeight(group, contentWidth);
+						if (group.ContentControl is NavigationBarGroupItemsContainer)
+							((NavigationBarGroupItemsContainer)group.ContentControl).SetScrollOffset(0);
 						group.ContentControl.SetBounds(0, y, contentWidth, height);
 						shown.Add(group.ContentControl);
 						y += height;
@@ -590,6 +590,21 @@ namespace Elegant.Ui
 			{
 				if (group.ContentControl != null)
 					group.ContentControl.Visible = shown.Contains(group.ContentControl);
+			}
+		}
+
+		/// <summary>Shows the scroll bar beside the space from <paramref name="top"/> when <paramref name="scroll"/>, else scrolls back to the start.</summary>
+		private void SetUpScrollBar(bool scroll, int top, int available, int total)
+		{
+			if (scroll)
+			{
+				_vScrollBar.SetBounds(Width - _vScrollBar.Width, top, _vScrollBar.Width, available);
+				_vScrollBar.Maximum = total - 1;
+				_vScrollBar.LargeChange = Math.Max(1, available);
+			}
+			else
+			{
+				_vScrollBar.Value = 0;
 			}
 		}
 
@@ -729,6 +744,12 @@ namespace Elegant.Ui
 		{
 			base.OnThemeChanged();
 			PerformLayout();
+		}
+
+		protected override void OnTextChanged(EventArgs e)
+		{
+			base.OnTextChanged(e);
+			Invalidate();
 		}
 	}
 
@@ -877,6 +898,7 @@ namespace Elegant.Ui
 		private static readonly INavigationBarGroupItemsContainerPaintManager _plainPaintManager = new PlainNavigationBarGroupItemsContainerPaintManager();
 		private readonly NavigationBarItemCollection _items;
 		private GroupedNavigationBarItemDisplayMode _itemDisplayMode;
+		private int _scrollOffset;
 
 		public NavigationBarGroupItemsContainer()
 		{
@@ -949,10 +971,17 @@ namespace Elegant.Ui
 			ResumeLayout(true);
 		}
 
+		/// <summary>Moves the items up by the bar's scroll bar value.</summary>
+		internal void SetScrollOffset(int offset)
+		{
+			_scrollOffset = offset;
+			PerformLayout();
+		}
+
 		protected override void OnLayout(LayoutEventArgs levent)
 		{
 			base.OnLayout(levent);
-			int y = 0;
+			int y = -_scrollOffset;
 			foreach (NavigationBarItem item in _items)
 			{
 				int height = item.MeasureHeight();

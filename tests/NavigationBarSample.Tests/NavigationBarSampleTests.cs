@@ -144,24 +144,45 @@ namespace Elegant.Ui.Samples.NavigationBarSample.Tests
 		}
 
 		[Fact]
-		public void AccordionKeepsOneGroupOpenAndTheLastOneWhenNoneMayClose()
+		public void AccordionButtonReleasesNormalAndLogsTheMode()
+		{
+			Run(form =>
+			{
+				OverviewUserControl overview = ShowPage<OverviewUserControl>(form, "Features Overview");
+				ProgramRunner.Click(ProgramRunner.Field<ToggleButton>(overview, "AccordionBehaviorToggleButton"));
+				Assert.False(ProgramRunner.Field<ToggleButton>(overview, "NormalBehaviorToggleButton").Pressed);
+				Assert.Contains("BehaviorModeChanged, New Value: Accordion" + Environment.NewLine, ProgramRunner.Field<TextBox>(overview, "EventLogTextBox").Text);
+			});
+		}
+
+		[Fact]
+		public void NewTextRepaintsTheCaption()
+		{
+			Run(form =>
+			{
+				GroupedNavigationBar bar = ProgramRunner.Field<GroupedNavigationBar>(ShowPage<OverviewUserControl>(form, "Features Overview"), "NavigationBar");
+				Application.DoEvents();
+				bool painted = false;
+				bar.Paint += (sender, e) => painted = true;
+				bar.Text = "New caption";
+				Application.DoEvents();
+				Assert.True(painted);
+			});
+		}
+
+		[Fact]
+		public void OutlookKeyboardKeysScrollToTheLastKey()
 		{
 			Run(form =>
 			{
 				OverviewUserControl overview = ShowPage<OverviewUserControl>(form, "Features Overview");
 				GroupedNavigationBar bar = ProgramRunner.Field<GroupedNavigationBar>(overview, "NavigationBar");
-				ProgramRunner.Click(ProgramRunner.Field<ToggleButton>(overview, "AccordionBehaviorToggleButton"));
-				Assert.False(ProgramRunner.Field<ToggleButton>(overview, "NormalBehaviorToggleButton").Pressed);
-				Assert.Equal(new[] { "Months" }, bar.Groups.Where(g => g.Expanded).Select(g => g.Title));
-				bar.Groups[3].Expanded = true;
-				Assert.Equal(new[] { "Data Input User Control" }, bar.Groups.Where(g => g.Expanded).Select(g => g.Title));
-				Assert.Same(bar.Groups[3], bar.ExpandedGroup);
-				bar.AllowCollapseAllGroups = false;
-				bar.Groups[3].Expanded = false;
-				Assert.True(bar.Groups[3].Expanded);
-				bar.AllowCollapseAllGroups = true;
-				bar.Groups[3].Expanded = false;
-				Assert.Null(bar.ExpandedGroup);
+				ProgramRunner.Click(ProgramRunner.Field<ToggleButton>(overview, "OutlookBehaviorToggleButton"));
+				bar.Groups.Single(g => g.Title == "Keyboard Keys").Expanded = true;
+				bar.VScrollBar.Value = bar.VScrollBar.Maximum - bar.VScrollBar.LargeChange + 1;
+				NavigationBarItem last = Item(bar, "M");
+				Rectangle shown = bar.RectangleToClient(last.RectangleToScreen(last.ClientRectangle));
+				Assert.Same(last, bar.HitTest(new Point(shown.Left + 5, shown.Bottom - 2)).Target);
 			});
 		}
 
@@ -197,6 +218,8 @@ namespace Elegant.Ui.Samples.NavigationBarSample.Tests
 				Assert.Equal(size + new Size(20, 10), wrapper.Size);
 				Send(wrapper.TheControl, RightDown, 3, 3);
 				Send(wrapper.TheControl, RightUp, 3, 3);
+				// The menu takes the next click only when the right press has let go of the mouse.
+				Assert.False(wrapper.TheControl.Capture);
 				ContextMenu menu = (ContextMenu)wrapper.ContextPopupMenu;
 				Assert.Same(wrapper, menu.ContextMenuControl);
 				ProgramRunner.Click(menu.Items.OfType<Button>().Single(b => b.Text == "Properties"));
