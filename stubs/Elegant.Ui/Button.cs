@@ -449,6 +449,12 @@ namespace Elegant.Ui
 	{
 		public SeparatorOrientation Orientation { get; set; }
 
+		/// <summary>A line asks for no length of its own: its container gives it one.</summary>
+		public override Size GetPreferredSize(Size proposedSize)
+		{
+			return Orientation == SeparatorOrientation.Vertical ? new Size(Width, 0) : new Size(0, Height);
+		}
+
 		protected override void OnPaintForeground(PaintEventArgs e)
 		{
 			using (Pen pen = new Pen(Palette.Border))
