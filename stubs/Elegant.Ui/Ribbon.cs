@@ -897,6 +897,7 @@ namespace Elegant.Ui
 			if (IsHandleCreated)
 				e.Control.Size = new Size(e.Control.GetPreferredSize(Size.Empty).Width, RowHeight - 2);
 			PerformLayout();
+			FitPage();
 		}
 
 		protected override void OnControlRemoved(ControlEventArgs e)
@@ -907,6 +908,53 @@ namespace Elegant.Ui
 			e.Control.SizeChanged -= Control_SizeChanged;
 			_shortcutKeys.Remove(e.Control);
 			PerformLayout();
+			FitPage();
+		}
+
+		private Popup _popup;
+		private RibbonGroup _popupGroup;
+		private bool _movingControls;
+
+		/// <summary>The group's controls changed: the page fits its groups again (a collapsed group keeps its width).</summary>
+		private void FitPage()
+		{
+			if (Parent != null && !_movingControls)
+				Parent.PerformLayout();
+		}
+
+		/// <summary>A click on a collapsed group opens its controls below it, in a popup, until the popup closes.</summary>
+		protected override void OnClick(EventArgs e)
+		{
+			base.OnClick(e);
+			if (_expanded || (_popup != null && _popup.IsShown))
+				return;
+			if (_popup == null)
+			{
+				_popupGroup = new RibbonGroup();
+				_popup = new Popup { Size = Size, SizeToContentMode = SizeToContentMode.Width, Child = _popupGroup };
+				_popup.Hidden += (sender, args) => MoveControls(_popupGroup, this);
+			}
+			_popupGroup.Text = Text;
+			MoveControls(this, _popupGroup);
+			// Below the group, moved left as far as the screen needs.
+			Rectangle r = RectangleToScreen(ClientRectangle);
+			_popup.Show(this, new Point(Math.Min(r.Left, Screen.FromControl(this).WorkingArea.Right - _popupGroup.GetPreferredSize(Size.Empty).Width), r.Bottom));
+		}
+
+		/// <summary>Moves the controls between the group and its popup's group, with the sizes the group gave them.</summary>
+		private void MoveControls(RibbonGroup from, RibbonGroup to)
+		{
+			System.Windows.Forms.Control[] controls = new System.Windows.Forms.Control[from.Controls.Count];
+			from.Controls.CopyTo(controls, 0);
+			_movingControls = true;
+			foreach (System.Windows.Forms.Control control in controls)
+			{
+				Size size = from.NaturalSize(control);
+				to.Controls.Add(control);
+				to._naturalSizes[control] = size;
+			}
+			_movingControls = false;
+			to.PerformLayout();
 		}
 
 		protected override void OnPaintForeground(PaintEventArgs e)

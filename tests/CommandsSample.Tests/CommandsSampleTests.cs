@@ -232,5 +232,36 @@ namespace Elegant.Ui.Samples.CommandsSample.Tests
 				Assert.Equal(400, ProgramRunner.Field<Panel>(form, "AllCommandsPanel").Width);
 			});
 		}
+
+		[Fact]
+		public void ApplicationMenuKeepsItsWidthAtEveryOpening()
+		{
+			RunCommands(form =>
+			{
+				ApplicationMenu menu = ProgramRunner.Field<ApplicationMenu>(form, "applicationMenu1");
+				var widths = new List<int>();
+				for (int i = 0; i < 5; i++)
+				{
+					ProgramRunner.Mouse(ProgramRunner.Field<Ribbon>(form, "Ribbon"), "OnMouseClick", 20, 36);
+					widths.Add(menu.Width);
+					menu.Hide();
+				}
+				Assert.Equal(widths[0], widths[4]);
+			});
+		}
+
+		[Fact]
+		public void AddingAndRemovingControlsFitsTheRibbonAgain()
+		{
+			RunCommands(form =>
+			{
+				for (int i = 0; i < 12; i++)
+					Press(form, "AddTextBoxButton");
+				Assert.False(DynamicGroup(form).Expanded);
+				for (int i = 0; i < 12; i++)
+					Press(form, "RemoveLastControlButton");
+				Assert.True(DynamicGroup(form).Expanded);
+			});
+		}
 	}
 }

@@ -304,5 +304,25 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 				Assert.True(top.Bounds.IsEmpty);
 			});
 		}
+
+		[Fact]
+		public void ClickOnTheCollapsedStylesGroupOpensItsControls()
+		{
+			Run(form =>
+			{
+				RibbonGroup styles = Field<RibbonGroup>(form, "StylesGroup");
+				Gallery gallery = Field<Gallery>(form, "StyleGallery");
+				Assert.False(styles.Expanded);
+				ProgramRunner.Click(styles);
+				Popup popup = Popup.GetParentPopup(gallery);
+				Assert.True(popup.IsShown);
+				gallery.ClickItem((GalleryItem)gallery.Items[2]);
+				Assert.Same(gallery.Items[2], gallery.SelectedItem);
+				popup.Hide();
+				Assert.Same(styles, gallery.Parent);
+				form.Width = 1600;
+				Assert.True(styles.Expanded);
+			});
+		}
 	}
 }
