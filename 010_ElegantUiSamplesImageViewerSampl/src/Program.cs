@@ -1,8 +1,8 @@
 using System;
 using System.Collections.Generic;
 using System.Drawing;
-using System.Drawing.Drawing2D;
 using System.Drawing.Imaging;
+using System.Reflection;
 using System.Windows.Forms;
 
 namespace Elegant.Ui.Samples.ImageViewerSample
@@ -142,49 +142,60 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 			RotateFlipCurrentImage(RotateFlipType.Rotate270FlipNone);
 		}
 
+		/// <summary>
+		/// Rotates 32-bpp copies of the current image and its thumbnail: libgdiplus ends the
+		/// program when it rotates a 24-bit image that has been drawn.
+		/// </summary>
 		private static void RotateFlipCurrentImage(RotateFlipType type)
 		{
-			if (CurrentImage == null || CurrentImage.Image == null)
-				return;
-			foreach (Image image in new[] { CurrentImage.Image, CurrentImage.ImageThumbnail })
+			ReplaceCurrentImages(image =>
 			{
-				if (image == null)
-					continue;
-				lock (image)
-				{
-					image.RotateFlip(type);
-				}
-			}
-			InvokeCurrentImageEffectApplied();
+				Bitmap rotated = new Bitmap(image);
+				rotated.RotateFlip(type);
+				return rotated;
+			});
 		}
 
-		/// <summary>Recolours the current image and its thumbnail in place.</summary>
+		/// <summary>Recolours the current image and its thumbnail.</summary>
 		public static void ApplyColorMatrixToCurrentImage(ColorMatrix colorMatrix)
 		{
+			ReplaceCurrentImages(image => ApplyColorMatrix(image, colorMatrix));
+		}
+
+		/// <summary>
+		/// Hands the current image and its thumbnail 32-bpp pictures that <paramref name="change"/>
+		/// makes of them (an indexed image takes no drawing), so the pixels they show change; the
+		/// images are private to WebImage, which has no setter for them.
+		/// </summary>
+		private static void ReplaceCurrentImages(Func<Image, Image> change)
+		{
 			if (CurrentImage == null || CurrentImage.Image == null)
 				return;
-			foreach (Image image in new[] { CurrentImage.Image, CurrentImage.ImageThumbnail })
+			foreach (string name in new[] { "_Image", "_ImageThumbnail" })
 			{
+				FieldInfo field = typeof(WebImage).GetField(name, BindingFlags.Instance | BindingFlags.NonPublic);
+				Image image = (Image)field.GetValue(CurrentImage);
 				if (image == null)
 					continue;
 				lock (image)
 				{
-					ApplyColorMatrix(image, colorMatrix);
+					field.SetValue(CurrentImage, change(image));
+					image.Dispose();
 				}
 			}
 			InvokeCurrentImageEffectApplied();
 		}
 
-		private static void ApplyColorMatrix(Image image, ColorMatrix colorMatrix)
+		private static Image ApplyColorMatrix(Image image, ColorMatrix colorMatrix)
 		{
-			using (Bitmap source = new Bitmap(image))
+			Bitmap result = new Bitmap(image.Width, image.Height);
 			using (ImageAttributes attributes = new ImageAttributes())
-			using (Graphics graphics = Graphics.FromImage(image))
+			using (Graphics graphics = Graphics.FromImage(result))
 			{
 				attributes.SetColorMatrix(colorMatrix);
-				graphics.CompositingMode = CompositingMode.SourceCopy;
-				graphics.DrawImage(source, new Rectangle(0, 0, image.Width, image.Height), 0, 0, source.Width, source.Height, GraphicsUnit.Pixel, attributes);
+				graphics.DrawImage(image, new Rectangle(0, 0, image.Width, image.Height), 0, 0, image.Width, image.Height, GraphicsUnit.Pixel, attributes);
 			}
+			return result;
 		}
 
 		/// <summary>Adds <paramref name="brightness"/> (-1..1) to every colour channel.</summary>

@@ -51,10 +51,18 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         public void StartDownload()
         {
             // A web download is already running; _Request is cleared only once the stream is fully
-            // read.
-            if (_Request != null)
+            // read. It is set here, before the thread starts, so that the calls that come meanwhile
+            // (painting, the indicator's timer thread) start no second download on the same fields.
+            lock (this)
             {
-                return;
+                if (_Request != null)
+                {
+                    return;
+                }
+                if (!WebImage.IsImageUrlLocal(ImageUrl))
+                {
+                    _Request = (HttpWebRequest) WebRequest.Create(ImageUrl);
+                }
             }
             var thread = new Thread(StartDownloadProc);
             thread.Start();
@@ -69,7 +77,6 @@ namespace Elegant.Ui.Samples.ImageViewerSample
                 return;
             }
 
-            _Request = (HttpWebRequest) WebRequest.Create(ImageUrl);
             _Request.Method = "GET";
             _Request.Timeout = 30000;
             _Request.ProtocolVersion = HttpVersion.Version11;

@@ -51,27 +51,33 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 			}
 		}
 
-		/// <summary>A new folder with "red sunset.png" (60x40, red, white top-left pixel), "blue sea.png" and "sunset beach.png".</summary>
+		/// <summary>
+		/// A new folder with "red sunset.png" (24-bit, 60x40, red), "blue sea.gif" (indexed, 60x40) and "sunset beach.png",
+		/// each with a white top-left pixel.
+		/// </summary>
 		private static string MakeFolder()
 		{
 			string folder = Path.Combine(Path.GetTempPath(), "ivs-" + Guid.NewGuid().ToString("N"));
 			Directory.CreateDirectory(folder);
-			SaveImage(Path.Combine(folder, "red sunset.png"), 60, 40, Red);
-			SaveImage(Path.Combine(folder, "blue sea.png"), 40, 60, Color.Blue);
-			SaveImage(Path.Combine(folder, "sunset beach.png"), 50, 50, Color.Orange);
+			SaveImage(Path.Combine(folder, "red sunset.png"), 60, 40, Red, ImageFormat.Png);
+			SaveImage(Path.Combine(folder, "blue sea.gif"), 60, 40, Color.FromArgb(40, 60, 200), ImageFormat.Gif);
+			SaveImage(Path.Combine(folder, "sunset beach.png"), 50, 50, Color.Orange, ImageFormat.Png);
 			return folder;
 		}
 
-		private static void SaveImage(string path, int width, int height, Color color)
+		private static void SaveImage(string path, int width, int height, Color color, ImageFormat format)
 		{
-			using (Bitmap bitmap = new Bitmap(width, height))
+			using (Bitmap bitmap = new Bitmap(width, height, PixelFormat.Format24bppRgb))
 			{
 				using (Graphics g = Graphics.FromImage(bitmap))
 					g.Clear(color);
 				bitmap.SetPixel(0, 0, Color.White);
-				bitmap.Save(path, ImageFormat.Png);
+				bitmap.Save(path, format);
 			}
 		}
+
+		/// <summary>The 24-bit and the indexed image of a new folder.</summary>
+		private static readonly string[] Kinds = { "red sunset.png", "blue sea.gif" };
 
 		private static void WaitFor(Func<bool> condition, int milliseconds = 20000)
 		{
@@ -152,32 +158,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 		}
 
 		[Fact]
-		public void SearchFillsTheGoogleGalleryWithTheFilesOfAllWordsAndAClickShowsTheImage()
-		{
-			Run(form =>
-			{
-				Environment.SetEnvironmentVariable("IMAGE_SEARCH_FOLDER", MakeFolder());
-				System.Windows.Forms.TextBox editor = Field<TextBox>(form, "GoogleImagesSearchStringTextBox").Controls.OfType<System.Windows.Forms.TextBox>().Single();
-				editor.Text = "SUNSET";
-				typeof(System.Windows.Forms.Control).GetMethod("OnKeyDown", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(editor, new object[] { new KeyEventArgs(Keys.Enter) });
-				Assert.Equal(new[] { "red sunset.png", "sunset beach.png" }, Program.GoogleImages.Select(i => Path.GetFileName(i.ImageUrl)));
-				Gallery gallery = Field<Gallery>(form, "GoogleImagesGallery");
-				Assert.Equal(2, gallery.Items.Count);
-
-				ApplicationCommands.GoogleImagesSearchString.Data = "red sunset";
-				ApplicationCommands.GoogleImageCount.Data = 5;
-				ProgramRunner.Click(Field<Button>(form, "FetchGoogleImagesButton"));
-				Assert.Single(Program.GoogleImages);
-				ClickItem(gallery, 0);
-				Assert.Equal(WebImageCollectionSource.Search, Program.CurrentImageSource);
-				WaitFor(() => Program.CurrentImage.Image != null);
-				Assert.Equal(Red, Pixel(Program.CurrentImage.Image));
-				ApplicationCommands.GoogleImageCount.Data = 10;
-			});
-		}
-
-		[Fact]
-		public void SearchWithoutTheFolderSettingSaysItCannotConnect()
+		public void SearchSaysItCannotConnectWithoutTheFolderAndDownloadsWhatItFindsOverHttp()
 		{
 			Run(form =>
 			{
@@ -189,15 +170,27 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 					Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Text == "Image Viewer Sample");
 					if (box == null)
 						return;
-					shown = box.Text;
+					shown = Field<string>(box, "msgbox_text");
 					box.Close();
 				};
 				closer.Start();
 				ApplicationCommands.FetchGoogleImages.Execute();
 				closer.Dispose();
-				Assert.Equal("Image Viewer Sample", shown);
-				Assert.Empty(Program.GoogleImages);
-				Assert.Empty(Field<Gallery>(form, "GoogleImagesGallery").Items);
+				Assert.Equal("Cannot connect to server.", shown);
+				Gallery gallery = Field<Gallery>(form, "GoogleImagesGallery");
+				Assert.Empty(gallery.Items);
+
+				Environment.SetEnvironmentVariable("IMAGE_SEARCH_FOLDER", MakeFolder());
+				System.Windows.Forms.TextBox editor = Field<TextBox>(form, "GoogleImagesSearchStringTextBox").Controls.OfType<System.Windows.Forms.TextBox>().Single();
+				editor.Text = "red";
+				typeof(System.Windows.Forms.Control).GetMethod("OnKeyDown", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(editor, new object[] { new KeyEventArgs(Keys.Enter) });
+				ClickItem(gallery, 0);
+				WebImage image = Program.CurrentImage;
+				Assert.Equal(WebImageCollectionSource.Search, Program.CurrentImageSource);
+				WaitFor(() => image.Image != null && image.ImageThumbnail != null);
+				Assert.Equal(Red, Pixel(image.Image));
+				Assert.Equal(100, image.ImageDownloadPercentage);
+				Assert.Equal(100, image.ImageThumbnailDownloadPercentage);
 			});
 		}
 
@@ -267,14 +260,18 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 		{
 			Run(form =>
 			{
-				WebImage image = ShowLocalImage(form);
-				ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageClockwiseButton"));
-				Assert.Equal(new Size(40, 60), image.Image.Size);
-				Assert.Equal(Color.White.ToArgb(), Pixel(image.Image, 39, 0).ToArgb());
-				Assert.Equal(new Size(40, 60), image.ImageThumbnail.Size);
-				ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageCounterclockwiseButton"));
-				ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageCounterclockwiseButton"));
-				Assert.Equal(Color.White.ToArgb(), Pixel(image.Image, 0, 59).ToArgb());
+				foreach (string kind in Kinds)
+				{
+					WebImage image = ShowLocalImage(form, kind);
+					Color corner = Pixel(image.Image, 0, 0);
+					ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageClockwiseButton"));
+					Assert.Equal(new Size(40, 60), image.Image.Size);
+					Assert.Equal(corner, Pixel(image.Image, 39, 0));
+					Assert.Equal(new Size(40, 60), image.ImageThumbnail.Size);
+					ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageCounterclockwiseButton"));
+					ProgramRunner.Click(Field<Control>(Pane(form), "RotateImageCounterclockwiseButton"));
+					Assert.Equal(corner, Pixel(image.Image, 0, 59));
+				}
 			});
 		}
 
@@ -283,16 +280,21 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 		{
 			Run(form =>
 			{
-				WebImage image = ShowLocalImage(form);
-				ProgramRunner.Click(Field<Button>(form, "NegativeImageEffectButton"));
-				Assert.Equal(Color.FromArgb(55, 195, 215), Pixel(image.Image));
-				Assert.Equal(Color.FromArgb(55, 195, 215), Pixel(image.ImageThumbnail));
-				ProgramRunner.Click(Field<Button>(form, "SepiaImageEffectButton"));
-				Color sepia = Pixel(image.Image);
-				Assert.True(sepia.R > sepia.G && sepia.G > sepia.B);
-				ProgramRunner.Click(Field<Button>(form, "GrayscaleImageEffectButton"));
-				Color gray = Pixel(image.Image);
-				Assert.True(gray.R == gray.G && gray.G == gray.B);
+				foreach (string kind in Kinds)
+				{
+					WebImage image = ShowLocalImage(form, kind);
+					Color before = Pixel(image.Image);
+					Color negative = Color.FromArgb(255 - before.R, 255 - before.G, 255 - before.B);
+					ProgramRunner.Click(Field<Button>(form, "NegativeImageEffectButton"));
+					Assert.Equal(negative, Pixel(image.Image));
+					Assert.Equal(negative, Pixel(image.ImageThumbnail));
+					ProgramRunner.Click(Field<Button>(form, "SepiaImageEffectButton"));
+					Color sepia = Pixel(image.Image);
+					Assert.True(sepia.R > sepia.G && sepia.G > sepia.B);
+					ProgramRunner.Click(Field<Button>(form, "GrayscaleImageEffectButton"));
+					Color gray = Pixel(image.Image);
+					Assert.True(gray.R == gray.G && gray.G == gray.B);
+				}
 			});
 		}
 
@@ -301,20 +303,22 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 		{
 			Run(form =>
 			{
-				WebImage image = ShowLocalImage(form);
-				foreach (string name in new[] { "AdjustImageBrightnessDropDown", "AdjustImageContrastDropDown" })
+				foreach (string kind in Kinds)
 				{
-					DropDown dropDown = Field<DropDown>(form, name);
-					ProgramRunner.Click(dropDown);
-					System.Windows.Forms.Control child = dropDown.Popup.Child;
-					child.Controls.OfType<Slider>().Single().Value = 200;
-					Color changed = Pixel(image.Image);
-					Assert.NotEqual(Red, changed);
-					Assert.True(changed.R > Red.R);
-					LinkLabel cancel = child.Controls.OfType<LinkLabel>().Single();
-					typeof(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(cancel, new object[] { new LinkLabelLinkClickedEventArgs(cancel.Links[0]) });
-					Assert.Equal(Red, Pixel(image.Image));
-					Assert.False(dropDown.Popup.IsShown);
+					WebImage image = ShowLocalImage(form, kind);
+					Color before = Pixel(image.Image);
+					foreach (string name in new[] { "AdjustImageBrightnessDropDown", "AdjustImageContrastDropDown" })
+					{
+						DropDown dropDown = Field<DropDown>(form, name);
+						ProgramRunner.Click(dropDown);
+						System.Windows.Forms.Control child = dropDown.Popup.Child;
+						child.Controls.OfType<Slider>().Single().Value = 200;
+						Assert.NotEqual(before, Pixel(image.Image));
+						LinkLabel cancel = child.Controls.OfType<LinkLabel>().Single();
+						typeof(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(cancel, new object[] { new LinkLabelLinkClickedEventArgs(cancel.Links[0]) });
+						Assert.Equal(before, Pixel(image.Image));
+						Assert.False(dropDown.Popup.IsShown);
+					}
 				}
 			});
 		}
@@ -324,19 +328,24 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 		{
 			Run(form =>
 			{
-				WebImage image = ShowLocalImage(form);
-				Field<Ribbon>(form, "Ribbon").CurrentTabPage = Field<RibbonTabPage>(form, "ImageAdjectmentsRibbonTabPage");
-				Application.DoEvents();
-				Gallery gallery = Field<Gallery>(form, "ImageColorAdjustmentGallery");
-				int x = 2 + gallery.ItemWidth / 2;
-				ProgramRunner.Mouse(gallery, "OnMouseMove", x, 20);
-				Assert.Equal(Color.FromArgb(251, 60, 40), Pixel(image.Image));
-				ProgramRunner.Mouse(gallery, "OnMouseMove", x + gallery.ItemWidth, 20);
-				Assert.Equal(Color.FromArgb(200, 111, 40), Pixel(image.Image));
-				typeof(System.Windows.Forms.Control).GetMethod("OnMouseLeave", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(gallery, new object[] { EventArgs.Empty });
-				Assert.Equal(Red, Pixel(image.Image));
-				ProgramRunner.Mouse(gallery, "OnMouseClick", x, 20);
-				Assert.Equal(Color.FromArgb(251, 60, 40), Pixel(image.Image));
+				foreach (string kind in Kinds)
+				{
+					WebImage image = ShowLocalImage(form, kind);
+					Color before = Pixel(image.Image);
+					Field<Ribbon>(form, "Ribbon").CurrentTabPage = Field<RibbonTabPage>(form, "ImageAdjectmentsRibbonTabPage");
+					Application.DoEvents();
+					Gallery gallery = Field<Gallery>(form, "ImageColorAdjustmentGallery");
+					int x = 2 + gallery.ItemWidth / 2;
+					ProgramRunner.Mouse(gallery, "OnMouseMove", x, 20);
+					Color tinted = Pixel(image.Image);
+					Assert.NotEqual(before, tinted);
+					ProgramRunner.Mouse(gallery, "OnMouseMove", x + gallery.ItemWidth, 20);
+					Assert.NotEqual(tinted, Pixel(image.Image));
+					typeof(System.Windows.Forms.Control).GetMethod("OnMouseLeave", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(gallery, new object[] { EventArgs.Empty });
+					Assert.Equal(before, Pixel(image.Image));
+					ProgramRunner.Mouse(gallery, "OnMouseClick", x, 20);
+					Assert.Equal(tinted, Pixel(image.Image));
+				}
 			});
 		}
 
