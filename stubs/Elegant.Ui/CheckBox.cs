@@ -122,7 +122,7 @@ namespace Elegant.Ui
 					e.Graphics.DrawRectangle(pen, box);
 				if (_checked)
 				{
-					using (Pen pen = new Pen(Enabled ? Palette.Foreground : SystemColors.GrayText, 2))
+					using (Pen pen = new Pen(Enabled ? SystemColors.WindowText : SystemColors.GrayText, 2))
 						e.Graphics.DrawLines(pen, new[] { new Point(box.Left + 2, box.Top + 6), new Point(box.Left + 5, box.Top + 9), new Point(box.Left + 10, box.Top + 3) });
 				}
 			}

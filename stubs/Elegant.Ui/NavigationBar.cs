@@ -111,6 +111,7 @@ namespace Elegant.Ui
 		private readonly NavigationBarGroupCollection _groups;
 		private readonly VerticalScrollBar _vScrollBar = new VerticalScrollBar();
 		private readonly NavigationBarOutlookIconBar _iconBar;
+		private readonly CaptionStrip _captionStrip = new CaptionStrip();
 		private readonly List<KeyValuePair<NavigationBarGroup, Rectangle>> _headers = new List<KeyValuePair<NavigationBarGroup, Rectangle>>();
 		private GroupedNavigationBarBehaviorMode _behaviorMode;
 		private GroupedNavigationBarItemDisplayMode _itemDisplayMode;
@@ -134,9 +135,10 @@ namespace Elegant.Ui
 			OutlookHeadersSplitterVisible = true;
 			_vScrollBar.Visible = false;
 			_vScrollBar.SmallChange = 20;
-			_vScrollBar.ValueChanged += (sender, e) => PerformLayout();
+			_vScrollBar.ValueChanged += (sender, e) => RelayOut();
 			_iconBar = new NavigationBarOutlookIconBar(this);
 			_iconBar.Visible = false;
+			Controls.Add(_captionStrip);
 			Controls.Add(_vScrollBar);
 			Controls.Add(_iconBar);
 		}
@@ -584,6 +586,8 @@ namespace Elegant.Ui
 					}
 				}
 			}
+			_captionStrip.Bounds = _captionBounds;
+			_captionStrip.Visible = CaptionVisible;
 			_vScrollBar.Visible = scroll;
 			_iconBar.Visible = iconBar;
 			foreach (NavigationBarGroup group in _groups)
@@ -736,6 +740,7 @@ namespace Elegant.Ui
 				paintManager.PaintMinimized(this, e.Graphics, _minimizedBounds, _expandedGroup != null ? _expandedGroup.Title : Text, hovered == NavigationBarHitTestResultType.MinimizedContent);
 			if (!_splitterBounds.IsEmpty)
 				paintManager.PaintOutlookHeadersSplitter(this, e.Graphics, _splitterBounds);
+			e.Graphics.ExcludeClip(_captionBounds);
 			foreach (KeyValuePair<NavigationBarGroup, Rectangle> header in _headers)
 				paintManager.PaintGroupHeader(this, e.Graphics, header.Key, header.Value, hovered == NavigationBarHitTestResultType.GroupHeader && _hovered.Target == header.Key, IsOutlook);
 		}
@@ -750,6 +755,47 @@ namespace Elegant.Ui
 		{
 			base.OnTextChanged(e);
 			Invalidate();
+		}
+
+		protected override void OnInvalidated(InvalidateEventArgs e)
+		{
+			base.OnInvalidated(e);
+			_captionStrip.Invalidate();
+		}
+
+		/// <summary>The caption's own window above the groups' contents, so that a content scrolled up goes
+		/// under the caption. It shows what the bar paints there and hands the mouse to the bar.</summary>
+		private class CaptionStrip : Control
+		{
+			private GroupedNavigationBar Bar
+			{
+				get { return (GroupedNavigationBar)Parent; }
+			}
+
+			protected override void PaintBackground(PaintEventArgs e)
+			{
+				PaintParentBackground(e);
+			}
+
+			protected override void OnMouseMove(MouseEventArgs e)
+			{
+				Bar.OnMouseMove(e);
+			}
+
+			protected override void OnMouseLeave(EventArgs e)
+			{
+				Bar.OnMouseLeave(e);
+			}
+
+			protected override void OnMouseDown(MouseEventArgs e)
+			{
+				Bar.OnMouseDown(e);
+			}
+
+			protected override void OnMouseUp(MouseEventArgs e)
+			{
+				Bar.OnMouseUp(e);
+			}
 		}
 	}
 

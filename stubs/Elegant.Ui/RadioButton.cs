@@ -33,10 +33,7 @@ namespace Elegant.Ui
 				using (Pen pen = new Pen(Palette.Border))
 					e.Graphics.DrawEllipse(pen, mark);
 				if (Pressed)
-				{
-					using (Brush brush = new SolidBrush(Palette.Foreground))
-						e.Graphics.FillEllipse(brush, mark.Left + 3, mark.Top + 3, 5, 5);
-				}
+					e.Graphics.FillEllipse(SystemBrushes.WindowText, mark.Left + 3, mark.Top + 3, 5, 5);
 			}
 			TextRenderer.DrawText(e.Graphics, Text, Font, new Rectangle(mark.Right + 4, 0, Width - mark.Right - 4, Height), Enabled ? Palette.Foreground : SystemColors.GrayText, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
 		}

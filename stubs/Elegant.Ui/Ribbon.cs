@@ -467,7 +467,11 @@ namespace Elegant.Ui
 				return;
 			if (ApplicationButtonBounds.Contains(e.Location))
 			{
-				ShowApplicationMenu();
+				// The button opens its menu and, while the menu is open, closes it.
+				if (ApplicationButtonPopup != null && ApplicationButtonPopup.IsShown)
+					ApplicationButtonPopup.Hide();
+				else
+					ShowApplicationMenu();
 				return;
 			}
 			for (int i = 0; i < AllTabPages.Count; i++)

@@ -186,6 +186,45 @@ namespace Elegant.Ui.Samples.NavigationBarSample.Tests
 			});
 		}
 
+		/// <summary>The pixels of a part of the screen, once the program has painted what is waiting.</summary>
+		private static int[] ScreenPixels(Rectangle bounds)
+		{
+			for (int i = 0; i < 5; i++)
+			{
+				Application.DoEvents();
+				System.Threading.Thread.Sleep(50);
+			}
+			using (Bitmap bitmap = new Bitmap(bounds.Width, bounds.Height))
+			{
+				using (Graphics g = Graphics.FromImage(bitmap))
+					g.CopyFromScreen(bounds.Location, Point.Empty, bounds.Size);
+				return Enumerable.Range(0, bounds.Width * bounds.Height).Select(i => bitmap.GetPixel(i % bounds.Width, i / bounds.Width).ToArgb()).ToArray();
+			}
+		}
+
+		[Fact]
+		public void ScrollingRepaintsTheBarUnderItsCaption()
+		{
+			Run(form =>
+			{
+				GroupedNavigationBar bar = ProgramRunner.Field<GroupedNavigationBar>(ShowPage<OverviewUserControl>(form, "Features Overview"), "NavigationBar");
+				foreach (NavigationBarGroup group in bar.Groups)
+					group.Expanded = group.Title == "Keyboard Keys";
+				Rectangle caption = bar.RectangleToScreen(new Rectangle(0, 0, bar.Width - 30, 20)), whole = bar.RectangleToScreen(bar.ClientRectangle);
+				int[] captionBefore = ScreenPixels(caption);
+				NavigationBarItem key = Item(bar, "1");
+				foreach (int step in new[] { 20, 20, 20, 0 })
+				{
+					// The last step brings the first key under the caption.
+					bar.VScrollBar.Value += step > 0 ? step : key.Parent.Top + key.Top + key.Height / 2 - 10;
+					int[] scrolled = ScreenPixels(whole);
+					Assert.Equal(captionBefore, ScreenPixels(caption));
+					bar.Invalidate(true);
+					Assert.Equal(scrolled, ScreenPixels(whole));
+				}
+			});
+		}
+
 		[Fact]
 		public void ToolboxAddsSelectsMovesResizesAndDeletesControls()
 		{

@@ -101,6 +101,38 @@ namespace Elegant.Ui.Samples.RibbonUISample.Tests
 		}
 
 		[Fact]
+		public void ApplicationButtonClosesItsOpenMenu()
+		{
+			Run(form =>
+			{
+				Ribbon ribbon = Field<Ribbon>(form, "SampleRibbon");
+				ApplicationMenu menu = Field<ApplicationMenu>(form, "applicationMenu1");
+				ProgramRunner.Mouse(ribbon, "OnMouseClick", 5, 30);
+				Assert.True(menu.IsShown);
+				ProgramRunner.Mouse(ribbon, "OnMouseClick", 5, 30);
+				Assert.False(menu.IsShown);
+			});
+		}
+
+		[Fact]
+		public void CheckBoxTickShowsInTheBlackTheme()
+		{
+			Run(form =>
+			{
+				ComboBox themes = Field<ComboBox>(form, "VisualThemeComboBox");
+				themes.SelectedIndex = themes.Items.IndexOf(MainForm.Office2007BlackTheme);
+				CheckBox show = Field<CheckBox>(form, "ShowContextualTabsCheckBox");
+				Assert.True(show.Checked);
+				using (Bitmap shot = new Bitmap(show.Width, show.Height))
+				{
+					show.DrawToBitmap(shot, new Rectangle(Point.Empty, shot.Size));
+					// The tick lies inside the box at the left; the box is white.
+					Assert.Contains(Enumerable.Range(0, 64), i => shot.GetPixel(4 + i % 8, show.Height / 2 - 4 + i / 8).GetBrightness() < 0.3f);
+				}
+			});
+		}
+
+		[Fact]
 		public void ShowContextualTabsHidesAndShowsTheContextualGroups()
 		{
 			Run(form =>
