@@ -740,6 +740,7 @@ namespace Elegant.Ui
 				paintManager.PaintMinimized(this, e.Graphics, _minimizedBounds, _expandedGroup != null ? _expandedGroup.Title : Text, hovered == NavigationBarHitTestResultType.MinimizedContent);
 			if (!_splitterBounds.IsEmpty)
 				paintManager.PaintOutlookHeadersSplitter(this, e.Graphics, _splitterBounds);
+			// A header scrolled up goes under the caption, which the caption strip shows from this painting.
 			e.Graphics.ExcludeClip(_captionBounds);
 			foreach (KeyValuePair<NavigationBarGroup, Rectangle> header in _headers)
 				paintManager.PaintGroupHeader(this, e.Graphics, header.Key, header.Value, hovered == NavigationBarHitTestResultType.GroupHeader && _hovered.Target == header.Key, IsOutlook);
