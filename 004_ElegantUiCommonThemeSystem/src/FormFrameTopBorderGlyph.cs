@@ -31,10 +31,11 @@ namespace Elegant.Ui.Common.Theme.System
 			IntPtr iconThemeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
 			if (iconThemeHandle != IntPtr.Zero) {
 				WinApi.RECT rect = new WinApi.RECT(bounds);
+				WinApi.RECT clipRect = new WinApi.RECT(bounds);
 				// The rectangle is extended by the caption height so the whole window part is laid
 				// out at full size.
 				rect.bottom += formFrameTopBorder.FormFrame.Caption.Height;
-				UxThemeUtilities.DrawThemeBackground(iconThemeHandle, hdc, Convert.ToInt32(UxThemePart.WP_WINDOW), Convert.ToInt32(this.Active ? UxThemeState.AS_ACTIVE : UxThemeState.AS_INACTIVE), ref rect, ref rect);
+				UxThemeUtilities.DrawThemeBackground(iconThemeHandle, hdc, Convert.ToInt32(UxThemePart.WP_WINDOW), Convert.ToInt32(this.Active ? UxThemeState.AS_ACTIVE : UxThemeState.AS_INACTIVE), ref rect, ref clipRect);
 			} else {
 				IntPtr fillColor;
 
