@@ -17,9 +17,8 @@ namespace Elegant.Ui.Common.Theme.System {
         public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "BUTTON");
             if (themeHandle != IntPtr.Zero) {
-                // The correction is turned off for right-to-left controls and on otherwise,
-                // whatever rtlCorrection argument was passed in.
-                bool rtlCorrection2 = control.RightToLeft != RightToLeft.Yes;
+                // The correction follows the rtlCorrection argument that was passed in.
+                bool rtlCorrection2 = rtlCorrection;
                 UxThemeUtilities.DrawThemeBackground(control, themeHandle, g, Convert.ToInt32(UxThemePart.BP_RADIOBUTTON), Convert.ToInt32(ThemeState), bounds, rtlCorrection2);
             }
             else {
