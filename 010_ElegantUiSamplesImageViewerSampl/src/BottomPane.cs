@@ -254,11 +254,11 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 
                 lock (image2)
                 {
-                    // If the display is larger than the image in either dimension, the mode is
-                    // ActualSize. FitToScreen is returned only when the image covers the display
-                    // in both dimensions.
-                    if (displayRectangle.Width > image2.Width ||
-                        displayRectangle.Height > image2.Height)
+                    // If the display is at least as large as the image in both dimensions, the
+                    // mode is ActualSize. FitToScreen is returned when the image overflows the
+                    // display in either dimension.
+                    if (displayRectangle.Width >= image2.Width &&
+                        displayRectangle.Height >= image2.Height)
                     {
                         return SizeSwitchMode.ActualSize;
                     }
