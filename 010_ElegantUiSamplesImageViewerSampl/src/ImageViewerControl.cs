@@ -85,7 +85,8 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         {
             get
             {
-                Image image = Program.CurrentImage.Image;
+                WebImage currentImage = Program.CurrentImage;
+                Image image = currentImage == null ? null : currentImage.Image;
                 if (image == null)
                     return Size.Empty;
 
@@ -102,7 +103,8 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         {
             get
             {
-                Image image = Program.CurrentImage.Image;
+                WebImage currentImage = Program.CurrentImage;
+                Image image = currentImage == null ? null : currentImage.Image;
                 if (image == null)
                     return Rectangle.Empty;
 
