@@ -607,11 +607,12 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 		private void CurrentImage_ImageDownloadComplete(object sender, EventArgs e)
 		{
 			WebImage currentImage = Program.CurrentImage;
-			if (currentImage != null)
+			WebImage downloadedImage = sender as WebImage;
+			if (downloadedImage != null)
 			{
-				// The handler is one-shot: it detaches from whatever image is current now, and
+				// The handler is one-shot: it detaches from the image that raised it, and
 				// CurrentImage_DataChanged attaches it again for each new current image.
-				currentImage.ImageDownloadComplete -= new EventHandler(this.CurrentImage_ImageDownloadComplete);
+				downloadedImage.ImageDownloadComplete -= new EventHandler(this.CurrentImage_ImageDownloadComplete);
 			}
 			this.InvokeUpdateImageContextualTabGroupVisibility(currentImage);
 		}

@@ -3,7 +3,10 @@ using System.Drawing;
 using System.Drawing.Imaging;
 using System.IO;
 using System.Linq;
+using System.Net;
+using System.Net.Sockets;
 using System.Reflection;
+using System.Text;
 using System.Threading;
 using System.Windows.Forms;
 using Elegant.Ui.Tests;
@@ -408,7 +411,62 @@ namespace Elegant.Ui.Samples.ImageViewerSample.Tests
 				Application.DoEvents();
 				Assert.False(imageTab.Visible);
 				Assert.Equal("Local Images", ribbon.CurrentTabPage.Text);
+
+				// An image that finishes after the user has moved on leaves the tab to the one shown now.
+				string path = Path.Combine(MakeFolder(), "red sunset.png");
+				using (HeldServer server = new HeldServer(path))
+				{
+					WebImage first = new WebImage("file://" + path, "file://" + path);
+					ApplicationCommands.CurrentImage.Data = first;
+					ApplicationCommands.CurrentImage.Data = new WebImage(server.Url, "file://" + path);
+					WaitFor(() => first.Image != null);
+					Thread.Sleep(200);
+					server.Release();
+					WaitFor(() => imageTab.Visible);
+				}
 			});
+		}
+
+		/// <summary>Answers one HTTP request on a free 127.0.0.1 port with the file, once released.</summary>
+		private sealed class HeldServer : IDisposable
+		{
+			private readonly TcpListener _listener = new TcpListener(IPAddress.Loopback, 0);
+			private readonly ManualResetEvent _released = new ManualResetEvent(false);
+
+			public HeldServer(string file)
+			{
+				_listener.Start();
+				Url = "http://127.0.0.1:" + ((IPEndPoint)_listener.LocalEndpoint).Port + "/" + Path.GetFileName(file);
+				byte[] body = File.ReadAllBytes(file);
+				new Thread(() =>
+				{
+					using (TcpClient client = _listener.AcceptTcpClient())
+					using (NetworkStream stream = client.GetStream())
+					{
+						StreamReader reader = new StreamReader(stream);
+						while (!string.IsNullOrEmpty(reader.ReadLine()))
+						{
+						}
+						_released.WaitOne();
+						byte[] head = Encoding.ASCII.GetBytes("HTTP/1.1 200 OK\r\nContent-Length: " + body.Length + "\r\nConnection: close\r\n\r\n");
+						stream.Write(head, 0, head.Length);
+						stream.Write(body, 0, body.Length);
+					}
+				}) { IsBackground = true }.Start();
+			}
+
+			public string Url { get; private set; }
+
+			public void Release()
+			{
+				_released.Set();
+			}
+
+			public void Dispose()
+			{
+				_released.Set();
+				_listener.Stop();
+			}
 		}
 	}
 }
