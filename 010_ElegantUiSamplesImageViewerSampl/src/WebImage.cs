@@ -115,7 +115,16 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 			// from different URLs never overwrite each other.
 			string directoryPath = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString());
 			Directory.CreateDirectory(directoryPath);
-			string filePath = Path.Combine(directoryPath, GetFileNameFromWebUrl(imageUrl));
+			string fileName = GetFileNameFromWebUrl(imageUrl.Split('?', '#')[0]);
+			if (string.IsNullOrEmpty(fileName))
+			{
+				fileName = "image";
+			}
+			foreach (char invalidChar in Path.GetInvalidFileNameChars())
+			{
+				fileName = fileName.Replace(invalidChar, '_');
+			}
+			string filePath = Path.Combine(directoryPath, fileName);
 			image.Save(filePath, GetImageFormat(filePath));
 
 			return filePath;
