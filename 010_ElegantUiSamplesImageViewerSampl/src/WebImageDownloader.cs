@@ -134,7 +134,17 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         private void OnDataRead(System.IAsyncResult res)
         {
             // EndRead returns 0 only at end of stream, which finishes the download.
-            int actualRead = _Response.GetResponseStream().EndRead(res);
+            int actualRead;
+            try
+            {
+                actualRead = _Response.GetResponseStream().EndRead(res);
+            }
+            catch (System.Exception)
+            {
+                _DownloadError = true;
+                ReflectDownloadComplete(null);
+                return;
+            }
             lock (_Stream)
             {
                 _Stream.Write(_DataBuffer, 0, actualRead);
@@ -150,6 +160,7 @@ namespace Elegant.Ui.Samples.ImageViewerSample
                     Image image = null;
                     try
                     {
+                        _Stream.Position = 0;
                         image = Image.FromStream(_Stream);
                     }
                     catch (System.ArgumentException)
