@@ -260,8 +260,13 @@ namespace Elegant.Ui.Samples.RibbonUISample
 
     private void CountOfPagesButton_Click(object sender, EventArgs e)
     {
-      // Expects the text to be an integer. int.Parse throws otherwise.
-      int value = int.Parse(NumberOfPageTextBox.Text);
+      // Expects the text to be an integer. Otherwise the text box is validated instead.
+      int value;
+      if (!int.TryParse(NumberOfPageTextBox.Text, out value))
+      {
+        ValidateNumberOfPageTextBox();
+        return;
+      }
 
       if (sender == IncrementCountOfPagesButton)
       {
@@ -594,7 +599,7 @@ namespace Elegant.Ui.Samples.RibbonUISample
       SortedList<string, PinItem> directories = new SortedList<string, PinItem>();
       foreach (string file in files)
       {
-        string directory = Path.GetDirectoryName(file);
+        string directory = Path.GetDirectoryName(file) ?? file;
         // Directories are de-duplicated and listed in path order.
         if (!directories.ContainsKey(directory))
         {
@@ -709,6 +714,7 @@ namespace Elegant.Ui.Samples.RibbonUISample
     /// <param name="count">The count.</param>
     private void RemoveQuicklyAccessedItems(int count)
     {
+      count = Math.Min(count, RecentDocumentsPinList.Items.Count);
       if (count > 0)
       {
         // One more item is removed for the separator that Fill inserts before the buttons.
