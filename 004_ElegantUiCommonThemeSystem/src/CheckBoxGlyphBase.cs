@@ -22,9 +22,8 @@ namespace Elegant.Ui.Common.Theme.System
 		public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
 			IntPtr buttonThemeHandle = UxThemeHandleCache.GetThemeHandle(control, "BUTTON");
 			if (buttonThemeHandle != IntPtr.Zero) {
-				// This flag is true when the control is right-to-left.
-				bool bfRtlCorrection = control.RightToLeft == RightToLeft.Yes;
-				UxThemeUtilities.DrawThemeBackground(control, buttonThemeHandle, g, Convert.ToInt32(UxThemePart.BP_CHECKBOX), Convert.ToInt32(ThemeState), bounds, bfRtlCorrection);
+				// The correction follows the control's own RightToLeft, not the rtlCorrection argument.
+				UxThemeUtilities.DrawThemeBackground(control, buttonThemeHandle, g, Convert.ToInt32(UxThemePart.BP_CHECKBOX), Convert.ToInt32(ThemeState), bounds, control.RightToLeft == RightToLeft.Yes);
 			} else {
 				RenderNonThemed(g, bounds);
 			}

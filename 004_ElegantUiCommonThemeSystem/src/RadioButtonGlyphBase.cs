@@ -17,9 +17,7 @@ namespace Elegant.Ui.Common.Theme.System {
         public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "BUTTON");
             if (themeHandle != IntPtr.Zero) {
-                // The correction follows the rtlCorrection argument that was passed in.
-                bool rtlCorrection2 = rtlCorrection;
-                UxThemeUtilities.DrawThemeBackground(control, themeHandle, g, Convert.ToInt32(UxThemePart.BP_RADIOBUTTON), Convert.ToInt32(ThemeState), bounds, rtlCorrection2);
+                UxThemeUtilities.DrawThemeBackground(control, themeHandle, g, Convert.ToInt32(UxThemePart.BP_RADIOBUTTON), Convert.ToInt32(ThemeState), bounds, rtlCorrection);
             }
             else {
                 RenderNonThemed(g, bounds);
