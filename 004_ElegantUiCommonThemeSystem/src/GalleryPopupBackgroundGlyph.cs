@@ -119,9 +119,9 @@ namespace Elegant.Ui.Common.Theme.System
 
     protected void RenderNonThemed(Graphics g, Rectangle bounds)
     {
-      Color color1 = SystemColors.ControlLight;
-      Color color2 = SystemColors.ControlLightLight;
-      using (Brush brush = GraphicsUtilities.GetBlendedBrush(color1, color2))
+      Color fromColor = SystemColors.ControlLight;
+      Color toColor = SystemColors.ControlLightLight;
+      using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor))
         g.FillRectangle(brush, bounds);
     }
   }
@@ -153,9 +153,9 @@ namespace Elegant.Ui.Common.Theme.System
 
     protected void RenderNonThemed(Graphics g, Rectangle bounds)
     {
-      Color color1 = SystemColors.ControlLight;
-      Color color2 = SystemColors.ControlLightLight;
-      using (Brush brush = GraphicsUtilities.GetBlendedBrush(color1, color2))
+      Color fromColor = SystemColors.ControlLight;
+      Color toColor = SystemColors.ControlLightLight;
+      using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor))
         g.FillRectangle(brush, bounds);
     }
   }

@@ -62,12 +62,12 @@ namespace Elegant.Ui.Common.Theme.System
 		{
 			// The hovered track is filled with a blend of these two system colours, with no
 			// border.
-			Color background = SystemColors.ControlLight;
-			Color background2 = SystemColors.ControlLightLight;
+			Color fromColor = SystemColors.ControlLight;
+			Color toColor = SystemColors.ControlLightLight;
 
 			// The brush is disposed after the fill, while the system colours themselves are shared
 			// and not owned here.
-			using( Brush brush = GraphicsUtilities.GetBlendedBrush( background, background2 ) )
+			using( Brush brush = GraphicsUtilities.GetBlendedBrush( fromColor, toColor ) )
 			{
 				g.FillRectangle( brush, bounds );
 			}

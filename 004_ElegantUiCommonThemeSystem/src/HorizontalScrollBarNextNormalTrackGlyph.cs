@@ -40,9 +40,9 @@ namespace Elegant.Ui.Common.Theme.System
         {
             // The classic track is a blend of two light colours, imitating the dithered track of
             // classic scroll bars.
-            Color color1 = SystemColors.ControlLight;
-            Color color2 = SystemColors.ControlLightLight;
-            using (Brush brush = GraphicsUtilities.GetBlendedBrush(color1, color2))
+            Color fromColor = SystemColors.ControlLight;
+            Color toColor = SystemColors.ControlLightLight;
+            using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor))
             {
                 g.FillRectangle(brush, bounds);
             }

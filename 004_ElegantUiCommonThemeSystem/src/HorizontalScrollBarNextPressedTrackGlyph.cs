@@ -37,9 +37,9 @@ namespace Elegant.Ui.Common.Theme.System
 
         protected void RenderNonThemed(Graphics g, Rectangle bounds)
         {
-            Color color1 = Color.Black;
-            Color color2 = SystemColors.ControlDarkDark;
-            using (Brush brush = GraphicsUtilities.GetBlendedBrush(color1, color2))
+            Color fromColor = Color.Black;
+            Color toColor = SystemColors.ControlDarkDark;
+            using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor))
             {
                 g.FillRectangle(brush, bounds);
             }

@@ -40,9 +40,9 @@ namespace Elegant.Ui.Common.Theme.System
     /// </summary>
     protected void RenderNonThemed(Graphics g, Rectangle bounds)
     {
-      Color color1 = SystemColors.ControlLight;
-      Color color2 = SystemColors.ControlLightLight;
-      using (Brush brush = GraphicsUtilities.GetBlendedBrush(color1, color2))
+      Color fromColor = SystemColors.ControlLight;
+      Color toColor = SystemColors.ControlLightLight;
+      using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor))
         g.FillRectangle(brush, bounds);
     }
     #endregion

@@ -19,9 +19,9 @@ namespace Elegant.Ui.Common.Theme.System
 		#region Methods
 
 		protected override void RenderNonThemed(Graphics g, Rectangle bounds) {
-			Color brushColor1 = SystemColors.ControlLight;
-			Color brushColor2 = SystemColors.ControlLightLight;
-			using (Brush brush = GraphicsUtilities.GetBlendedBrush(brushColor1, brushColor2)) {
+			Color fromColor = SystemColors.ControlLight;
+			Color toColor = SystemColors.ControlLightLight;
+			using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor)) {
 				g.FillRectangle(brush, bounds);
 			}
 		}

@@ -13,10 +13,10 @@ namespace Elegant.Ui.Common.Theme.System {
         }
 
         protected override void RenderNonThemed(Graphics g, Rectangle bounds) {
-            Color c1 = SystemColors.ControlLight;
-            Color c2 = SystemColors.ControlLightLight;
-            using (Brush b = GraphicsUtilities.GetBlendedBrush(c1, c2)) {
-                g.FillRectangle(b, bounds);
+            Color fromColor = SystemColors.ControlLight;
+            Color toColor = SystemColors.ControlLightLight;
+            using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor)) {
+                g.FillRectangle(brush, bounds);
             }
         }
     }

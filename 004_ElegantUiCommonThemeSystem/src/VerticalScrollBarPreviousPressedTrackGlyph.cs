@@ -19,9 +19,9 @@ namespace Elegant.Ui.Common.Theme.System
 		#region Methods
 
 		protected override void RenderNonThemed(Graphics g, Rectangle bounds) {
-			Color brushColor1 = Color.Black;
-			Color brushColor2 = SystemColors.ControlDarkDark;
-			using (Brush brush = GraphicsUtilities.GetBlendedBrush(brushColor1, brushColor2)) {
+			Color fromColor = Color.Black;
+			Color toColor = SystemColors.ControlDarkDark;
+			using (Brush brush = GraphicsUtilities.GetBlendedBrush(fromColor, toColor)) {
 				g.FillRectangle(brush, bounds);
 			}
 		}
