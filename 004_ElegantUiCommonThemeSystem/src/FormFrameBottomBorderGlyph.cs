@@ -12,8 +12,8 @@ namespace Elegant.Ui.Common.Theme.System {
         private bool _Active = true;
 
         public override void Render(global::System.Windows.Forms.Control control, IntPtr hdc, Rectangle bounds) {
-            FormFrameBottomBorder cb = control as FormFrameBottomBorder;
-            if (cb == null) {
+            FormFrameBottomBorder bottomBorder = control as FormFrameBottomBorder;
+            if (bottomBorder == null) {
                 return;
             }
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
@@ -21,18 +21,18 @@ namespace Elegant.Ui.Common.Theme.System {
                 WinApi.RECT r = new WinApi.RECT(bounds);
                 // The themed frame bottom is widened across both side borders, so its corners line
                 // up with them.
-                r.left -= cb.FormFrame.LeftBorder.Width;
-                r.right += cb.FormFrame.RightBorder.Width;
+                r.left -= bottomBorder.FormFrame.LeftBorder.Width;
+                r.right += bottomBorder.FormFrame.RightBorder.Width;
                 UxThemeUtilities.DrawThemeBackground(themeHandle, hdc, Convert.ToInt32(UxThemePart.WP_FRAMEBOTTOM), Convert.ToInt32(Active ? UxThemeState.FS_ACTIVE : UxThemeState.FS_INACTIVE), ref r, ref r);
             }
             else {
                 WinApi.RECT r = new WinApi.RECT(bounds);
-                IntPtr b = WinApi.CreateSolidBrush(GdiUtilities.ColorToRgb(Active ? SystemColors.ActiveBorder : SystemColors.InactiveBorder));
-                WinApi.FillRect(hdc, ref r, b);
-                WinApi.DeleteObject(b);
+                IntPtr hbrush = WinApi.CreateSolidBrush(GdiUtilities.ColorToRgb(Active ? SystemColors.ActiveBorder : SystemColors.InactiveBorder));
+                WinApi.FillRect(hdc, ref r, hbrush);
+                WinApi.DeleteObject(hbrush);
                 WinApi.POINT p = new WinApi.POINT();
                 // The pen that was previously selected is kept, so it can be put back at the end.
-                IntPtr lightPen = WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark)));
+                IntPtr oldPen = WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark)));
                 WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 1, ref p);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 1);
                 // The newly created pen is selected first, and then the returned ControlDarkDark
@@ -41,8 +41,8 @@ namespace Elegant.Ui.Common.Theme.System {
                 WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 2, ref p);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 2);
                 // Putting the original pen back hands over the last created pen to be deleted.
-                WinApi.DeleteObject(WinApi.SelectObject(hdc, lightPen));
-                if (FormFrameTitleBarGlyph.Border3DFrame(cb.FormFrame)) {
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, oldPen));
+                if (FormFrameTitleBarGlyph.Border3DFrame(bottomBorder.FormFrame)) {
                     // For 3D frames, a one-border-high strip at the top is extended sideways by
                     // the border width and gets a raised edge.
                     r.bottom = r.top + SystemInformation.Border3DSize.Height;

@@ -34,13 +34,13 @@ namespace Elegant.Ui.Common.Theme.System {
             IntPtr themeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
             if (themeHandle != IntPtr.Zero) {
 
-                WinApi.RECT bounds2 = new WinApi.RECT(bounds);
+                WinApi.RECT frameBounds = new WinApi.RECT(bounds);
                 // The themed left frame stops above the bottom border, and starts below the
                 // caption when the caption is outside the non-client area, so the parts do not
                 // overlap.
-                bounds2.bottom -= formFrameLeftBorder.FormFrame.BottomBorder.Height;
+                frameBounds.bottom -= formFrameLeftBorder.FormFrame.BottomBorder.Height;
                 if (!formFrameLeftBorder.FormFrame.Caption.IncludeInNonClientArea) {
-                    bounds2.top += formFrameLeftBorder.FormFrame.Caption.Height;
+                    frameBounds.top += formFrameLeftBorder.FormFrame.Caption.Height;
                 }
 
                 UxThemeUtilities.DrawThemeBackground(
@@ -48,8 +48,8 @@ namespace Elegant.Ui.Common.Theme.System {
                     hdc,
                     Convert.ToInt32(UxThemePart.WP_FRAMELEFT),
                     Convert.ToInt32(Active ? UxThemeState.FS_ACTIVE : UxThemeState.FS_INACTIVE),
-                    ref bounds2,
-                    ref bounds2
+                    ref frameBounds,
+                    ref frameBounds
                 );
 
             } else {
@@ -62,7 +62,7 @@ namespace Elegant.Ui.Common.Theme.System {
                 WinApi.FillRect(hdc, ref rectangle, hbrush);
                 WinApi.DeleteObject(hbrush);
 
-                WinApi.POINT originalBrushOrigin = new WinApi.POINT();
+                WinApi.POINT previousPosition = new WinApi.POINT();
 
                 // Each new pen is selected in and the pen it replaces is deleted. The original pen
                 // is selected back last and the final pen is deleted.
@@ -70,19 +70,19 @@ namespace Elegant.Ui.Common.Theme.System {
 
                 // LineTo leaves out its end point, so Top - 1 extends the line up through
                 // bounds.Top.
-                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 2, ref originalBrushOrigin);
+                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 2, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Left, bounds.Top - 1);
                 WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlLightLight))));
 
-                WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 3, ref originalBrushOrigin);
+                WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 3, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Left + 1, bounds.Top - 1);
                 WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark))));
 
-                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 1, ref originalBrushOrigin);
+                WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 1, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 1);
                 WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
 
-                WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 2, ref originalBrushOrigin);
+                WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 2, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 2);
 
                 WinApi.DeleteObject(WinApi.SelectObject(hdc, hOldPen));

@@ -28,28 +28,28 @@ namespace Elegant.Ui.Common.Theme.System
 			if (formFrameTopBorder == null) {
 				return;
 			}
-			IntPtr iconThemeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
-			if (iconThemeHandle != IntPtr.Zero) {
+			IntPtr windowThemeHandle = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
+			if (windowThemeHandle != IntPtr.Zero) {
 				WinApi.RECT rect = new WinApi.RECT(bounds);
 				WinApi.RECT clipRect = new WinApi.RECT(bounds);
 				// The rectangle is extended by the caption height so the whole window part is laid
 				// out at full size.
 				rect.bottom += formFrameTopBorder.FormFrame.Caption.Height;
-				UxThemeUtilities.DrawThemeBackground(iconThemeHandle, hdc, Convert.ToInt32(UxThemePart.WP_WINDOW), Convert.ToInt32(this.Active ? UxThemeState.AS_ACTIVE : UxThemeState.AS_INACTIVE), ref rect, ref clipRect);
+				UxThemeUtilities.DrawThemeBackground(windowThemeHandle, hdc, Convert.ToInt32(UxThemePart.WP_WINDOW), Convert.ToInt32(this.Active ? UxThemeState.AS_ACTIVE : UxThemeState.AS_INACTIVE), ref rect, ref clipRect);
 			} else {
-				IntPtr fillColor;
+				IntPtr gdiObject;
 
 				WinApi.RECT rect = new WinApi.RECT(bounds);
 				// Each GDI brush and pen is deleted right after use, and the pen originally
 				// selected in the DC is put back at the end.
-				fillColor = WinApi.CreateSolidBrush(GdiUtilities.ColorToRgb(this.Active ? SystemColors.ActiveBorder : SystemColors.InactiveBorder));
-				WinApi.FillRect(hdc, ref rect, fillColor);
-				WinApi.DeleteObject(fillColor);
+				gdiObject = WinApi.CreateSolidBrush(GdiUtilities.ColorToRgb(this.Active ? SystemColors.ActiveBorder : SystemColors.InactiveBorder));
+				WinApi.FillRect(hdc, ref rect, gdiObject);
+				WinApi.DeleteObject(gdiObject);
 
 				WinApi.POINT lpPoint = new WinApi.POINT();
 				// The original pen is saved here and restored at the end. The variable is reused
 				// to hold it.
-				fillColor = WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
+				gdiObject = WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
 				WinApi.MoveToEx(hdc, bounds.Left, bounds.Top, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 1, bounds.Top);
 				WinApi.MoveToEx(hdc, bounds.Left, bounds.Top, ref lpPoint);
@@ -67,7 +67,7 @@ namespace Elegant.Ui.Common.Theme.System
 				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
 				WinApi.MoveToEx(hdc, bounds.Right - 2, bounds.Top + 1, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 2, bounds.Bottom);
-				WinApi.DeleteObject(WinApi.SelectObject(hdc, fillColor));
+				WinApi.DeleteObject(WinApi.SelectObject(hdc, gdiObject));
 			}
 		}
 

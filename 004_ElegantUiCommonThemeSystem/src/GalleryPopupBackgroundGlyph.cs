@@ -527,8 +527,8 @@ namespace Elegant.Ui.Common.Theme.System
     {
       // Only a FormFrameRightBorder has the frame sizes needed here; for any other control nothing
       // is drawn.
-      FormFrameRightBorder formFrameRightBoder = control as FormFrameRightBorder;
-      if (formFrameRightBoder == null)
+      FormFrameRightBorder formFrameRightBorder = control as FormFrameRightBorder;
+      if (formFrameRightBorder == null)
         return;
 
       IntPtr theme = UxThemeHandleCache.GetThemeHandle(control, "WINDOW");
@@ -537,9 +537,9 @@ namespace Elegant.Ui.Common.Theme.System
         WinApi.RECT rectangle = new WinApi.RECT(bounds);
         // The themed right edge stops above the bottom border and, when the caption is outside the
         // non-client area, starts below it, so the pieces do not overlap.
-        rectangle.bottom -= formFrameRightBoder.FormFrame.BottomBorder.Height;
-        if (!formFrameRightBoder.FormFrame.Caption.IncludeInNonClientArea)
-          rectangle.top += formFrameRightBoder.FormFrame.Caption.Height;
+        rectangle.bottom -= formFrameRightBorder.FormFrame.BottomBorder.Height;
+        if (!formFrameRightBorder.FormFrame.Caption.IncludeInNonClientArea)
+          rectangle.top += formFrameRightBorder.FormFrame.Caption.Height;
         UxThemeUtilities.DrawThemeBackground(theme, hdc,
           Convert.ToInt32(UxThemePart.WP_FRAMERIGHT),
           Convert.ToInt32((this.Active ?
@@ -577,7 +577,7 @@ namespace Elegant.Ui.Common.Theme.System
       }
 
       // Draw right border sunken 3D effect
-      if (FormFrameTitleBarGlyph.Border3DFrame(formFrameRightBoder.FormFrame))
+      if (FormFrameTitleBarGlyph.Border3DFrame(formFrameRightBorder.FormFrame))
       {
         WinApi.RECT rectangle = new WinApi.RECT(bounds);
         // The sunken edge band is Border3DSize wide from the left edge and stops short of the
