@@ -44,11 +44,11 @@ namespace Elegant.Ui.Common.Theme.System {
                 WinApi.DeleteObject(WinApi.SelectObject(hdc, oldPen));
                 if (FormFrameTitleBarGlyph.Border3DFrame(bottomBorder.FormFrame)) {
                     // For 3D frames, a one-border-high strip at the top is extended sideways by
-                    // the border width and gets a raised edge.
+                    // the border width and gets a sunken edge.
                     r.bottom = r.top + SystemInformation.Border3DSize.Height;
                     r.left -= SystemInformation.Border3DSize.Width;
                     r.right += SystemInformation.Border3DSize.Width;
-                    WinApi.DrawEdge(hdc, ref r, 10, 13);
+                    WinApi.DrawEdge(hdc, ref r, WinApi.EDGE_SUNKEN, 13);
                 }
             }
         }

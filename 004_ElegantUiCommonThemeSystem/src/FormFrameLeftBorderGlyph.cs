@@ -66,21 +66,21 @@ namespace Elegant.Ui.Common.Theme.System {
 
                 // Each new pen is selected in and the pen it replaces is deleted. The original pen
                 // is selected back last and the final pen is deleted.
-                IntPtr hOldPen = WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
+                IntPtr hOldPen = WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
 
                 // LineTo leaves out its end point, so Top - 1 extends the line up through
                 // bounds.Top.
                 WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 2, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Left, bounds.Top - 1);
-                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlLightLight))));
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlLightLight))));
 
                 WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 3, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Left + 1, bounds.Top - 1);
-                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark))));
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark))));
 
                 WinApi.MoveToEx(hdc, bounds.Left, bounds.Bottom - 1, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 1);
-                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
+                WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
 
                 WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Bottom - 2, ref previousPosition);
                 WinApi.LineTo(hdc, bounds.Right, bounds.Bottom - 2);
@@ -95,7 +95,7 @@ namespace Elegant.Ui.Common.Theme.System {
                 WinApi.RECT rectangle = new WinApi.RECT(bounds);
                 rectangle.left = rectangle.right - SystemInformation.Border3DSize.Width;
                 rectangle.bottom -= SystemInformation.FixedFrameBorderSize.Height;
-                WinApi.DrawEdge(hdc, ref rectangle, 10 /*EDGE_SUNKEN*/, 9 /*BF_LEFT | BF_BOTTOM*/);
+                WinApi.DrawEdge(hdc, ref rectangle, WinApi.EDGE_SUNKEN, 9 /*BF_LEFT | BF_BOTTOM*/);
             }
         }
     }

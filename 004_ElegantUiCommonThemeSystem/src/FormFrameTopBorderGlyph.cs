@@ -49,22 +49,22 @@ namespace Elegant.Ui.Common.Theme.System
 				WinApi.POINT lpPoint = new WinApi.POINT();
 				// The original pen is saved here and restored at the end. The variable is reused
 				// to hold it.
-				gdiObject = WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
+				gdiObject = WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.Control)));
 				WinApi.MoveToEx(hdc, bounds.Left, bounds.Top, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 1, bounds.Top);
 				WinApi.MoveToEx(hdc, bounds.Left, bounds.Top, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Left, bounds.Bottom);
 				// Selecting each new pen returns the previous one, and that previous pen is
 				// deleted at the same time.
-				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlLightLight))));
+				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlLightLight))));
 				WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Top + 1, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 2, bounds.Top + 1);
 				WinApi.MoveToEx(hdc, bounds.Left + 1, bounds.Top + 1, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Left + 1, bounds.Bottom);
-				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark))));
+				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDarkDark))));
 				WinApi.MoveToEx(hdc, bounds.Right - 1, bounds.Top, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 1, bounds.Bottom);
-				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(0, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
+				WinApi.DeleteObject(WinApi.SelectObject(hdc, WinApi.CreatePen(WinApi.PS_SOLID, 0, GdiUtilities.ColorToRgb(SystemColors.ControlDark))));
 				WinApi.MoveToEx(hdc, bounds.Right - 2, bounds.Top + 1, ref lpPoint);
 				WinApi.LineTo(hdc, bounds.Right - 2, bounds.Bottom);
 				WinApi.DeleteObject(WinApi.SelectObject(hdc, gdiObject));
