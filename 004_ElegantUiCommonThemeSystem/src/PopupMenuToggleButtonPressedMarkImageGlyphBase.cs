@@ -75,7 +75,7 @@ namespace Elegant.Ui.Common.Theme.System {
                                 controlBounds.Y,
                                 unchecked((int)0x80CC0020) // NoMirrorBitmap | SrcCopy
                             );
-                            WinApi.RECT bounds2 = new WinApi.RECT(
+                            WinApi.RECT bitmapBounds = new WinApi.RECT(
                                 new Rectangle(
                                     Point.Empty,
                                     controlBounds.Size
@@ -86,8 +86,8 @@ namespace Elegant.Ui.Common.Theme.System {
                                 bitmapHdc,
                                 Convert.ToInt32(UxThemePart.MP_POPUPCHECK),
                                 Convert.ToInt32(ThemeState),
-                                ref bounds2,
-                                ref bounds2
+                                ref bitmapBounds,
+                                ref bitmapBounds
                             );
                             // The HDC must be released before the Graphics object draws again.
                             // GDI+ calls on g fail while its HDC is held.

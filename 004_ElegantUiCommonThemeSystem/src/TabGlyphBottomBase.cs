@@ -11,15 +11,15 @@ namespace Elegant.Ui.Common.Theme.System {
     public abstract class TabGlyphBottomBase : TabGlyphBase {
         public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             // For example, bounds of 60x20 with overflows 2, 3 and 1 give a 65x21 bitmap.
-            using (Bitmap b = new Bitmap(bounds.Width + LeftOverflow + RightOverflow, bounds.Height + BottomOverflow)) {
-                using (Graphics bg = Graphics.FromImage(b)) {
+            using (Bitmap bitmap = new Bitmap(bounds.Width + LeftOverflow + RightOverflow, bounds.Height + BottomOverflow)) {
+                using (Graphics bitmapGraphics = Graphics.FromImage(bitmap)) {
                     // The tab is drawn at x = LeftOverflow, so the left margin stays clear in the
                     // bitmap.
-                    base.Render(control, bg, new Rectangle(new Point(LeftOverflow, 0), bounds.Size), rtlCorrection);
+                    base.Render(control, bitmapGraphics, new Rectangle(new Point(LeftOverflow, 0), bounds.Size), rtlCorrection);
                 }
                 // Rotating 180 degrees and then flipping on X comes to a vertical flip only. Left
                 // and right stay where they were.
-                b.RotateFlip(RotateFlipType.Rotate180FlipX);
+                bitmap.RotateFlip(RotateFlipType.Rotate180FlipX);
                 bounds.X -= LeftOverflow;
                 bounds.Width += LeftOverflow + RightOverflow;
                 // After the flip, the bottom overflow row sits at the top, so Y moves up by
@@ -29,7 +29,7 @@ namespace Elegant.Ui.Common.Theme.System {
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(Control.RtlCorrectionOffset, 0);
                 }
-                g.DrawImageUnscaledAndClipped(b, bounds);
+                g.DrawImageUnscaledAndClipped(bitmap, bounds);
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(-Control.RtlCorrectionOffset, 0);
                 }

@@ -12,11 +12,11 @@ namespace Elegant.Ui.Common.Theme.System {
         public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             // For example, bounds of 20x60 with overflows 2, 3 and 1 give a 65x21 bitmap before
             // rotation.
-            using (Bitmap b = new Bitmap(bounds.Height + LeftOverflow + RightOverflow, bounds.Width + BottomOverflow)) {
-                using (Graphics bg = Graphics.FromImage(b)) {
-                    base.Render(control, bg, new Rectangle(LeftOverflow, 0, bounds.Height, bounds.Width), rtlCorrection);
+            using (Bitmap bitmap = new Bitmap(bounds.Height + LeftOverflow + RightOverflow, bounds.Width + BottomOverflow)) {
+                using (Graphics bitmapGraphics = Graphics.FromImage(bitmap)) {
+                    base.Render(control, bitmapGraphics, new Rectangle(LeftOverflow, 0, bounds.Height, bounds.Width), rtlCorrection);
                 }
-                b.RotateFlip(RotateFlipType.Rotate90FlipNone);
+                bitmap.RotateFlip(RotateFlipType.Rotate90FlipNone);
                 // After rotation the bottom overflow lies on the left and the left overflow lies
                 // on top, so X and Y move back to match.
                 bounds.X -= BottomOverflow;
@@ -26,7 +26,7 @@ namespace Elegant.Ui.Common.Theme.System {
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(Control.RtlCorrectionOffset, 0);
                 }
-                g.DrawImageUnscaledAndClipped(b, bounds);
+                g.DrawImageUnscaledAndClipped(bitmap, bounds);
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(-Control.RtlCorrectionOffset, 0);
                 }

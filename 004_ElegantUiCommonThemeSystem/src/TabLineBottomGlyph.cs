@@ -21,9 +21,9 @@ namespace Elegant.Ui.Common.Theme.System
             Rectangle tabPageLineSource = new Rectangle(0, 0, bounds.Width, 1);
             using (Bitmap tabPageLine = new Bitmap(tabPageLineSource.Width, tabPageLineSource.Height))
             {
-                using (Graphics g2 = Graphics.FromImage(tabPageLine))
+                using (Graphics lineGraphics = Graphics.FromImage(tabPageLine))
                 {
-                    TabPageGlyphBase.DrawTabPage(control, g2, tabPageLineSource);
+                    TabPageGlyphBase.DrawTabPage(control, lineGraphics, tabPageLineSource);
                 }
 
                 {

@@ -11,16 +11,16 @@ namespace Elegant.Ui.Common.Theme.System {
     public class TabLineLeftGlyph : Glyph {
         public override void Render(global::System.Windows.Forms.Control control, Graphics g, Rectangle bounds, bool rtlCorrection) {
             g.FillRectangle(SystemBrushes.Control, bounds);
-            Rectangle innerBounds = new Rectangle(0, 0, 1, bounds.Height);
-            using (Bitmap b = new Bitmap(innerBounds.Width, innerBounds.Height)) {
-                using (Graphics bg = Graphics.FromImage(b)) {
-                    TabPageGlyphBase.DrawTabPage(control, bg, innerBounds);
+            Rectangle bufferBounds = new Rectangle(0, 0, 1, bounds.Height);
+            using (Bitmap bufferBmp = new Bitmap(bufferBounds.Width, bufferBounds.Height)) {
+                using (Graphics bufferGraphics = Graphics.FromImage(bufferBmp)) {
+                    TabPageGlyphBase.DrawTabPage(control, bufferGraphics, bufferBounds);
                 }
-                Rectangle innerBounds2 = new Rectangle(bounds.Right - 1, bounds.Top, 1, bounds.Height);
+                Rectangle drawBounds = new Rectangle(bounds.Right - 1, bounds.Top, 1, bounds.Height);
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(Control.RtlCorrectionOffset, 0);
                 }
-                g.DrawImageUnscaledAndClipped(b, innerBounds2);
+                g.DrawImageUnscaledAndClipped(bufferBmp, drawBounds);
                 if (control.RightToLeft == RightToLeft.Yes) {
                     g.TranslateTransform(-Control.RtlCorrectionOffset, 0);
                 }
