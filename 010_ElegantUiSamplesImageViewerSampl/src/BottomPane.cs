@@ -189,10 +189,9 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 
         private void ImageSizeSwitchButton_Click(object sender, EventArgs e)
         {
-            WebImage image = Program.CurrentImage;
-            MainForm form = Program.MainForm;
+            WebImage currentImage = Program.CurrentImage;
 
-            Size displayRectangle = form.CurrentImageDisplayDectangle;
+            Size displaySize = Program.MainForm.CurrentImageDisplayDectangle;
 
             if (SizeSwitchMode == SizeSwitchMode.ActualSize)
             {
@@ -202,20 +201,20 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 
             if (SizeSwitchMode == SizeSwitchMode.FitToScreen)
             {
-                Image image2 = image.Image;
+                Image image = currentImage.Image;
 
                 // There is nothing to fit until the image has loaded.
-                if (image2 == null)
+                if (image == null)
                 {
                     return;
                 }
 
-                lock (image2)
+                lock (image)
                 {
                     // Scale is the image width over the display width, and height is not
                     // considered. For example, a 3000 px wide image in a 1000 px wide area gives
                     // 3.0.
-                    Program.ImageScaleFactor = (double)image2.Width / (double)displayRectangle.Width;
+                    Program.ImageScaleFactor = (double)image.Width / displaySize.Width;
                     return;
                 }
             }
@@ -239,26 +238,25 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         {
             get
             {
-                WebImage image = Program.CurrentImage;
+                WebImage currentImage = Program.CurrentImage;
 
                 // With no image, or an image not yet loaded, the mode defaults to ActualSize.
-                if (image == null || image.Image == null)
+                if (currentImage == null || currentImage.Image == null)
                 {
                     return SizeSwitchMode.ActualSize;
                 }
 
-                Image image2 = image.Image;
-                MainForm form = Program.MainForm;
+                Image image = currentImage.Image;
 
-                Size displayRectangle = form.CurrentImageDisplayDectangle;
+                Size displaySize = Program.MainForm.CurrentImageDisplayDectangle;
 
-                lock (image2)
+                lock (image)
                 {
                     // If the display is at least as large as the image in both dimensions, the
                     // mode is ActualSize. FitToScreen is returned when the image overflows the
                     // display in either dimension.
-                    if (displayRectangle.Width >= image2.Width &&
-                        displayRectangle.Height >= image2.Height)
+                    if (displaySize.Width >= image.Width &&
+                        displaySize.Height >= image.Height)
                     {
                         return SizeSwitchMode.ActualSize;
                     }

@@ -24,11 +24,11 @@ namespace Elegant.Ui.Samples.ImageViewerSample
             using(SolidBrush backgroundBrush = new SolidBrush(Color.White))
                 e.Graphics.FillRectangle(backgroundBrush, e.ContentBounds);
 
-            WebImage item = Program.CurrentImage;
-            if(item == null)
+            WebImage currentImage = Program.CurrentImage;
+            if(currentImage == null)
                 return;
 
-            Image thumbnail = item.ImageThumbnail;
+            Image thumbnail = currentImage.ImageThumbnail;
             if(thumbnail == null)
                 return;
 

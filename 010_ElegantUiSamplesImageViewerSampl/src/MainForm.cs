@@ -620,9 +620,9 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 		private void SlideShow_DataChanged(object sender, CommandDataEventArgs e)
 		{
 			// SlideShow.Data must hold a boxed bool; both galleries are disabled while it is true.
-			bool flag = !(bool)ApplicationCommands.SlideShow.Data;
-			this.LocalImagesGallery.Enabled = flag;
-			this.GoogleImagesGallery.Enabled = flag;
+			bool galleriesEnabled = !(bool)ApplicationCommands.SlideShow.Data;
+			this.LocalImagesGallery.Enabled = galleriesEnabled;
+			this.GoogleImagesGallery.Enabled = galleriesEnabled;
 		}
 
 		protected override void OnHandleCreated(EventArgs e)
@@ -644,13 +644,12 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 			saveFileDialog.Filter = "PNG Images (*.png)|*.png|JPEG Images (*.jpg,*.jpeg)|*.jpg;*.jpeg|GIF Images (*.gif)|*.gif|Windows Bitmaps (*.bmp)|*.bmp";
 			WebImage currentImage = Program.CurrentImage;
 			// This assumes Program.CurrentImage is not null.
-			string imageUrl = currentImage.ImageUrl;
-			saveFileDialog.FileName = WebImage.GetFileNameFromWebUrl(imageUrl);
+			saveFileDialog.FileName = WebImage.GetFileNameFromWebUrl(currentImage.ImageUrl);
 			if (saveFileDialog.ShowDialog(this) != DialogResult.OK)
 			{
 				return;
 			}
-			string text = saveFileDialog.FileName;
+			string fileName = saveFileDialog.FileName;
 			Image image = currentImage.Image;
 			// An image that has not finished downloading is skipped silently, even after the user
 			// picked a file.
@@ -684,14 +683,14 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 					}
 					// ImageFormat.ToString gives the format's name for the built-in formats, so
 					// choosing the JPEG filter turns "photo.jpg" into "photo.Jpeg".
-					text = Path.ChangeExtension(text, "." + imageFormat);
+					fileName = Path.ChangeExtension(fileName, "." + imageFormat);
 				}
 				else
 				{
 					// With no filter index, the format is taken from the typed file name.
-					imageFormat = WebImage.GetImageFormat(text);
+					imageFormat = WebImage.GetImageFormat(fileName);
 				}
-				image.Save(text, imageFormat);
+				image.Save(fileName, imageFormat);
 			}
 		}
 
