@@ -135,8 +135,8 @@ namespace Elegant.Ui.Common.Theme.System {
                         // The theme reports the size in device pixels. It is divided by the scale
                         // factor to get logical units; for example, 26 at a scale of 1.3 gives 20.
                         if (Control.ScaleFactor.Width > 1 && SystemInfo.IsWindowsXPOrHigher) {
-                            size.Width = (int)Math.Round((float)size.Width / Control.ScaleFactor.Width);
-                            size.Height = (int)Math.Round((float)size.Height / Control.ScaleFactor.Height);
+                            size.Width = (int)Math.Round(size.Width / Control.ScaleFactor.Width);
+                            size.Height = (int)Math.Round(size.Height / Control.ScaleFactor.Height);
                         }
 
                         return size;

@@ -66,8 +66,8 @@ namespace Elegant.Ui.Samples.ImageViewerSample
             // Scale the size of image           
             if ((actualSize.Width > viewSize.Width) || (actualSize.Height > viewSize.Height))
             {
-                float widthRatio = (float)actualSize.Width / (float)viewSize.Width;
-                float heightRatio = (float)actualSize.Height / (float)viewSize.Height;
+                float widthRatio = (float)actualSize.Width / viewSize.Width;
+                float heightRatio = (float)actualSize.Height / viewSize.Height;
 
                 // Fit view using larger ratio
                 float ratio = widthRatio > heightRatio ? widthRatio : heightRatio;

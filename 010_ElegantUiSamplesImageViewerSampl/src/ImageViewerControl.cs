@@ -173,11 +173,11 @@ namespace Elegant.Ui.Samples.ImageViewerSample
         {
             if (actualSize.Width > viewSize.Width || actualSize.Height > viewSize.Height)
             {
-                float kx = (float)actualSize.Width / (float)viewSize.Width;
-                float ky = (float)actualSize.Height / (float)viewSize.Height;
+                float kx = (float)actualSize.Width / viewSize.Width;
+                float ky = (float)actualSize.Height / viewSize.Height;
                 float k = ky < kx ? kx : ky;
-                actualSize.Width = Convert.ToInt32((float)actualSize.Width / k);
-                actualSize.Height = Convert.ToInt32((float)actualSize.Height / k);
+                actualSize.Width = Convert.ToInt32(actualSize.Width / k);
+                actualSize.Height = Convert.ToInt32(actualSize.Height / k);
             }
             return actualSize;
         }

@@ -316,8 +316,8 @@ namespace Elegant.Ui.Samples.ImageViewerSample
 			// keep their own size.
 			if (image.Width > thumbnailSize.Width || image.Height > thumbnailSize.Height)
 			{
-				float widthFactor = ((float)image.Width / (float)thumbnailSize.Width);
-				float heightFactor = ((float)image.Height / (float)thumbnailSize.Height);
+				float widthFactor = ((float)image.Width / thumbnailSize.Width);
+				float heightFactor = ((float)image.Height / thumbnailSize.Height);
 				float factor = (widthFactor > heightFactor ? widthFactor : heightFactor);
 
 				thumbnailImageSize.Width = Convert.ToInt32(thumbnailImageSize.Width / factor);
