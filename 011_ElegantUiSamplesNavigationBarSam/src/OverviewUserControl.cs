@@ -208,10 +208,10 @@ namespace Elegant.Ui.Samples.NavigationBarSample
 		/// reaches 100, so the box keeps a rolling window of recent events instead of growing
 		/// without bound.
 		/// </summary>
-		private void AddEventsLogMessage(string m)
+		private void AddEventsLogMessage(string message)
 		{
 			_eventsCounter++;
-			string newText = EventLogTextBox.Text + m + Environment.NewLine;
+			string newText = EventLogTextBox.Text + message + Environment.NewLine;
 			int firstIndex = newText.IndexOf(Environment.NewLine);
 			// firstIndex is 0 only when the log starts with an empty line, and then no trimming is
 			// done. The appended text always ends with a newline, so firstIndex is never -1 here.

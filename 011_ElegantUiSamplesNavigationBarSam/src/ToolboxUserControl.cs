@@ -158,12 +158,12 @@ namespace Elegant.Ui.Samples.NavigationBarSample
 
             foreach (var control in controls)
             {
-                var text = control.Title;
-                if (text.Length == 0)
+                var title = control.Title;
+                if (title.Length == 0)
                     continue;
 
                 // The key is the title's first character, upper-cased with the current culture.
-                string key = text.Substring(0, 1).ToUpper();
+                string key = title.Substring(0, 1).ToUpper();
                 if (groupKey != key)
                 {
                     groupKey = key;

@@ -50,40 +50,40 @@ namespace Elegant.Auxilary.NgenUtility
                 // below.
                 GetCORSystemDirectory(buffer, buffer.Capacity, out length);
                 // Normalize string format.
-                String path1 = buffer.ToString();
+                String runtimeDirectory = buffer.ToString();
                 // The runtime directory is returned with a trailing separator, e.g.
                 // "...\Framework64\v4.0.30319\"; trimming it lets GetFileName yield the version
                 // folder instead of an empty string.
-                path1 = path1.TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar);
+                runtimeDirectory = runtimeDirectory.TrimEnd(Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar);
                 // Find out .NET version and framework architecture.
                 List<String> frameworkDirectories = new List<string>();
                 List<String> versions = new List<string>();
                 // For "...\Microsoft.NET\Framework64\v4.0.30319" this gives "v4.0.30319", the
                 // folder to probe under each architecture directory.
-                String framework = Path.GetFileName(path1);
+                String framework = Path.GetFileName(runtimeDirectory);
                 versions.Add(framework);
-                String frameworkDirectory = Path.GetDirectoryName(path1);
+                String frameworkDirectory = Path.GetDirectoryName(runtimeDirectory);
                 // One level above the architecture folder, e.g. "...\Microsoft.NET", where the
                 // sibling architecture folder is looked for.
                 String frameworkRoot = Path.GetDirectoryName(frameworkDirectory);
                 // Possible combinations.
-                List<String> arcitectures = new List<string>();
+                List<String> architectures = new List<string>();
                 // Only the sibling of the running architecture is added; any other folder name
                 // adds nothing, so just the current directory is searched.
                 switch (Path.GetFileName(frameworkDirectory))
                 {
                     case "Framework":
-                        arcitectures.Add("Framework64");
+                        architectures.Add("Framework64");
                         break;
                     case "Framework64":
-                        arcitectures.Add("Framework");
+                        architectures.Add("Framework");
                         break;
                 }
                 // The running architecture goes first, so its ngen.exe runs before the sibling's.
                 frameworkDirectories.Add(frameworkDirectory);
-                foreach (String arcitecture in arcitectures)
+                foreach (String architecture in architectures)
                 {
-                    String frameworkPath = Path.Combine(frameworkRoot, arcitecture);
+                    String frameworkPath = Path.Combine(frameworkRoot, architecture);
                     if (Directory.Exists(frameworkPath))
                     {
                         frameworkDirectories.Add(frameworkPath);
@@ -95,11 +95,11 @@ namespace Elegant.Auxilary.NgenUtility
                 {
                     foreach (String version in versions)
                     {
-                        path1 = Path.Combine(directory, version);
-                        String path2 = Path.Combine(path1, "ngen.exe");
-                        if (File.Exists(path2))
+                        String versionDirectory = Path.Combine(directory, version);
+                        String ngenFilePath = Path.Combine(versionDirectory, "ngen.exe");
+                        if (File.Exists(ngenFilePath))
                         {
-                            _NGENFilePaths.Add(path2);
+                            _NGENFilePaths.Add(ngenFilePath);
                         }
                     }
                 }

@@ -632,7 +632,7 @@ namespace Elegant.Ui.Samples.CommandsSample
 		private Image GenerateImageForDynamicControl(int number, Size imageSize)
 		{
 			Bitmap image = new Bitmap(imageSize.Width, imageSize.Height);
-			string text = number.ToString();
+			string numberText = number.ToString();
 
 			using (Graphics g = Graphics.FromImage(image))
 			{
@@ -650,7 +650,7 @@ namespace Elegant.Ui.Samples.CommandsSample
 					{
 						// The measure uses the whole image as its layout area, and the fit test
 						// then compares the rounded-up size against the smaller padded area.
-						textSizeF = g.MeasureString(text, font, imageSize, sf);
+						textSizeF = g.MeasureString(numberText, font, imageSize, sf);
 						if ((Math.Ceiling(textSizeF.Width) <= requiredSize.Width) && (Math.Ceiling(textSizeF.Height) <= requiredSize.Height))
 						{
 							break;
@@ -682,7 +682,7 @@ namespace Elegant.Ui.Samples.CommandsSample
 						//center the text vertically in the declared rectangle.
 						textBounds.Y += ((requiredSize.Height - Convert.ToInt32(Math.Floor(textSizeF.Height))) / 2);
 
-						g.DrawString(text, font, textBrush, textBounds, sf);
+						g.DrawString(numberText, font, textBrush, textBounds, sf);
 					}
 
 				}
@@ -717,7 +717,7 @@ namespace Elegant.Ui.Samples.CommandsSample
 				}
 
 				//dynamically create command for button and add it to the command manager
-				Command c = new Command("Dynamic" + number);
+				Command command = new Command("Dynamic" + number);
 
 				//dynamically create button
 				Control buttonControl = (Control)Activator.CreateInstance(typeof(TControl));
@@ -731,7 +731,7 @@ namespace Elegant.Ui.Samples.CommandsSample
 				// Spaces are stripped, so "Dynamic Button 3" is named "DynamicButton3". This name
 				// appears in the Invoker column of the log.
 				buttonControl.Name = controlText.Replace(" ", "");
-				buttonControl.Command = c;
+				buttonControl.Command = command;
 				// The images are set only for the state passed in, such as ButtonState.Normal.
 				buttonControl.SmallImages.SetImage(stateForImage, this.GenerateImageForDynamicControl(number, new Size(16, 16)));
 				buttonControl.LargeImages.SetImage(stateForImage, this.GenerateImageForDynamicControl(number, new Size(32, 32)));

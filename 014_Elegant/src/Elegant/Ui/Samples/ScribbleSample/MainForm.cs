@@ -183,10 +183,10 @@ namespace Elegant.Ui.Samples.ScribbleSample
 			// As above, only the press applies; this writes the shared Program.CurrentPenColor.
 			if ((bool)e.Command.Data)
 			{
-				object backColor = e.Invoker.Tag;
-				if (backColor != null)
+				object penColor = e.Invoker.Tag;
+				if (penColor != null)
 				{
-					Program.CurrentPenColor = (Color)backColor;
+					Program.CurrentPenColor = (Color)penColor;
 				}
 			}
 		}
