@@ -204,8 +204,7 @@ namespace Elegant.Ui
         private void AddCommandButton_Click(object sender, EventArgs e)
         {
             AddCommandForm form = new AddCommandForm(_ServiceProvider);
-            DialogResult formResult = form.ShowDialog(this);
-            if (formResult != DialogResult.OK)
+            if (form.ShowDialog(this) != DialogResult.OK)
             {
                 return;
             }

@@ -43,8 +43,7 @@ namespace Elegant.Ui.Common.Theme.Office2013OrangeDarkGrey
                     skinKey = "CheckBox.SmallImage.Hovered.Check";
                 }
             }
-            var check = SkinManager.GetGlyph(skinKey);
-            check.Render(itemControl, g, rect);
+            SkinManager.GetGlyph(skinKey).Render(itemControl, g, rect);
         }
 
         public Size GetItemCheckBoxSize(CheckedListBox listBox)

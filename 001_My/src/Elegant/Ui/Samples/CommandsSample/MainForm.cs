@@ -905,10 +905,9 @@ namespace Elegant.Ui.Samples.CommandsSample
 		}
 		private void MainForm_SizeChanged(object sender, EventArgs e)
 		{
-			int formWidth = Width;
 			// The left panel takes the outer form width divided by 2.5: 822 px gives 328.8,
 			// truncated to 328.
-			AllCommandsPanel.Width = (int)(formWidth / 2.5);
+			AllCommandsPanel.Width = (int)(Width / 2.5);
 		}
 
 		protected override void OnClosing(System.ComponentModel.CancelEventArgs e)

@@ -56,9 +56,7 @@ namespace Elegant.Ui.Samples.ScribbleSample
 
 		private void InitializeDashStyleComboBox()
 		{
-			Array dashStyles = Enum.GetValues(typeof(DashStyle));
-
-			foreach (DashStyle dashStyle in dashStyles)
+			foreach (DashStyle dashStyle in Enum.GetValues(typeof(DashStyle)))
 			{
 				// Custom is skipped. It depends on a dash pattern, and nothing here supplies one.
 				if (dashStyle != DashStyle.Custom)
