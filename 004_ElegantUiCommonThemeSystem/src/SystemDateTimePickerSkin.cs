@@ -21,8 +21,8 @@ namespace Elegant.Ui.Common.Theme.System {
         /// </summary>
         public override Padding BorderThickness {
             get {
-                Size s = SystemInformation.Border3DSize;
-                return new Padding(s.Width, s.Height, 0, s.Height);
+                Size borderSize = SystemInformation.Border3DSize;
+                return new Padding(borderSize.Width, borderSize.Height, 0, borderSize.Height);
             }
             set { base.BorderThickness = value; }
         }

@@ -661,16 +661,16 @@ namespace Elegant.Ui.Samples.CommandsSample
 				//generate random bright background color
 				Color backgroundColor = Color.FromArgb(_random.Next(200, 255), _random.Next(200, 255), _random.Next(200, 255));
 
-				using (Brush b = new SolidBrush(backgroundColor))
+				using (Brush backgroundBrush = new SolidBrush(backgroundColor))
 				{
 					//fill with this background color
-					g.FillRectangle(b, new Rectangle(new Point(), imageSize));
+					g.FillRectangle(backgroundBrush, new Rectangle(new Point(), imageSize));
 				}
 
-				using (Pen p = new Pen(_imageForDynamicControlBorderColor, ImageForDynamicControlBorderThickness))
+				using (Pen borderPen = new Pen(_imageForDynamicControlBorderColor, ImageForDynamicControlBorderThickness))
 				{
 					//draw the border
-					g.DrawRectangle(p, new Rectangle(new Point(), imageSize));
+					g.DrawRectangle(borderPen, new Rectangle(new Point(), imageSize));
 				}
 
 				//draw the text
