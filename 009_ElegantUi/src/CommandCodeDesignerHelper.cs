@@ -256,11 +256,20 @@ namespace Elegant.Ui
                 return;
             }
 
+            // gets the code class that contains current commands.
+            CodeClass commandsClass = FindCommandsClass(project);
+
+            // fills the same as commands information for each command from code.
+            List<CommandInfo> infos = commandsClass == null ? new List<CommandInfo>() : GetCommandsFromCode(commandsClass);
+            // A class that could not be read leaves the registered commands as they are.
+            if (infos == null)
+            {
+                return;
+            }
+
             // unregisters the current commands that will be processed with the new code.
             CommandManager.UnregisterAllCommands();
 
-            // gets the code class that contains current commands.
-            CodeClass commandsClass = FindCommandsClass(project);
             // Commands were unregistered above, so when no class or no commands are found, the
             // manager is not refilled.
             if (commandsClass == null)
@@ -268,8 +277,6 @@ namespace Elegant.Ui
                 return;
             }
 
-            // fills the same as commands information for each command from code.
-            List<CommandInfo> infos = GetCommandsFromCode(commandsClass);
             if (infos.Count == 0)
             {
                 return;
@@ -318,6 +325,10 @@ namespace Elegant.Ui
 
             // fills the same as commands information for each command from code.
             List<CommandInfo> infos = GetCommandsFromCode(commandsClass);
+            if (infos == null)
+            {
+                return;
+            }
 
             // reflect changes to code.
             AddNewCommandsToCode(commandsClass, infos);
@@ -597,12 +608,14 @@ namespace Elegant.Ui
             }
             catch (Exception ex)
             {
-                // On failure the domain is unloaded and an empty list is returned, which callers
-                // treat like a class with no commands.
-                AppDomain.Unload(appDomain);
-
+                // On failure null is returned, and callers then leave commands and code as they
+                // are.
                 MessageBox.Show("An error occured when loading the designer: " + ex.Message, CommandEditorTitle);
-                return new List<CommandInfo>();
+                return null;
+            }
+            finally
+            {
+                AppDomain.Unload(appDomain);
             }
         }
 
@@ -885,7 +898,11 @@ namespace Elegant.Ui
                         // domain, where FillCommandInfoObjects looks for it.
                         CompilerParameters parameters = new CompilerParameters(new string[] { typeof(CommandManager).Assembly.Location });
                         parameters.GenerateInMemory = true;
-                        provider.CompileAssemblyFromFile(parameters, commandsClassPath);
+                        CompilerResults results = provider.CompileAssemblyFromFile(parameters, commandsClassPath);
+                        if (results.Errors.HasErrors)
+                        {
+                            throw new ApplicationException(results.Errors[0].ToString());
+                        }
 
                         return FillCommandInfoObjects();
                     }

@@ -150,6 +150,22 @@ namespace Elegant.Ui.Tests
 			Assert.Contains("public static Elegant.Ui.Command Print = new Elegant.Ui.Command(\"Print\");", text);
 			Assert.DoesNotContain("Open", text);
 			Designer(folder, form => Assert.Equal(new[] { "Print", "Save" }, Listed(form).OrderBy(n => n)));
+
+			// A file that does not compile is reported, and neither the listed commands nor the file change.
+			string broken = text.Replace("new Elegant.Ui.Command(\"Save\")", "new Elegant.Ui.Comand(\"Save\")");
+			File.WriteAllText(Path.Combine(folder, "ApplicationCommands.cs"), broken);
+			int told = 0;
+			string[] listed = null;
+			Answer(f => f.GetType().Name == "MessageBoxForm", box => { told++; box.Close(); });
+			Designer(folder, form =>
+			{
+				listed = Listed(form);
+				Answer(f => f.GetType().Name == "MessageBoxForm", box => { told++; box.Close(); });
+				Ok(form);
+			});
+			Assert.Equal(new[] { "Print", "Save" }, listed.OrderBy(n => n));
+			Assert.Equal(2, told);
+			Assert.Equal(broken, File.ReadAllText(Path.Combine(folder, "ApplicationCommands.cs")));
 		}
 
 		[Fact]
