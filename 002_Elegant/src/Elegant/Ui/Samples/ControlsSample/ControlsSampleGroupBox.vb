@@ -24,7 +24,7 @@ Namespace Elegant.Ui.Samples.ControlsSample
         Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
             Get
                 Dim p As System.Windows.Forms.CreateParams = MyBase.CreateParams
-                p.Style = p.Style Or &H4000000 Or &H4000000
+                p.Style = p.Style Or &H4000000 Or &H2000000
                 Return p
             End Get
         End Property
