@@ -169,11 +169,11 @@ namespace Elegant.Ui
             }
 
             // for each project items we try to find a code element with specified element type and full name.
-            foreach (ProjectItem obj in projectItems)
+            foreach (ProjectItem projectItem in projectItems)
             {
                 // The search is depth first: a file's own code model is searched before its nested
                 // items, and the first match ends the search.
-                FileCodeModel codeModel = obj.FileCodeModel;
+                FileCodeModel codeModel = projectItem.FileCodeModel;
                 if (codeModel != null)
                 {
                     CodeElement element = SearchForCodeElement(codeModel.CodeElements, elementType, fullName);
@@ -183,7 +183,7 @@ namespace Elegant.Ui
                     }
                 }
 
-                CodeElement codeElement = SearchForCodeElement(obj.ProjectItems, elementType, fullName);
+                CodeElement codeElement = SearchForCodeElement(projectItem.ProjectItems, elementType, fullName);
                 if (codeElement != null)
                 {
                     return codeElement;
@@ -429,8 +429,8 @@ namespace Elegant.Ui
                 MessageBox.Show("Cannot create a file with the name: " + commandsClassPath + "\nReason: " + ex.Message, CommandEditorTitle);
             }
 
-            ProjectItem item1 = project.ProjectItems.AddFromFile(commandsClassPath);
-            if (item1 == null)
+            ProjectItem commandsFileItem = project.ProjectItems.AddFromFile(commandsClassPath);
+            if (commandsFileItem == null)
             {
                 throw new ApplicationException("Cannot add the file to the project.");
             }
@@ -442,7 +442,7 @@ namespace Elegant.Ui
             string defaultNamespace = GetDefaultNameSpaceName(project);
             if (!string.IsNullOrEmpty(defaultNamespace))
             {
-                EnvDTE.CodeNamespace codeNamespace = item1.FileCodeModel.AddNamespace(defaultNamespace, 0);
+                EnvDTE.CodeNamespace codeNamespace = commandsFileItem.FileCodeModel.AddNamespace(defaultNamespace, 0);
 
                 // The class goes inside the project's default namespace when one is set, otherwise
                 // at the top level of the file.
@@ -454,7 +454,7 @@ namespace Elegant.Ui
             }
             else
             {
-                commandsClass = item1.FileCodeModel.AddClass(_CommandsClassName, 0, null, null, vsCMAccess.vsCMAccessPublic);
+                commandsClass = commandsFileItem.FileCodeModel.AddClass(_CommandsClassName, 0, null, null, vsCMAccess.vsCMAccessPublic);
                 commandsClassFullName = _CommandsClassName;
 
                 // the assembly attribute is inserted before the class.

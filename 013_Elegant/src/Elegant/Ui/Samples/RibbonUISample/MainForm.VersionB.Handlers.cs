@@ -389,12 +389,12 @@ namespace Elegant.Ui.Samples.RibbonUISample
         // Margins drop down button shows the image scaled to 32x32
         if (dropDown == PrintMarginsDropDown)
         {
-          Bitmap bmp2 = new Bitmap(32, 32);
-          using (Graphics g = Graphics.FromImage(bmp2))
+          Bitmap scaledImage = new Bitmap(32, 32);
+          using (Graphics g = Graphics.FromImage(scaledImage))
           {
-            g.DrawImage(image, new Rectangle(new Point(0, 0), bmp2.Size));
+            g.DrawImage(image, new Rectangle(new Point(0, 0), scaledImage.Size));
 
-            image = bmp2;
+            image = scaledImage;
           }
         }
 
