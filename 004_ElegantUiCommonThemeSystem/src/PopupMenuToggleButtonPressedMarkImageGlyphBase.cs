@@ -110,7 +110,7 @@ namespace Elegant.Ui.Common.Theme.System {
                             WinApi.DeleteDC(bitmapHdc);
                         }
                     } finally {
-                        WinApi.DeleteDC(screenHdc);
+                        WinApi.ReleaseDC(IntPtr.Zero, screenHdc);
                     }
                 }
 

@@ -157,6 +157,11 @@ namespace Elegant.Ui
 			return true;
 		}
 
+		public static int ReleaseDC(IntPtr hwnd, IntPtr hdc)
+		{
+			return 1;
+		}
+
 		public static bool BitBlt(IntPtr hdcDest, int x, int y, int width, int height, IntPtr hdcSource, int sourceX, int sourceY, int rop)
 		{
 			return true;
